@@ -1,0 +1,269 @@
+using System;
+using System.Data;
+using VistaDB;
+using VistaDB.Provider;
+
+
+
+namespace PrilaNia
+{
+	public class csData
+	{
+		
+		
+		private string sSQLPass="";
+		/// <summary>
+		/// No method here resets this; it only changes on failure, so callers clear it before a
+		/// call.
+		/// </summary>
+		private string sErrorReturn="";
+		private string sDataBaseName="PrilaNia.vdb3";
+		private string sConnVistaDB="Data Source = C:\\BackInfo\\Dealership Director USE ME\\Bin\\Data\\" ;
+		private string sSQL;
+		
+		//SQL properties
+		VistaDBConnection oConn=new VistaDBConnection();
+		private DataTable dtDataOut;
+		private VistaDBCommand cmd;
+		private Int32 iInsertID;
+
+		public Int32 InsertID
+		{
+			get{return iInsertID;}
+		}
+
+		public string SQLPass
+		{
+			get{return sSQLPass;}
+			set{sSQLPass = value;}
+		}
+
+		public string ErrorReturn
+		{
+			get{return sErrorReturn;}
+			set{sErrorReturn = value;}
+		}
+
+		public string ConnVistaDB
+		{
+			get{return sConnVistaDB;}
+			set{sConnVistaDB = value;}
+		}
+
+		public string DatabaseName
+		{
+			get{return sDataBaseName;}
+			set{sDataBaseName = value;}
+		}
+
+		public DataTable DataOut
+		{
+			get{return dtDataOut;}
+			set{dtDataOut = value;}
+		}
+
+		public string SQL
+		{
+			get{return sSQL;}
+			set{sSQL = value;}
+		}
+
+		
+		
+
+		public void FillDataTableVistaDB()
+		{
+			try
+			{
+				//
+                // fill a dateset with the SQL string.
+                //
+                DataTable dtOrders = new DataTable( "FillDate" );
+				VistaDBConnection oConn = new VistaDBConnection();
+					sConnVistaDB = sConnVistaDB + sDataBaseName;
+                oConn.ConnectionString = sConnVistaDB;
+			
+				
+				VistaDBDataAdapter oDataAdapter = new VistaDBDataAdapter();
+				
+				oDataAdapter.SelectCommand = new VistaDBCommand(sSQL, oConn);
+				
+                // Fill opens and closes the unopened connection itself.
+                oDataAdapter.Fill( dtOrders );
+
+				dtDataOut = dtOrders;
+			
+				oDataAdapter = null;
+			
+                oConn = null;
+			}
+			catch(Exception Ex)
+			{
+				// On failure DataOut keeps whatever it held before.
+				sErrorReturn = Ex.Message;
+				Ex=null;
+			}
+		}
+
+
+
+		public void UpdateDataVistaDB()
+		{
+			try
+			{
+                
+				sConnVistaDB = sConnVistaDB + sDataBaseName;
+				oConn.ConnectionString = sConnVistaDB;
+				VistaDBCommand cmd;
+				cmd = new VistaDBCommand( "", oConn );
+
+				sSQL.Replace("''","NULL");
+
+				cmd.Connection.Open();
+				cmd.CommandText = sSQL;
+
+				cmd.ExecuteNonQuery();
+			
+				cmd.Connection.Close();
+			
+				cmd = null;
+
+				oConn = null;
+			}
+			catch(Exception Ex)
+			{
+				sErrorReturn = Ex.Message;
+				Ex=null;
+			}
+		}
+
+		/// <summary>
+		/// Starts a stored-procedure call and opens the connection. The command is kept in a field
+		/// so the SetParameter methods and ExecuteSQL can use it.
+		/// </summary>
+		public void SetCommand(string sProcedure)
+		{
+			try
+			{
+				sConnVistaDB = sConnVistaDB + sDataBaseName;
+				oConn.ConnectionString = sConnVistaDB;
+				cmd = new VistaDBCommand(sProcedure, oConn);
+				cmd.Connection.Open();
+				cmd.CommandType = CommandType.StoredProcedure;
+
+				// Added before any caller parameters; ExecuteSQL looks it up by this name.
+				VistaDBParameter returnValue = cmd.Parameters.Add("RETURN_VALUE", VistaDBType.Int);
+				returnValue.Direction = ParameterDirection.ReturnValue;
+			}
+			catch(Exception Ex)
+			{
+				sErrorReturn = Ex.Message;
+				Ex=null;
+			}
+		}
+
+		/// <summary>
+		/// Needs SetCommand first; otherwise cmd is null and the exception text goes to
+		/// ErrorReturn.
+		/// </summary>
+		public void SetParameterVarChar(string sParameter,string oValue)
+		{
+			try
+			{
+				cmd.Parameters.Add(sParameter, (object)SqlDbType.VarChar).Value = oValue;
+			}
+			catch(Exception Ex)
+			{
+				sErrorReturn = Ex.Message;
+				Ex=null;
+			}
+		}
+
+		public void SetParameterInt(string sParameter,Int32 oValue)
+
+		{
+			try
+			{
+				cmd.Parameters.Add(sParameter, (object)SqlDbType.Int).Value = oValue;
+			}
+			catch(Exception Ex)
+			{
+				sErrorReturn = Ex.Message;
+				Ex=null;
+			}
+		}
+
+		public void SetParameterImage(string sParameter,ref Byte[] oValue)
+		{
+			try
+			{
+				cmd.Parameters.Add( sParameter, (object)SqlDbType.Image ).Value = oValue;
+			}
+			catch(Exception Ex)
+			{
+				sErrorReturn = Ex.Message;
+				Ex=null;
+			}
+		}
+
+		public void ExecuteSQL()
+		{
+			try
+			{
+				cmd.ExecuteNonQuery();
+				// The procedure's RETURN_VALUE, registered in SetCommand, is read here as the new
+				// identity. The call order is SetCommand, then the SetParameter methods, then
+				// this.
+				iInsertID = (Int32)cmd.Parameters["RETURN_VALUE"].Value;
+			
+				oConn=null; 
+				cmd = null;
+			}
+			catch(Exception Ex)
+			{
+				sErrorReturn = Ex.Message;
+				Ex=null;
+			}
+		}
+
+		public void InsertDataVistaDB()
+		{
+			try
+			{
+                
+				
+				sConnVistaDB = sConnVistaDB + sDataBaseName;
+				oConn.ConnectionString = sConnVistaDB;
+				VistaDBCommand cmd;
+
+				DataTable dtOrders = new DataTable( "FillDate" );
+				cmd = new VistaDBCommand( "", oConn );
+
+				sSQL.Replace("''","NULL");
+
+				cmd.Connection.Open();
+				cmd.CommandText = sSQL;
+
+				cmd.ExecuteNonQuery();
+
+				// Runs on the same open connection right after the insert, so the identity belongs
+				// to this session. DataOut receives it as a one-row table.
+				VistaDBDataAdapter oDataAdapter = new VistaDBDataAdapter("SELECT @@IDENTITY", oConn);
+
+				oDataAdapter.Fill( dtOrders );
+						
+				dtDataOut = dtOrders;
+
+				cmd = null;
+
+				oConn = null;
+			}
+			catch(Exception Ex)
+			{
+				sErrorReturn = Ex.Message;
+				Ex=null;
+			}
+		}
+
+	}
+}

@@ -1,0 +1,311 @@
+using System;
+using System.Data;
+using System.Data.SqlClient;
+
+namespace CalvaLia
+{
+	/// <summary>
+	/// One late fee charged to an account, plus the sum of all fees for that account. These calls
+	/// set no database name, so they use the connection's default.
+	/// </summary>
+	public class csFees
+	{
+		System.Data.DataTable dtDataOut;
+		private string sErrorReturn = "";
+		private long lAcctLateFeeID;
+		private long lAcctId;
+		/// <summary>
+		/// A new fee defaults to the moment the object was created. It is not refreshed when the
+		/// fee is saved.
+		/// </summary>
+		private DateTime dDTApplied = DateTime.Now;
+		private double dFeeAmount;
+
+		public System.Data.DataTable DataOut
+		{
+			get	{return dtDataOut;} 
+			set	{dtDataOut = value;}
+		}
+		public string ErrorReturn
+		{
+			get	{return sErrorReturn;} 
+			set	{sErrorReturn = value;}
+		}
+		public long AcctLateFeeID
+		{
+			get	{return lAcctLateFeeID;} 
+			set	{lAcctLateFeeID = value;}
+		}
+		public long AcctId
+		{
+			get	{return lAcctId;} 
+			set	{lAcctId = value;}
+		}
+		public DateTime DTApplied
+		{
+			get	{return dDTApplied;} 
+			set	{dDTApplied = value;}
+		}
+		public double FeeAmount
+		{
+			get	{return dFeeAmount;} 
+			set	{dFeeAmount = value;}
+		}
+
+		/// <summary>
+		/// Loads the fee with AcctLateFeeID. AcctLateFeeID itself is not read back from the row.
+		/// </summary>
+		public void SelectFees()
+		{
+			string strSQL = ReturnSelectSQL;
+
+			csGlobal oueGlobal = new csGlobal();
+			PrilaNia.csData oueData = new PrilaNia.csData();
+			System.Data.DataRow dr;
+
+			oueData.ConnVistaDB = oueGlobal.Conn.ToString();
+
+			oueData.SQL = strSQL;
+			oueData.FillDataTableVistaDB();
+
+			// A failed read is not copied into ErrorReturn, so the caller only sees unchanged
+			// values.
+			if (oueData.ErrorReturn == "")
+			{
+				dtDataOut = oueData.DataOut;
+				if (dtDataOut.Rows.Count != 0)
+				{
+					dr = dtDataOut.Rows[0];
+						
+					if (dr["AcctId"].ToString() != "")
+					{lAcctId = Convert.ToInt64(dr["AcctId"].ToString());}
+					if (dr["DTApplied"].ToString() != "")
+					{dDTApplied = Convert.ToDateTime(dr["DTApplied"].ToString());}
+					if (dr["FeeAmount"].ToString() != "")
+					{dFeeAmount = Convert.ToDouble(dr["FeeAmount"].ToString());}
+				}
+			}
+
+			oueData = null;
+		}
+
+		/// <summary>
+		/// Returns display-ready columns for every fee on AcctId in DataOut. Errors are not
+		/// reported.
+		/// </summary>
+		public void SelectAllFess()
+		{
+			string strSQL = ReturnSelectAllSQL;
+
+			csGlobal oueGlobal = new csGlobal();
+			PrilaNia.csData oueData = new PrilaNia.csData();
+
+			oueData.ConnVistaDB = oueGlobal.Conn.ToString();
+
+			oueData.SQL = strSQL;
+			oueData.FillDataTableVistaDB();
+
+			if (oueData.ErrorReturn == "")
+			{
+				dtDataOut = oueData.DataOut;
+			}
+			oueData = null;
+		}
+
+		public void UpdateFee ()
+		{           
+			string strSQL = ReturnUpdateSQL;
+
+			csGlobal oueGlobal = new csGlobal();
+			PrilaNia.csData oueData = new PrilaNia.csData();
+			
+			oueData.ConnVistaDB = oueGlobal.Conn.ToString();
+			
+			oueData.SQL = strSQL;
+
+			oueData.UpdateDataVistaDB();
+  
+			if (oueData.ErrorReturn != "")
+			{
+			    ErrorReturn = oueData.ErrorReturn;
+			}
+			
+			oueData = null;
+	        
+		}
+
+		/// <summary>
+		/// Inserts the current fee and then takes the new key from column 0 of the last returned
+		/// row.
+		/// </summary>
+		public void InserFee()
+		{
+			string strSQL = ReturnInsertSQL;
+
+			csGlobal oueGlobal = new csGlobal();
+			PrilaNia.csData oueData = new PrilaNia.csData();
+			System.Data.DataRow dr;
+
+			oueData.ConnVistaDB = oueGlobal.Conn.ToString();
+			
+			oueData.SQL = strSQL;
+			oueData.InsertDataVistaDB();
+
+			if (oueData.ErrorReturn != "")
+			{
+				ErrorReturn = oueData.ErrorReturn;
+			}
+			else
+			{
+				this.dtDataOut = oueData.DataOut;
+							
+				if (dtDataOut.Rows.Count != 0)
+				{
+					dr = dtDataOut.Rows[dtDataOut.Rows.Count - 1];
+					lAcctLateFeeID = Convert.ToInt64(dr[0].ToString());
+				}
+			}
+
+			oueData = null;
+		}
+
+		public void DeleteFee()
+		{
+			string strSQL = ReturnDeleteSQL;
+
+			csGlobal oueGlobal = new csGlobal();
+			PrilaNia.csData oueData = new PrilaNia.csData();
+			
+			oueData.ConnVistaDB = oueGlobal.Conn.ToString();
+			
+			oueData.SQL = strSQL;
+			oueData.UpdateDataVistaDB();
+
+			if (oueData.ErrorReturn != "")
+			{
+				ErrorReturn = oueData.ErrorReturn;
+			}
+			oueData = null;
+		}
+
+		private string ReturnSelectSQL
+		{
+			get
+			{
+				string strSQL = "";
+				strSQL += "SELECT ";
+				strSQL += "AcctLateFeeID ";
+				strSQL += ", AcctId ";
+				strSQL += ", DTApplied ";
+				strSQL += ", FeeAmount ";
+				strSQL += "FROM tblAcctLateFees ";
+				strSQL += "WHERE AcctLateFeeID = " + lAcctLateFeeID.ToString();
+				return strSQL;
+			}
+		}
+
+		private string ReturnSelectAllSQL
+		{
+			get
+			{
+				string sSQL = "";
+				sSQL += "SELECT ";
+				sSQL += "AcctLateFeeID ";
+				// The aliases are column headers for display. Code reading DataOut from
+				// SelectAllFess has to use these names.
+				sSQL += ", DTApplied as [Date Applied]";
+				sSQL += ", FeeAmount as [Late Fee Amount]";
+				// The alias above ends with no space, so this leading space keeps FROM separate
+				// from it.
+				sSQL += "FROM tblAcctLateFees ";
+				sSQL += "WHERE AcctId = " + lAcctId.ToString();
+				return sSQL;
+			}
+		}
+
+		private string ReturnUpdateSQL
+		{
+			get
+			{
+				string sSQL = "";
+				sSQL += "Update tblAcctLateFees ";
+				sSQL += "Set ";
+				sSQL += "AcctID = " + lAcctId;
+				// The date is written with the current culture's default format, so the database
+				// has to parse that same format.
+				sSQL += ", DTApplied = '" + dDTApplied + "' ";
+				// The double also uses the current culture, so a comma decimal separator such as
+				// 12,5 would break the SQL.
+				sSQL += ", FeeAmount = " + dFeeAmount  ;
+				sSQL += " Where AcctLateFeeID = " + lAcctLateFeeID;
+				return sSQL;
+			}
+		}
+
+		private string ReturnInsertSQL
+		{
+			get
+			{
+				string sSQL = "";
+				sSQL += "Insert Into tblAcctLateFees ";
+				sSQL += "(";
+				sSQL += "AcctID ";
+				sSQL += ", DTApplied";
+				sSQL += ", FeeAmount";
+				sSQL += ") Values (";
+				sSQL += " " + lAcctId;
+				sSQL += ", '" + dDTApplied + "' ";
+				sSQL += ", " + dFeeAmount ;
+				sSQL += ")";
+				return sSQL;
+			}
+		}
+
+		private string ReturnDeleteSQL
+		{
+			get
+			{
+				string sSQL = "";
+				sSQL += "Delete ";
+				sSQL += "From tblAcctLateFees ";
+				sSQL += "Where AcctLateFeeID = " + lAcctLateFeeID.ToString();
+				return sSQL;
+			}
+		}
+
+		/// <summary>
+		/// Runs a query every time it is read. With no fees, SUM returns NULL, which gives "" and
+		/// leaves the total at 0.
+		/// </summary>
+		public double GetFeesTotal
+		{
+			get
+			{
+				double dLateFeesTotal = 0;
+				string strSQL = "Select Sum(FeeAmount) From tblAcctLateFees Where AcctID = " + lAcctId.ToString();
+				csGlobal oueGlobal = new csGlobal();
+				PrilaNia.csData oueData = new PrilaNia.csData();
+				System.Data.DataRow dr;
+				
+				oueData.ConnVistaDB = oueGlobal.Conn.ToString();
+				
+				oueData.SQL = strSQL;
+				oueData.FillDataTableVistaDB();
+
+				// Errors are not reported; a failed query also gives 0.
+				if (oueData.ErrorReturn == "")
+				{
+					if (oueData.DataOut.Rows.Count != 0)
+					{
+						dr = oueData.DataOut.Rows[0];
+						
+						if (dr[0].ToString() != "")
+						{dLateFeesTotal = Convert.ToDouble(dr[0].ToString());}
+					}
+				}
+
+				return dLateFeesTotal;
+			}
+		}
+	}
+}

@@ -1,0 +1,1067 @@
+using System;
+using System.Data;
+
+namespace CalvaLia
+{
+	/// <summary>
+	/// One reconditioning supplier row in tblListReconSupplier. Load it by setting ReconSupID and
+	/// calling SelectListReconSupplier; the properties then feed Update, Insert and Delete.
+	/// </summary>
+	public class csListReconSupplier
+	{
+		#region variables
+				
+	private    string  sErrorReturn = "";
+	private    long  lReconSupID = 0;
+	private    string  sPaytermsID = "";
+	private    long  lAcctID = 0;
+	private    string  sLookupCode = "";
+	private    string  sCompanyName = "";
+	private    string  sFirstName = "";
+	private    string  sLastName = "";
+	private    string  sAddress = "";
+	private    string  sCity = "";
+	private    string  sState = "";
+	private    string  sZip = "";
+	private    string  sPhone = "";
+	private    string  sFax = "";
+	private    string  semail = "";
+	private    string  sWebSite = "";
+	private    DateTime  dDateStarted = DateTime.Today;
+	private    long  lFedTaxNo = 0;
+	private    long  lStateTaxNo = 0;
+	private    DateTime  dLastCrg = DateTime.Today;
+	private    double  dAmtLastCrg = 0;
+	private    DateTime  dLastPayment = DateTime.Today;
+	private    double  dAmtLastPayment = 0;
+	private    double  dCreditLimit = 0;
+	private    string  sComments = "";
+	private DataTable dtDataOut;
+
+		#endregion
+
+		#region Properties
+
+		public DataTable DataOut
+		{
+			get
+			{
+				return dtDataOut;
+			}
+			set
+			{
+				dtDataOut = value;
+			}
+		}
+		public string ErrorReturn
+		{
+			get
+			{
+				return sErrorReturn;
+			}
+			set
+			{
+				sErrorReturn = value;
+			}
+		}
+
+	
+	public long ReconSupID
+	{
+		get
+		{
+			return lReconSupID;
+		}
+		set
+		{
+			lReconSupID = value;
+		}
+	}
+
+	public string PaytermsID
+	{
+		get
+		{
+			return sPaytermsID;
+		}
+		set
+		{
+			sPaytermsID = value;
+		}
+	}
+
+	public long AcctID
+	{
+		get
+		{
+			return lAcctID;
+		}
+		set
+		{
+			lAcctID = value;
+		}
+	}
+
+	public string LookupCode
+	{
+		get
+		{
+			return sLookupCode;
+		}
+		set
+		{
+			sLookupCode = value;
+		}
+	}
+
+	public string CompanyName
+	{
+		get
+		{
+			return sCompanyName;
+		}
+		set
+		{
+			sCompanyName = value;
+		}
+	}
+
+	public string FirstName
+	{
+		get
+		{
+			return sFirstName;
+		}
+		set
+		{
+			sFirstName = value;
+		}
+	}
+
+	public string LastName
+	{
+		get
+		{
+			return sLastName;
+		}
+		set
+		{
+			sLastName = value;
+		}
+	}
+
+	public string Address
+	{
+		get
+		{
+			return sAddress;
+		}
+		set
+		{
+			sAddress = value;
+		}
+	}
+
+	public string City
+	{
+		get
+		{
+			return sCity;
+		}
+		set
+		{
+			sCity = value;
+		}
+	}
+
+	public string State
+	{
+		get
+		{
+			return sState;
+		}
+		set
+		{
+			sState = value;
+		}
+	}
+
+	public string Zip
+	{
+		get
+		{
+			return sZip;
+		}
+		set
+		{
+			sZip = value;
+		}
+	}
+
+	public string Phone
+	{
+		get
+		{
+			return sPhone;
+		}
+		set
+		{
+			sPhone = value;
+		}
+	}
+
+	public string Fax
+	{
+		get
+		{
+			return sFax;
+		}
+		set
+		{
+			sFax = value;
+		}
+	}
+
+	public string email
+	{
+		get
+		{
+			return semail;
+		}
+		set
+		{
+			semail = value;
+		}
+	}
+
+	public string WebSite
+	{
+		get
+		{
+			return sWebSite;
+		}
+		set
+		{
+			sWebSite = value;
+		}
+	}
+
+	public DateTime DateStarted
+	{
+		get
+		{
+			return dDateStarted;
+		}
+		set
+		{
+			dDateStarted = value;
+		}
+	}
+
+	public long FedTaxNo
+	{
+		get
+		{
+			return lFedTaxNo;
+		}
+		set
+		{
+			lFedTaxNo = value;
+		}
+	}
+
+	public long StateTaxNo
+	{
+		get
+		{
+			return lStateTaxNo;
+		}
+		set
+		{
+			lStateTaxNo = value;
+		}
+	}
+
+	public DateTime LastCrg
+	{
+		get
+		{
+			return dLastCrg;
+		}
+		set
+		{
+			dLastCrg = value;
+		}
+	}
+
+	public double AmtLastCrg
+	{
+		get
+		{
+			return dAmtLastCrg;
+		}
+		set
+		{
+			dAmtLastCrg = value;
+		}
+	}
+
+	public DateTime LastPayment
+	{
+		get
+		{
+			return dLastPayment;
+		}
+		set
+		{
+			dLastPayment = value;
+		}
+	}
+
+	public double AmtLastPayment
+	{
+		get
+		{
+			return dAmtLastPayment;
+		}
+		set
+		{
+			dAmtLastPayment = value;
+		}
+	}
+
+	public double CreditLimit
+	{
+		get
+		{
+			return dCreditLimit;
+		}
+		set
+		{
+			dCreditLimit = value;
+		}
+	}
+
+	public string Comments
+	{
+		get
+		{
+			return sComments;
+		}
+		set
+		{
+			sComments = value;
+		}
+	}
+
+		#endregion
+
+		#region Return SQL
+
+		/// <summary>
+		/// Doubles single quotes so text can sit inside a '...' literal, e.g. Joe's becomes Joe''s.
+		/// Null becomes an empty literal instead of throwing.
+		/// </summary>
+		private static string EscapeSqlText(string value)
+		{
+			if (value == null)
+			{
+				return "";
+			}
+			return value.Replace("'", "''");
+		}
+
+		private string ReturnSelectListReconSupplierSQL
+		{
+			get
+			{
+			
+				string DDlsSQL = "";
+				
+				DDlsSQL = DDlsSQL + "SELECT ";
+				DDlsSQL = DDlsSQL + "ReconSupID ";
+				DDlsSQL = DDlsSQL + ",PaytermsID ";
+				DDlsSQL = DDlsSQL + ",AcctID ";
+				DDlsSQL = DDlsSQL + ",LookupCode ";
+				DDlsSQL = DDlsSQL + ",CompanyName ";
+				DDlsSQL = DDlsSQL + ",FirstName ";
+				DDlsSQL = DDlsSQL + ",LastName ";
+				DDlsSQL = DDlsSQL + ",Address ";
+				DDlsSQL = DDlsSQL + ",City ";
+				DDlsSQL = DDlsSQL + ",State ";
+				DDlsSQL = DDlsSQL + ",Zip ";
+				DDlsSQL = DDlsSQL + ",Phone ";
+				DDlsSQL = DDlsSQL + ",Fax ";
+				DDlsSQL = DDlsSQL + ",email ";
+				DDlsSQL = DDlsSQL + ",WebSite ";
+				DDlsSQL = DDlsSQL + ",DateStarted ";
+				DDlsSQL = DDlsSQL + ",FedTaxNo ";
+				DDlsSQL = DDlsSQL + ",StateTaxNo ";
+				DDlsSQL = DDlsSQL + ",LastCrg ";
+				DDlsSQL = DDlsSQL + ",AmtLastCrg ";
+				DDlsSQL = DDlsSQL + ",LastPayment ";
+				DDlsSQL = DDlsSQL + ",AmtLastPayment ";
+				DDlsSQL = DDlsSQL + ",CreditLimit ";
+				DDlsSQL = DDlsSQL + ",Comments ";
+				DDlsSQL = DDlsSQL + "FROM tblListReconSupplier ";
+				// The long is concatenated straight in, so an unset ID of 0 selects whatever row
+				// has ID 0, usually none.
+				DDlsSQL = DDlsSQL + "WHERE ReconSupID = " + lReconSupID ;
+				return DDlsSQL;
+			}
+		}
+
+		private string ReturnSelectALLListReconSupplierSQL
+		{
+			get
+			{
+
+				string DDlsSQL = "";
+				
+				DDlsSQL = DDlsSQL + "SELECT ";
+				DDlsSQL = DDlsSQL + "ReconSupID ";
+				DDlsSQL = DDlsSQL + ",PaytermsID ";
+				DDlsSQL = DDlsSQL + ",AcctID ";
+				DDlsSQL = DDlsSQL + ",LookupCode ";
+				DDlsSQL = DDlsSQL + ",CompanyName ";
+				DDlsSQL = DDlsSQL + ",FirstName ";
+				DDlsSQL = DDlsSQL + ",LastName ";
+				DDlsSQL = DDlsSQL + ",Address ";
+				DDlsSQL = DDlsSQL + ",City ";
+				DDlsSQL = DDlsSQL + ",State ";
+				DDlsSQL = DDlsSQL + ",Zip ";
+				DDlsSQL = DDlsSQL + ",Phone ";
+				DDlsSQL = DDlsSQL + ",Fax ";
+				DDlsSQL = DDlsSQL + ",email ";
+				DDlsSQL = DDlsSQL + ",WebSite ";
+				DDlsSQL = DDlsSQL + ",DateStarted ";
+				DDlsSQL = DDlsSQL + ",FedTaxNo ";
+				DDlsSQL = DDlsSQL + ",StateTaxNo ";
+				DDlsSQL = DDlsSQL + ",LastCrg ";
+				DDlsSQL = DDlsSQL + ",AmtLastCrg ";
+				DDlsSQL = DDlsSQL + ",LastPayment ";
+				DDlsSQL = DDlsSQL + ",AmtLastPayment ";
+				DDlsSQL = DDlsSQL + ",CreditLimit ";
+				DDlsSQL = DDlsSQL + ",Comments ";
+				DDlsSQL = DDlsSQL + "FROM tblListReconSupplier ";
+				return DDlsSQL;
+			}
+		}
+
+		private string ReturnUpdateListReconSupplierSQL
+		{
+			get
+			{
+			
+				string DDlsSQL = "";
+				
+				DDlsSQL = DDlsSQL + "Update ";
+				DDlsSQL = DDlsSQL + "tblListReconSupplier ";
+				DDlsSQL = DDlsSQL + "Set ";
+				DDlsSQL = DDlsSQL + "PaytermsID = '" + EscapeSqlText(sPaytermsID) + "' ";
+				DDlsSQL = DDlsSQL + ", AcctID = " + lAcctID ;
+				DDlsSQL = DDlsSQL + ", LookupCode = '" + EscapeSqlText(sLookupCode) + "'";
+				DDlsSQL = DDlsSQL + ", CompanyName = '" + EscapeSqlText(sCompanyName) + "'";
+				DDlsSQL = DDlsSQL + ", FirstName = '" + EscapeSqlText(sFirstName) + "'";
+				DDlsSQL = DDlsSQL + ", LastName = '" + EscapeSqlText(sLastName) + "'";
+				DDlsSQL = DDlsSQL + ", Address = '" + EscapeSqlText(sAddress) + "'";
+				DDlsSQL = DDlsSQL + ", City = '" + EscapeSqlText(sCity) + "'";
+				DDlsSQL = DDlsSQL + ", State = '" + EscapeSqlText(sState) + "'";
+				DDlsSQL = DDlsSQL + ", Zip = '" + EscapeSqlText(sZip) + "'";
+				DDlsSQL = DDlsSQL + ", Phone = '" + EscapeSqlText(sPhone) + "'";
+				DDlsSQL = DDlsSQL + ", Fax = '" + EscapeSqlText(sFax) + "'";
+				DDlsSQL = DDlsSQL + ", email = '" + EscapeSqlText(semail) + "'";
+				DDlsSQL = DDlsSQL + ", WebSite = '" + EscapeSqlText(sWebSite) + "'";
+				// DateTime and double values are formatted with the current culture here, so the
+				// SQL text for dates and amounts depends on the machine's regional settings, e.g.
+				// a decimal comma in 12,5.
+				DDlsSQL = DDlsSQL + ", DateStarted = '" + dDateStarted + "'";
+				DDlsSQL = DDlsSQL + ", FedTaxNo = " + lFedTaxNo ;
+				DDlsSQL = DDlsSQL + ", StateTaxNo = " + lStateTaxNo ;
+				DDlsSQL = DDlsSQL + ", LastCrg = '" + dLastCrg + "'";
+				DDlsSQL = DDlsSQL + ", AmtLastCrg = " + dAmtLastCrg ;
+				DDlsSQL = DDlsSQL + ", LastPayment = '" + dLastPayment + "'";
+				DDlsSQL = DDlsSQL + ", AmtLastPayment = " + dAmtLastPayment ;
+				DDlsSQL = DDlsSQL + ", CreditLimit = " + dCreditLimit ;
+				DDlsSQL = DDlsSQL + ", Comments = '" + EscapeSqlText(sComments) + "'";
+				// Without this WHERE every supplier row would be overwritten; ReconSupID must be
+				// set to the target row before calling.
+				DDlsSQL = DDlsSQL + " WHERE ReconSupID = " + lReconSupID ;
+				return DDlsSQL;
+			}
+		}
+
+		/// <summary>
+		/// Column list and value list must stay in the same order; adding a field means adding it
+		/// at the same position in both. ReconSupID is left out so the database assigns it.
+		/// </summary>
+		private string ReturnInsertListReconSupplierSQL
+		{
+			get
+			{
+			
+				string DDlsSQL = "";
+				
+				DDlsSQL = DDlsSQL + "Insert Into ";
+				DDlsSQL = DDlsSQL + "tblListReconSupplier ";
+				DDlsSQL = DDlsSQL + "( ";
+				DDlsSQL = DDlsSQL + "PaytermsID ";
+				DDlsSQL = DDlsSQL + ",AcctID ";
+				DDlsSQL = DDlsSQL + ",LookupCode ";
+				DDlsSQL = DDlsSQL + ",CompanyName ";
+				DDlsSQL = DDlsSQL + ",FirstName ";
+				DDlsSQL = DDlsSQL + ",LastName ";
+				DDlsSQL = DDlsSQL + ",Address ";
+				DDlsSQL = DDlsSQL + ",City ";
+				DDlsSQL = DDlsSQL + ",State ";
+				DDlsSQL = DDlsSQL + ",Zip ";
+				DDlsSQL = DDlsSQL + ",Phone ";
+				DDlsSQL = DDlsSQL + ",Fax ";
+				DDlsSQL = DDlsSQL + ",email ";
+				DDlsSQL = DDlsSQL + ",WebSite ";
+				DDlsSQL = DDlsSQL + ",DateStarted ";
+				DDlsSQL = DDlsSQL + ",FedTaxNo ";
+				DDlsSQL = DDlsSQL + ",StateTaxNo ";
+				DDlsSQL = DDlsSQL + ",LastCrg ";
+				DDlsSQL = DDlsSQL + ",AmtLastCrg ";
+				DDlsSQL = DDlsSQL + ",LastPayment ";
+				DDlsSQL = DDlsSQL + ",AmtLastPayment ";
+				DDlsSQL = DDlsSQL + ",CreditLimit ";
+				DDlsSQL = DDlsSQL + ",Comments ";
+				DDlsSQL = DDlsSQL + ")  ";
+				DDlsSQL = DDlsSQL + "Values ";
+				DDlsSQL = DDlsSQL + "( ";
+				DDlsSQL = DDlsSQL + " '" + EscapeSqlText(sPaytermsID) +"' ";
+				DDlsSQL = DDlsSQL + ", " + lAcctID ;
+				DDlsSQL = DDlsSQL + ", '" + EscapeSqlText(sLookupCode) + "' ";
+				DDlsSQL = DDlsSQL + ", '" + EscapeSqlText(sCompanyName) + "' ";
+				DDlsSQL = DDlsSQL + ", '" + EscapeSqlText(sFirstName) + "' ";
+				DDlsSQL = DDlsSQL + ", '" + EscapeSqlText(sLastName) + "' ";
+				DDlsSQL = DDlsSQL + ", '" + EscapeSqlText(sAddress) + "' ";
+				DDlsSQL = DDlsSQL + ", '" + EscapeSqlText(sCity) + "' ";
+				DDlsSQL = DDlsSQL + ", '" + EscapeSqlText(sState) + "' ";
+				DDlsSQL = DDlsSQL + ", '" + EscapeSqlText(sZip) + "' ";
+				DDlsSQL = DDlsSQL + ", '" + EscapeSqlText(sPhone) + "' ";
+				DDlsSQL = DDlsSQL + ", '" + EscapeSqlText(sFax) + "' ";
+				DDlsSQL = DDlsSQL + ", '" + EscapeSqlText(semail) + "' ";
+				DDlsSQL = DDlsSQL + ", '" + EscapeSqlText(sWebSite) + "' ";
+				DDlsSQL = DDlsSQL + ", '" + dDateStarted + "' ";
+				DDlsSQL = DDlsSQL + ", " + lFedTaxNo ;
+				DDlsSQL = DDlsSQL + ", " + lStateTaxNo ;
+				DDlsSQL = DDlsSQL + ", '" + dLastCrg + "' ";
+				DDlsSQL = DDlsSQL + ", " + dAmtLastCrg ;
+				DDlsSQL = DDlsSQL + ", '" + dLastPayment + "' ";
+				DDlsSQL = DDlsSQL + ", " + dAmtLastPayment ;
+				DDlsSQL = DDlsSQL + ", " + dCreditLimit ;
+				DDlsSQL = DDlsSQL + ", '" + EscapeSqlText(sComments) + "' ";
+				DDlsSQL = DDlsSQL + ") ";
+				return DDlsSQL;
+			}
+		}
+
+		private string ReturnDeleteListReconSupplierSQL
+		{
+			get
+			{
+			
+				string DDlsSQL = "";
+				
+				DDlsSQL = DDlsSQL + "Delete ";
+				DDlsSQL = DDlsSQL + "FROM tblListReconSupplier ";
+				// Deletes only the row matching ReconSupID; with ID 0 typically nothing is removed
+				// and no error is reported.
+				DDlsSQL = DDlsSQL + "WHERE ReconSupID = " + lReconSupID ;
+				return DDlsSQL;
+			}
+		}
+		#endregion
+		#region Methods
+
+		/// <summary>
+		/// Fills the properties from the first row returned. A column that comes back empty or null
+		/// leaves the current property value in place, so stale values from an earlier load can
+		/// survive.
+		/// </summary>
+		public void SelectListReconSupplier()
+		{
+			string DDlsSQL = ReturnSelectListReconSupplierSQL;
+			DataRow retDataRow = null;
+			csGlobal oData = new csGlobal();
+			PrilaNia.csData oRead = new PrilaNia.csData();
+			oRead.ConnVistaDB = oData.Conn.ToString();
+			oRead.SQL = DDlsSQL;
+			oRead.FillDataTableVistaDB();
+			if (oRead.ErrorReturn == "")
+			{
+				dtDataOut = oRead.DataOut;
+				// Zero rows means no such ID; properties stay as they were and no error is raised.
+				if (dtDataOut.Rows.Count != 0)
+				{
+					retDataRow = dtDataOut.Rows[0];
+					if(retDataRow["ReconSupID"].ToString() != "")
+					{
+						ReconSupID = Convert.ToInt64(retDataRow["ReconSupID"].ToString());
+					}
+					if(retDataRow["PaytermsID"].ToString() != "")
+					{
+						PaytermsID = retDataRow["PaytermsID"].ToString();
+					}
+					if(retDataRow["AcctID"].ToString() != "")
+					{
+						AcctID = Convert.ToInt64(retDataRow["AcctID"].ToString());
+					}
+					if(retDataRow["LookupCode"].ToString() != "")
+					{
+						LookupCode = retDataRow["LookupCode"].ToString();
+					}
+					if(retDataRow["CompanyName"].ToString() != "")
+					{
+						CompanyName = retDataRow["CompanyName"].ToString();
+					}
+					if(retDataRow["FirstName"].ToString() != "")
+					{
+						FirstName = retDataRow["FirstName"].ToString();
+					}
+					if(retDataRow["LastName"].ToString() != "")
+					{
+						LastName = retDataRow["LastName"].ToString();
+					}
+					if(retDataRow["Address"].ToString() != "")
+					{
+						Address = retDataRow["Address"].ToString();
+					}
+					if(retDataRow["City"].ToString() != "")
+					{
+						City = retDataRow["City"].ToString();
+					}
+					if(retDataRow["State"].ToString() != "")
+					{
+						State = retDataRow["State"].ToString();
+					}
+					if(retDataRow["Zip"].ToString() != "")
+					{
+						Zip = retDataRow["Zip"].ToString();
+					}
+					if(retDataRow["Phone"].ToString() != "")
+					{
+						Phone = retDataRow["Phone"].ToString();
+					}
+					if(retDataRow["Fax"].ToString() != "")
+					{
+						Fax = retDataRow["Fax"].ToString();
+					}
+					if(retDataRow["email"].ToString() != "")
+					{
+						email = retDataRow["email"].ToString();
+					}
+					if(retDataRow["WebSite"].ToString() != "")
+					{
+						WebSite = retDataRow["WebSite"].ToString();
+					}
+					if(retDataRow["DateStarted"].ToString() != "")
+					{
+						DateStarted = Convert.ToDateTime(retDataRow["DateStarted"].ToString());
+					}
+					if(retDataRow["FedTaxNo"].ToString() != "")
+					{
+						FedTaxNo = Convert.ToInt64(retDataRow["FedTaxNo"].ToString());
+					}
+					if(retDataRow["StateTaxNo"].ToString() != "")
+					{
+						StateTaxNo = Convert.ToInt64(retDataRow["StateTaxNo"].ToString());
+					}
+					if(retDataRow["LastCrg"].ToString() != "")
+					{
+						LastCrg = Convert.ToDateTime(retDataRow["LastCrg"].ToString());
+					}
+					if(retDataRow["AmtLastCrg"].ToString() != "")
+					{
+						AmtLastCrg = Convert.ToDouble(retDataRow["AmtLastCrg"].ToString());
+					}
+					if(retDataRow["LastPayment"].ToString() != "")
+					{
+						LastPayment = Convert.ToDateTime(retDataRow["LastPayment"].ToString());
+					}
+					if(retDataRow["AmtLastPayment"].ToString() != "")
+					{
+						AmtLastPayment = Convert.ToDouble(retDataRow["AmtLastPayment"].ToString());
+					}
+					if(retDataRow["CreditLimit"].ToString() != "")
+					{
+						CreditLimit = Convert.ToDouble(retDataRow["CreditLimit"].ToString());
+					}
+					if(retDataRow["Comments"].ToString() != "")
+					{
+						Comments = retDataRow["Comments"].ToString();
+					}
+				}
+
+			}
+			oRead = null;
+		}
+
+		/// <summary>
+		/// Errors from the write are copied into ErrorReturn; success leaves any earlier
+		/// ErrorReturn untouched, so clear it before calling if it is checked afterward.
+		/// </summary>
+		public void UpdateListReconSupplier()
+		{
+			string DDlsSQL = ReturnUpdateListReconSupplierSQL;
+			csGlobal oData = new csGlobal();
+			PrilaNia.csData oUpdate = new PrilaNia.csData();
+			oUpdate.ConnVistaDB = oData.Conn.ToString();
+			oUpdate.SQL = DDlsSQL;
+			oUpdate.UpdateDataVistaDB();
+			if(oUpdate.ErrorReturn != "")
+			{
+				this.ErrorReturn = oUpdate.ErrorReturn;
+			}
+			oUpdate = null;
+		}
+
+		/// <summary>
+		/// After a successful insert the new ID is taken from the first column of the last row in
+		/// DataOut, which is what this class expects InsertDataVistaDB to return.
+		/// </summary>
+		public void InsertListReconSupplier()
+		{
+			string DDlsSQL = ReturnInsertListReconSupplierSQL;
+			csGlobal oData = new csGlobal();
+			PrilaNia.csData oUpdate = new PrilaNia.csData();
+			DataRow retDataRow = null;
+			oUpdate.ConnVistaDB = oData.Conn.ToString();
+			oUpdate.SQL = DDlsSQL;
+			oUpdate.InsertDataVistaDB();
+			if(oUpdate.ErrorReturn != "")
+			{
+				this.ErrorReturn = oUpdate.ErrorReturn;
+			}
+			else
+			{
+				dtDataOut = oUpdate.DataOut;
+				if (dtDataOut.Rows.Count != 0)
+				{
+					// Last row rather than first, so if several rows come back the most recent one
+					// supplies the ID.
+					retDataRow = dtDataOut.Rows[dtDataOut.Rows.Count-1];
+					lReconSupID = Convert.ToInt64(retDataRow[0].ToString());
+				}
+			}
+			oUpdate = null;
+		}
+
+		public void DeleteListReconSupplier()
+		{
+			string DDlsSQL = ReturnDeleteListReconSupplierSQL;
+			csGlobal oData = new csGlobal();
+			PrilaNia.csData oDelete = new PrilaNia.csData();
+			oDelete.ConnVistaDB = oData.Conn.ToString();
+			oDelete.SQL = DDlsSQL;
+			oDelete.UpdateDataVistaDB();
+			if(oDelete.ErrorReturn != "")
+			{
+				this.ErrorReturn = oDelete.ErrorReturn;
+			}
+			oDelete = null;
+		}
+
+		/// <summary>
+		/// Loads every supplier into DataOut without touching the single-record properties.
+		/// </summary>
+		public void SelectAllListReconSupplier()
+		{
+			string DDlsSQL = ReturnSelectALLListReconSupplierSQL;
+			csGlobal oData = new csGlobal();
+			PrilaNia.csData oRead = new PrilaNia.csData();
+			oRead.ConnVistaDB = oData.Conn.ToString();
+			oRead.SQL = DDlsSQL;
+			oRead.FillDataTableVistaDB();
+			if (oRead.ErrorReturn == "")
+			{
+				dtDataOut = oRead.DataOut;
+			}
+			oRead = null;
+		}
+		#endregion
+
+	}
+
+	/// <summary>
+	/// One aftermarket add-on item in tblDropAfterMarket, with the same load, update, insert and
+	/// delete pattern as the supplier class.
+	/// </summary>
+	public class csDropAfterMarket
+	{
+		#region variables
+		private    string  sErrorReturn = "";
+		private    long  lAfterMarketID = 0;
+		private    string  sAfterMarketDesc = "";
+		private    double  dAfterMarketCost = 0;
+		private    bool  bAfterMarketTaxable = false;
+		private DataTable dtDataOut;
+		#endregion
+		#region Properties
+
+		public DataTable DataOut
+		{
+			get
+			{
+				return dtDataOut;
+			}
+			set
+			{
+				dtDataOut = value;
+			}
+		}
+		public string ErrorReturn
+		{
+			get
+			{
+				return sErrorReturn;
+			}
+			set
+			{
+				sErrorReturn = value;
+			}
+		}
+
+		public long AfterMarketID
+		{
+			get
+			{
+				return lAfterMarketID;
+			}
+			set
+			{
+				lAfterMarketID = value;
+			}
+		}
+
+		public string AfterMarketDesc
+		{
+			get
+			{
+				return sAfterMarketDesc;
+			}
+			set
+			{
+				sAfterMarketDesc = value;
+			}
+		}
+
+		public double AfterMarketCost
+		{
+			get
+			{
+				return dAfterMarketCost;
+			}
+			set
+			{
+				dAfterMarketCost = value;
+			}
+		}
+
+		public bool AfterMarketTaxable
+		{
+			get
+			{
+				return bAfterMarketTaxable;
+			}
+			set
+			{
+				bAfterMarketTaxable = value;
+			}
+		}
+
+		#endregion
+		#region Return SQL
+
+		private static string EscapeSqlText(string value)
+		{
+			if (value == null)
+			{
+				return "";
+			}
+			return value.Replace("'", "''");
+		}
+
+		public string ReturnSelectDropAfterMarketSQL
+		{
+			get
+			{
+			
+				string DDlsSQL = "";
+				
+				DDlsSQL = DDlsSQL + "SELECT ";
+				DDlsSQL = DDlsSQL + "AfterMarketID ";
+				DDlsSQL = DDlsSQL + ",AfterMarketDesc ";
+				DDlsSQL = DDlsSQL + ",AfterMarketCost ";
+				DDlsSQL = DDlsSQL + ",AfterMarketTaxable ";
+				DDlsSQL = DDlsSQL + "FROM tblDropAfterMarket ";
+				DDlsSQL = DDlsSQL + "WHERE AfterMarketID = " + lAfterMarketID ;
+				return DDlsSQL;
+			}
+		}
+
+		public string ReturnUpdateDropAfterMarketSQL
+		{
+			get
+			{
+			
+				string DDlsSQL = "";
+				
+				DDlsSQL = DDlsSQL + "Update ";
+				DDlsSQL = DDlsSQL + "tblDropAfterMarket ";
+				DDlsSQL = DDlsSQL + "Set ";
+				DDlsSQL = DDlsSQL + "AfterMarketDesc = '" + EscapeSqlText(sAfterMarketDesc) + "' ";
+				DDlsSQL = DDlsSQL + ", AfterMarketCost = " + dAfterMarketCost ;
+				// The bool is written as the text True or False inside quotes in the update, but
+				// unquoted in the insert, so the column must accept both forms.
+				DDlsSQL = DDlsSQL + ", AfterMarketTaxable = '" + bAfterMarketTaxable + "' ";
+				DDlsSQL = DDlsSQL + " WHERE AfterMarketID = " + lAfterMarketID ;
+				return DDlsSQL;
+			}
+		}
+
+		public string ReturnInsertDropAfterMarketSQL
+		{
+			get
+			{
+			
+				string DDlsSQL = "";
+				
+				DDlsSQL = DDlsSQL + "Insert Into ";
+				DDlsSQL = DDlsSQL + "tblDropAfterMarket ";
+				DDlsSQL = DDlsSQL + "( ";
+				DDlsSQL = DDlsSQL + "AfterMarketDesc ";
+				DDlsSQL = DDlsSQL + ",AfterMarketCost ";
+				DDlsSQL = DDlsSQL + ",AfterMarketTaxable ";
+				DDlsSQL = DDlsSQL + ")  ";
+				DDlsSQL = DDlsSQL + "Values ";
+				DDlsSQL = DDlsSQL + "( ";
+				DDlsSQL = DDlsSQL + " '" + EscapeSqlText(sAfterMarketDesc) +"' ";
+				DDlsSQL = DDlsSQL + ", " + dAfterMarketCost ;
+				DDlsSQL = DDlsSQL + ", " + bAfterMarketTaxable ;
+				DDlsSQL = DDlsSQL + ") ";
+				return DDlsSQL;
+			}
+		}
+
+		public string ReturnDeleteDropAfterMarketSQL
+		{
+			get
+			{
+			
+				string DDlsSQL = "";
+				
+				DDlsSQL = DDlsSQL + "Delete ";
+				DDlsSQL = DDlsSQL + "FROM tblDropAfterMarket ";
+				DDlsSQL = DDlsSQL + "WHERE AfterMarketID = " + lAfterMarketID ;
+				return DDlsSQL;
+			}
+		}
+		#endregion
+		#region Methods
+
+		public void SelectDropAfterMarket()
+		{
+			string sSQL = ReturnSelectDropAfterMarketSQL;
+			csGlobal oCsGlobal = new csGlobal();
+			PrilaNia.csData oReadPrilaNia = new PrilaNia.csData();
+			DataRow retDataRow = null;
+			oReadPrilaNia.ConnVistaDB = oCsGlobal.Conn.ToString();
+			oReadPrilaNia.SQL = sSQL;
+			oReadPrilaNia.FillDataTableVistaDB();
+			if (oReadPrilaNia.ErrorReturn == "")
+			{
+				dtDataOut = oReadPrilaNia.DataOut;
+				if (dtDataOut.Rows.Count != 0)
+				{
+					retDataRow = dtDataOut.Rows[0];
+					if(retDataRow["AfterMarketID"].ToString() != "")
+					{
+						AfterMarketID = Convert.ToInt64(retDataRow["AfterMarketID"].ToString());
+					}
+					if(retDataRow["AfterMarketDesc"].ToString() != "")
+					{
+						AfterMarketDesc = retDataRow["AfterMarketDesc"].ToString();
+					}
+					if(retDataRow["AfterMarketCost"].ToString() != "")
+					{
+						AfterMarketCost = Convert.ToDouble(retDataRow["AfterMarketCost"].ToString());
+					}
+					if(retDataRow["AfterMarketTaxable"].ToString() != "")
+					{
+						// Convert.ToBoolean accepts only True or False text here; a stored 1 or 0
+						// would throw.
+						AfterMarketTaxable = Convert.ToBoolean(retDataRow["AfterMarketTaxable"].ToString());
+					}
+				}
+
+			}
+			oReadPrilaNia = null;
+		}
+
+		public void UpdateDropAfterMarket()
+		{
+			string DDlsSQL = ReturnUpdateDropAfterMarketSQL;
+			csGlobal oData = new csGlobal();
+			PrilaNia.csData oUpdate = new PrilaNia.csData();
+			oUpdate.ConnVistaDB = oData.Conn.ToString();
+			oUpdate.SQL = DDlsSQL;
+			oUpdate.UpdateDataVistaDB();
+			if(oUpdate.ErrorReturn != "")
+			{
+				this.ErrorReturn = oUpdate.ErrorReturn;
+			}
+			oUpdate = null;
+		}
+
+		/// <summary>
+		/// The new AfterMarketID is read from the first column of the last returned row; if no rows
+		/// come back the ID stays at its old value.
+		/// </summary>
+		public void InsertDropAfterMarket()
+		{
+			string DDlsSQL = ReturnInsertDropAfterMarketSQL;
+			csGlobal oData = new csGlobal();
+			PrilaNia.csData oUpdate = new PrilaNia.csData();
+			DataRow retDataRow = null;
+			oUpdate.ConnVistaDB = oData.Conn.ToString();
+			oUpdate.SQL = DDlsSQL;
+			oUpdate.InsertDataVistaDB();
+			if(oUpdate.ErrorReturn != "")
+			{
+				this.ErrorReturn = oUpdate.ErrorReturn;
+			}
+			else
+			{
+				dtDataOut = oUpdate.DataOut;
+				if (dtDataOut.Rows.Count != 0)
+				{
+					retDataRow = dtDataOut.Rows[dtDataOut.Rows.Count-1];
+					lAfterMarketID = Convert.ToInt64(retDataRow[0].ToString());
+				}
+			}
+			oUpdate = null;
+		}
+
+		public void DeleteDropAfterMarket()
+		{
+			string DDlsSQL = ReturnDeleteDropAfterMarketSQL;
+			csGlobal oData = new csGlobal();
+			PrilaNia.csData oDelete = new PrilaNia.csData();
+			oDelete.ConnVistaDB = oData.Conn.ToString();
+			oDelete.SQL = DDlsSQL;
+			oDelete.UpdateDataVistaDB();
+			if(oDelete.ErrorReturn != "")
+			{
+				this.ErrorReturn = oDelete.ErrorReturn;
+			}
+			oDelete = null;
+		}
+		#endregion
+
+	}
+
+}

@@ -1,0 +1,296 @@
+using System;
+using System.Data;
+using System.Data.SqlClient;
+using PrilaNia;
+
+namespace CalvaLia
+{
+	/// <summary>
+	/// One vehicle photo row. VehImgID is the key and VehID groups photos by vehicle. All of it
+	/// lives in a separate images database file.
+	/// </summary>
+	public class csVehImages
+	{
+		System.Data.DataTable dtDataOut;
+		private string sErrorReturn = "";
+		/// <summary>
+		/// Defaults to 0 until set or until InsertVehImages fills it from the new row.
+		/// </summary>
+		private long lVehImgID; 
+		private long lVehID; 
+		private string sVehImgName = "";
+		private string sVehImgDesc = "";
+		private byte[] byVehImage;
+
+		public System.Data.DataTable DataOut
+		{
+			get	{return dtDataOut;} 
+			set	{dtDataOut = value;}
+		}
+		public string ErrorReturn
+		{
+			get	{return sErrorReturn;} 
+			set	{sErrorReturn = value;}
+		}
+		public long VehImgID
+		{
+			get	{return lVehImgID;} 
+			set	{lVehImgID = value;}
+		}
+		public long VehID
+		{
+			get	{return lVehID;} 
+			set	{lVehID = value;}
+		}
+		public string VehImgDesc
+		{
+			get	{return sVehImgDesc;} 
+			set	{sVehImgDesc = value;}
+		}
+		public string VehImgName
+		{
+			get	{return sVehImgName;} 
+			set	{sVehImgName = value;}
+		}
+		public byte[] VehImage
+		{
+			get	{return byVehImage;} 
+			set	{byVehImage = value;}
+		}
+
+		private static string SqlText(string sValue)
+		{
+			if (sValue == null)
+			{return "";}
+			return sValue.Replace("'", "''");
+		}
+
+		/// <summary>
+		/// Numeric ids are appended unquoted, so their values go straight into the SQL text.
+		/// </summary>
+		public string ReturnSelectVehImagesSQL
+		{
+			get
+			{
+				string sSQL = "";
+				sSQL = sSQL + "SELECT ";
+				sSQL = sSQL + "VehImgID ";
+				sSQL = sSQL + ",VehID ";
+				sSQL = sSQL + ",VehImgName ";
+				sSQL = sSQL + ",VehImgDesc ";
+				sSQL = sSQL + ",VehImage ";
+				sSQL = sSQL + "FROM tblVehImages ";
+				sSQL = sSQL + "WHERE VehImgID = " + lVehImgID;
+				return sSQL;
+			}
+		}
+	
+		/// <summary>
+		/// Changes only the owner, name and description. The image bytes are not part of this
+		/// update.
+		/// </summary>
+		public string ReturnUpdateVehImagesSQL
+		{
+			get
+			{
+				string sSQL = "";
+				sSQL = sSQL + "Update ";
+				sSQL = sSQL + "tblVehImages ";
+				sSQL = sSQL + "Set ";
+				sSQL = sSQL + "VehID = " + lVehID + "";
+				sSQL = sSQL + ", VehImgName = '" + SqlText(sVehImgName) + "'";
+				sSQL = sSQL + ", VehImgDesc = '" + SqlText(sVehImgDesc) + "'";
+				sSQL = sSQL + " WHERE VehImgID = " + lVehImgID;
+				return sSQL;
+			}
+		}
+
+
+		/// <summary>
+		/// Concatenating a byte array appends its type name, not its contents. InsertVehImages
+		/// sends the bytes as a parameter instead of using this text.
+		/// </summary>
+		public string ReturnInsertVehImagesSQL
+		{
+			get
+			{
+				string sSQL = "";
+				sSQL = sSQL + "sp_InsertVehImage ";
+				sSQL = sSQL + "( ";
+				sSQL = sSQL + lVehID;
+				sSQL = sSQL + ", '" + SqlText(sVehImgName) + "' ";
+				sSQL = sSQL + ", '" + SqlText(sVehImgDesc) + "' ";
+				sSQL = sSQL + ", " + byVehImage ;
+				sSQL = sSQL + ") ";
+				return sSQL;
+			}
+		}
+		public string ReturnDeleteVehImagesSQL
+		{
+			get
+			{
+				string sSQL = "";
+				sSQL = sSQL + "Delete ";
+				sSQL = sSQL + "FROM tblVehImages ";
+				sSQL = sSQL + "WHERE VehImgID = " + lVehImgID;
+				return sSQL;
+			}
+		}
+
+		/// <summary>
+		/// Fills DataOut with every column of every photo for VehID. The single-image properties
+		/// are left untouched.
+		/// </summary>
+		public void SelectAllVehicleImages()
+		{
+			//select all images related to the vehicle id
+			string strSQL = "Select * From tblVehImages Where VehID = " + lVehID; 
+
+			csGlobal oueGlobal = new csGlobal();
+			csData oueData = new csData();
+
+			oueData.ConnVistaDB = oueGlobal.Conn.ToString();
+			oueData.DatabaseName = "DDVehImg.vdb3";
+			
+			oueData.SQL = strSQL;
+			oueData.FillDataTableVistaDB();
+
+			if (oueData.ErrorReturn == "")
+			{
+				dtDataOut = oueData.DataOut;
+			}
+
+			if (oueData.ErrorReturn != "")
+			{
+					ErrorReturn = oueData.ErrorReturn;
+			}
+			oueData = null;
+		}
+
+		/// <summary>
+		/// Loads the photo with VehImgID into the properties. If no row matches, nothing changes.
+		/// </summary>
+		public void SelectVehImages()
+		{
+			string strSQL = ReturnSelectVehImagesSQL;
+
+			csGlobal oueGlobal = new csGlobal();
+			PrilaNia.csData oueData = new PrilaNia.csData();
+			System.Data.DataRow dr;
+
+			oueData.ConnVistaDB = oueGlobal.Conn.ToString();
+			oueData.DatabaseName = "DDVehImg.vdb3";
+
+			oueData.SQL = strSQL;
+			oueData.FillDataTableVistaDB();
+
+			if (oueData.ErrorReturn == "")
+			{
+					dtDataOut = oueData.DataOut;
+					if (dtDataOut.Rows.Count != 0)
+					{
+						dr = dtDataOut.Rows[0];
+						
+						if (dr["VehImgID"].ToString() != "")
+						{lVehImgID = Convert.ToInt64(dr["VehImgID"].ToString());}
+						if (dr["VehID"].ToString() != "")
+						{lVehID = Convert.ToInt64(dr["VehID"].ToString());}
+						if (dr["VehImgName"].ToString() != "")
+						{sVehImgName = dr["VehImgName"].ToString();}
+						if (dr["VehImgDesc"].ToString() != "")
+						{sVehImgDesc = dr["VehImgDesc"].ToString();}
+						// Checks for DBNull before the cast, since casting a DBNull to byte[]
+						// would throw.
+						if (dr["VehImage"].ToString() != "")
+						{byVehImage = (byte[])dr["VehImage"];}
+
+					}
+			}
+
+			if (oueData.ErrorReturn != "")
+			{
+				ErrorReturn = oueData.ErrorReturn;
+			}
+			oueData = null;
+		}
+
+		public void UpdateVehImages ()
+		{           
+			string strSQL = ReturnUpdateVehImagesSQL;
+
+			csGlobal oueGlobal = new csGlobal();
+			PrilaNia.csData oueData = new PrilaNia.csData();
+			
+			oueData.ConnVistaDB = oueGlobal.Conn.ToString();
+			oueData.DatabaseName = "DDVehImg.vdb3";
+			
+			oueData.SQL = strSQL;
+
+			oueData.UpdateDataVistaDB();
+  
+			if (oueData.ErrorReturn != "")
+			{
+			    ErrorReturn = oueData.ErrorReturn;
+			}
+			
+			oueData = null;
+	        
+		}
+
+		/// <summary>
+		/// Calls the stored procedure with typed parameters, so the image bytes go in as binary
+		/// data.
+		/// </summary>
+		public void InsertVehImages()
+		{
+
+			csGlobal oueGlobal = new csGlobal();
+			PrilaNia.csData oueData = new PrilaNia.csData();
+		
+			oueData.ConnVistaDB = oueGlobal.Conn.ToString();
+			oueData.DatabaseName = "DDVehImg.vdb3";
+				oueData.SetCommand("sp_InsertVehImage");
+
+				// Convert.ToInt32 throws OverflowException if VehID is outside the int range.
+				oueData.SetParameterInt("@VehID", Convert.ToInt32(lVehID));
+				oueData.SetParameterVarChar("@VehImgName", sVehImgName);
+				oueData.SetParameterVarChar("@VehImgDesc", sVehImgDesc);
+				oueData.SetParameterImage("@VehImage", ref byVehImage);
+			oueData.ExecuteSQL();
+
+			if (oueData.ErrorReturn != "")
+			{
+				ErrorReturn = oueData.ErrorReturn;
+			}
+			else
+			{
+				// The new key comes from InsertID and is only set when no error came back.
+				lVehImgID = oueData.InsertID;
+			}
+
+			oueData = null;
+		}
+
+		public void DeleteVehImages()
+		{
+
+			string strSQL = ReturnDeleteVehImagesSQL;
+
+			csGlobal oueGlobal = new csGlobal();
+			PrilaNia.csData oueData = new PrilaNia.csData();
+			
+			oueData.ConnVistaDB = oueGlobal.Conn.ToString();
+			oueData.DatabaseName = "DDVehImg.vdb3";
+			
+			oueData.SQL = strSQL;
+			oueData.UpdateDataVistaDB();
+
+			if (oueData.ErrorReturn != "")
+			{
+				ErrorReturn = oueData.ErrorReturn;
+			}
+
+			oueData = null;
+		}
+	}
+}

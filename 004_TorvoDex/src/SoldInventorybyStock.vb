@@ -1,0 +1,100 @@
+Imports DataDynamics.ActiveReports 
+Imports DataDynamics.ActiveReports.Document
+''' <summary>
+''' Report whose layout comes from an embedded .rpx resource. Every section and control field below
+''' is filled from that layout, sections by name and controls by position.
+''' </summary>
+Public Class SoldInventorybyStock
+    Inherits DataDynamics.ActiveReports.ActiveReport
+    Private WithEvents ReportHeader As DataDynamics.ActiveReports.ReportHeader = Nothing
+	Private WithEvents PageHeader As DataDynamics.ActiveReports.PageHeader = Nothing
+	Public WithEvents Detail As DataDynamics.ActiveReports.Detail = Nothing
+	Private WithEvents PageFooter As DataDynamics.ActiveReports.PageFooter = Nothing
+	Private WithEvents ReportFooter As DataDynamics.ActiveReports.ReportFooter = Nothing
+    Public ds As DataDynamics.ActiveReports.DataSources.XMLDataSource = Nothing
+    Private Label1 As DataDynamics.ActiveReports.Label = Nothing
+    Private Label2 As DataDynamics.ActiveReports.Label = Nothing
+    Private TextBox1 As DataDynamics.ActiveReports.TextBox = Nothing
+    Private TextBox2 As DataDynamics.ActiveReports.TextBox = Nothing
+    Private Label3 As DataDynamics.ActiveReports.Label = Nothing
+    Private Label4 As DataDynamics.ActiveReports.Label = Nothing
+    Private TextBox3 As DataDynamics.ActiveReports.TextBox = Nothing
+    Private TextBox4 As DataDynamics.ActiveReports.TextBox = Nothing
+    Private Label5 As DataDynamics.ActiveReports.Label = Nothing
+    Private Label6 As DataDynamics.ActiveReports.Label = Nothing
+    Private Label7 As DataDynamics.ActiveReports.Label = Nothing
+    Private Label8 As DataDynamics.ActiveReports.Label = Nothing
+    Private Label9 As DataDynamics.ActiveReports.Label = Nothing
+    Private Label10 As DataDynamics.ActiveReports.Label = Nothing
+    Private Label11 As DataDynamics.ActiveReports.Label = Nothing
+    Private Label12 As DataDynamics.ActiveReports.Label = Nothing
+    Private txtReportTitle As DataDynamics.ActiveReports.TextBox = Nothing
+    Private txtStockNumber As DataDynamics.ActiveReports.TextBox = Nothing
+    Private txtVehicleYear As DataDynamics.ActiveReports.TextBox = Nothing
+    Private txtModel As DataDynamics.ActiveReports.TextBox = Nothing
+    Private txtVinNumber As DataDynamics.ActiveReports.TextBox = Nothing
+    Private txtTitleIn As DataDynamics.ActiveReports.TextBox = Nothing
+    Private txtDateIn As DataDynamics.ActiveReports.TextBox = Nothing
+    Private txtMileageIn As DataDynamics.ActiveReports.TextBox = Nothing
+    Private txtAskingPrice As DataDynamics.ActiveReports.TextBox = Nothing
+    Private TextBox As DataDynamics.ActiveReports.TextBox = nothing
+    Private Label13 As DataDynamics.ActiveReports.Label = Nothing
+
+    Public Sub New()
+        InitializeReport()
+    End Sub
+
+    ''' <summary>
+    ''' Until this runs, every section and control field is Nothing.
+    ''' </summary>
+    Public Sub InitializeReport()
+        ' This must run first, because the sections, controls and data source read below exist
+        ' only once the layout is loaded. The resource name must exactly match the embedded file's
+        ' namespace-qualified name.
+        Me.LoadLayout(Me.GetType(), "TorvoDex.SoldInventorybyStock.rpx")
+        ' Keeps the layout's data source in a public field so callers can reach it before the
+        ' report runs. The implicit conversion throws InvalidCastException if the layout defines
+        ' anything other than an XMLDataSource.
+        ds = DataSource
+        Me.ReportHeader = CType(Me.Sections("ReportHeader"), DataDynamics.ActiveReports.ReportHeader)
+        Me.PageHeader = CType(Me.Sections("PageHeader"), DataDynamics.ActiveReports.PageHeader)
+        Me.Detail = CType(Me.Sections("Detail"), DataDynamics.ActiveReports.Detail)
+        Me.PageFooter = CType(Me.Sections("PageFooter"), DataDynamics.ActiveReports.PageFooter)
+        Me.ReportFooter = CType(Me.Sections("ReportFooter"), DataDynamics.ActiveReports.ReportFooter)
+        ' Controls are bound by their index in the page header's collection, 0 through 16.
+        ' Reordering controls in the layout shifts these indices. A Label landing where a TextBox
+        ' is expected throws InvalidCastException, while two controls of the same type swap
+        ' silently.
+        Label1 = CType(Me.PageHeader.Controls(0), DataDynamics.ActiveReports.Label)
+        Label2 = CType(Me.PageHeader.Controls(1), DataDynamics.ActiveReports.Label)
+        TextBox1 = CType(Me.PageHeader.Controls(2), DataDynamics.ActiveReports.TextBox)
+        TextBox2 = CType(Me.PageHeader.Controls(3), DataDynamics.ActiveReports.TextBox)
+        Label3 = CType(Me.PageHeader.Controls(4), DataDynamics.ActiveReports.Label)
+        Label4 = CType(Me.PageHeader.Controls(5), DataDynamics.ActiveReports.Label)
+        TextBox3 = CType(Me.PageHeader.Controls(6), DataDynamics.ActiveReports.TextBox)
+        TextBox4 = CType(Me.PageHeader.Controls(7), DataDynamics.ActiveReports.TextBox)
+        Label5 = CType(Me.PageHeader.Controls(8), DataDynamics.ActiveReports.Label)
+        Label6 = CType(Me.PageHeader.Controls(9), DataDynamics.ActiveReports.Label)
+        Label7 = CType(Me.PageHeader.Controls(10), DataDynamics.ActiveReports.Label)
+        Label8 = CType(Me.PageHeader.Controls(11), DataDynamics.ActiveReports.Label)
+        Label9 = CType(Me.PageHeader.Controls(12), DataDynamics.ActiveReports.Label)
+        Label10 = CType(Me.PageHeader.Controls(13), DataDynamics.ActiveReports.Label)
+        Label11 = CType(Me.PageHeader.Controls(14), DataDynamics.ActiveReports.Label)
+        Label12 = CType(Me.PageHeader.Controls(15), DataDynamics.ActiveReports.Label)
+        txtReportTitle = CType(Me.PageHeader.Controls(16), DataDynamics.ActiveReports.TextBox)
+        ' The detail row holds ten controls, indices 0 through 9. Index 9 must be a Label and the
+        ' rest TextBoxes.
+        txtStockNumber = CType(Me.Detail.Controls(0), DataDynamics.ActiveReports.TextBox)
+        txtVehicleYear = CType(Me.Detail.Controls(1), DataDynamics.ActiveReports.TextBox)
+        txtModel = CType(Me.Detail.Controls(2), DataDynamics.ActiveReports.TextBox)
+        txtVinNumber = CType(Me.Detail.Controls(3), DataDynamics.ActiveReports.TextBox)
+        txtTitleIn = CType(Me.Detail.Controls(4), DataDynamics.ActiveReports.TextBox)
+        txtDateIn = CType(Me.Detail.Controls(5), DataDynamics.ActiveReports.TextBox)
+        txtMileageIn = CType(Me.Detail.Controls(6), DataDynamics.ActiveReports.TextBox)
+        txtAskingPrice = CType(Me.Detail.Controls(7), DataDynamics.ActiveReports.TextBox)
+        TextBox = CType(Me.Detail.Controls(8), DataDynamics.ActiveReports.TextBox)
+        Label13 = CType(Me.Detail.Controls(9), DataDynamics.ActiveReports.Label)
+    End Sub
+
+
+End Class

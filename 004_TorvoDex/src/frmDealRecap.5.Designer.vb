@@ -1,0 +1,5 @@
+Partial Class frmDealRecap
+    Inherits System.Windows.Forms.Form
+
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmDealRecap
+    Inherits System.Windows.Forms.Form
+
+End Class
