@@ -265,5 +265,72 @@ namespace PrilaNia
 			}
 		}
 
+		// Values for the @Name parameters of SQL, handed on with it by FillDataTableParams and
+		// UpdateDataParams.
+		private System.Collections.Hashtable htParameters = new System.Collections.Hashtable();
+
+		public void SetSQLParameter(string sParameter, object oValue)
+		{
+			htParameters[sParameter] = oValue;
+		}
+
+		/// <summary>
+		/// FillDataTableVistaDB for SQL that takes its values as parameters (SetSQLParameter).
+		/// </summary>
+		public void FillDataTableParams()
+		{
+			try
+			{
+				DataTable dtOrders = new DataTable( "FillDate" );
+				VistaDBConnection oParamConn = new VistaDBConnection();
+				oParamConn.ConnectionString = sConnVistaDB + sDataBaseName;
+
+				VistaDBDataAdapter oDataAdapter = new VistaDBDataAdapter();
+				oDataAdapter.SelectCommand = ParamCommand(oParamConn);
+				oDataAdapter.Fill( dtOrders );
+
+				dtDataOut = dtOrders;
+			}
+			catch(Exception Ex)
+			{
+				sErrorReturn = Ex.Message;
+			}
+		}
+
+		/// <summary>
+		/// Runs SQL that takes its values as parameters (SetSQLParameter). After an INSERT,
+		/// InsertID holds the new row's identity, read on the same connection.
+		/// </summary>
+		public void UpdateDataParams()
+		{
+			try
+			{
+				VistaDBConnection oParamConn = new VistaDBConnection();
+				oParamConn.ConnectionString = sConnVistaDB + sDataBaseName;
+				VistaDBCommand oParamCmd = ParamCommand(oParamConn);
+
+				oParamConn.Open();
+				oParamCmd.ExecuteNonQuery();
+
+				DataTable dtIdentity = new DataTable( "Identity" );
+				new VistaDBDataAdapter("SELECT @@IDENTITY", oParamConn).Fill( dtIdentity );
+				iInsertID = Convert.ToInt32(dtIdentity.Rows[0][0]);
+
+				oParamConn.Close();
+			}
+			catch(Exception Ex)
+			{
+				sErrorReturn = Ex.Message;
+			}
+		}
+
+		private VistaDBCommand ParamCommand(VistaDBConnection oParamConn)
+		{
+			VistaDBCommand oParamCmd = new VistaDBCommand(sSQL, oParamConn);
+			foreach (System.Collections.DictionaryEntry oEntry in htParameters)
+				oParamCmd.Parameters.Add((string)oEntry.Key, oEntry.Value ?? DBNull.Value);
+			return oParamCmd;
+		}
+
 	}
 }

@@ -252,8 +252,6 @@ namespace CalvaLia
 			csGlobal	gl = new csGlobal();
 			csData		clsData = new csData();
 
-			clsData.ConnVistaDB = gl.Conn.ToString();
-
 			for(loop = 0; loop < dtAmort.Rows.Count; loop++)
 			{
 				dr = dtAmort.Rows[loop];
@@ -271,6 +269,8 @@ namespace CalvaLia
 				sSQL += ", "+AmountLiteral(dr["Interest"])+" ";
 				sSQL += ")";
 
+				clsData = new csData();
+				clsData.ConnVistaDB = gl.Conn.ToString();
 				clsData.SQL = sSQL;
 				clsData.UpdateDataVistaDB();
 			}
@@ -290,8 +290,6 @@ namespace CalvaLia
 			csGlobal	gl = new csGlobal();
 			csData		clsData = new csData();
 
-			clsData.ConnVistaDB = gl.Conn.ToString();
-
 			for(loop = 0; loop < dtDefferedDeal.Rows.Count; loop++)
 			{
 				dr = dtDefferedDeal.Rows[loop];
@@ -299,6 +297,8 @@ namespace CalvaLia
 				sSQL = "";
 				sSQL += "Update tblDealDefferedDown Set AcctID = "+lAcctDealID+" Where DefferedDownID = "+Convert.ToInt64(dr[0]);
 
+				clsData = new csData();
+				clsData.ConnVistaDB = gl.Conn.ToString();
 				clsData.SQL = sSQL;
 				clsData.UpdateDataVistaDB();
 			}
@@ -318,8 +318,6 @@ namespace CalvaLia
 			csGlobal	gl = new csGlobal();
 			csData		clsData = new csData();
 
-			clsData.ConnVistaDB = gl.Conn.ToString();
-
 			for(loop = 0; loop < dtDeferred.Rows.Count; loop++)
 			{
 				dr = dtDeferred.Rows[loop];
@@ -334,6 +332,8 @@ namespace CalvaLia
 				sSQL += ", 'Open' ";
 				sSQL += ")";
 
+				clsData = new csData();
+				clsData.ConnVistaDB = gl.Conn.ToString();
 				clsData.SQL = sSQL;
 				clsData.UpdateDataVistaDB();
 			}

@@ -1,0 +1,8 @@
+-- Procedure sp_Finance_Deal_XML_Color 'begin', 'end': the deals sold (Completed) from the begin date
+-- through the end date, each with its vehicle, ordered by Color.
+SELECT tblDealMain.*, tblVehicles.*, tblCustomers.ContactFirstName, tblCustomers.ContactLastName
+FROM tblDealMain INNER JOIN tblVehicles ON tblDealMain.VehID = tblVehicles.VehicleID
+  LEFT JOIN tblCustomers ON tblDealMain.CustomerID = tblCustomers.CustomerID
+WHERE tblDealMain.DealStatus = 'Completed'
+  AND tblDealMain.SalesDate >= @BeginDate AND tblDealMain.SalesDate < datetime(@EndDate, '+1 day')
+ORDER BY tblVehicles.Color;

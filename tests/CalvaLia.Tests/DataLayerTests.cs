@@ -1,0 +1,118 @@
+using System;
+using System.Data;
+using Xunit;
+
+namespace CalvaLia.Tests
+{
+	/// <summary>
+	/// The CalvaLia classes over PrilaNia.csData and the VistaDB stand-in, with the SQL they send.
+	/// </summary>
+	public class DataLayerTests
+	{
+		public DataLayerTests()
+		{
+			FreshDatabase.Make();
+		}
+
+		[Fact]
+		public void Lender_is_inserted_with_its_identity_then_loaded_updated_and_deleted()
+		{
+			DateTime dStarted = new DateTime(2009, 3, 14, 13, 5, 0);
+			csListLenders cLender = new csListLenders();
+			cLender.CompanyName = "First Auto Credit";
+			cLender.DateStarted = dStarted;
+			cLender.CreditLimit = 2500.5;
+			cLender.InsertListLenders();
+			Assert.Equal("", cLender.ErrorReturn);
+			Assert.True(cLender.LenderID > 0);
+
+			csListLenders cLoaded = new csListLenders();
+			cLoaded.LenderID = cLender.LenderID;
+			cLoaded.SelectListLenders();
+			Assert.Equal("First Auto Credit", cLoaded.CompanyName);
+			Assert.Equal(dStarted, cLoaded.DateStarted);
+			Assert.Equal(2500.5, cLoaded.CreditLimit);
+
+			cLoaded.CompanyName = "Second Auto Credit";
+			cLoaded.UpdateListLenders();
+			csListLenders cUpdated = new csListLenders();
+			cUpdated.LenderID = cLender.LenderID;
+			cUpdated.SelectListLenders();
+			Assert.Equal("Second Auto Credit", cUpdated.CompanyName);
+
+			cUpdated.DeleteListLenders();
+			cUpdated.SelectAllListLenders();
+			Assert.Equal(0, cUpdated.DataOut.Rows.Count);
+		}
+
+		[Fact]
+		public void Salesman_list_joins_last_and_first_name_with_plus()
+		{
+			csEmployees cEmp = new csEmployees();
+			cEmp.Firstname = "Ann";
+			cEmp.Lastname = "Lee";
+			cEmp.Title = "Salesman";
+			cEmp.InsertEmployees();
+			Assert.Equal("", cEmp.ErrorReturn);
+
+			csEmployees cList = new csEmployees();
+			cList.SelectSalesman();
+			Assert.Equal("Lee Ann", cList.DataOut.Rows[0]["EmployeeName"]);
+		}
+
+		[Fact]
+		public void Company_row_comes_through_select_top_1()
+		{
+			csMCI cMCI = new csMCI();
+			cMCI.FilleMCITable();
+			Assert.Single(cMCI.DataOut.Rows);
+			Assert.Equal(1L, Convert.ToInt64(cMCI.DataOut.Rows[0]["SetupID"]));
+		}
+
+		[Fact]
+		public void Vehicle_picture_is_stored_by_procedure_and_read_back()
+		{
+			byte[] byImage = { 137, 80, 78, 71, 0, 255 };
+			csVehImages cImage = new csVehImages();
+			cImage.VehID = 7;
+			cImage.VehImgName = "front.png";
+			cImage.VehImgDesc = "Front";
+			cImage.VehImage = byImage;
+			cImage.InsertVehImages();
+			Assert.Equal("", cImage.ErrorReturn);
+			Assert.True(cImage.VehImgID > 0);
+
+			csVehImages cLoaded = new csVehImages();
+			cLoaded.VehImgID = cImage.VehImgID;
+			cLoaded.SelectVehImages();
+			Assert.Equal("front.png", cLoaded.VehImgName);
+			Assert.Equal(byImage, cLoaded.VehImage);
+		}
+
+		[Fact]
+		public void Sold_deal_report_runs_its_procedure_over_the_date_range()
+		{
+			csVehicle cVeh = new csVehicle();
+			cVeh.StockNumber = "A100";
+			cVeh.Make = "Ford";
+			cVeh.InsertVehicle();
+			Assert.Equal("", cVeh.ErrorReturn);
+
+			csDealMain cDeal = new csDealMain();
+			cDeal.VehID = cVeh.VehicleID;
+			cDeal.DealStatus = "Completed";
+			cDeal.SalesDate = new DateTime(2009, 3, 14, 15, 30, 0);
+			cDeal.InsertDealMain();
+			Assert.Equal("", cDeal.ErrorReturn);
+
+			csReports cReports = new csReports();
+			cReports.FinanceDealXML("3/1/2009", "3/14/2009", "Make");
+			Assert.Equal("", cReports.ErrorReturn);
+			Assert.Single(cReports.DataReturned.Rows);
+			Assert.Equal("A100", cReports.DataReturned.Rows[0]["StockNumber"]);
+
+			cReports.FinanceDealXML("3/15/2009", "3/31/2009", "Make");
+			Assert.Empty(cReports.DataReturned.Rows);
+		}
+	}
+}
