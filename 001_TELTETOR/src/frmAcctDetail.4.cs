@@ -55,6 +55,12 @@ namespace TELTETOR
 
         }
 
+        public long AcctStatusID
+        {
+            get { return lAcctStatusID; }
+            set { lAcctStatusID = value; }
+        }
+
 
         #endregion Fields
 

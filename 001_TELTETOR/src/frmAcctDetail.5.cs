@@ -122,7 +122,11 @@ namespace TELTETOR
 			// The status dialog is modal and gets this form, so it can act on this account before
 			// control returns here.
 			Form F = new frmStatus(this);
-			F.ShowDialog();
+			if (F.ShowDialog() == DialogResult.OK)
+			{
+				UpdateAcctStatus();
+				GetStatus();
+			}
 		}
 		
 		/// <summary>

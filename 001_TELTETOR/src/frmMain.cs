@@ -23,6 +23,12 @@ namespace TELTETOR
 
 		}
 
+		[STAThread]
+		static void Main() 
+		{
+			Application.Run(new frmMain());
+		}
+
 		private void uxMainMenu_ItemClick(object sender, Infragistics.Win.UltraWinExplorerBar.ItemEventArgs e)
 		{
 			// The index is each item's position in the AddRange list in InitializeComponent, so

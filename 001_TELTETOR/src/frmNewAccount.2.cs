@@ -1,3 +1,5 @@
+using System.Data;
+
 namespace TELTETOR
 {
     partial class frmNewAccount : System.Windows.Forms.Form
@@ -216,6 +218,227 @@ namespace TELTETOR
             cVeh.InsertVehicle();
             // Keeping the new ID in lVehID lets a later LoadVehicle reload this same record.
             lVehID = System.Convert.ToInt64(cVeh.VehicleID);
+        }
+
+        /// <summary>
+        /// Fills the buyer tab from the stored customer whose ID is lBuyerID.
+        /// </summary>
+        void LoadBuyer()
+        {
+            cBuyer = new CalvaLia.csBuyer();
+            cBuyer.CustomerID = lBuyerID;
+            cBuyer.LoadCustomer();
+            if (cBuyer.ErrorReturn == "")
+            {
+                this.tblBuyConFirst.Text = cBuyer.ContactFirstName.ToString();
+                this.tblBuyConMI.Text = cBuyer.CustomerMI.ToString();
+                this.tblBuyConLast.Text = cBuyer.ContactLastName.ToString();
+                this.tblBuyConJrSr.Text = cBuyer.ContactJrSr.ToString();
+                this.tblBuyConSSN.Text = cBuyer.ContactSSN.ToString();
+                this.tblBuyConBDay.Value = cBuyer.ContactBDay.Date;
+                this.tblBuyConAge.Value = cBuyer.ContactAge;
+                this.tblBuyCurAddr1.Text = cBuyer.Address1.ToString();
+                this.tblBuyCurAddr2.Text = cBuyer.Address2.ToString();
+                this.tblBuyCurCity.Text = cBuyer.City.ToString();
+                this.tblBuyCurState.Text = cBuyer.State.ToString();
+                this.tblBuyCurPostal.Text = cBuyer.PostalCode.ToString();
+                this.tblBuyCurSince.Value = cBuyer.AddrSince.Date;
+                this.tblBuyConDLNo.Text = cBuyer.ContactDLNo.ToString();
+                this.tblBuyConDLState.Text = cBuyer.ContactDLNoSt.ToString();
+                this.tblBuyConDLExp.Value = cBuyer.ContactDLExp.Date;
+                this.tblBuyConPhone.Text = cBuyer.PhoneNumber.ToString();
+                this.tblBuyConOffice.Text = cBuyer.WorkPhone.ToString();
+                this.tblBuyConEmail.Text = cBuyer.EmailAddr.ToString();
+                this.tblBuySpouseFirst.Text = cBuyer.SpouseFirstName.ToString();
+                this.tblBuySpouseMI.Text = cBuyer.SpouseMI.ToString();
+                this.tblBuySpouseLast.Text = cBuyer.SpouseLastName.ToString();
+                this.tblBuySpouseJrSr.Text = cBuyer.SpouseJrSr.ToString();
+                this.tblBuySpouseSSN.Text = cBuyer.SpouseSSN.ToString();
+                this.tblBuySpouseBDay.Value = cBuyer.SpouseBDay.Date;
+                this.tblBuySpouseAge.Value = cBuyer.SpouseAge;
+                this.tblBuySpouseDLNo.Text = cBuyer.SpouseDLNo.ToString();
+                this.tblBuySpouseDLState.Text = cBuyer.SpouseDLNoSt.ToString();
+                this.tblBuySpouseDLExp.Value = cBuyer.SpouseDLExp.Date;
+                FillBlueFields(this, System.EventArgs.Empty);
+            }
+            else { System.Windows.Forms.MessageBox.Show(cBuyer.ErrorReturn.ToString()); }
+        }
+
+        /// <summary>
+        /// Fills the co-buyer tab from the stored customer whose ID is lCoBuyerID.
+        /// </summary>
+        void LoadCoBuyer()
+        {
+            cCoBuyer = new CalvaLia.csBuyer();
+            cCoBuyer.CustomerID = lCoBuyerID;
+            cCoBuyer.LoadCustomer();
+            if (cCoBuyer.ErrorReturn == "")
+            {
+                this.txtCoBuyFirst.Text = cCoBuyer.ContactFirstName.ToString();
+                this.txtCoBuyMI.Text = cCoBuyer.CustomerMI.ToString();
+                this.txtCoBuyLast.Text = cCoBuyer.ContactLastName.ToString();
+                this.txtCoBuyJrSr.Text = cCoBuyer.ContactJrSr.ToString();
+                this.txtCoBuySSN.Text = cCoBuyer.ContactSSN.ToString();
+                this.txtCoBuyBDay.Value = cCoBuyer.ContactBDay.Date;
+                this.txtCoBuyAge.Value = cCoBuyer.ContactAge;
+                this.txtCoBuyCurAddr1.Text = cCoBuyer.Address1.ToString();
+                this.txtCoBuyCurAddr2.Text = cCoBuyer.Address2.ToString();
+                this.txtCoBuyCurCity.Text = cCoBuyer.City.ToString();
+                this.txtCoBuyCurState.Text = cCoBuyer.State.ToString();
+                this.txtCoBuyCurPostal.Text = cCoBuyer.PostalCode.ToString();
+                this.txtCoBuyCurSince.Value = cCoBuyer.AddrSince.Date;
+                this.txtCoBuyDLNo.Text = cCoBuyer.ContactDLNo.ToString();
+                this.txtCoBuyDLState.Text = cCoBuyer.ContactDLNoSt.ToString();
+                this.txtCoBuyDLExp.Value = cCoBuyer.ContactDLExp.Date;
+                this.txtCoBuyPhone.Text = cCoBuyer.PhoneNumber.ToString();
+                this.txtCoBuyOffice.Text = cCoBuyer.WorkPhone.ToString();
+                this.txtCoBuyEmail.Text = cCoBuyer.EmailAddr.ToString();
+                FillBlueFields(this, System.EventArgs.Empty);
+            }
+            else { System.Windows.Forms.MessageBox.Show(cCoBuyer.ErrorReturn.ToString()); }
+        }
+
+        /// <summary>
+        /// Saves the buyer tab as a new customer. On return, lBuyerID holds the new record's ID.
+        /// </summary>
+        void InsertNewBuyer()
+        {
+            cBuyer = new CalvaLia.csBuyer();
+            cBuyer.ContactFirstName = this.tblBuyConFirst.Text;
+            cBuyer.CustomerMI = this.tblBuyConMI.Text;
+            cBuyer.ContactLastName = this.tblBuyConLast.Text;
+            cBuyer.ContactJrSr = this.tblBuyConJrSr.Text;
+            cBuyer.ContactSSN = this.tblBuyConSSN.Text;
+            cBuyer.ContactBDay = this.tblBuyConBDay.Value;
+            cBuyer.ContactAge = System.Convert.ToInt32(this.tblBuyConAge.Value);
+            cBuyer.Address1 = this.tblBuyCurAddr1.Text;
+            cBuyer.Address2 = this.tblBuyCurAddr2.Text;
+            cBuyer.City = this.tblBuyCurCity.Text;
+            cBuyer.State = this.tblBuyCurState.Text;
+            cBuyer.PostalCode = this.tblBuyCurPostal.Text;
+            cBuyer.AddrSince = this.tblBuyCurSince.Value;
+            cBuyer.ContactDLNo = this.tblBuyConDLNo.Text;
+            cBuyer.ContactDLNoSt = this.tblBuyConDLState.Text;
+            cBuyer.ContactDLExp = this.tblBuyConDLExp.Value;
+            cBuyer.PhoneNumber = this.tblBuyConPhone.Text;
+            cBuyer.WorkPhone = this.tblBuyConOffice.Text;
+            cBuyer.EmailAddr = this.tblBuyConEmail.Text;
+            cBuyer.SpouseFirstName = this.tblBuySpouseFirst.Text;
+            cBuyer.SpouseMI = this.tblBuySpouseMI.Text;
+            cBuyer.SpouseLastName = this.tblBuySpouseLast.Text;
+            cBuyer.SpouseJrSr = this.tblBuySpouseJrSr.Text;
+            cBuyer.SpouseSSN = this.tblBuySpouseSSN.Text;
+            cBuyer.SpouseBDay = this.tblBuySpouseBDay.Value;
+            cBuyer.SpouseAge = System.Convert.ToInt32(this.tblBuySpouseAge.Value);
+            cBuyer.SpouseDLNo = this.tblBuySpouseDLNo.Text;
+            cBuyer.SpouseDLNoSt = this.tblBuySpouseDLState.Text;
+            cBuyer.SpouseDLExp = this.tblBuySpouseDLExp.Value;
+            cBuyer.InsertCustomer();
+            lBuyerID = cBuyer.CustomerID;
+        }
+
+        /// <summary>
+        /// Saves the co-buyer tab as a new customer. On return, lCoBuyerID holds the new record's ID.
+        /// </summary>
+        void InsertNewCoBuyer()
+        {
+            cCoBuyer = new CalvaLia.csBuyer();
+            cCoBuyer.ContactFirstName = this.txtCoBuyFirst.Text;
+            cCoBuyer.CustomerMI = this.txtCoBuyMI.Text;
+            cCoBuyer.ContactLastName = this.txtCoBuyLast.Text;
+            cCoBuyer.ContactJrSr = this.txtCoBuyJrSr.Text;
+            cCoBuyer.ContactSSN = this.txtCoBuySSN.Text;
+            cCoBuyer.ContactBDay = this.txtCoBuyBDay.Value;
+            cCoBuyer.ContactAge = System.Convert.ToInt32(this.txtCoBuyAge.Value);
+            cCoBuyer.Address1 = this.txtCoBuyCurAddr1.Text;
+            cCoBuyer.Address2 = this.txtCoBuyCurAddr2.Text;
+            cCoBuyer.City = this.txtCoBuyCurCity.Text;
+            cCoBuyer.State = this.txtCoBuyCurState.Text;
+            cCoBuyer.PostalCode = this.txtCoBuyCurPostal.Text;
+            cCoBuyer.AddrSince = this.txtCoBuyCurSince.Value;
+            cCoBuyer.ContactDLNo = this.txtCoBuyDLNo.Text;
+            cCoBuyer.ContactDLNoSt = this.txtCoBuyDLState.Text;
+            cCoBuyer.ContactDLExp = this.txtCoBuyDLExp.Value;
+            cCoBuyer.PhoneNumber = this.txtCoBuyPhone.Text;
+            cCoBuyer.WorkPhone = this.txtCoBuyOffice.Text;
+            cCoBuyer.EmailAddr = this.txtCoBuyEmail.Text;
+            cCoBuyer.InsertCustomer();
+            lCoBuyerID = cCoBuyer.CustomerID;
+        }
+
+        /// <summary>
+        /// Writes the account, then its whole amortization schedule and its deferred down rows,
+        /// all keyed by the new AcctID.
+        /// </summary>
+        void SaveAccountInfo()
+        {
+            CalvaLia.csAccount cAcct = new CalvaLia.csAccount();
+            cAcct.AcctNumber = this.txtAccountNumber.Text;
+            cAcct.VehicleID = lVehID;
+            cAcct.CustomerID = lBuyerID;
+            cAcct.CoCustomerID = lCoBuyerID;
+            cAcct.AcctStatus = 1;
+            cAcct.SalesDate = this.udLoanDate.Value;
+            cAcct.TotalAmtFinanced = System.Convert.ToDouble(this.txtLoanAmount.Value);
+            cAcct.TotalFinanceCharge = dTotalInterest;
+            cAcct.TotalofPayments = dTotalPayments;
+            cAcct.TDefeeredDown = dTotalDeferred;
+            cAcct.LoanFreq = this.ucLoanFrequincy.Text;
+            cAcct.LoanTerm = System.Convert.ToInt32(this.ucLoanTerm.Text);
+            cAcct.LoanIntRate = System.Convert.ToDouble(this.txtIntRate.Value);
+            cAcct.LoanAddOnRate = 0.0;
+            cAcct.PaymentAmount = System.Double.Parse(this.txtPaymentAmt.Text, System.Globalization.NumberStyles.Currency);
+            cAcct.InsertAccount();
+            lAcctID = cAcct.AcctID;
+            cAcct.InsertAmortSchedule(dtAmort);
+            cAcct.InsertDeferredDown(dtDeffered);
+            if (cAcct.ErrorReturn != "") { System.Windows.Forms.MessageBox.Show(cAcct.ErrorReturn); }
+            cAcct = null;
+        }
+
+        /// <summary>
+        /// Binds the vehicle lists, like frmVehicle, and the loan term and frequency lists from
+        /// csFinance.
+        /// </summary>
+        void LoadDropDowns()
+        {
+            CalvaLia.csDropDowns d = new CalvaLia.csDropDowns();
+            cboTransMission.DataSource = d.dtTransmissionsOut;
+            cboColor.DataSource = d.dtColorsOut;
+            cboTrimColor.DataSource = d.dtTrimColorsOut;
+            cboFuelType.DataSource = d.dtFuelTypesOut;
+            cboMake.DataSource = d.dtMakesOut;
+            cboBodyStyle.DataSource = d.dtBodyStyleOut;
+            cboCylinders.DataSource = d.dtCylindersOut;
+            cboInvType.DataSource = d.dtInvTypeOut;
+            cboNewUsed.DataSource = d.dtNewUsedOut;
+            cboVehType.DataSource = d.dtVehTypesOut;
+            cboState.DataSource = d.dtStatesOut;
+            cboVehSource.DataSource = d.dtVehicleSourcesOut;
+            d = null;
+
+            CalvaLia.csFinance cFinance = new CalvaLia.csFinance();
+            cFinance.NumberOfPayments();
+            ucLoanTerm.DataSource = cFinance.AmortSch;
+            cFinance.Frequincy();
+            ucLoanFrequincy.DataSource = cFinance.AmortSch;
+            cFinance = null;
+
+            DataTable dtMethod = new DataTable();
+            dtMethod.Columns.Add("Calc Method", typeof(string));
+            dtMethod.Rows.Add("Rule of 78");
+            dtMethod.Rows.Add("Simple Interest");
+            ucCalcMethod.DataSource = dtMethod;
+        }
+
+        /// <summary>
+        /// The deferred rows carry the columns csAccount.InsertDeferredDown reads.
+        /// </summary>
+        void CreateDeferredTableColumns()
+        {
+            dtDeffered.Columns.Add("Due In Days", System.Type.GetType("System.Int32"));
+            dtDeffered.Columns.Add("Date Due", System.Type.GetType("System.DateTime"));
+            dtDeffered.Columns.Add("Deferred Amount", System.Type.GetType("System.Double"));
         }
 
         #region Initialize Layouts

@@ -470,6 +470,181 @@ namespace TELTETOR
             else
                 MessageBox.Show("Before saving this account you must first enter the Buyers First and Last Name an Account Number and the Vehicle Year, Make and Model");
         }
+
+        /// <summary>
+        /// Copies the entered names, phones, email and vehicle into the blue summary fields.
+        /// </summary>
+        private void FillBlueFields(object sender, EventArgs e)
+        {
+            txtBuyerFullName.Text = (tblBuyConFirst.Text + " " + tblBuyConLast.Text).Trim();
+            txtCoBuyerFullName.Text = (txtCoBuyFirst.Text + " " + txtCoBuyLast.Text).Trim();
+            txtBuyerHomePh.Text = tblBuyConPhone.Text;
+            txtBuyerWorkPh.Text = tblBuyConOffice.Text;
+            txtBuyerEmailAddr.Text = tblBuyConEmail.Text;
+            txtVehicleYMM.Text = (txtvdYear.Text + " " + cboMake.Text + " " + cboModel.Text).Trim();
+        }
+
+        /// <summary>
+        /// The blue fields are read-only summaries, so focus moves on to the account number.
+        /// </summary>
+        private void BounceFieldAccountDetails(object sender, EventArgs e)
+        {
+            txtAccountNumber.Select();
+        }
+
+        /// <summary>
+        /// The blue loan results are read-only, so focus moves on to the calculate button.
+        /// </summary>
+        private void BounceFieldAccountStructure(object sender, EventArgs e)
+        {
+            cmdCalcLoan.Select();
+        }
+
+        /// <summary>
+        /// Replaces cboModel's list with the models of the make picked in cboMake.
+        /// </summary>
+        private void LoadSelectModels(object sender, Infragistics.Win.UltraWinGrid.RowSelectedEventArgs e)
+        {
+            if (this.cboMake.SelectedRow != null)
+            {
+                CalvaLia.csDropDowns objDDs = new CalvaLia.csDropDowns();
+                objDDs.FilterMakeID = this.cboMake.SelectedRow.Cells[1].Text.ToString();
+                this.cboModel.DataSource = objDDs.dtModelsOut;
+                objDDs = null;
+            }
+        }
+
+        /// <summary>
+        /// Builds the payment and the schedule from amount, APR, term and loan date; the first
+        /// payment falls due one month after the loan date.
+        /// </summary>
+        private void cmdCalcLoan_Click(object sender, EventArgs e)
+        {
+            CalvaLia.csFinance cFinance = new CalvaLia.csFinance();
+            CalvaLia.csDataFormat cdf = new CalvaLia.csDataFormat();
+            cdf.DataFormat = "Currency";
+
+            cFinance.Principal = Convert.ToDouble(txtLoanAmount.Value);
+            cFinance.IntRate = Convert.ToDouble(txtIntRate.Value);
+            cFinance.Payments = Convert.ToInt32(ucLoanTerm.Text);
+            cFinance.StartDate = udLoanDate.Value.Date.AddMonths(1);
+            cFinance.ReturnPaymentAmt();
+            cdf.DataIn = cFinance.Payment.ToString();
+            txtPaymentAmt.Text = cdf.DataOut;
+
+            if (ucCalcMethod.Text == "Rule of 78")
+                cFinance.Return78AmortSchedule();
+            else
+                cFinance.ReturnSimpleAmortSchedule();
+
+            dtAmort = cFinance.AmortSch;
+            ugAmortSchedule.DataSource = dtAmort;
+            dTotalInterest = cFinance.TotalInterest;
+            dTotalPayments = cFinance.TotalPayments;
+            cdf.DataIn = cFinance.PaymentFinal.ToString();
+            txtPaymentFinalAmt.Text = cdf.DataOut;
+            txtFirstDueDate.Text = cFinance.FirstDue.ToShortDateString();
+            txtFinalDueDate.Text = cFinance.FinalDue.ToShortDateString();
+        }
+
+        private void cmdAddDeferred_Click(object sender, EventArgs e)
+        {
+            DataRow dr = dtDeffered.NewRow();
+            dr["Due In Days"] = Convert.ToInt32(txtInDays.Value);
+            dr["Date Due"] = txtDateDue.Value.Date;
+            dr["Deferred Amount"] = Convert.ToDouble(txtDefAmount.Value);
+            dtDeffered.Rows.Add(dr);
+            dTotalDeferred = dTotalDeferred + Convert.ToDouble(txtDefAmount.Value);
+            txtInDays.Value = 0;
+            txtDefAmount.Value = 0;
+        }
+
+        private void cmdDeleteDeferred_Click(object sender, EventArgs e)
+        {
+            if (lvDeffered.Selected.Rows.Count != 0)
+            {
+                DataRow dr = dtDeffered.Rows[lvDeffered.Selected.Rows[0].Index];
+                dTotalDeferred = dTotalDeferred - Convert.ToDouble(dr["Deferred Amount"]);
+                dtDeffered.Rows.Remove(dr);
+            }
+        }
+
+        /// <summary>
+        /// The deferred payment falls due the given number of days after the loan date.
+        /// </summary>
+        private void txtInDays_ValueChanged(object sender, EventArgs e)
+        {
+            txtDateDue.Value = udLoanDate.Value.Date.AddDays(Convert.ToInt32(txtInDays.Value));
+        }
+
+        /// <summary>
+        /// The vehicle's age is the number of days since its date in.
+        /// </summary>
+        private void dtvdDateIn_ValueChanged(object sender, EventArgs e)
+        {
+            txtvdAge.Value = DateDiff("d", dtvdDateIn.Value.Date, DateTime.Today);
+        }
+
+        private void tblBuyConBDay_ValueChanged(object sender, EventArgs e)
+        {
+            tblBuyConAge.Value = DateDiff("yyyy", tblBuyConBDay.Value, DateTime.Today);
+        }
+
+        private void tblBuySpouseBDay_ValueChanged(object sender, EventArgs e)
+        {
+            tblBuySpouseAge.Value = DateDiff("yyyy", tblBuySpouseBDay.Value, DateTime.Today);
+        }
+
+        private void txtCoBuyBDay_ValueChanged(object sender, EventArgs e)
+        {
+            txtCoBuyAge.Value = DateDiff("yyyy", txtCoBuyBDay.Value, DateTime.Today);
+        }
+
+        private void tblBuyConLast_TextChanged(object sender, EventArgs e)
+        {
+            FillBlueFields(sender, e);
+        }
+
+        /// <summary>
+        /// Whole years count 365-day blocks and "d" whole days, the way frmBuyer counts ages; a
+        /// start after the end gives 0.
+        /// </summary>
+        private int DateDiff(string howtocompare, DateTime startDate, DateTime endDate)
+        {
+            TimeSpan tsTimeSpan = new TimeSpan(endDate.Ticks - startDate.Ticks);
+            int dayDiff = howtocompare == "yyyy"
+                ? Convert.ToInt32(Math.Floor(tsTimeSpan.TotalDays / 365))
+                : Convert.ToInt32(Math.Floor(tsTimeSpan.TotalDays));
+            return dayDiff < 0 ? 0 : dayDiff;
+        }
+        #endregion
+
+        #region Initialize Layouts
+        private void ucLoanTerm_InitializeLayout(object sender, Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs e)
+        {
+            e.Layout.Override.SelectTypeRow = Infragistics.Win.UltraWinGrid.SelectType.Single;
+            e.Layout.Override.CellClickAction = Infragistics.Win.UltraWinGrid.CellClickAction.RowSelect;
+            e.Layout.AutoFitColumns = true;
+            e.Layout.Bands[0].ColHeadersVisible = false;
+        }
+
+        private void ucLoanFrequincy_InitializeLayout(object sender, Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs e)
+        {
+            e.Layout.Override.SelectTypeRow = Infragistics.Win.UltraWinGrid.SelectType.Single;
+            e.Layout.Override.CellClickAction = Infragistics.Win.UltraWinGrid.CellClickAction.RowSelect;
+            e.Layout.AutoFitColumns = true;
+            e.Layout.Bands[0].ColHeadersVisible = false;
+        }
+
+        private void ugAmortSchedule_InitializeLayout(object sender, Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs e)
+        {
+            e.Layout.Override.SelectTypeRow = Infragistics.Win.UltraWinGrid.SelectType.Single;
+            e.Layout.Override.CellClickAction = Infragistics.Win.UltraWinGrid.CellClickAction.RowSelect;
+            e.Layout.Bands[0].Columns[2].Format = "$#,##0.00";
+            e.Layout.Bands[0].Columns[3].Format = "$#,##0.00";
+            e.Layout.Bands[0].Columns[4].Format = "$#,##0.00";
+            e.Layout.AutoFitColumns = true;
+        }
         #endregion
 
     }

@@ -453,7 +453,7 @@ Partial Public Class frmDealRecap
     ''' Binds the employee pickers, then loads the saved recap before the first calculation so the
     ''' totals start from stored values.
     ''' </summary>
-    Private Sub frmDealRecap_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmDealRecap_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim datSalesMen As DataTable = New DataTable("Salesman")
         Dim datClosers As DataTable = New DataTable("Closer")
         Dim datFIManagers As DataTable = New DataTable("FIManager")

@@ -313,6 +313,8 @@ Public Class frmDropItems
                 Case "Models"
                     Dim model As New csDropModels
                     model.Model = txtDescription.Text
+                    ' The model belongs to the make picked in cbovdMake, the same one LoadModels lists.
+                    model.MakeID = FixNull(cbovdMake.SelectedRow.GetCellValue(cbovdMake.Rows.Band.Columns(1)))
                     If txtCurrentID.Text = "" Then
                         model.InsertDropModels()
                     Else

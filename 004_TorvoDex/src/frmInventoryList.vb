@@ -84,11 +84,14 @@ Public Class frmInventoryList
                 frmVehDet.VehID = CLng(Me.lvResults.Selected.Rows(0).Cells(0).Text.ToString)
                 frmVehDet.vdLoadVehicle()
                 ' The list stays open but blocked until the detail form closes.
+                Console.Error.WriteLine("DBG before showdialog")
                 frmVehDet.ShowDialog()
+                Console.Error.WriteLine("DBG after showdialog " & frmVehDet.DialogResult.ToString & " " & frmVehDet.IsDisposed)
                 frmVehDet = Nothing
             End If
         Catch ex As Exception
             Console.WriteLine(ex.Message.ToString)
+            Console.Error.WriteLine("DBG " & ex.ToString)
             Err.Clear()
         End Try
     End Sub

@@ -23,4 +23,50 @@ Partial Class frmSystemDefaults
     Private WithEvents txtLuxuryTaxFloorAmt As Infragistics.Win.UltraWinEditors.UltraCurrencyEditor
     Private WithEvents txtDealerPackAmt As Infragistics.Win.UltraWinEditors.UltraCurrencyEditor
 
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents UltraTabPageControl1 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraTabPageControl2 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraTabPageControl3 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraTabPageControl4 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraTabPageControl5 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraTabPageControl6 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraTabPageControl7 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraTabSharedControlsPage1 As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
+    Friend WithEvents utcSystemDefaults As Infragistics.Win.UltraWinTabControl.UltraTabControl
+    Friend WithEvents npSystemDefaults As PureComponents.NicePanel.NicePanel
+    Friend WithEvents pnSystemDefaults As System.Windows.Forms.Panel
+    Friend WithEvents pnSystemDefaults1 As System.Windows.Forms.Panel
+    Friend WithEvents pnSystemDefaults2 As System.Windows.Forms.Panel
+    Friend WithEvents pnSystemDefaults3 As System.Windows.Forms.Panel
+    Friend WithEvents cmdSave As System.Windows.Forms.Button
+    Friend WithEvents cmdCancel As System.Windows.Forms.Button
+    Friend WithEvents txtDefOtherTaxRate As System.Windows.Forms.TextBox
+    Friend WithEvents txtLicenseFee As System.Windows.Forms.TextBox
+    Friend WithEvents txtLoanTerm As System.Windows.Forms.TextBox
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
 End Class

@@ -77,26 +77,32 @@ Module modRegistration
             IsFirst = True
         Else
             IsFirst = False
-            'decode and check
-            sReg = decode(sCore.Reg.ToString)
-            'determine version first.
-            If sReg.Substring(0, 4) = "Demo" Then
-                'demo version, check expiration date.
-                IsDemo = True
-                ExpireDate = CType(sReg.Substring(4, Len(sReg) - 4), DateTime)
+            Try
+                'decode and check
+                sReg = decode(sCore.Reg.ToString)
+                'determine version first.
+                If sReg.Substring(0, 4) = "Demo" Then
+                    'demo version, check expiration date.
+                    IsDemo = True
+                    ExpireDate = CType(sReg.Substring(4, Len(sReg) - 4), DateTime)
 
-                'check current date against expiration date.
-                If ExpireDate <= Date.Today Then
+                    'check current date against expiration date.
+                    If ExpireDate <= Date.Today Then
+                        IsExpired = True
+                    End If
+                ElseIf sReg.Substring(0, 8) = "Customer" Then
+                    IsDemo = False
+                Else
+                    'tampered with
+                    IsDemo = True
                     IsExpired = True
+                    IsFirst = False
                 End If
-            ElseIf sReg.Substring(0, 8) = "Customer" Then
-                IsDemo = False
-            Else
-                'tampered with
+            Catch
+                ' A value that does not decode, or a demo without a date, was tampered with too.
                 IsDemo = True
                 IsExpired = True
-                IsFirst = False
-            End If
+            End Try
         End If
         sCore = Nothing
     End Sub
