@@ -62,6 +62,18 @@ namespace TELTETOR
 		}
 
 		/// <summary>
+		/// A closed search is no longer the open instance.
+		/// </summary>
+		protected override void OnClosed(EventArgs e)
+		{
+			if (m_Childform == this)
+			{
+				m_Childform = null;
+			}
+			base.OnClosed(e);
+		}
+
+		/// <summary>
 		/// Runs the search again with what the form holds and returns the text shown to the user.
 		/// </summary>
 		public string GetAccounts

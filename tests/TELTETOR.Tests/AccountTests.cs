@@ -20,6 +20,7 @@ namespace TELTETOR.Tests
 		/// </summary>
 		public static void FreshDatabase()
 		{
+			Application.DoEvents();
 			FormKit.FreshDatabase();
 			string sDb = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "PrilaNia.vdb3");
 			string sSeed = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Account.sql");
@@ -123,6 +124,7 @@ namespace TELTETOR.Tests
 		public void Dispose()
 		{
 			main.Hide();
+			Application.DoEvents();
 		}
 
 		[Fact]
@@ -196,6 +198,7 @@ namespace TELTETOR.Tests
 		public void Dispose()
 		{
 			main.Hide();
+			Application.DoEvents();
 		}
 
 		string Box(string sName)
@@ -324,6 +327,30 @@ namespace TELTETOR.Tests
 			Assert.Equal(200.0, Convert.ToDouble(dt.Rows[0]["DefAmount"]));
 			Assert.Equal("$200.00", Box("txtAFPickPaidtoDate"));
 			Assert.Equal("$300.00", Box("txtAFPickupRemainder"));
+		}
+
+		[Fact]
+		public void CouponBookAndAmortSchedulePrintOutsOpenInThePreview()
+		{
+			ShowPaymentHistory();
+			AcctTest.Click(detail, "cmdPrintCouponBook");
+			AcctTest.Find<UltraTabControl>(detail, "utcPayHistory").Tabs[1].Selected = true;
+			AcctTest.Click(detail, "cmdPrintAmort");
+
+			int iPreviews = 0;
+			Form[] forms = new Form[Application.OpenForms.Count];
+			((System.Collections.ICollection)Application.OpenForms).CopyTo(forms, 0);
+			foreach (Form f in forms)
+			{
+				if (f is frmReportPreview)
+				{
+					DataDynamics.ActiveReports.Viewer.Viewer v = AcctTest.Find<DataDynamics.ActiveReports.Viewer.Viewer>(f, "arvMain");
+					Assert.NotEqual(0, v.Document.Pages.Count);
+					iPreviews++;
+					f.Close();
+				}
+			}
+			Assert.Equal(2, iPreviews);
 		}
 
 		[Fact]
