@@ -1117,7 +1117,7 @@ INSERT INTO tblDropStates (StateDesc) VALUES ('AL'), ('AK'), ('AZ'), ('AR'), ('C
 
 INSERT INTO tblDropPayTypes (TypeofPayment) VALUES ('Cash'), ('Check'), ('Credit Card'), ('Money Order');
 
-INSERT INTO tblDropCreditLifeTypes (CreditLifeTypeDesc) VALUES ('Credit Life Single'), ('Credit Life Joint'), ('Disability');
+INSERT INTO tblDropCreditLifeTypes (CreditLifeTypeDesc) VALUES ('Single C/L Only'), ('Single C/L and A/H 30 Day'), ('Single C/L and A/H 14 Day'), ('Single C/L and A/H 7 Day'), ('Joint C/L Only'), ('Joint C/L and A/H 30 Day'), ('Joint C/L and A/H 14 Day'), ('Joint C/L and A/H 7 Day');
 
 -- AcctStatusID 1 is what a new account gets.
 INSERT INTO tblAcctStatus (AcctStatusID, AcctStatus) VALUES (1, 'Active'), (2, 'Paid Off'), (3, 'Repossessed'), (4, 'Charged Off');
