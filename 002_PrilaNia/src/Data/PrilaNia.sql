@@ -1110,6 +1110,8 @@ CREATE TABLE tblVehicles (
 -- Seed rows that no screen writes but jobs read.
 -- Company setup row: first-run setup UPDATEs SetupID 1; an empty Reg means not yet registered.
 INSERT INTO tblMCI (SetupID, Reg) VALUES (1, '');
+-- The one settings row that System Defaults edits; a new deal reads its pay period, term and first due.
+INSERT INTO tblSystemSettings (SystemSetupID, PayPeriodDefault, LoanTermDefault, FirstDueInDefault) VALUES (1, 'Monthly', 48, 30);
 
 INSERT INTO tblDropNewUsed (NUDesc) VALUES ('New'), ('Used');
 
