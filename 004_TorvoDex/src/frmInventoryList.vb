@@ -29,26 +29,26 @@ Public Class frmInventoryList
 
         'Hide All sort indicators and set active one
         Try
-            Me.lvResults.DisplayLayout.Bands(0).Columns(0).SortIndicator = Infragistics.Win.UltraWinGrid.SortIndicator.None
-            Me.lvResults.DisplayLayout.Bands(0).Columns(5).SortIndicator = Infragistics.Win.UltraWinGrid.SortIndicator.None
             Me.lvResults.DisplayLayout.Bands(0).Columns(1).SortIndicator = Infragistics.Win.UltraWinGrid.SortIndicator.None
+            Me.lvResults.DisplayLayout.Bands(0).Columns(6).SortIndicator = Infragistics.Win.UltraWinGrid.SortIndicator.None
             Me.lvResults.DisplayLayout.Bands(0).Columns(2).SortIndicator = Infragistics.Win.UltraWinGrid.SortIndicator.None
             Me.lvResults.DisplayLayout.Bands(0).Columns(3).SortIndicator = Infragistics.Win.UltraWinGrid.SortIndicator.None
-            Me.lvResults.DisplayLayout.Bands(0).Columns(6).SortIndicator = Infragistics.Win.UltraWinGrid.SortIndicator.None
+            Me.lvResults.DisplayLayout.Bands(0).Columns(4).SortIndicator = Infragistics.Win.UltraWinGrid.SortIndicator.None
+            Me.lvResults.DisplayLayout.Bands(0).Columns(7).SortIndicator = Infragistics.Win.UltraWinGrid.SortIndicator.None
 
             Select Case Me.uosSearchBy.Value.ToString
                 Case "StockNumber"
-                    Me.lvResults.DisplayLayout.Bands(0).Columns(0).SortIndicator = Infragistics.Win.UltraWinGrid.SortIndicator.Ascending
-                Case "VinNumber"
-                    Me.lvResults.DisplayLayout.Bands(0).Columns(5).SortIndicator = Infragistics.Win.UltraWinGrid.SortIndicator.Ascending
-                Case "VehicleYear"
                     Me.lvResults.DisplayLayout.Bands(0).Columns(1).SortIndicator = Infragistics.Win.UltraWinGrid.SortIndicator.Ascending
-                Case "Make"
-                    Me.lvResults.DisplayLayout.Bands(0).Columns(2).SortIndicator = Infragistics.Win.UltraWinGrid.SortIndicator.Ascending
-                Case "Model"
-                    Me.lvResults.DisplayLayout.Bands(0).Columns(3).SortIndicator = Infragistics.Win.UltraWinGrid.SortIndicator.Ascending
-                Case "License"
+                Case "VinNumber"
                     Me.lvResults.DisplayLayout.Bands(0).Columns(6).SortIndicator = Infragistics.Win.UltraWinGrid.SortIndicator.Ascending
+                Case "VehicleYear"
+                    Me.lvResults.DisplayLayout.Bands(0).Columns(2).SortIndicator = Infragistics.Win.UltraWinGrid.SortIndicator.Ascending
+                Case "Make"
+                    Me.lvResults.DisplayLayout.Bands(0).Columns(3).SortIndicator = Infragistics.Win.UltraWinGrid.SortIndicator.Ascending
+                Case "Model"
+                    Me.lvResults.DisplayLayout.Bands(0).Columns(4).SortIndicator = Infragistics.Win.UltraWinGrid.SortIndicator.Ascending
+                Case "License"
+                    Me.lvResults.DisplayLayout.Bands(0).Columns(7).SortIndicator = Infragistics.Win.UltraWinGrid.SortIndicator.Ascending
             End Select
         Catch
             Err.Clear()
@@ -84,14 +84,11 @@ Public Class frmInventoryList
                 frmVehDet.VehID = CLng(Me.lvResults.Selected.Rows(0).Cells(0).Text.ToString)
                 frmVehDet.vdLoadVehicle()
                 ' The list stays open but blocked until the detail form closes.
-                Console.Error.WriteLine("DBG before showdialog")
                 frmVehDet.ShowDialog()
-                Console.Error.WriteLine("DBG after showdialog " & frmVehDet.DialogResult.ToString & " " & frmVehDet.IsDisposed)
                 frmVehDet = Nothing
             End If
         Catch ex As Exception
             Console.WriteLine(ex.Message.ToString)
-            Console.Error.WriteLine("DBG " & ex.ToString)
             Err.Clear()
         End Try
     End Sub
