@@ -152,7 +152,8 @@ namespace Infragistics.Win.UltraWinExplorerBar
                 if (!g.Visible) continue;
                 UltraExplorerBarGroup grp = g;
                 Button head = new Button { Text = g.Text, Dock = DockStyle.Top, Height = Font.Height + 14, FlatStyle = FlatStyle.Flat, TextAlign = ContentAlignment.MiddleLeft, Font = new Font(Font, FontStyle.Bold), BackColor = Color.FromArgb(180, 205, 240), TabStop = false };
-                head.Click += (s, e) => SelectedGroup = grp;
+                // The pane is rebuilt after the click has finished, not inside the clicked button's handler.
+                head.Click += (s, e) => { if (IsHandleCreated) BeginInvoke((Action)(() => SelectedGroup = grp)); else SelectedGroup = grp; };
                 list.Add(head);
                 if (g != selectedGroup) continue;
                 foreach (UltraExplorerBarItem it in g.Items)

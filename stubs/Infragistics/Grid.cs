@@ -186,11 +186,8 @@ namespace Infragistics.Win.UltraWinGrid
         public UltraGridBand Band { get { return owner.Band; } }
         public CellsCollection Cells { get { return new CellsCollection(this); } }
         public int Index { get { return owner.IndexOf(view); } }
-        public object ListObject { get { return view; } }
         public object GetCellValue(UltraGridColumn column) { return view[column.Index]; }
-        public string GetCellText(UltraGridColumn column) { return Cells[column].Text; }
         public bool Selected { get { return owner.IsSelected(view); } set { owner.SelectRow(view, value); } }
-        public void Delete() { view.Delete(); }
         public override bool Equals(object o) { UltraGridRow r = o as UltraGridRow; return r != null && r.view.Row == view.Row; }
         public override int GetHashCode() { return view.Row.GetHashCode(); }
     }
@@ -275,7 +272,7 @@ namespace Infragistics.Win.UltraWinGrid
     public class UltraGrid : DataGridView
     {
         readonly GridData g = new GridData();
-        object source; string member; bool syncing, touched;
+        object source; bool syncing, touched;
 
         public UltraGrid()
         {
@@ -295,17 +292,21 @@ namespace Infragistics.Win.UltraWinGrid
             get { return source; }
             set { source = value; Rebind(); }
         }
-        public new string DataMember { get { return member; } set { member = value; if (source != null) Rebind(); } }
         public UltraGridRow ActiveRow
         {
-            get { var r = CurrentRow; return r != null && r.DataBoundItem is DataRowView ? new UltraGridRow(g, (DataRowView)r.DataBoundItem) : null; }
+            get { if (Selected.Rows.Count > 0) return Selected.Rows[0]; var r = CurrentRow; return r != null && r.DataBoundItem is DataRowView ? new UltraGridRow(g, (DataRowView)r.DataBoundItem) : null; }
             set { if (value != null) value.Selected = true; }
         }
-        public void SetDataBinding(object src, string dataMember) { member = dataMember; DataSource = src; }
 
         public event InitializeLayoutEventHandler InitializeLayout;
-        public event RowSelectedEventHandler AfterSelectChange;
         public event BeforeRowRegionScrollEventHandler BeforeRowRegionScroll;
+
+        // Mono's DataGridView throws while disposing bound rows; unbind first.
+        protected override void Dispose(bool disposing)
+        {
+            if (disposing) base.DataSource = null;
+            base.Dispose(disposing);
+        }
 
         void Rebind()
         {
@@ -313,9 +314,9 @@ namespace Infragistics.Win.UltraWinGrid
             touched = false;
             try
             {
-                g.Bind(source, member);
+                g.Bind(source, null);
                 base.DataSource = g.View;
-                if (InitializeLayout != null) InitializeLayout(this, new InitializeLayoutEventArgs(g.Layout));
+                if (InitializeLayout != null && source != null) InitializeLayout(this, new InitializeLayoutEventArgs(g.Layout));
                 ApplyLayout();
             }
             finally { syncing = false; }
@@ -396,7 +397,6 @@ namespace Infragistics.Win.UltraWinGrid
             if (!touched) { SyncToView(); return; }
             g.selected.Clear();
             foreach (DataGridViewRow r in base.Rows) if (r.Selected && r.DataBoundItem is DataRowView) g.selected.Add(((DataRowView)r.DataBoundItem).Row);
-            if (AfterSelectChange != null && g.selected.Count > 0) AfterSelectChange(this, new RowSelectedEventArgs(Selected.Rows[0]));
         }
         protected override void OnMouseDown(MouseEventArgs e) { touched = true; base.OnMouseDown(e); }
         protected override void OnKeyDown(KeyEventArgs e) { touched = true; base.OnKeyDown(e); }
@@ -442,7 +442,7 @@ namespace Infragistics.Win.UltraWinGrid
         void Rebind()
         {
             g.Bind(source, null);
-            if (InitializeLayout != null) InitializeLayout(this, new InitializeLayoutEventArgs(g.Layout));
+            if (InitializeLayout != null && source != null) InitializeLayout(this, new InitializeLayoutEventArgs(g.Layout));
             Fill();
         }
         int DisplayIndex
@@ -468,10 +468,16 @@ namespace Infragistics.Win.UltraWinGrid
             filling = true;
             try
             {
+                BeginUpdate();
                 Items.Clear();
                 int d = DisplayIndex;
                 if (g.View != null && d >= 0)
-                    for (int i = 0; i < g.View.Count; i++) Items.Add(Rows[i].Cells[d].Text);
+                {
+                    object[] texts = new object[g.View.Count];
+                    for (int i = 0; i < texts.Length; i++) texts[i] = Rows[i].Cells[d].Text;
+                    Items.AddRange(texts);
+                }
+                EndUpdate();
             }
             finally { filling = false; }
             g.selected.Clear();
@@ -516,7 +522,7 @@ namespace Infragistics.Win.UltraWinGrid
             g.selected.Clear();
             UltraGridRow r = SelectedRow;
             if (r != null) g.selected.Add(r.view.Row);
-            if (RowSelected != null) RowSelected(this, new RowSelectedEventArgs(r));
+            if (r != null && RowSelected != null) RowSelected(this, new RowSelectedEventArgs(r));
         }
         protected override void OnKeyPress(KeyPressEventArgs e)
         {

@@ -124,7 +124,7 @@ namespace Infragistics.Win.UltraWinTabControl
             Invalidate();
         }
 
-        int StripHeight { get { return Style == UltraTabControlStyle.Wizard ? 0 : Font.Height + 10; } }
+        int StripHeight { get { return Font.Height + 10; } }
 
         protected override void OnControlAdded(ControlEventArgs e) { base.OnControlAdded(e); e.Control.Visible = selected != null && e.Control == selected.TabPage; }
         protected override void OnLayout(LayoutEventArgs e)
