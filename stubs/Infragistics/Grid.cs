@@ -399,6 +399,8 @@ namespace Infragistics.Win.UltraWinGrid
             foreach (DataGridViewRow r in base.Rows) if (r.Selected && r.DataBoundItem is DataRowView) g.selected.Add(((DataRowView)r.DataBoundItem).Row);
         }
         protected override void OnMouseDown(MouseEventArgs e) { touched = true; base.OnMouseDown(e); }
+        // Mono's DataGridView hit-tests after raising DoubleClick; a handler may have closed the form.
+        protected override void OnDoubleClick(EventArgs e) { try { base.OnDoubleClick(e); } catch (ObjectDisposedException) when (IsDisposed) { } }
         protected override void OnKeyDown(KeyEventArgs e) { touched = true; base.OnKeyDown(e); }
         protected override void OnScroll(ScrollEventArgs e)
         {
