@@ -148,7 +148,7 @@ Public Class frmEditContacts
     Private Sub cmdCancel_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdCancel.Enter
         Me.Close()
     End Sub
-    Private Sub cmdOK_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdOK.Enter
+    Private Sub cmdOK_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
         Me.Close()
     End Sub
     ''' <summary>
