@@ -239,9 +239,9 @@ Partial Public Class frmCustomerCreditReport
             txtBuyLandLordAcctNum.Text = .MortAcctNum
             txtBuyLandLordMortBal.Text = .MortBalance.ToString
             txtBuyLandLordPmt.Text = .MortPayment.ToString
-            ' The picker's Text setter parses this string, so it must read as a date between the
-            ' picker's MinDate and MaxDate, or the setter throws.
-            dtBuyLandLordDtPurchased.Text = .MortDtPurchased.ToString
+            ' The date goes in as a value: the picker's Text setter here only takes text in the
+            ' picker's own display format. It must lie between MinDate and MaxDate.
+            dtBuyLandLordDtPurchased.Value = .MortDtPurchased
             txtBuyLandLordHmAge.Text = .MortHomeAge.ToString
             txtBuyLandLordPricePaid.Text = .MortCost.ToString
             txtBuyLandLordMarket.Text = .MortValue.ToString

@@ -80,7 +80,7 @@ Partial Public Class frmCustomerCreditReport
             .Postal1 = txtBuyPrevEmployerZip1.Text
             .Phone1 = txtBuyPrevEmployerPhone1.Text
             .Years1 = txtBuyPrevEmployerHLYears1.Text
-            .Years2 = txtBuyPrevEmployerHLMonths1.Text
+            .Months1 = txtBuyPrevEmployerHLMonths1.Text
             .Employer2 = txtBuyPrevEmployer2.Text
             .Address2 = txtBuyPrevEmployerAddr2.Text
             .City2 = txtBuyPrevEmployerCity2.Text
@@ -219,7 +219,7 @@ Partial Public Class frmCustomerCreditReport
             txtCoBuyPrevEmployerZip1.Text = .Postal1
             txtCoBuyPrevEmployerPhone1.Text = .Phone1
             txtCoBuyPrevEmployerHLYears1.Text = .Years1
-            txtCoBuyPrevEmployerHLMonths1.Text = .Years2
+            txtCoBuyPrevEmployerHLMonths1.Text = .Months1
             txtCoBuyPrevEmployer2.Text = .Employer2
             txtCoBuyPrevEmployerAddr2.Text = .Address2
             txtCoBuyPrevEmployerCity2.Text = .City2
@@ -300,7 +300,7 @@ Partial Public Class frmCustomerCreditReport
             .Postal1 = txtCoBuyPrevEmployerZip1.Text
             .Phone1 = txtCoBuyPrevEmployerPhone1.Text
             .Years1 = txtCoBuyPrevEmployerHLYears1.Text
-            .Years2 = txtCoBuyPrevEmployerHLMonths1.Text
+            .Months1 = txtCoBuyPrevEmployerHLMonths1.Text
             .Employer2 = txtCoBuyPrevEmployer2.Text
             .Address2 = txtCoBuyPrevEmployerAddr2.Text
             .City2 = txtCoBuyPrevEmployerCity2.Text

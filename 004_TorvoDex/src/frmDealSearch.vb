@@ -96,7 +96,8 @@ Public Class frmDealSearch
 
     Public Sub PendingDeals()
 
-        ' Searches with whatever uosInclude holds; a new form starts on "Pending".
+        ' Index 0 is the "Pending" item; a search closed from its window box keeps the last one.
+        Me.uosInclude.CheckedIndex = 0
         refreshdb()
 
     End Sub

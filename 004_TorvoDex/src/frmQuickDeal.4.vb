@@ -341,7 +341,7 @@ Partial Public Class frmQuickDeal
     End Sub
 #End Region
 
-    Private Sub dvQDFirstPay_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub dvQDFirstPay_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles dvQDFirstPay.LostFocus
         txtQDCashDown.Focus()
     End Sub
 

@@ -1,0 +1,63 @@
+Imports Infragistics.Win.UltraWinEditors
+
+<Collection("TorvoDex")>
+Public Class CreditReportTests
+    Implements IDisposable
+
+    Public Sub New()
+        FreshDatabase()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        frmDeals.GlobalForm.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Job 5: Roll Back Payment on interest solves the rate for the desired payment; accepted, the
+    ''' deal takes it and saves it.
+    ''' </summary>
+    <Fact>
+    Public Sub RollBackInterestReachesTheDeal()
+        Dim f As frmDeals = NewSavedDeal()
+        Dim amt As Double = FieldToDouble([Get](Of TextBox)(f, "txtFinanceAmt").Text)
+        Dim term As Integer = CInt([Get](Of Control)(f, "ucLoanTerm").Text)
+        Dim desired As Double = Math.Round(-Microsoft.VisualBasic.Financial.Pmt(0.06 / 12, term, amt), 2)
+        Answer(Of frmDealRollBack)(Sub() Raise([Get](Of Button)(f, "cmdRollBackPayment"), "OnClick"),
+            Sub(r)
+                [Get](Of UltraOptionSet)(r, "uosLimitTo").CheckedIndex = 3
+                [Get](Of UltraCurrencyEditor)(r, "txtDesiredPmt").Value = desired
+                Click(r, "cmdOK")
+            End Sub)
+        Answer(Sub() Click(f, "cmdSave"))
+        Dim rate As Double = CDbl(Query("SELECT LoanIntRate FROM tblDealMain WHERE DealID = " & f.DealID).Rows(0)(0))
+        Assert.InRange(rate, 5.98, 6.0)
+    End Sub
+
+    ''' <summary>
+    ''' Job 5: the buyer's credit application from the deal saves the buyer's employment and income,
+    ''' and its print shows them in the credit report.
+    ''' </summary>
+    <Fact>
+    Public Sub CreditApplicationSavesAndPrints()
+        Dim f As frmDeals = NewSavedDeal()
+        Answer(Of frmCustomerCreditReport)(Sub() Raise([Get](Of Button)(f, "cmdCreditAppBuyer"), "OnClick"),
+            Sub(c)
+                Assert.Equal("Ann", [Get](Of TextBox)(c, "txtBuyConFirst").Text)
+                [Get](Of TextBox)(c, "txtBuyCurEmployer").Text = "Acme Tools"
+                [Get](Of TextBox)(c, "txtBuyPrevEmployerHLMonths1").Text = "7"
+                [Get](Of TextBox)(c, "txtBuyMonthlyGrossIncome").Text = "3000"
+                Raise([Get](Of TextBox)(c, "txtBuyMonthlyGrossIncome"), "OnLostFocus")
+                Click(c, "cmdSave")
+                Answer(Of frmPreviewReport)(Sub() Click(c, "cmdPrint"),
+                    Sub(p)
+                        Dim items = p.Report.Document.Pages(0).Items
+                        Assert.Contains(items, Function(i) i.Text = "Acme Tools")
+                        Assert.Contains(items, Function(i) i.Text = "3,000.00")
+                    End Sub)
+            End Sub)
+        Dim ext As DataTable = Query("SELECT Employer, Months1 FROM tblCustomersExtended WHERE CustomerID = " & f.CustomerID)
+        Assert.Equal("Acme Tools", ext.Rows(0)(0).ToString())
+        Assert.Equal("7", ext.Rows(0)(1).ToString())
+        Assert.Equal(3000.0, CDbl(Query("SELECT MonthlyTotalIncome FROM tblCustomers WHERE CustomerID = " & f.CustomerID).Rows(0)(0)))
+    End Sub
+End Class

@@ -1,0 +1,50 @@
+Imports Infragistics.Win.UltraWinEditors
+
+<Collection("TorvoDex")>
+Public Class QuickDealTests
+    Implements IDisposable
+
+    Public Sub New()
+        FreshDatabase()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        frmDeals.GlobalForm.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Job 6: Deals › Quick Deal picks a vehicle from the inventory search, works out tax, amount
+    ''' financed and the payments, and prints (the print reads the deal open in the deals window).
+    ''' </summary>
+    <Fact>
+    Public Sub QuickDealPicksVehicleWorksOutPaymentAndPrints()
+        NewSavedDeal()
+        Dim v As New CalvaLia.csVehicle
+        v.StockNumber = "Q7" : v.VehicleYear = "2006" : v.Make = "Honda" : v.Model = "Fit"
+        v.AskingPrice = 10000 : v.LicenseFee = 100 : v.Sold = "No"
+        v.InsertVehicle()
+        Dim q As New frmQuickDeal
+        Answer(Of frmQuickDeal)(Sub() q.ShowDialog(),
+            Sub(w)
+                Answer(Of frmSDealVehicle)(Sub() Click(w, "cmdInvSearch"),
+                    Sub(s)
+                        s.uosSearchBy.Value = "StockNumber"
+                        s.txtSearchText.Text = "Q7"
+                        Click(s, "cmdOK")
+                        s.lvResults.Rows(0).Selected = True
+                        Raise(s.lvResults, "OnDoubleClick")
+                    End Sub)
+                Assert.Equal("2006 Honda Fit", [Get](Of Label)(w, "lblQDVehicle").Text)
+                [Get](Of TextBox)(w, "txtQDCashDown").Text = "1000"
+                Raise([Get](Of TextBox)(w, "txtQDCashDown"), "OnLostFocus")
+                [Get](Of TextBox)(w, "txtQDAPRRate").Text = "12"
+                Raise([Get](Of TextBox)(w, "txtQDAPRRate"), "OnLostFocus")
+                ' 10,000 at 8.25% tax, plus the 100 licence fee, less 1,000 down.
+                Assert.Equal("$825.00", [Get](Of TextBox)(w, "txtQDSalesTax").Text)
+                Assert.Equal("$9,925.00", [Get](Of TextBox)(w, "txtQDAmountFinanced").Text)
+                Assert.Equal(Format(-Microsoft.VisualBasic.Financial.Pmt(0.01, 36, 9925), "Currency"), [Get](Of Label)(w, "lblQD36").Text)
+                Answer(Of frmPreviewReport)(Sub() Click(w, "cmdPrint"),
+                    Sub(p) Assert.Contains(p.Report.Document.Pages(0).Items, Function(i) i.Text = "Lee"))
+            End Sub)
+    End Sub
+End Class
