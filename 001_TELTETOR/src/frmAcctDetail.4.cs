@@ -337,6 +337,8 @@ namespace TELTETOR
                     // The rate is shown as returned, without passing through the formatter.
                     txtApr.Text = cAcct.LoanIntRate.ToString();
                 }
+                ucLoanTerm.Text = cAcct.LoanTerm.ToString();
+                ucLoanFrequincy.Text = cAcct.LoanFreq.ToString();
             }
             else
             {

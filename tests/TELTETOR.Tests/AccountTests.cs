@@ -165,6 +165,7 @@ namespace TELTETOR.Tests
 			Assert.Equal("Doe, Jane", AcctTest.Find<TextBox>(detail, "txtCoBuyerFullName").Text);
 			Assert.Equal("2004 Ford Mustang", AcctTest.Find<TextBox>(detail, "txtVehicleYMM").Text);
 			Assert.Equal("Active", AcctTest.Find<TextBox>(detail, "txtAcctStatus").Text);
+			Assert.Equal("4", AcctTest.Find<TextBox>(detail, "ucLoanTerm").Text);
 			Assert.Equal("$1,000.00", AcctTest.Find<TextBox>(detail, "txtAFLoanTotal").Text);
 			Assert.Equal("$1,580.00", AcctTest.Find<TextBox>(detail, "txtAFTotalsGrand").Text);
 			// 1000 principal + 80 interest due + 500 pickup
@@ -354,6 +355,23 @@ namespace TELTETOR.Tests
 		}
 
 		[Fact]
+		public void BuyerDetailsAreSavedAndShownInTheAccount()
+		{
+			AcctTest.WhenShown<frmBuyer>(delegate(frmBuyer f)
+			{
+				AcctTest.Find<TextBox>(f, "tblBuyCurAddr1").Text = "9 Elm St";
+				AcctTest.AnswerMessageBox(DialogResult.OK);
+				AcctTest.Click(f, "cmdSave");
+			});
+			AcctTest.Find<UltraTabControl>(detail, "utcAccountInfo").Tabs[1].Selected = true;
+			AcctTest.Find<UltraTabControl>(detail, "utCustomer").Tabs[0].Selected = true;
+			AcctTest.Click(detail, "cmdCustomerDetails1");
+
+			Assert.Equal("9 Elm St", FormKit.Query("SELECT Address1 FROM tblCustomers WHERE CustomerID = 1").Rows[0][0].ToString());
+			Assert.Equal("9 Elm St", Box("tblBuyCurAddr1"));
+		}
+
+		[Fact]
 		public void StatusChangeIsSavedAndShownInTheHeader()
 		{
 			AcctTest.WhenShown<frmStatus>(delegate(frmStatus f)
@@ -365,6 +383,31 @@ namespace TELTETOR.Tests
 
 			Assert.Equal("2", FormKit.Query("SELECT AcctStatus FROM tblAccounts WHERE AcctID = 1").Rows[0][0].ToString());
 			Assert.Equal("Paid Off", Box("txtAcctStatus"));
+		}
+	}
+
+	public class MainMenuTests
+	{
+		/// <summary>
+		/// Job 21 and the reporting item: the explorer bar's items as frmMain dispatches them.
+		/// Exit closes every window of the process, so each test class makes its own.
+		/// </summary>
+		[Fact]
+		public void ReportingShowsThePreviewOptionsItsMessageAndExitClosesTheProgram()
+		{
+			AcctTest.FreshDatabase();
+			frmMain main = new frmMain();
+			main.Show();
+			Infragistics.Win.UltraWinExplorerBar.UltraExplorerBar bar = FormKit.Get<Infragistics.Win.UltraWinExplorerBar.UltraExplorerBar>(main, "uxMainMenu");
+
+			bar.PerformItemClick(bar.Groups[0].Items[1]);
+			Assert.Contains(main.MdiChildren, f => f is frmReportPreview);
+
+			Assert.Contains(FormKit.AnswerMessages(() => bar.PerformItemClick(bar.Groups[0].Items[2])), s => s.Contains("System Options."));
+
+			bar.PerformItemClick(bar.Groups[0].Items[3]);
+			Assert.True(main.IsDisposed);
+			Assert.Empty(Application.OpenForms);
 		}
 	}
 }
