@@ -271,8 +271,9 @@ Partial Public Class frmDeals
     ''' </summary>
     Public Function CalcTax() As String
         Dim sTax, sDestiAmt, sSmog As String
-        ' TaxRate is held as a percent, so 7.25 becomes 0.0725.
-        Dim dblSalesTaxRate As Double = (cDeal.TaxRate / 100)
+        ' The rate on the form is a percent, so 7.25 becomes 0.0725; the tax dialogs change the form
+        ' before this runs, and cDeal takes it only when the deal is saved.
+        Dim dblSalesTaxRate As Double = (FieldToDouble(txtTaxPercent.Text) / 100)
         Dim dblSalesTaxAmt, dblDestiAmt, dblSmogAmt As Double
         Dim dblAccTaxAmt As Double = GetAccesoryTax()
         'Destimation amount should come from the official fees vaiable may not be correct
@@ -335,8 +336,12 @@ Partial Public Class frmDeals
         ' that is not a whole number still makes CInt throw here.
         dblTotalPayments = CDbl(sLoanPayment) * CInt(ucLoanTerm.Text)
         dblLoanFinaced = CDbl(sLoanFinanced)
-        ' These are Doubles, so a zero amount financed gives Infinity or NaN below, not an
-        ' exception.
+        ' Nothing financed has no add-on rate.
+        If dblLoanFinaced = 0 Then
+            txtDealAddOn.Text = FieldToPercent(0)
+            lblAddOn.Text = txtDealAddOn.Text
+            Exit Sub
+        End If
         dblAddon = dblTotalPayments - dblLoanFinaced
         'need to div the correct year out
         Select Case ucLoanTerm.Text
