@@ -113,9 +113,17 @@ Public Class DealTests
         Assert.Equal("Lee", Query("SELECT ContactLastName FROM tblCustomers WHERE CustomerID = " & CLng(dt.Rows(0)("CustomerID"))).Rows(0)(0).ToString)
         f.Close()
 
-        ' Deals › Pending Deals lists it; a double-click opens it in the deals window.
+        ' Deals › Completed Deals does not list it; the search is closed from its window box.
         Dim d As frmDeals = frmDeals.GlobalForm
         d.Show()
+        Answer(Of frmDealSearch)(
+            Sub()
+                frmDealSearch.GlobalForm.CompletedDeals()
+                frmDealSearch.GlobalForm.ShowDialog()
+            End Sub,
+            Sub(s) Assert.Equal(0, s.lvResults.Rows.Count))
+
+        ' Deals › Pending Deals lists it; a double-click opens it in the deals window.
         Answer(Of frmDealSearch)(
             Sub()
                 frmDealSearch.GlobalForm.PendingDeals()
@@ -301,9 +309,10 @@ Public Class DealTests
             End Sub)
         Assert.Equal("Fresno", f.txtTaxCounty.Text)
         Assert.Equal("7.5%", f.txtTaxPercent.Text)
+        ' Taxed at the picked rate at once: vehicle 9,000 + doc fee 75 + dealer smog 20.
+        Assert.Equal(Format(9095 * 0.075, "Currency"), f.txtSalesTaxAmt.Text)
         SaveAndReopen(f)
         Assert.Equal(7.5, Deal("TaxRate"))
-        ' Taxed: vehicle 9,000 + doc fee 75 + dealer smog 20.
         Assert.Equal(Format(9095 * 0.075, "Currency"), f.txtSalesTaxAmt.Text)
     End Sub
 

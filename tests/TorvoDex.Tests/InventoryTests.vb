@@ -16,6 +16,16 @@ Friend Module InventoryKit
 
     Public Sub FreshDatabase()
         Thread.CurrentThread.CurrentCulture = New CultureInfo("en-US")
+        ' A test starts as the program does: the windows an earlier test left open or hidden are
+        ' gone, and the shared ones (GlobalForm) are built again on first use.
+        For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form))
+            f.Dispose()
+        Next
+        frmDeals.GlobalForm = Nothing
+        frmDealSearch.GlobalForm = Nothing
+        frmPreviewReport.GlobalForm = Nothing
+        frmReportCreator.GlobalForm = Nothing
+        Application.DoEvents()
         Dim data As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data")
         Directory.CreateDirectory(data)
         For Each name As String In New String() {"PrilaNia", "DDVehImg"}
@@ -103,6 +113,9 @@ Friend Module InventoryKit
         Finally
             tm.Stop()
             tm.Dispose()
+            ' Takes up what closing a modal form from the timer left in the queue, which would
+            ' otherwise end the next modal form or message box at once.
+            Application.DoEvents()
         End Try
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
         Assert.Null(pending)
