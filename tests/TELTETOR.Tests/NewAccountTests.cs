@@ -17,14 +17,14 @@ namespace TELTETOR.Tests
     /// </summary>
     internal static class FormKit
     {
-        public static void FreshDatabase([System.Runtime.CompilerServices.CallerFilePath] string source = "")
+        public static void FreshDatabase()
         {
             Thread.CurrentThread.CurrentCulture = new CultureInfo("en-US");
             string data = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data");
             Directory.CreateDirectory(data);
             string db = Path.Combine(data, "PrilaNia.vdb3");
             if (File.Exists(db)) File.Delete(db);
-            string script = Path.Combine(Path.GetDirectoryName(source), "..", "..", "002_PrilaNia", "src", "Data", "PrilaNia.sql");
+            string script = Path.Combine(data, "PrilaNia.sql");
             ProcessStartInfo psi = new ProcessStartInfo("sqlite3", "\"" + db + "\" \".read '" + script + "'\"");
             psi.UseShellExecute = false;
             Process.Start(psi).WaitForExit();
