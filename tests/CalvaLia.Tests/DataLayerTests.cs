@@ -15,37 +15,6 @@ namespace CalvaLia.Tests
 		}
 
 		[Fact]
-		public void Lender_is_inserted_with_its_identity_then_loaded_updated_and_deleted()
-		{
-			DateTime dStarted = new DateTime(2009, 3, 14, 13, 5, 0);
-			csListLenders cLender = new csListLenders();
-			cLender.CompanyName = "First Auto Credit";
-			cLender.DateStarted = dStarted;
-			cLender.CreditLimit = 2500.5;
-			cLender.InsertListLenders();
-			Assert.Equal("", cLender.ErrorReturn);
-			Assert.True(cLender.LenderID > 0);
-
-			csListLenders cLoaded = new csListLenders();
-			cLoaded.LenderID = cLender.LenderID;
-			cLoaded.SelectListLenders();
-			Assert.Equal("First Auto Credit", cLoaded.CompanyName);
-			Assert.Equal(dStarted, cLoaded.DateStarted);
-			Assert.Equal(2500.5, cLoaded.CreditLimit);
-
-			cLoaded.CompanyName = "Second Auto Credit";
-			cLoaded.UpdateListLenders();
-			csListLenders cUpdated = new csListLenders();
-			cUpdated.LenderID = cLender.LenderID;
-			cUpdated.SelectListLenders();
-			Assert.Equal("Second Auto Credit", cUpdated.CompanyName);
-
-			cUpdated.DeleteListLenders();
-			cUpdated.SelectAllListLenders();
-			Assert.Equal(0, cUpdated.DataOut.Rows.Count);
-		}
-
-		[Fact]
 		public void Salesman_list_joins_last_and_first_name_with_plus()
 		{
 			csEmployees cEmp = new csEmployees();

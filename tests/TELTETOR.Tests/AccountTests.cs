@@ -238,6 +238,8 @@ namespace TELTETOR.Tests
 			Assert.Equal("$780.00", Box("txtAFLoanRemainder"));
 			// 780 principal + 0 interest due + 500 pickup
 			Assert.Equal("$1,280.00", Box("txtASLoanPayoff"));
+			// 1080 due by today less the 300 paid
+			Assert.Equal("$780.00", Box("txtAmtPastDue"));
 		}
 
 		[Fact]
