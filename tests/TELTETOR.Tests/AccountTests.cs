@@ -391,7 +391,7 @@ namespace TELTETOR.Tests
 	public class MainMenuTests
 	{
 		/// <summary>
-		/// Job 21 and the reporting item: the explorer bar's items as frmMain dispatches them.
+		/// The explorer bar's BHPH Reporting, BHPH Options and Exit BHPH items as frmMain dispatches them.
 		/// Exit closes every window of the process, so each test class makes its own.
 		/// </summary>
 		[Fact]

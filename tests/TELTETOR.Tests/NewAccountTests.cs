@@ -122,7 +122,7 @@ namespace TELTETOR.Tests
         }
 
         /// <summary>
-        /// Job 20: buyer and vehicle picked through their searches, loan calculated, two deferred
+        /// New Account: buyer and vehicle picked through their searches, loan calculated, two deferred
         /// rows added; the save writes the account, its whole schedule and both deferred rows.
         /// </summary>
         [Fact]

@@ -50,7 +50,7 @@ namespace TELTETOR.Tests
         }
 
         /// <summary>
-        /// Job 18: the account's vehicle opens with its record, a changed field is saved to the
+        /// Vehicle details: the account's vehicle opens with its record, a changed field is saved to the
         /// database, and Print runs rptVehDetails into the preview.
         /// </summary>
         [Fact]

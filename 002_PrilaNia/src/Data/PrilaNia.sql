@@ -1107,7 +1107,7 @@ CREATE TABLE tblVehicles (
   VehWarrantyPlanDuration TEXT COLLATE NOCASE
 );
 
--- Seed rows that no screen writes but jobs read.
+-- Seed rows that no screen writes but the programs read.
 -- Company setup row: first-run setup UPDATEs SetupID 1; an empty Reg means not yet registered.
 INSERT INTO tblMCI (SetupID, Reg) VALUES (1, '');
 -- The one settings row that System Defaults edits; a new deal reads its pay period, term and first due.
