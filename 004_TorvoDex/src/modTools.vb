@@ -114,12 +114,10 @@ Module modTools
         Return sString
     End Function
     ''' <summary>
-    ''' The folder holding the executable. The report XML files are written beneath it. Taken
-    ''' from the application's base folder, as the data layer takes Data\, so that a host such
-    ''' as the test runner finds the same folders.
+    ''' The folder holding the executable. The report XML files are written beneath it.
     ''' </summary>
     Public Function AppPath() As String
-        Return AppDomain.CurrentDomain.BaseDirectory.TrimEnd("\"c, "/"c)
+        Return Application.StartupPath
     End Function
     Public Function YesNo() As DataTable
         Dim dt As New DataTable

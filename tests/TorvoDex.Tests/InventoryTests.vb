@@ -36,6 +36,14 @@ Friend Module InventoryKit
             psi.UseShellExecute = False
             Process.Start(psi).WaitForExit()
         Next
+        ' The program reads its layouts and writes its report data under its own folder,
+        ' Application.StartupPath, here the test host's: the layouts are put there as beside it.
+        For Each d As String In New String() {"DDReports", "Forms"}
+            Directory.CreateDirectory(Path.Combine(Application.StartupPath, d))
+            For Each f As String In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, d), "*.rpx")
+                File.Copy(f, Path.Combine(Application.StartupPath, d, Path.GetFileName(f)), True)
+            Next
+        Next
     End Sub
 
     Public Function Query(ByVal sql As String) As DataTable

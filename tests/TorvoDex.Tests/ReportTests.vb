@@ -73,7 +73,7 @@ Public Class ReportTests
     <Fact>
     Public Sub ReportCreatorPreviewsAndSavesLayout()
         Assert.True(CreateVehReportXML(Date.Today.AddDays(-30).ToString, Date.Today.AddDays(1).ToString, "StockNumber", "Stock"))
-        Dim sLayout As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DDReports", "Lot Models.rpx")
+        Dim sLayout As String = Path.Combine(Application.StartupPath, "DDReports", "Lot Models.rpx")
         File.Delete(sLayout)
 
         Dim frm As frmReportCreator = frmReportCreator.GlobalForm
