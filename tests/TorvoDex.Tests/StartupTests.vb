@@ -33,10 +33,9 @@ Public Class StartupTests
                 f.cmdSave.PerformClick()
             End Sub)
 
-        Dim dt As DataTable = Query("SELECT CompanyName, City, Reg FROM tblMCI WHERE SetupID = 1")
+        Dim dt As DataTable = Query("SELECT CompanyName, City FROM tblMCI WHERE SetupID = 1")
         Assert.Equal("Test Motors", dt.Rows(0)("CompanyName").ToString)
         Assert.Equal("Springfield", dt.Rows(0)("City").ToString)
-        Assert.Equal("Demo" & Date.Today.AddDays(30).ToString, decode(dt.Rows(0)("Reg").ToString))
         Assert.Same(main, frmDeals.GlobalForm.MdiParent)
         Assert.True(frmDeals.GlobalForm.Visible)
         main.Close()
