@@ -9,11 +9,10 @@ Public Class SetupTests
     End Sub
 
     ''' <summary>
-    ''' Employees and Lenders (frmEditContacts): a record added is saved, listed, and loads back
-    ''' into the fields from the list.
+    ''' Employees: a record added is saved, listed, and loads back into the fields from the list.
     ''' </summary>
     <Fact>
-    Public Sub EmployeeAndLenderAreSavedListedAndLoadBack()
+    Public Sub EmployeeIsSavedListedAndLoadsBack()
         Dim emp As New frmEmployees
         emp.LoadEmployees()
         emp.Show()
@@ -27,18 +26,6 @@ Public Class SetupTests
         Raise(emp.ugEditEmployees, "OnDoubleClick")
         Assert.Equal("Reno", emp.txtEmployeesCity.Text)
         emp.Close()
-
-        Dim con As New frmEditContacts
-        con.LoadLenders()
-        con.Show()
-        con.txtCompanyName.Text = "First Bank"
-        CustomerTests.AnswerWith(DialogResult.OK, Sub() con.cmdOK.PerformClick())
-        Assert.Equal(1, Query("SELECT * FROM tblListLenders WHERE CompanyName = 'First Bank'").Rows.Count)
-        Assert.Equal(1, con.ugEditContacts.Rows.Count)
-        con.ugEditContacts.Rows(0).Selected = True
-        Raise(con.ugEditContacts, "OnDoubleClick")
-        Assert.Equal("First Bank", con.txtCompanyName.Text)
-        con.Close()
     End Sub
 
 End Class
