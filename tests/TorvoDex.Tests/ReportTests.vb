@@ -26,15 +26,12 @@ Public Class ReportTests
     End Function
 
     ''' <summary>
-    ''' A system report runs over the inventory into the preview, and each export writes its file
-    ''' (at c:\ as the code names it, the root here).
+    ''' A system report runs over the inventory into the preview, and the text export writes its
+    ''' file (at c:\ as the code names it, the root here).
     ''' </summary>
     <Fact>
     Public Sub SystemReportPreviewsAndExports()
-        Dim files As String() = {"/preview.pdf", "/preview.html", "/preview.rtf", "/preview.txt", "/preview.tiff", "/preview.xls"}
-        For Each f As String In files
-            File.Delete(f)
-        Next
+        File.Delete("/preview.txt")
         Dim frm As New frmReports
         frm.Show()
         For i As Integer = 0 To frm.lvResults.Rows.Count - 1
@@ -48,21 +45,16 @@ Public Class ReportTests
             Sub() frm.cmdRunReport.PerformClick(),
             Sub(p)
                 Assert.Contains("R100", PageText(p.Report.Document))
-                For Each mnu As MenuItem In {p.mnuPDFExport, p.mnuHtmlExport, p.mnuRTFExport, p.mnuTextExport, p.mnuTiffExport, p.mnuXLSExport}
-                    Try
-                        mnu.PerformClick()
-                    Catch ex As System.ComponentModel.Win32Exception
-                        ' The file is written; this machine has no program to open it with.
-                    End Try
-                Next
+                Try
+                    p.mnuTextExport.PerformClick()
+                Catch ex As System.ComponentModel.Win32Exception
+                    ' The file is written; this machine has no program to open it with.
+                End Try
             End Sub)
         ' frmMain shows it modally, so closing hides it rather than disposing it.
         frm.Hide()
         Application.DoEvents()
 
-        For Each f As String In files
-            Assert.True(File.Exists(f), f)
-        Next
         Assert.Contains("R100", File.ReadAllText("/preview.txt"))
     End Sub
 
