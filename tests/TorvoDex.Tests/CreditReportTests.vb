@@ -13,7 +13,7 @@ Public Class CreditReportTests
     End Sub
 
     ''' <summary>
-    ''' Job 5: Roll Back Payment on interest solves the rate for the desired payment; accepted, the
+    ''' Roll Back Payment on interest solves the rate for the desired payment; accepted, the
     ''' deal takes it and saves it.
     ''' </summary>
     <Fact>
@@ -34,7 +34,7 @@ Public Class CreditReportTests
     End Sub
 
     ''' <summary>
-    ''' Job 5: the buyer's credit application from the deal saves the buyer's employment and income,
+    ''' The buyer's credit application from the deal saves the buyer's employment and income,
     ''' and its print shows them in the credit report.
     ''' </summary>
     <Fact>

@@ -2,7 +2,7 @@ Imports System.Collections.Generic
 Imports System.Linq
 
 ''' <summary>
-''' Job 11: Customers › Add Customer (frmCustomerInfo), Complete Customer List (frmCustomerList)
+''' Customers › Add Customer (frmCustomerInfo), Complete Customer List (frmCustomerList)
 ''' and Find Customer (frmSDealBuyer), as frmMain opens them.
 ''' </summary>
 <Collection("TorvoDex")>

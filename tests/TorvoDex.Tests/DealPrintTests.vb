@@ -1,7 +1,7 @@
 Imports System.Linq
 
 ''' <summary>
-''' Job 5: the deal summary and purchase order print-outs of the deals window, in the report preview.
+''' The deal summary and purchase order print-outs of the deals window, in the report preview.
 ''' </summary>
 <Collection("TorvoDex")>
 Public Class DealPrintTests

@@ -2,8 +2,8 @@ Imports Infragistics.Win.UltraWinEditors
 Imports Infragistics.Win.UltraWinGrid
 
 ''' <summary>
-''' Job 2 and 3: the deals window as Deals › New Deal opens it (frmDeals.GlobalForm, NewDeal), its
-''' dialogs answered as they show, and the deal read back from the database.
+''' Deals › New Deal (frmDeals.GlobalForm, NewDeal) and Pending / Completed Deals (frmDealSearch):
+''' the dialogs answered as they show, and the deal read back from the database.
 ''' </summary>
 <Collection("TorvoDex")>
 Public Class DealTests

@@ -167,7 +167,7 @@ Public Class InventoryTests
     End Sub
 
     ''' <summary>
-    ''' Job 7 and 8: Add Inventory Item saves a vehicle with its drop-downs, prices, accessories and
+    ''' Add Inventory Item saves a vehicle with its drop-downs, prices, accessories and
     ''' recon; the inventory list shows it, a double-click opens it with every value, and a change
     ''' is saved.
     ''' </summary>
@@ -249,7 +249,7 @@ Public Class InventoryTests
     End Sub
 
     ''' <summary>
-    ''' Job 8: Search Inventory finds a vehicle by its stock number and a pick opens it.
+    ''' Search Inventory finds a vehicle by its stock number and a pick opens it.
     ''' </summary>
     <Fact>
     Public Sub SearchInventoryOpensPickedVehicle()
@@ -275,7 +275,7 @@ Public Class InventoryTests
     End Sub
 
     ''' <summary>
-    ''' Job 9: Drop Down Lists adds a model under the make picked in the make list.
+    ''' Drop Down Lists adds a model under the make picked in the make list.
     ''' </summary>
     <Fact>
     Public Sub DropDownListAddsModelToPickedMake()
@@ -297,7 +297,7 @@ Public Class InventoryTests
     End Sub
 
     ''' <summary>
-    ''' Job 10: Warranty Setup saves a plan and lists it.
+    ''' Warranty Setup saves a plan and lists it.
     ''' </summary>
     <Fact>
     Public Sub WarrantySetupSavesPlan()

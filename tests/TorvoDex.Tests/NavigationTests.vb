@@ -2,7 +2,7 @@ Imports System.Collections.Generic
 Imports System.Linq
 
 ''' <summary>
-''' Job 1 and the navigation of every job: after start-up each visible item of the main window's
+''' Navigation: after start-up each visible item of the main window's
 ''' pane opens its screen, dispatched by group and item index.
 ''' </summary>
 <Collection("TorvoDex")>

@@ -13,7 +13,7 @@ Public Class QuickDealTests
     End Sub
 
     ''' <summary>
-    ''' Job 6: Deals › Quick Deal picks a vehicle from the inventory search, works out tax, amount
+    ''' Deals › Quick Deal picks a vehicle from the inventory search, works out tax, amount
     ''' financed and the payments, and prints (the print reads the deal open in the deals window).
     ''' </summary>
     <Fact>

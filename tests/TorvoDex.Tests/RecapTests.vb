@@ -40,7 +40,7 @@ Public Class RecapTests
     End Sub
 
     ''' <summary>
-    ''' Job 4: recon costs entered from the deal reach the recap, which shows the gross and works
+    ''' Deal recap: recon costs entered from the deal reach the recap, which shows the gross and works
     ''' out the salesman's commission and saves it; Save Sold (Buy Here / Pay Here,
     ''' loan and deferred) marks the deal sold and makes the account, its schedule and deferred down.
     ''' </summary>

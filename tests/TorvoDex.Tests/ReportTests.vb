@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Linq
 
 ''' <summary>
-''' Jobs 12 and 13: Reporting › Available System Reports (frmReports into frmPreviewReport) and
+''' Reporting › Available System Reports (frmReports into frmPreviewReport) and
 ''' Reporting › Report Creator (frmReportCreator).
 ''' </summary>
 <Collection("TorvoDex")>

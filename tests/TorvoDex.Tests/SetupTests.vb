@@ -1,5 +1,5 @@
 ''' <summary>
-''' Job 14: System Setup screens as frmMain opens them (New, Load..., ShowDialog).
+''' System Setup screens as frmMain opens them (New, Load..., ShowDialog).
 ''' </summary>
 <Collection("TorvoDex")>
 Public Class SetupTests

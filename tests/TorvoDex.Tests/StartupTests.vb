@@ -1,7 +1,7 @@
 Imports System.Collections.Generic
 
 ''' <summary>
-''' Job 1: start-up. frmMain_Load runs the registration check (modRegistration.CheckVersion on
+''' Start-up: frmMain_Load runs the registration check (modRegistration.CheckVersion on
 ''' tblMCI.Reg) before anything else opens.
 ''' </summary>
 <Collection("TorvoDex")>

@@ -20,7 +20,7 @@ Public Class SystemDefaultsTests
     End Sub
 
     ''' <summary>
-    ''' Job 14: System Defaults saves its fields, shows them again, saves a change over the same
+    ''' System Defaults saves its fields, shows them again, saves a change over the same
     ''' row, and a new deal takes the saved loan defaults.
     ''' </summary>
     <Fact>

@@ -1,7 +1,7 @@
 Imports Infragistics.Win.UltraWinEditors
 
 ''' <summary>
-''' Job 14: the System Setup screens frmMain opens as dialogs (New, Load..., ShowDialog), read back
+''' The System Setup screens frmMain opens as dialogs (New, Load..., ShowDialog), read back
 ''' from the database.
 ''' </summary>
 <Collection("TorvoDex")>
