@@ -1,6 +1,3 @@
-Imports System.IO
-Imports System.Xml
-
 ''' <summary>
 ''' Custom report designer: builds a column report over one of the report data files the program
 ''' writes under DDReports (VehReport.xml, CustReport.xml, DealFinReport.xml and the like),

@@ -1,6 +1,3 @@
-Imports System.Collections.Generic
-Imports System.Linq
-
 ''' <summary>
 ''' Customers › Add Customer (frmCustomerInfo), Complete Customer List (frmCustomerList)
 ''' and Find Customer (frmSDealBuyer), as frmMain opens them.

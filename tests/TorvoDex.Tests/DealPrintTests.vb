@@ -1,5 +1,3 @@
-Imports System.Linq
-
 ''' <summary>
 ''' The deal summary and purchase order print-outs of the deals window, in the report preview.
 ''' </summary>

@@ -1,6 +1,3 @@
-Imports Infragistics.Win.UltraWinEditors
-Imports Infragistics.Win.UltraWinGrid
-
 ''' <summary>
 ''' Deals › New Deal (frmDeals.GlobalForm, NewDeal) and Pending / Completed Deals (frmDealSearch):
 ''' the dialogs answered as they show, and the deal read back from the database.

@@ -1,13 +1,3 @@
-Imports System.Collections.Generic
-Imports System.Diagnostics
-Imports System.Globalization
-Imports System.IO
-Imports System.Linq
-Imports System.Reflection
-Imports System.Threading
-Imports Infragistics.Win.UltraWinEditors
-Imports Infragistics.Win.UltraWinGrid
-
 ''' <summary>
 ''' What the inventory and system defaults tests share: a fresh database from the shipped schema,
 ''' the forms' controls by name, their events, and the dialogs they open answered as they show.
@@ -15,7 +5,7 @@ Imports Infragistics.Win.UltraWinGrid
 Friend Module InventoryKit
 
     Public Sub FreshDatabase()
-        Thread.CurrentThread.CurrentCulture = New CultureInfo("en-US")
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
         ' A test starts as the program does: the windows an earlier test left open or hidden are
         ' gone, and the shared ones (GlobalForm) are built again on first use.
         For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form))

@@ -1,6 +1,3 @@
-Imports System.Collections.Generic
-Imports System.Linq
-
 ''' <summary>
 ''' Navigation: after start-up each visible item of the main window's
 ''' pane opens its screen, dispatched by group and item index.

@@ -1,5 +1,3 @@
-Imports Infragistics.Win.UltraWinEditors
-
 <Collection("TorvoDex")>
 Public Class QuickDealTests
     Implements IDisposable

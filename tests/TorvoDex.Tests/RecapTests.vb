@@ -1,6 +1,3 @@
-Imports System.Collections.Generic
-Imports Infragistics.Win.UltraWinEditors
-
 ''' <summary>A deal saved the way Deals › New Deal saves one: a vehicle picked, the buyer named, Save.</summary>
 Friend Module DealKit
     Public Function NewSavedDeal() As frmDeals

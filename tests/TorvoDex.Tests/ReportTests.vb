@@ -1,6 +1,3 @@
-Imports System.IO
-Imports System.Linq
-
 ''' <summary>
 ''' Reporting › Available System Reports (frmReports into frmPreviewReport) and
 ''' Reporting › Report Creator (frmReportCreator).

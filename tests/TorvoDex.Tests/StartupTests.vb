@@ -1,5 +1,3 @@
-Imports System.Collections.Generic
-
 ''' <summary>
 ''' Start-up: frmMain_Load runs the registration check (modRegistration.CheckVersion on
 ''' tblMCI.Reg) before anything else opens.

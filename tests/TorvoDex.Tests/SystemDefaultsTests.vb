@@ -1,6 +1,3 @@
-Imports Infragistics.Win.UltraWinEditors
-Imports Infragistics.Win.UltraWinGrid
-
 <Collection("TorvoDex")>
 Public Class SystemDefaultsTests
 

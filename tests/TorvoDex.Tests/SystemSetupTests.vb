@@ -1,5 +1,3 @@
-Imports Infragistics.Win.UltraWinEditors
-
 ''' <summary>
 ''' The System Setup screens frmMain opens as dialogs (New, Load..., ShowDialog), read back
 ''' from the database.
