@@ -45,9 +45,4 @@ Public Class frmSOffialFees
     Private Sub txtFees_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtLicenseFee.LostFocus, txtRegistrationFee.LostFocus, txtWeightFee.LostFocus, txtTitleFee.LostFocus, txtFilingFee.LostFocus, txtTireWasteFee.LostFocus, txtSmogExemptFee.LostFocus
         txtFeeTotal.Value = CDbl(txtLicenseFee.Value) + CDbl(txtRegistrationFee.Value) + CDbl(txtWeightFee.Value) + CDbl(txtTitleFee.Value) + CDbl(txtFilingFee.Value) + CDbl(txtTireWasteFee.Value) + CDbl(txtSmogExemptFee.Value)
     End Sub
-
-    ' The total is derived, so focus moves on to the first fee.
-    Private Sub txtFeeTotal_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFeeTotal.Enter
-        txtLicenseFee.Select()
-    End Sub
 End Class

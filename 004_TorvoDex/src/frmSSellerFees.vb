@@ -39,9 +39,4 @@ Public Class frmSSellerFees
     Private Sub txtFees_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDocFee.LostFocus, txtDealerSmog.LostFocus, txtSmogCert.LostFocus, txtSellerOther.LostFocus
         txtSellerTotal.Value = CDbl(txtDocFee.Value) + CDbl(txtDealerSmog.Value) + CDbl(txtSmogCert.Value) + CDbl(txtSellerOther.Value)
     End Sub
-
-    ' The total is derived, so focus moves on to the first fee.
-    Private Sub txtSellerTotal_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSellerTotal.Enter
-        txtDocFee.Select()
-    End Sub
 End Class

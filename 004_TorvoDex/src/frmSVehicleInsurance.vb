@@ -68,9 +68,4 @@ Public Class frmSVehicleInsurance
     Private Sub txtPremium_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPremiumComFireTheft.LostFocus, txtPremiumCollision.LostFocus, txtPremiumBodilyInjry.LostFocus, txtPremiumProperty.LostFocus, txtPremiumMedical.LostFocus, txtPremiumOther.LostFocus
         txtPremiumTotal.Value = CDbl(txtPremiumComFireTheft.Value) + CDbl(txtPremiumCollision.Value) + CDbl(txtPremiumBodilyInjry.Value) + CDbl(txtPremiumProperty.Value) + CDbl(txtPremiumMedical.Value) + CDbl(txtPremiumOther.Value)
     End Sub
-
-    ' The total is derived, so focus moves on to the first premium.
-    Private Sub txtPremiumTotal_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPremiumTotal.Enter
-        txtPremiumComFireTheft.Select()
-    End Sub
 End Class
