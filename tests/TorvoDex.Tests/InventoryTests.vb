@@ -1,13 +1,3 @@
-Imports System.Collections.Generic
-Imports System.Diagnostics
-Imports System.Globalization
-Imports System.IO
-Imports System.Linq
-Imports System.Reflection
-Imports System.Threading
-Imports Infragistics.Win.UltraWinEditors
-Imports Infragistics.Win.UltraWinGrid
-
 ''' <summary>
 ''' What the inventory and system defaults tests share: a fresh database from the shipped schema,
 ''' the forms' controls by name, their events, and the dialogs they open answered as they show.
@@ -15,7 +5,7 @@ Imports Infragistics.Win.UltraWinGrid
 Friend Module InventoryKit
 
     Public Sub FreshDatabase()
-        Thread.CurrentThread.CurrentCulture = New CultureInfo("en-US")
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
         ' A test starts as the program does: the windows an earlier test left open or hidden are
         ' gone, and the shared ones (GlobalForm) are built again on first use.
         For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form))
@@ -35,6 +25,14 @@ Friend Module InventoryKit
             Dim psi As New ProcessStartInfo("sqlite3", """" & db & """ "".read '" & Path.Combine(data, name & ".sql") & "'""")
             psi.UseShellExecute = False
             Process.Start(psi).WaitForExit()
+        Next
+        ' The program reads its layouts and writes its report data under its own folder,
+        ' Application.StartupPath, here the test host's: the layouts are put there as beside it.
+        For Each d As String In New String() {"DDReports", "Forms"}
+            Directory.CreateDirectory(Path.Combine(Application.StartupPath, d))
+            For Each f As String In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, d), "*.rpx")
+                File.Copy(f, Path.Combine(Application.StartupPath, d, Path.GetFileName(f)), True)
+            Next
         Next
     End Sub
 
@@ -159,7 +157,7 @@ Public Class InventoryTests
     End Sub
 
     ''' <summary>
-    ''' Job 7 and 8: Add Inventory Item saves a vehicle with its drop-downs, prices, accessories and
+    ''' Add Inventory Item saves a vehicle with its drop-downs, prices, accessories and
     ''' recon; the inventory list shows it, a double-click opens it with every value, and a change
     ''' is saved.
     ''' </summary>
@@ -241,7 +239,7 @@ Public Class InventoryTests
     End Sub
 
     ''' <summary>
-    ''' Job 8: Search Inventory finds a vehicle by its stock number and a pick opens it.
+    ''' Search Inventory finds a vehicle by its stock number and a pick opens it.
     ''' </summary>
     <Fact>
     Public Sub SearchInventoryOpensPickedVehicle()
@@ -267,7 +265,7 @@ Public Class InventoryTests
     End Sub
 
     ''' <summary>
-    ''' Job 9: Drop Down Lists adds a model under the make picked in the make list.
+    ''' Drop Down Lists adds a model under the make picked in the make list.
     ''' </summary>
     <Fact>
     Public Sub DropDownListAddsModelToPickedMake()
@@ -289,7 +287,7 @@ Public Class InventoryTests
     End Sub
 
     ''' <summary>
-    ''' Job 10: Warranty Setup saves a plan and lists it.
+    ''' Warranty Setup saves a plan and lists it.
     ''' </summary>
     <Fact>
     Public Sub WarrantySetupSavesPlan()

@@ -1,6 +1,3 @@
-Imports Infragistics.Win.UltraWinEditors
-Imports Infragistics.Win.UltraWinGrid
-
 <Collection("TorvoDex")>
 Public Class SystemDefaultsTests
 
@@ -20,7 +17,7 @@ Public Class SystemDefaultsTests
     End Sub
 
     ''' <summary>
-    ''' Job 14: System Defaults saves its fields, shows them again, saves a change over the same
+    ''' System Defaults saves its fields, shows them again, saves a change over the same
     ''' row, and a new deal takes the saved loan defaults.
     ''' </summary>
     <Fact>
