@@ -170,8 +170,8 @@ namespace TELTETOR
 
 
         /// <summary>
-        /// Refreshes paid and remaining amounts and the payoff, without reloading the account or
-        /// the grand totals. The account details must already be on the form, because LoadPayTotals
+        /// Refreshes paid and remaining amounts, the grand totals and the payoff, without reloading
+        /// the account. The account details must already be on the form, because LoadPayTotals
         /// reads the totals back from its text boxes.
         /// </summary>
         public string LoadPaymentTotals
@@ -181,6 +181,7 @@ namespace TELTETOR
                 if (lAcctID != 0)
                 {
                     LoadPayTotals();
+                    LoadGrandTotals();
                     LoadLoanPayoff();
                 }
              return "Refreshed";

@@ -188,6 +188,7 @@ namespace TELTETOR
 						// Totals must be reloaded before the payoff, after UpdatePayment has saved
 						// the zeroed amounts; otherwise the screen still shows the old figures.
 						LoadPayTotals();
+						LoadGrandTotals();
 						LoadLoanPayoff();
 					}
 				}
@@ -233,6 +234,7 @@ namespace TELTETOR
 						paymentInfo = null;
 
 						LoadPayTotals();
+						LoadGrandTotals();
 						LoadLoanPayoff();
 					}
 				}

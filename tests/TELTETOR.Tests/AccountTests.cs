@@ -238,6 +238,7 @@ namespace TELTETOR.Tests
 			Assert.Equal("$780.00", Box("txtAFLoanRemainder"));
 			// 780 principal + 0 interest due + 500 pickup
 			Assert.Equal("$1,280.00", Box("txtASLoanPayoff"));
+			Assert.Equal("$300.00", Box("txtAFPaidtoDateGrand"));
 		}
 
 		[Fact]
@@ -252,6 +253,7 @@ namespace TELTETOR.Tests
 			Assert.Equal("VOID", dt.Rows[0]["PmtStatus"].ToString());
 			Assert.Equal(0.0, Convert.ToDouble(dt.Rows[0]["AmtPaid"]));
 			Assert.Equal("$1,580.00", Box("txtASLoanPayoff"));
+			Assert.Equal("$1,580.00", Box("txtAFRemainderGrand"));
 		}
 
 		[Fact]
@@ -266,6 +268,7 @@ namespace TELTETOR.Tests
 			Assert.Equal("BAD", dt.Rows[0]["PmtStatus"].ToString());
 			Assert.Equal(0.0, Convert.ToDouble(dt.Rows[0]["PrincipalPaid"]));
 			Assert.Equal("$1,000.00", Box("txtAFLoanRemainder"));
+			Assert.Equal("$0.00", Box("txtAFPaidtoDateGrand"));
 		}
 
 		[Fact]
