@@ -67,8 +67,8 @@ namespace TELTETOR
 			// loading fails at run time, not at compile time.
 			this.LoadLayout(this.GetType(), "TELTETOR.BHPH_Reports.rptAmortSchedule.rpx");
 			// Assumes the layout declares an OLE DB data source; any other source type makes this
-			// cast throw. The caller is expected to fill in the connection and query through this
-			// field before running the report.
+			// cast throw. The layout gives it the program's database and the schedule of every
+			// account; a caller with its own table sets DataSource instead.
 			this.ds = ((DataDynamics.ActiveReports.DataSources.OleDBDataSource)(this.DataSource));
 			// Section names are looked up by string and must match the names saved in the layout.
 			this.PageHeader = ((DataDynamics.ActiveReports.PageHeader)(this.Sections["PageHeader"]));

@@ -440,7 +440,10 @@ namespace DataDynamics.ActiveReports.DataSources
 		}
 	}
 
-	/// <summary>Records are the rows SQL returns over ConnectionString; with no connection, none.</summary>
+	/// <summary>Records are the rows SQL returns from the database file that ConnectionString's
+	/// "Data Source=" names, a path from the program's folder; with no connection, none. The
+	/// program's databases are SQLite files here, read through Mono.Data.Sqlite as the VistaDB
+	/// stand-in reads them, so SQL is SQLite's.</summary>
 	public class OleDBDataSource
 	{
 		public string ConnectionString { get; set; }
@@ -450,7 +453,16 @@ namespace DataDynamics.ActiveReports.DataSources
 		{
 			DataTable dt = new DataTable();
 			if (string.IsNullOrEmpty(ConnectionString) || string.IsNullOrEmpty(SQL)) return dt;
-			using (System.Data.OleDb.OleDbDataAdapter da = new System.Data.OleDb.OleDbDataAdapter(SQL, ConnectionString))
+			string file = null;
+			foreach (string part in ConnectionString.Split(';'))
+			{
+				int i = part.IndexOf('=');
+				if (i > 0 && part.Substring(0, i).Trim().Equals("Data Source", StringComparison.OrdinalIgnoreCase))
+					file = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, Paths.Resolve(part.Substring(i + 1).Trim()));
+			}
+			if (file == null) throw new ReportException("No Data Source in the report's connection string.");
+			using (Mono.Data.Sqlite.SqliteConnection cn = new Mono.Data.Sqlite.SqliteConnection("Data Source=" + file + ";FailIfMissing=True"))
+			using (Mono.Data.Sqlite.SqliteDataAdapter da = new Mono.Data.Sqlite.SqliteDataAdapter(SQL, cn))
 				da.Fill(dt);
 			return dt;
 		}

@@ -405,6 +405,8 @@ namespace TELTETOR.Tests
 
 			bar.PerformItemClick(bar.Groups[0].Items[1]);
 			Assert.Contains(main.MdiChildren, f => f is frmReportPreview);
+			Form preview = Array.Find(main.MdiChildren, f => f is frmReportPreview);
+			Assert.Contains(AcctTest.Find<DataDynamics.ActiveReports.Viewer.Viewer>(preview, "arvMain").Document.Pages[0].Items, it => it.Text == "A1001");
 
 			Assert.Contains(FormKit.AnswerMessages(() => bar.PerformItemClick(bar.Groups[0].Items[2])), s => s.Contains("System Options."));
 
