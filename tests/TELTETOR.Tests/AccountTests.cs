@@ -240,6 +240,7 @@ namespace TELTETOR.Tests
 			Assert.Equal("$1,280.00", Box("txtASLoanPayoff"));
 			// 1080 due by today less the 300 paid
 			Assert.Equal("$780.00", Box("txtAmtPastDue"));
+			Assert.Equal("$300.00", Box("txtAFPaidtoDateGrand"));
 		}
 
 		[Fact]
@@ -254,6 +255,7 @@ namespace TELTETOR.Tests
 			Assert.Equal("VOID", dt.Rows[0]["PmtStatus"].ToString());
 			Assert.Equal(0.0, Convert.ToDouble(dt.Rows[0]["AmtPaid"]));
 			Assert.Equal("$1,580.00", Box("txtASLoanPayoff"));
+			Assert.Equal("$1,580.00", Box("txtAFRemainderGrand"));
 		}
 
 		[Fact]
@@ -268,6 +270,7 @@ namespace TELTETOR.Tests
 			Assert.Equal("BAD", dt.Rows[0]["PmtStatus"].ToString());
 			Assert.Equal(0.0, Convert.ToDouble(dt.Rows[0]["PrincipalPaid"]));
 			Assert.Equal("$1,000.00", Box("txtAFLoanRemainder"));
+			Assert.Equal("$0.00", Box("txtAFPaidtoDateGrand"));
 		}
 
 		[Fact]
@@ -404,6 +407,8 @@ namespace TELTETOR.Tests
 
 			bar.PerformItemClick(bar.Groups[0].Items[1]);
 			Assert.Contains(main.MdiChildren, f => f is frmReportPreview);
+			Form preview = Array.Find(main.MdiChildren, f => f is frmReportPreview);
+			Assert.Contains(AcctTest.Find<DataDynamics.ActiveReports.Viewer.Viewer>(preview, "arvMain").Document.Pages[0].Items, it => it.Text == "A1001");
 
 			Assert.Contains(FormKit.AnswerMessages(() => bar.PerformItemClick(bar.Groups[0].Items[2])), s => s.Contains("System Options."));
 
