@@ -191,7 +191,7 @@ namespace Infragistics.Win.UltraWinEditors
             {
                 RadioButton r = new RadioButton { Text = items[i].DisplayText, AutoSize = true, Tag = i, Checked = i == checkedIndex, BackColor = Color.Transparent };
                 if (ItemAppearance != null && !ItemAppearance.ForeColor.IsEmpty) r.ForeColor = ItemAppearance.ForeColor;
-                r.Font = Font; // measured in the set's own font, which it takes once added
+                r.Font = ItemAppearance == null ? Font : ItemAppearance.FontData.ToFont(Font); // the items' font, else the set's own
                 Size s = r.GetPreferredSize(Size.Empty);
                 if (y > ItemOrigin.Y && y + s.Height > Height) { x += colW + ItemSpacingHorizontal + 4; y = ItemOrigin.Y; colW = 0; }
                 r.Location = new Point(x, y);
