@@ -55,8 +55,8 @@ Public Class frmDealRollBack
     End Sub
 
     Private Sub uosLimitTo_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles uosLimitTo.ValueChanged
-        ' These strings must match the designer's ValueListItem data values.
-        Select Case uosLimitTo.CheckedItem.DataValue.ToString
+        ' These strings must match the designer's ValueListItem tags.
+        Select Case uosLimitTo.CheckedItem.Tag.ToString
             Case "Price"
                 ResetObject()
                 txtNewAmt.Text = CurrencyToZero(dLoanAsking)
@@ -79,7 +79,7 @@ Public Class frmDealRollBack
     Private Sub CalculateAmount()
         ' A zero desired payment leaves the shown amount as it is.
         If txtDesiredPmt.Value = 0 Then Exit Sub
-        Select Case uosLimitTo.CheckedItem.DataValue.ToString
+        Select Case uosLimitTo.CheckedItem.Tag.ToString
             Case "Price"
                 ResetObject()
                 cRoll.LoanAmountCur = dAmtFinanced
@@ -149,7 +149,7 @@ Public Class frmDealRollBack
     ''' parsed back from the rounded display text.
     ''' </summary>
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
-        Select Case uosLimitTo.CheckedItem.DataValue.ToString
+        Select Case uosLimitTo.CheckedItem.Tag.ToString
             Case "Price"
                 ResetObject()
                 cRoll.LoanAmountCur = dAmtFinanced
