@@ -331,10 +331,7 @@ namespace DataDynamics.ActiveReports
 
 	public class ReportHeader : Section { }
 	public class PageHeader : Section { }
-	public class GroupHeader : Section
-	{
-		public string DataField { get { return base.DataField; } set { base.DataField = value; } }
-	}
+	public class GroupHeader : Section { }
 	public class Detail : Section { }
 	public class GroupFooter : Section { }
 	public class PageFooter : Section { }
@@ -382,16 +379,11 @@ namespace DataDynamics.ActiveReports
 		internal override float DefaultWidth(float rest) { return string.IsNullOrEmpty(Text) ? 0 : 0.1f + 0.07f * Text.Length; }
 	}
 
-	public class TextBox : ARControl
-	{
-		public string DataField { get { return base.DataField; } set { base.DataField = value; } }
-		public string OutputFormat { get { return base.OutputFormat; } set { base.OutputFormat = value; } }
-	}
+	public class TextBox : ARControl { }
 
 	public class CheckBox : ARControl
 	{
 		public bool Checked { get; set; }
-		public string DataField { get { return base.DataField; } set { base.DataField = value; } }
 		internal override float DefaultWidth(float rest) { return 0.3f + 0.07f * (Text ?? "").Length; }
 	}
 

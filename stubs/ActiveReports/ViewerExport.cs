@@ -11,7 +11,7 @@ using DataDynamics.ActiveReports.Document;
 
 namespace DataDynamics.ActiveReports.Viewer
 {
-	public enum ViewType { Normal, Continuous, Multipage }
+	public enum ViewType { Normal }
 
 	public class ReportViewerSettings
 	{
@@ -121,7 +121,7 @@ namespace DataDynamics.ActiveReports.Export
 namespace DataDynamics.ActiveReports.Export.Pdf
 {
 	[Flags]
-	public enum PdfPermissions { None = 0, AllowPrint = 4, AllowModify = 8, AllowCopy = 16, AllowModifyAnnotations = 32, AllowFillIn = 256, AllowAccessibleReaders = 512, AllowAssembly = 1024 }
+	public enum PdfPermissions { }
 
 	public class PdfSecurity
 	{

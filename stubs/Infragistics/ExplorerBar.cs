@@ -11,10 +11,10 @@ using Infragistics.Win;
 
 namespace Infragistics.Win.UltraWinExplorerBar
 {
-    public enum UltraExplorerBarStyle { Default, ExplorerBar, Listbar, OutlookNavigationPane, Toolbox, VisualStudio2005Toolbox }
-    public enum UltraExplorerBarViewStyle { Default, Standard, XP, Office2003, Office2007, VisualStudio2005 }
-    public enum GroupStyle { Default, LargeImages, SmallImages, LargeImagesWithText, SmallImagesWithText, Outlook, ControlContainer }
-    public enum ItemDragStyle { Default, None, WithinGroup, WithinAndAcrossGroups }
+    public enum UltraExplorerBarStyle { OutlookNavigationPane }
+    public enum UltraExplorerBarViewStyle { Office2003 }
+    public enum GroupStyle { Outlook }
+    public enum ItemDragStyle { None }
 
     public class ItemEventArgs : EventArgs
     {
@@ -46,7 +46,6 @@ namespace Infragistics.Win.UltraWinExplorerBar
     {
         string text; bool visible = true;
         public UltraExplorerBarItem() { Settings = new ItemSettings(); }
-        public UltraExplorerBarItem(string key) : this() { Key = key; }
         public string Key { get; set; }
         public object Tag { get; set; }
         public ItemSettings Settings { get; private set; }
@@ -64,10 +63,7 @@ namespace Infragistics.Win.UltraWinExplorerBar
         internal UltraExplorerBarItemsCollection(UltraExplorerBarGroup g) { group = g; }
         public int Count { get { return list.Count; } }
         public UltraExplorerBarItem this[int i] { get { return list[i]; } }
-        public UltraExplorerBarItem this[string key] { get { return list.Find(x => x.Key == key); } }
         public int IndexOf(UltraExplorerBarItem i) { return list.IndexOf(i); }
-        public UltraExplorerBarItem Add(UltraExplorerBarItem i) { list.Add(i); i.Group = group; group.Refresh(); return i; }
-        public UltraExplorerBarItem Add(string key, string text) { return Add(new UltraExplorerBarItem(key) { Text = text }); }
         public void AddRange(UltraExplorerBarItem[] items) { foreach (UltraExplorerBarItem i in items) { list.Add(i); i.Group = group; } group.Refresh(); }
         public IEnumerator GetEnumerator() { return list.GetEnumerator(); }
     }
@@ -76,7 +72,6 @@ namespace Infragistics.Win.UltraWinExplorerBar
     {
         string text; bool visible = true;
         public UltraExplorerBarGroup() { Items = new UltraExplorerBarItemsCollection(this); Settings = new GroupSettings(); }
-        public UltraExplorerBarGroup(string key) : this() { Key = key; }
         public string Key { get; set; }
         public object Tag { get; set; }
         public GroupSettings Settings { get; private set; }
@@ -96,9 +91,7 @@ namespace Infragistics.Win.UltraWinExplorerBar
         internal UltraExplorerBarGroupsCollection(UltraExplorerBar b) { bar = b; }
         public int Count { get { return list.Count; } }
         public UltraExplorerBarGroup this[int i] { get { return list[i]; } }
-        public UltraExplorerBarGroup this[string key] { get { return list.Find(x => x.Key == key); } }
         public int IndexOf(UltraExplorerBarGroup g) { return list.IndexOf(g); }
-        public UltraExplorerBarGroup Add(UltraExplorerBarGroup g) { list.Add(g); g.ExplorerBar = bar; bar.Rebuild(); return g; }
         public void AddRange(UltraExplorerBarGroup[] groups) { foreach (UltraExplorerBarGroup g in groups) { list.Add(g); g.ExplorerBar = bar; } bar.Rebuild(); }
         public IEnumerator GetEnumerator() { return list.GetEnumerator(); }
     }

@@ -13,16 +13,16 @@ using Infragistics.Win;
 
 namespace Infragistics.Win.UltraWinGrid
 {
-    public enum AllowAddNew { Default, No, Yes, TabRepeat, FixedAddRowOnTop, FixedAddRowOnBottom }
-    public enum CellClickAction { Default, Edit, RowSelect, CellSelect, EditAndSelectText }
-    public enum ColumnAutoSizeMode { Default, None, VisibleRows, SiblingRowsOnly, AllRowsInBand }
-    public enum HeaderClickAction { Default, Select, SortSingle, SortMulti, ExternalSortSingle, ExternalSortMulti }
+    public enum AllowAddNew { Default, No, Yes }
+    public enum CellClickAction { Default, RowSelect, EditAndSelectText }
+    public enum ColumnAutoSizeMode { Default, AllRowsInBand = 4 }
+    public enum HeaderClickAction { Default, SortSingle, SortMulti }
     public enum ScrollBounds { ScrollToLastItem, ScrollToFill }
-    public enum ScrollStyle { Default, Deferred, Immediate }
-    public enum SelectType { Default, None, Single, Extended, SingleAutoDrag, ExtendedAutoDrag }
-    public enum SortIndicator { Default, None, Ascending, Descending, Disabled }
-    public enum TabNavigation { NextCell, NextControl, NextControlOnLastCell }
-    public enum ViewStyle { SingleBand, MultiBand }
+    public enum ScrollStyle { Immediate }
+    public enum SelectType { Default, None, Single, Extended }
+    public enum SortIndicator { Default, None, Ascending, Descending }
+    public enum TabNavigation { NextControl }
+    public enum ViewStyle { SingleBand }
 
     public class InitializeLayoutEventArgs : EventArgs
     {
@@ -95,7 +95,6 @@ namespace Infragistics.Win.UltraWinGrid
         public UltraGridBand Band { get; private set; }
         public int Count { get { return list.Count; } }
         public UltraGridColumn this[int i] { get { return list[i]; } }
-        public UltraGridColumn this[string key] { get { foreach (UltraGridColumn c in list) if (string.Equals(c.Key, key, StringComparison.OrdinalIgnoreCase)) return c; throw new ArgumentException("Key not found: " + key); } }
         public IEnumerator GetEnumerator() { return list.GetEnumerator(); }
     }
 
@@ -174,8 +173,6 @@ namespace Infragistics.Win.UltraWinGrid
         internal CellsCollection(UltraGridRow r) { row = r; }
         public int Count { get { return row.Band.Columns.Count; } }
         public UltraGridCell this[int i] { get { return new UltraGridCell(row, row.Band.Columns[i]); } }
-        public UltraGridCell this[string key] { get { return new UltraGridCell(row, row.Band.Columns[key]); } }
-        public UltraGridCell this[UltraGridColumn c] { get { return new UltraGridCell(row, c); } }
     }
 
     public class UltraGridRow
@@ -291,11 +288,6 @@ namespace Infragistics.Win.UltraWinGrid
         {
             get { return source; }
             set { source = value; Rebind(); }
-        }
-        public UltraGridRow ActiveRow
-        {
-            get { if (Selected.Rows.Count > 0) return Selected.Rows[0]; var r = CurrentRow; return r != null && r.DataBoundItem is DataRowView ? new UltraGridRow(g, (DataRowView)r.DataBoundItem) : null; }
-            set { if (value != null) value.Selected = true; }
         }
 
         public event InitializeLayoutEventHandler InitializeLayout;
@@ -491,7 +483,6 @@ namespace Infragistics.Win.UltraWinGrid
             get { int i = SelectedIndex; return i >= 0 && g.View != null && i < g.View.Count ? Rows[i] : null; }
             set { SelectedIndex = value == null ? -1 : value.Index; }
         }
-        public UltraGridRow ActiveRow { get { return SelectedRow; } set { SelectedRow = value; } }
         public object Value
         {
             get { UltraGridRow r = SelectedRow; int v = ValueIndex; return r != null && v >= 0 ? r.GetCellValue(g.Band.Columns[v]) : (base.Text.Length == 0 ? null : base.Text); }

@@ -11,8 +11,8 @@ using Infragistics.Win.UltraWinTabs;
 
 namespace Infragistics.Win.UltraWinTabControl
 {
-    public enum UltraTabControlStyle { Default, Flat, Office2003, VisualStudio2005, Wizard, PropertyPage }
-    public enum NavigationStyle { Default, NextTab, NextControl, AutoSelect }
+    public enum UltraTabControlStyle { Office2003, VisualStudio2005, Wizard }
+    public enum NavigationStyle { }
 
     public class UltraTabPageControl : Panel
     {
@@ -26,7 +26,6 @@ namespace Infragistics.Win.UltraWinTabControl
         UltraTabPageControl page;
         string text; bool visible = true;
         public UltraTab() { }
-        public UltraTab(string key) { Key = key; }
         public UltraTab(bool allowTabClosing) { }
         public string Key { get; set; }
         public object Tag { get; set; }
@@ -47,10 +46,7 @@ namespace Infragistics.Win.UltraWinTabControl
         internal UltraTabsCollection(UltraTabControl o) { owner = o; }
         public int Count { get { return list.Count; } }
         public UltraTab this[int i] { get { return list[i]; } }
-        public UltraTab this[string key] { get { return list.Find(t => t.Key == key); } }
         public int IndexOf(UltraTab t) { return list.IndexOf(t); }
-        public UltraTab Add(UltraTab t) { list.Add(t); t.owner = owner; owner.Reselect(); return t; }
-        public UltraTab Add(string key, string text) { return Add(new UltraTab(key) { Text = text }); }
         public void AddRange(UltraTab[] tabs) { foreach (UltraTab t in tabs) { list.Add(t); t.owner = owner; } owner.Reselect(); }
         public IEnumerator GetEnumerator() { return list.GetEnumerator(); }
     }
@@ -86,8 +82,6 @@ namespace Infragistics.Win.UltraWinTabControl
         public NavigationStyle NavigationStyle { get; set; }
         public bool HotTrack { get; set; }
 
-        public event EventHandler SelectedTabChanged;
-
         public UltraTab SelectedTab
         {
             get { return selected; }
@@ -96,10 +90,8 @@ namespace Infragistics.Win.UltraWinTabControl
                 if (value == selected || (value != null && !value.Visible)) return;
                 selected = value;
                 ShowSelected();
-                if (SelectedTabChanged != null) SelectedTabChanged(this, EventArgs.Empty);
             }
         }
-        public UltraTab ActiveTab { get { return SelectedTab; } set { SelectedTab = value; } }
 
         internal void Reselect()
         {
