@@ -241,8 +241,9 @@ Public Class frmCustomerInfo
         Dim sub_sub_ctl As Control    ' For Each Looping var.
 
         ' Walks the group boxes on this panel and the controls inside them. Only controls whose
-        ' exact type name is TextBox are emptied there; date pickers and age editors keep their
-        ' values.
+        ' exact type name is TextBox or MaskedTextBox are emptied there; date pickers and age
+        ' editors keep their values. txtCustomerID sits on the panel itself.
+        Me.txtCustomerID.Text = ""
         For Each Ctl In Me.pnCustTextBoxes.Controls
 
             ' loop thru the controls on the Outer box/ panel control
@@ -255,13 +256,13 @@ Public Class frmCustomerInfo
                         Select Case sub_sub_ctl.GetType.ToString
                             Case "System.Windows.Forms.TextBox"
                                 sub_sub_ctl.Text = ""
-                            Case "system.Windows.Forms.MaskedTextBox"
+                            Case "System.Windows.Forms.MaskedTextBox"
                                 sub_sub_ctl.Text = ""
                         End Select
                     Next
                 Else
                     ' if the control on the outer panel Is a textbox then emtpy that
-                    If sub_ctl.GetType.ToString = "System.Windows.Forms.TextBox" Then
+                    If sub_ctl.GetType.ToString = "System.Windows.Forms.TextBox" Or sub_ctl.GetType.ToString = "System.Windows.Forms.MaskedTextBox" Then
                         sub_ctl.Text = ""
 
                     End If
