@@ -784,9 +784,11 @@ Public Class frmEditContacts
 
     End Sub
     ''' <summary>
-    ''' Blanks the edit fields only. It leaves txtCurrentID and the grid selection as they are.
+    ''' Blanks the edit fields and txtCurrentID, so the next save adds a new contact. It leaves the
+    ''' grid selection as it is.
     ''' </summary>
     Private Sub ClearForm()
+        txtCurrentID.Text = ""
         txtCompanyName.Text = ""
         txtFirst.Text = ""
         txtLast.Text = ""
