@@ -620,6 +620,7 @@ Partial Public Class frmDeals
                 End If
                 cDeal.DeleteDealMain()
                 ' Clears the screen so it no longer shows the deal that was just deleted.
+                lDealID = 0
                 Call NewDeal(True)
             End If
         End If
