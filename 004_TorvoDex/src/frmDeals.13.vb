@@ -347,6 +347,8 @@ Partial Public Class frmDeals
 
     Private Sub cmdRollBackPayment_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRollBackPayment.Click
         Dim frmReset As New frmDealRollBack
+        ' The roll-back pushes cDeal back to this form, so it must hold what the form shows.
+        Call MoveDealToObject()
         frmReset.dAmtFinanced = FieldToDouble(txtFinanceAmt.Text)
         frmReset.dLoanAsking = FieldToDouble(txtAskingPrice.Value)
         frmReset.dLoanOther = CDbl(String.Format(lblTotalCost.Text, "C"))
