@@ -144,9 +144,6 @@ Public Class frmInventoryList
     End Sub
 
     Private Sub uosLimitTo_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles uosLimitTo.ValueChanged
-        ' While the grid has no rows, changing the limit does not reload the list.
-        If Me.lvResults.Rows.Count = 0 Then Exit Sub
-
         refreshdb(Me.uosLimitTo.Value.ToString)
     End Sub
 End Class
