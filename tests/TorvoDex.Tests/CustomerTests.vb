@@ -136,6 +136,9 @@ Public Class CustomerTests
 
         AnswerWith(DialogResult.Yes, Sub() edit.cmdDelete.PerformClick())
         Assert.Equal(0, Query("SELECT * FROM tblCustomers").Rows.Count)
+        ' The emptied screen takes the next customer: Save adds it, without the old SSN.
+        edit.tblBuyConFirst.Text = "Ann" : AnswerWith(DialogResult.OK, Sub() edit.cmdSave.PerformClick())
+        Assert.NotEqual("123-45-6789", Query("SELECT ContactSSN FROM tblCustomers WHERE ContactFirstName = 'Ann'").Rows(0)(0).ToString)
         edit.Close()
     End Sub
 
