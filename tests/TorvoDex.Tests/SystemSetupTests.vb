@@ -72,6 +72,9 @@ Public Class SystemSetupTests
                     Raise(f.ugEditContacts, "OnDoubleClick")
                     Assert.Equal(name, f.txtCompanyName.Text)
                     Assert.Equal("Fresno", f.txtCity.Text)
+                    ' Saved again, the emptied fields take a new contact, which is added beside it.
+                    f.cmdOK.PerformClick() : f.txtCompanyName.Text = name & "B" : f.cmdOK.PerformClick()
+                    Assert.Equal(2, f.ugEditContacts.Rows.Count)
                 End Sub))
             Assert.Equal("Fresno", Query("SELECT City FROM " & kinds(k, 1) & " WHERE CompanyName = '" & name & "'").Rows(0)(0).ToString)
         Next
