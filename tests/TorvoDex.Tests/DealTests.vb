@@ -140,6 +140,11 @@ Public Class DealTests
         Assert.Equal("Fresno", d.tblBuyCurCity.Text)
         Assert.Equal("S100", d.txtStockNumber.Text)
         Assert.Equal("Ford", d.txtVehMake.Text)
+
+        ' Delete Deal empties the screen; the next deal's Save adds it anew.
+        CustomerTests.AnswerWith(DialogResult.Yes, Sub() Click(d, "cmdDelete"))
+        d.tblBuyConFirst.Text = "Bo" : d.tblBuyConLast.Text = "Ray" : d.VehID = lVehID : Answer(Sub() d.LoadVehicle())
+        Assert.Contains("Deal Added successfully to the system.", String.Join("|", Answer(Sub() Click(d, "cmdSave"))))
     End Sub
 
     <Fact>
