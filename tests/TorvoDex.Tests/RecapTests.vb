@@ -91,4 +91,20 @@ Public Class RecapTests
         Assert.Equal(CInt(deal.Rows(0)(1)), Query("SELECT AmortID FROM tblAcctAmort WHERE AcctID = " & id).Rows.Count)
         Assert.Equal(id, Query("SELECT AcctID FROM tblDealDefferedDown WHERE DealID = " & f.DealID).Rows(0)(0).ToString())
     End Sub
+
+    ''' <summary>Job 4: a cash deal (nothing financed, no APR) has no finance charge in its recap.</summary>
+    <Fact>
+    Public Sub RecapOfCashDealHasNoFinanceCharge()
+        Dim f As frmDeals = NewSavedDeal()
+        [Get](Of TextBox)(f, "txtDealAPR").Text = "0.000%"
+        [Get](Of UltraCurrencyEditor)(f, "txtCashDown").Value = 9120
+        Raise([Get](Of UltraCurrencyEditor)(f, "txtCashDown"), "OnLostFocus")
+        Answer(Sub() Click(f, "cmdPayment"))
+        Assert.Equal(0.0, FieldToDouble([Get](Of TextBox)(f, "txtFinanceAmt").Text))
+        Answer(Of frmDealRecap)(Sub() Click(f, "cmdDealRecap"),
+            Sub(r)
+                Assert.Equal("$0.00", [Get](Of TextBox)(r, "txtDealRecapFinChrg").Text)
+                Assert.Equal("$3,000.00", [Get](Of TextBox)(r, "txtDealRecapTotalGross").Text)
+            End Sub)
+    End Sub
 End Class
