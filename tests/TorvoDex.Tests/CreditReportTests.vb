@@ -22,6 +22,8 @@ Public Class CreditReportTests
         Dim amt As Double = FieldToDouble([Get](Of TextBox)(f, "txtFinanceAmt").Text)
         Dim term As Integer = CInt([Get](Of Control)(f, "ucLoanTerm").Text)
         Dim desired As Double = Math.Round(-Microsoft.VisualBasic.Financial.Pmt(0.06 / 12, term, amt), 2)
+        ' A change not yet saved stays on the deal through the roll-back.
+        [Get](Of TextBox)(f, "txtRefference").Text = "R-7"
         Answer(Of frmDealRollBack)(Sub() Raise([Get](Of Button)(f, "cmdRollBackPayment"), "OnClick"),
             Sub(r)
                 [Get](Of UltraOptionSet)(r, "uosLimitTo").CheckedIndex = 3
@@ -31,6 +33,7 @@ Public Class CreditReportTests
         Answer(Sub() Click(f, "cmdSave"))
         Dim rate As Double = CDbl(Query("SELECT LoanIntRate FROM tblDealMain WHERE DealID = " & f.DealID).Rows(0)(0))
         Assert.InRange(rate, 5.98, 6.0)
+        Assert.Equal("R-7", Query("SELECT Refference FROM tblDealMain WHERE DealID = " & f.DealID).Rows(0)(0).ToString)
     End Sub
 
     ''' <summary>
