@@ -209,6 +209,8 @@ Public Class InventoryTests
             Sub()
                 list.Show()
                 Dim grid As UltraGrid = [Get](Of UltraGrid)(list, "lvResults")
+                ' Limited to Sold (none), then back to ALL, the list reloads.
+                [Get](Of UltraOptionSet)(list, "uosLimitTo").CheckedIndex = 1 : [Get](Of UltraOptionSet)(list, "uosLimitTo").CheckedIndex = 2
                 Assert.Equal(1, grid.Rows.Count)
                 Assert.Equal("A100", grid.Rows(0).Cells(1).Text)
                 grid.Rows(0).Selected = True
