@@ -192,7 +192,8 @@ namespace Infragistics.Win.UltraWinEditors
                 RadioButton r = new RadioButton { Text = items[i].DisplayText, AutoSize = true, Tag = i, Checked = i == checkedIndex, BackColor = Color.Transparent };
                 if (ItemAppearance != null && !ItemAppearance.ForeColor.IsEmpty) r.ForeColor = ItemAppearance.ForeColor;
                 r.Font = ItemAppearance == null ? Font : ItemAppearance.FontData.ToFont(Font); // the items' font, else the set's own
-                Size s = r.GetPreferredSize(Size.Empty);
+                Size s = new Size(r.GetPreferredSize(Size.Empty).Width, r.Font.Height); // a row as high as its text
+                r.AutoSize = false; r.Size = s;
                 if (y > ItemOrigin.Y && y + s.Height > Height) { x += colW + ItemSpacingHorizontal + 4; y = ItemOrigin.Y; colW = 0; }
                 r.Location = new Point(x, y);
                 y += s.Height + ItemSpacingVertical;
