@@ -110,8 +110,11 @@ namespace CalvaLia
 			{
 				pow = pow * (1 + dPerIntRate);
 			}
-			//complete the financial formula
-			dPayment = System.Math.Round((dPrinciple * (pow) * (dPerIntRate)) / (pow - 1), 2);
+			//complete the financial formula; at no interest the principal is split evenly
+			if(dPerIntRate == 0)
+				dPayment = System.Math.Round(dPrinciple / iPayments, 2);
+			else
+				dPayment = System.Math.Round((dPrinciple * (pow) * (dPerIntRate)) / (pow - 1), 2);
 		}
 		/// <summary>
 		/// A dry run of the simple-interest schedule that totals the unrounded interest into

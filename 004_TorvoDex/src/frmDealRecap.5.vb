@@ -409,8 +409,6 @@ Partial Public Class frmDealRecap
         objFinance.ReturnPaymentAmt()
         objFinance.ReturnSimpleAmortSchedule()
         decTotalInterest = objFinance.TotalInterest
-        ' Nothing financed has no finance charge.
-        If decLoanAmt = 0 Then decTotalInterest = 0
         ' Both reserve inputs are unlocked here, and the branch below locks whichever one does not
         ' apply.
         txtAllowFinChrg.ReadOnly = False

@@ -89,19 +89,24 @@ Public Class RecapTests
         Assert.Equal(id, Query("SELECT AcctID FROM tblDealDefferedDown WHERE DealID = " & f.DealID).Rows(0)(0).ToString())
     End Sub
 
-    ''' <summary>Job 4: a cash deal (nothing financed, no APR) has no finance charge in its recap.</summary>
+    ''' <summary>Deal recap: a cash deal, then the same deal with 4,120 financed at 0 % APR, has no
+    ''' finance charge in its recap, and the 0 % recap saves.</summary>
     <Fact>
-    Public Sub RecapOfCashDealHasNoFinanceCharge()
+    Public Sub RecapWithoutInterestHasNoFinanceCharge()
         Dim f As frmDeals = NewSavedDeal()
         [Get](Of TextBox)(f, "txtDealAPR").Text = "0.000%"
-        [Get](Of UltraCurrencyEditor)(f, "txtCashDown").Value = 9120
-        Raise([Get](Of UltraCurrencyEditor)(f, "txtCashDown"), "OnLostFocus")
-        Answer(Sub() Click(f, "cmdPayment"))
-        Assert.Equal(0.0, FieldToDouble([Get](Of TextBox)(f, "txtFinanceAmt").Text))
-        Answer(Of frmDealRecap)(Sub() Click(f, "cmdDealRecap"),
-            Sub(r)
-                Assert.Equal("$0.00", [Get](Of TextBox)(r, "txtDealRecapFinChrg").Text)
-                Assert.Equal("$3,000.00", [Get](Of TextBox)(r, "txtDealRecapTotalGross").Text)
-            End Sub)
+        For Each down As Integer In {9120, 5000}
+            [Get](Of UltraCurrencyEditor)(f, "txtCashDown").Value = down
+            Raise([Get](Of UltraCurrencyEditor)(f, "txtCashDown"), "OnLostFocus")
+            Answer(Sub() Click(f, "cmdPayment"))
+            Assert.Equal(9120.0 - down, FieldToDouble([Get](Of TextBox)(f, "txtFinanceAmt").Text))
+            Answer(Of frmDealRecap)(Sub() Click(f, "cmdDealRecap"),
+                Sub(r)
+                    Assert.Equal("$0.00", [Get](Of TextBox)(r, "txtDealRecapFinChrg").Text)
+                    Assert.Equal("$3,000.00", [Get](Of TextBox)(r, "txtDealRecapTotalGross").Text)
+                    Answer(Sub() Click(r, "cmdSave"))
+                End Sub)
+        Next
+        Assert.Equal(3000.0, CDbl(Query("SELECT BackEndTotalGross FROM tblDealMain WHERE DealID = " & f.DealID).Rows(0)(0)))
     End Sub
 End Class
