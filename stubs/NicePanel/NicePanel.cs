@@ -75,14 +75,13 @@ namespace PureComponents.NicePanel
         {
             HeaderImage = new HeaderImage(); FooterImage = new HeaderImage(); ContainerImage = new ContainerImage();
             SetStyle(ControlStyles.ResizeRedraw | ControlStyles.OptimizedDoubleBuffer | ControlStyles.AllPaintingInWmPaint, true);
-            Reserve();
         }
         public void BeginInit() { }
         public void EndInit() { }
-        public PanelStyle Style { get { return style; } set { style = value ?? new PanelStyle(); Reserve(); } }
+        public PanelStyle Style { get { return style; } set { style = value ?? new PanelStyle(); Invalidate(); } }
         public string HeaderText { get { return header; } set { header = value; Invalidate(); } }
         public string FooterText { get { return footer; } set { footer = value; Invalidate(); } }
-        public bool FooterVisible { get { return footerVisible; } set { footerVisible = value; Reserve(); } }
+        public bool FooterVisible { get { return footerVisible; } set { footerVisible = value; Invalidate(); } }
         public HeaderImage HeaderImage { get; set; }
         public HeaderImage FooterImage { get; set; }
         public ContainerImage ContainerImage { get; set; }
@@ -99,10 +98,13 @@ namespace PureComponents.NicePanel
             int font = s.Font != null ? s.Font.Height : 13;
             return font + (n.Contains("Small") || n == "Short" ? 4 : n.Contains("Large") || n == "Thick" || n == "Extended" ? 14 : 8);
         }
-        void Reserve()
+        protected override void OnHandleCreated(EventArgs e)
         {
-            Padding = new Padding(1, HeightOf(style.HeaderStyle), 1, footerVisible ? HeightOf(style.FooterStyle) : 1);
-            Invalidate();
+            base.OnHandleCreated(e);
+            // Mono takes the caption of a fixed-border form without a control box out of the client size
+            // the designer gave it; a panel filling such a form gives the form that size back.
+            Form f = Parent as Form;
+            if (f != null && Dock == DockStyle.Fill && f.FormBorderStyle == FormBorderStyle.FixedSingle) f.ClientSize = Size;
         }
 
         static void Fill(Graphics g, Rectangle r, Color a, Color b, FillStyle f)
@@ -147,8 +149,11 @@ namespace PureComponents.NicePanel
         {
             base.OnPaint(e);
             Graphics g = e.Graphics;
-            Bar(g, new Rectangle(0, 0, Width, Padding.Top), style.HeaderStyle, HeaderImage, header);
-            if (footerVisible) Bar(g, new Rectangle(0, Height - Padding.Bottom, Width, Padding.Bottom), style.FooterStyle, FooterImage, footer);
+            // The caption bars are drawn over the top and bottom of the client area; the children keep
+            // the whole of it, as the designer laid them out (their spacers leave the caption showing).
+            int top = HeightOf(style.HeaderStyle), bottom = HeightOf(style.FooterStyle);
+            Bar(g, new Rectangle(0, 0, Width, top), style.HeaderStyle, HeaderImage, header);
+            if (footerVisible) Bar(g, new Rectangle(0, Height - bottom, Width, bottom), style.FooterStyle, FooterImage, footer);
             ContainerStyle c = style.ContainerStyle;
             if (c.BorderStyle != global::PureComponents.NicePanel.BorderStyle.None)
                 using (Pen p = new Pen(c.BorderColor.IsEmpty ? SystemColors.ControlDark : c.BorderColor)) g.DrawRectangle(p, 0, 0, Width - 1, Height - 1);
