@@ -112,7 +112,7 @@ namespace Infragistics.Win.UltraWinTabControl
                 foreach (Control c in SharedControls) if (c.Parent != page) c.Parent = page;
             }
             foreach (Control c in Controls) c.Visible = c == page;
-            PerformLayout();
+            OnLayout(new LayoutEventArgs(this, null));
             Invalidate();
         }
 
