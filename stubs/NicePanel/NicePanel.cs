@@ -106,6 +106,20 @@ namespace PureComponents.NicePanel
             Form f = Parent as Form;
             if (f != null && Dock == DockStyle.Fill && f.FormBorderStyle == FormBorderStyle.FixedSingle) f.ClientSize = Size;
         }
+        bool placed;
+        protected override void OnLayout(LayoutEventArgs e)
+        {
+            // Some designers put a top spacer under the caption, others start the docked children below
+            // it; the first layout keeps whatever room the designer left above them.
+            if (!placed)
+            {
+                placed = true;
+                int top = Height;
+                foreach (Control c in Controls) if (c.Dock == DockStyle.Top || c.Dock == DockStyle.Fill) top = Math.Min(top, c.Top);
+                if (top < Height) Padding = new Padding(0, top, 0, 0);
+            }
+            base.OnLayout(e);
+        }
 
         static void Fill(Graphics g, Rectangle r, Color a, Color b, FillStyle f)
         {
@@ -150,7 +164,7 @@ namespace PureComponents.NicePanel
             base.OnPaint(e);
             Graphics g = e.Graphics;
             // The caption bars are drawn over the top and bottom of the client area; the children keep
-            // the whole of it, as the designer laid them out (their spacers leave the caption showing).
+            // the area the designer laid them out in (a spacer or the room above them shows the caption).
             int top = HeightOf(style.HeaderStyle), bottom = HeightOf(style.FooterStyle);
             Bar(g, new Rectangle(0, 0, Width, top), style.HeaderStyle, HeaderImage, header);
             if (footerVisible) Bar(g, new Rectangle(0, Height - bottom, Width, bottom), style.FooterStyle, FooterImage, footer);
