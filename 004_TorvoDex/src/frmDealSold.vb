@@ -77,7 +77,9 @@ Public Class frmDealSold
         frmDeals.GlobalForm.DealDetails()
         frmDeals.GlobalForm.SaveDeal()
         frmDeals.GlobalForm.SaveCustomer()
-        frmDeals.GlobalForm.SaveCoCustomer()
+        If frmDeals.GlobalForm.txtCoBuyFirst.Text <> "" And frmDeals.GlobalForm.txtCoBuyLast.Text <> "" Then
+            frmDeals.GlobalForm.SaveCoCustomer()
+        End If
         Me.Close()
     End Sub
     Private Sub FillAmortSchedule()

@@ -307,6 +307,23 @@ Partial Public Class frmQuickDeal
         lblQD84.Text = Format(Abs(Pmt(APRRate / 100 / 12, 84, AmountFinanced, 0, DueDate.EndOfPeriod)).ToString, "Currency")
         lblQD90.Text = Format(Abs(Pmt(APRRate / 100 / 12, 90, AmountFinanced, 0, DueDate.EndOfPeriod)).ToString, "Currency")
 
+        ' The payment boxes follow # Of Payments with the deal window's rules: the last payment is
+        ' the same figure, and the totals use the cent-rounded payment. An empty # Of Payments
+        ' counts as none, so the five boxes show $0.00.
+        Dim NumPayments As Integer = FixNullInt(cboQDNumPayments.Text)
+        Dim Payment, TotalPayments, FinanceCharge, TotalSale As Double
+        If NumPayments > 0 Then
+            Payment = CDbl(Format(Abs(Pmt(APRRate / 100 / 12, NumPayments, AmountFinanced, 0, DueDate.EndOfPeriod)), "Currency"))
+            TotalPayments = Payment * NumPayments
+            FinanceCharge = TotalPayments - AmountFinanced
+            TotalSale = TotalPayments + TotalDown
+        End If
+        txtQDMonthlyPayment.Text = Format(Payment, "Currency")
+        txtQDLastPayment.Text = txtQDMonthlyPayment.Text
+        txtQDTotalPayments.Text = Format(TotalPayments, "Currency")
+        txtQDFinanceCharge.Text = Format(FinanceCharge, "Currency")
+        txtQDTotalSale.Text = Format(TotalSale, "Currency")
+
 
     End Sub
 #End Region
@@ -362,6 +379,9 @@ Partial Public Class frmQuickDeal
     Private Sub frmQuickDeal_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The combo's rows come from NoOfPayments each time the form loads.
         cboQDNumPayments.DataSource = NoOfPayments()
+    End Sub
+    Private Sub cboQDNumPayments_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboQDNumPayments.LostFocus, cboQDNumPayments.RowSelected
+        GetTotals()
     End Sub
     Private Sub cboQDNumPayments_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles cboQDNumPayments.InitializeLayout
         ' One row can be selected at a time, and clicking any cell selects the whole row. Column

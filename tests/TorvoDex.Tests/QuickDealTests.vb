@@ -45,4 +45,25 @@ Public Class QuickDealTests
                     Sub(p) Assert.Contains(p.Report.Document.Pages(0).Items, Function(i) i.Text = "Lee"))
             End Sub)
     End Sub
+
+    ''' <summary>Quick Deal: # Of Payments fills the payment, the last payment and the totals; an
+    ''' empty one counts as none.</summary>
+    <Fact>
+    Public Sub QuickDealNumberOfPaymentsFillsPaymentBoxes()
+        Dim q As New frmQuickDeal
+        Answer(Of frmQuickDeal)(Sub() q.ShowDialog(),
+            Sub(w)
+                For Each entry As String() In {New String() {"txtQDCashPrice", "11000"}, New String() {"txtQDCashDown", "5000"}, New String() {"txtQDAPRRate", "12"}}
+                    [Get](Of TextBox)(w, entry(0)).Text = entry(1)
+                    Raise([Get](Of TextBox)(w, entry(0)), "OnLostFocus")
+                Next
+                Dim boxes As String() = {"txtQDMonthlyPayment", "txtQDLastPayment", "txtQDTotalPayments", "txtQDFinanceCharge", "txtQDTotalSale"}
+                Dim cbo As UltraCombo = [Get](Of UltraCombo)(w, "cboQDNumPayments")
+                PickRow(cbo, "36")
+                Assert.Equal({"$229.43", "$229.43", "$8,259.48", "$1,351.98", "$13,259.48"}, boxes.Select(Function(b) [Get](Of TextBox)(w, b).Text))
+                cbo.Text = ""
+                Raise(cbo, "OnLostFocus")
+                Assert.All(boxes, Sub(b) Assert.Equal("$0.00", [Get](Of TextBox)(w, b).Text))
+            End Sub)
+    End Sub
 End Class

@@ -109,4 +109,22 @@ Public Class RecapTests
         Next
         Assert.Equal(3000.0, CDbl(Query("SELECT BackEndTotalGross FROM tblDealMain WHERE DealID = " & f.DealID).Rows(0)(0)))
     End Sub
+
+    ''' <summary>Save and Transfer to SOLD saves the co-buyer only when he is named, so a deal without
+    ''' one adds no empty customer.</summary>
+    <Fact>
+    Public Sub TransferToSoldSavesOnlyANamedCoBuyer()
+        Dim f As frmDeals = NewSavedDeal()
+        For Each coBuyer As String In {"", "Max"}
+            [Get](Of TextBox)(f, "txtCoBuyFirst").Text = coBuyer
+            [Get](Of TextBox)(f, "txtCoBuyLast").Text = coBuyer
+            Answer(Of frmDealRecap)(Sub() Click(f, "cmdDealRecap"),
+                Sub(r) Answer(Of frmDealSold)(Sub() Click(r, "cmdSaveSold"),
+                    Sub(s)
+                        [Get](Of UltraOptionSet)(s, "uosLimitTo").CheckedIndex = 0
+                        Click(s, "cmdSaveSold")
+                    End Sub))
+            Assert.Equal(If(coBuyer = "", "Lee", "Lee Max"), String.Join(" ", Query("SELECT ContactLastName FROM tblCustomers ORDER BY CustomerID").Rows.Cast(Of DataRow).Select(Function(c) c(0).ToString())))
+        Next
+    End Sub
 End Class
