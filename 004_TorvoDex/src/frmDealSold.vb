@@ -72,14 +72,12 @@ Public Class frmDealSold
                     End If
                 End If
         End Select
-        ' These saves run for every option, including outside financing.
+        ' These saves run for every option, including outside financing. SaveDeal saves a named
+        ' co-buyer, so a deal without one adds no customer.
         frmDeals.GlobalForm.MoveDealToForm()
         frmDeals.GlobalForm.DealDetails()
         frmDeals.GlobalForm.SaveDeal()
         frmDeals.GlobalForm.SaveCustomer()
-        If frmDeals.GlobalForm.txtCoBuyFirst.Text <> "" And frmDeals.GlobalForm.txtCoBuyLast.Text <> "" Then
-            frmDeals.GlobalForm.SaveCoCustomer()
-        End If
         Me.Close()
     End Sub
     Private Sub FillAmortSchedule()
