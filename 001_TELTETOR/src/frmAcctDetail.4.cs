@@ -581,7 +581,7 @@ namespace TELTETOR
             curInterestPaid = Convert.ToDouble(cPayment.TInterestPaid);
 
 
-            curAdjTotal = Convert.ToDouble(txtAFAdjTotal.Text.Replace("$", ""));
+            curAdjTotal = txtAFAdjTotal.Text.StartsWith("(") ? (Convert.ToDouble(txtAFAdjTotal.Text.Replace("$", "").Replace("(", "").Replace(")", "")) * -1) : Convert.ToDouble(txtAFAdjTotal.Text.Replace("$", ""));
 
             curAdjPaid = Convert.ToDouble(cPayment.TAdjFeePaid);
 

@@ -294,6 +294,18 @@ namespace TELTETOR.Tests
 			Assert.Equal(125.5, Convert.ToDouble(dt.Rows[0]["AdjAmount"]));
 			Assert.Equal("$125.50", Box("txtAFAdjTotal"));
 			Assert.Equal("$1,705.50", Box("txtASLoanPayoff"));
+
+			// A credit that takes the total below zero is shown in parentheses and still counts.
+			AcctTest.WhenShown<frmAdjustment>(delegate(frmAdjustment f)
+			{
+				AcctTest.Find<TextBox>(f, "txtAdjDesc").Text = "Credit";
+				AcctTest.Find<TextBox>(f, "txtAdjAmount").Text = "-200";
+				AcctTest.Click(f, "cmdSave");
+				AcctTest.Click(f, "cmdClose");
+			});
+			AcctTest.Click(detail, "button2");
+			Assert.Equal("($74.50)", Box("txtAFAdjTotal"));
+			Assert.Equal("$1,505.50", Box("txtASLoanPayoff"));
 		}
 
 		[Fact]
