@@ -80,8 +80,8 @@ namespace PrilaNia
                 //
                 DataTable dtOrders = new DataTable( "FillDate" );
 				VistaDBConnection oConn = new VistaDBConnection();
-					sConnVistaDB = sConnVistaDB + sDataBaseName;
-                oConn.ConnectionString = sConnVistaDB;
+					string sConn = sConnVistaDB + sDataBaseName;
+                oConn.ConnectionString = sConn;
 			
 				
 				VistaDBDataAdapter oDataAdapter = new VistaDBDataAdapter();
@@ -112,8 +112,9 @@ namespace PrilaNia
 			try
 			{
                 
-				sConnVistaDB = sConnVistaDB + sDataBaseName;
-				oConn.ConnectionString = sConnVistaDB;
+				string sConn = sConnVistaDB + sDataBaseName;
+				oConn = new VistaDBConnection();
+				oConn.ConnectionString = sConn;
 				VistaDBCommand cmd;
 				cmd = new VistaDBCommand( "", oConn );
 
@@ -145,8 +146,9 @@ namespace PrilaNia
 		{
 			try
 			{
-				sConnVistaDB = sConnVistaDB + sDataBaseName;
-				oConn.ConnectionString = sConnVistaDB;
+				string sConn = sConnVistaDB + sDataBaseName;
+				oConn = new VistaDBConnection();
+				oConn.ConnectionString = sConn;
 				cmd = new VistaDBCommand(sProcedure, oConn);
 				cmd.Connection.Open();
 				cmd.CommandType = CommandType.StoredProcedure;
@@ -215,6 +217,7 @@ namespace PrilaNia
 				// identity. The call order is SetCommand, then the SetParameter methods, then
 				// this.
 				iInsertID = (Int32)cmd.Parameters["RETURN_VALUE"].Value;
+				cmd.Connection.Close();
 			
 				oConn=null; 
 				cmd = null;
@@ -232,8 +235,9 @@ namespace PrilaNia
 			{
                 
 				
-				sConnVistaDB = sConnVistaDB + sDataBaseName;
-				oConn.ConnectionString = sConnVistaDB;
+				string sConn = sConnVistaDB + sDataBaseName;
+				oConn = new VistaDBConnection();
+				oConn.ConnectionString = sConn;
 				VistaDBCommand cmd;
 
 				DataTable dtOrders = new DataTable( "FillDate" );
@@ -251,6 +255,7 @@ namespace PrilaNia
 				VistaDBDataAdapter oDataAdapter = new VistaDBDataAdapter("SELECT @@IDENTITY", oConn);
 
 				oDataAdapter.Fill( dtOrders );
+				cmd.Connection.Close();
 						
 				dtDataOut = dtOrders;
 
