@@ -254,9 +254,9 @@ namespace CalvaLia
                 // The date goes in as a culture-formatted string literal; the database must read
                 // it in the same format.
                 sSQL += ", AdjDTApplied = '" + dAdjDTApplied.ToString() + "' ";
-                // Amount is written with the current culture; a comma decimal separator would
-                // break the statement.
-                sSQL += ", AdjAmount = " + dAdjAmount.ToString();
+                // Amount is written with the invariant culture so the decimal separator is always
+                // a period.
+                sSQL += ", AdjAmount = " + dAdjAmount.ToString(System.Globalization.CultureInfo.InvariantCulture);
                 sSQL += ", AdjRONumber = '" + sAdjRONumber.ToString().Replace("'", "''") + "' ";
                 sSQL += ", AdjRefNumber = '" + sAdjRefNumber.ToString().Replace("'", "''") + "' ";
                 sSQL += ", AdjPurchFrom = '" + sAdjPurchFrom.ToString().Replace("'", "''") + "' ";
@@ -284,7 +284,7 @@ namespace CalvaLia
                 sSQL += " '" + lAcctId.ToString() + "' ";
                 sSQL += ", '" + sAdjDesc.ToString().Replace("'", "''") + "' ";
                 sSQL += ", '" + dAdjDTApplied.ToString() + "' ";
-                sSQL += ", " + dAdjAmount.ToString();
+                sSQL += ", " + dAdjAmount.ToString(System.Globalization.CultureInfo.InvariantCulture);
                 sSQL += ", '" + sAdjRONumber.ToString().Replace("'", "''") + "' ";
                 sSQL += ", '" + sAdjRefNumber.ToString().Replace("'", "''") + "' ";
                 sSQL += ", '" + sAdjPurchFrom.ToString().Replace("'", "''") + "') ";
