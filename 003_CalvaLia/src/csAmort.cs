@@ -31,8 +31,8 @@ namespace CalvaLia
         private string lAcctID;
         private string sErrorReturn = "";
         /// <summary>
-        /// Until a schedule row is read, the first and last payment getters return "0" and the date
-        /// getters return today's short date.
+        /// Until a schedule row of the current account is read, the first and last payment getters
+        /// return "0" and the date getters return today's short date.
         /// </summary>
         private string cFirstPayment = "0";
         private string cLastPayment = "0";
@@ -109,8 +109,8 @@ namespace CalvaLia
                 DataRow dr = null;
                 if (dtAmort.Rows.Count != 0)
                 {
-                    // The last row counts as the final payment only because rows come back in the
-                    // order the database returns them. The query has no ORDER BY.
+                    // The last row is the final payment because the query orders rows by
+                    // payment number.
                     dr = dtAmort.Rows[dtAmort.Rows.Count - 1];
                     cLastPayment = dr[2].ToString();
 
@@ -175,6 +175,10 @@ namespace CalvaLia
             if (oData.ErrorReturn == "")
             {
                 dtAmort = oData.DataOut;
+                cFirstPayment = "0";
+                cLastPayment = "0";
+                dtFirstDue = DateTime.Today.ToShortDateString();
+                dtLastDue = DateTime.Today.ToShortDateString();
             }
             else
             {
@@ -206,6 +210,7 @@ namespace CalvaLia
 
                 sSel +=" FROM tblAcctAmort";
                 sSel = sSel + " WHERE AcctID = " + lID.ToString() + " " ;
+                sSel += " ORDER BY PmtNo";
 
                 return sSel;
             }
