@@ -210,7 +210,7 @@ namespace CalvaLia
 
 		private void GetFirstName()
 		{
-			string sTemp = sDataIn.Substring(sDataIn.IndexOf("^") + 1,sDataIn.IndexOf("$"));
+			string sTemp = sDataIn.Substring(sDataIn.IndexOf("^") + 1);
 			sTemp = sTemp.Substring(sTemp.IndexOf("$") + 1,sTemp.Length-sTemp.IndexOf("$")-1);
 			sContactFirstName = sTemp.Substring(0,sTemp.IndexOf("$"));
 		}
