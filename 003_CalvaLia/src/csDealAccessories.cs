@@ -23,7 +23,7 @@ namespace CalvaLia
         private double dAccRetail;
         private string sAccTaxable = "";
         /// <summary>
-        /// Filled only by SelectDealAccessoryTotals. A null sum leaves the previous value in place.
+        /// Filled only by SelectDealAccessoryTotals. A null sum sets the value to zero.
         /// </summary>
         private double dTotalAccCost;
         private double dTotalAccRetail;
@@ -105,8 +105,7 @@ namespace CalvaLia
                 string sqlStr = "";
                 sqlStr += "SELECT ";
                 // With no accessories for the deal, SUM returns one row holding nulls rather than
-                // zero rows. SelectDealAccessoryTotals then skips both fields, so the totals keep
-                // their earlier values.
+                // zero rows. SelectDealAccessoryTotals then sets both totals to zero.
                 sqlStr += " Sum(AccCost) as TAccCost ";
                 sqlStr += ", Sum(AccRetail) as TAccRetail ";
                 sqlStr += "FROM tblDealAccessories ";
@@ -279,9 +278,9 @@ namespace CalvaLia
                     dr = dtDataOut.Rows[0];
 
                     // SUM over no rows gives DBNull, whose ToString is empty, so the totals are
-                    // not updated in that case.
-                    if (dr["TAccCost"].ToString() != "") { TotalAccCost = Convert.ToDouble(dr["TAccCost"].ToString()); }
-                    if (dr["TAccRetail"].ToString() != "") { TotalAccRetail = Convert.ToDouble(dr["TAccRetail"].ToString()); }
+                    // set to zero in that case.
+                    TotalAccCost = dr["TAccCost"].ToString() != "" ? Convert.ToDouble(dr["TAccCost"].ToString()) : 0;
+                    TotalAccRetail = dr["TAccRetail"].ToString() != "" ? Convert.ToDouble(dr["TAccRetail"].ToString()) : 0;
                 }
             }
             else
