@@ -78,9 +78,9 @@ namespace CalvaLia
 				sSQL+="Update ";
 				sSQL+="tblDealGAPIns ";
 				sSQL+="Set ";
-				// The double is formatted with the current culture. A culture with a comma decimal
-				// separator would write 12,5 and break the column list.
-				sSQL += " DealGAPAmount = " + dDealGAPAmount;
+				// The double is formatted with the invariant culture, so a comma decimal
+				// separator cannot break the column list.
+				sSQL += " DealGAPAmount = " + dDealGAPAmount.ToString(System.Globalization.CultureInfo.InvariantCulture);
 				sSQL += ", DealGAPTerms = " + sDealGAPTerms;
 				// Quotes in the company name are doubled, and null is stored as an empty string.
 				sSQL += ", DealGAPCompany = '" + (sDealGAPCompany ?? "").Replace("'", "''") + "'";
@@ -105,7 +105,7 @@ namespace CalvaLia
 				sSQL+="( ";
 				// The values must stay in the same order as the column list above: amount, terms,
 				// company.
-				sSQL += dDealGAPAmount;
+				sSQL += dDealGAPAmount.ToString(System.Globalization.CultureInfo.InvariantCulture);
 				sSQL += ", " + sDealGAPTerms;
 				sSQL += ", '" + (sDealGAPCompany ?? "").Replace("'", "''") + "' ";
 				sSQL+=") ";
