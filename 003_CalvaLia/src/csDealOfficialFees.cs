@@ -186,6 +186,10 @@ namespace CalvaLia
 			dd.ConnVistaDB = global.Conn.ToString() ;
 			dd.SQL = sSql;
 			dd.FillDataTableVistaDB();
+			if (dd.ErrorReturn != "")
+			{
+			  ErrorReturn = dd.ErrorReturn;
+			}
 			if (dd.ErrorReturn == "")
 			{
 			  dtDataOut = dd.DataOut;
