@@ -71,8 +71,7 @@ namespace CalvaLia
 				sReturn += "tblVehicles.Model, tblVehicles.MileageOut, tblVehicles.License, tblDealMain.TAskingPrice,  ";
 				sReturn += "tblDealMain.TAssessories, tblDealSellerFees.DocFee, tblDealSellerFees.DealerSmog, tblDealMain.TTax,  ";
 				// The computed totals add up columns from joined tables. If a joined row is
-				// missing, such as seller or official fees, the sum comes out NULL instead of
-				// leaving that part out.
+				// missing, such as seller or official fees, that part counts as zero.
 				sReturn += "[TServiceCon1]+[TServiceCon2] AS TService, tblDealMain.TPaidOther, tblDealMain.TTradeIns,  ";
 				// The trade payoff is taken as the gross trade amount minus the net trade.
 				sReturn += "tblDealMain.TNetTrade, [TTradeIns]-[TNetTrade] AS TTradePayOff, tblDealMain.TDefeeredDown,  ";
@@ -83,13 +82,13 @@ namespace CalvaLia
 				sReturn += "tblDealOffialFees.LicenseFee, tblDealOffialFees.RegistrationFee, tblDealOffialFees.TitleFee, ";
 				sReturn += "tblDealOffialFees.FilingFee, tblDealOffialFees.TireWasteFee, tblDealOffialFees.FeeTotal,  ";
 				sReturn += "tblDealMain.TCreditDisability, tblDealMain.TGAPIns, tblDealSellerFees.SmogCert,  ";
-				sReturn += "[TAskingPrice]+[TAssessories]+[DocFee]+[DealerSmog]+[TTax]+[TServiceCon1]+[TServiceCon2]+[TPaidOther] AS TSales,  ";
+				sReturn += "[TAskingPrice]+[TAssessories]+ISNULL([DocFee],0)+ISNULL([DealerSmog],0)+[TTax]+[TServiceCon1]+[TServiceCon2]+[TPaidOther] AS TSales,  ";
 				// The balance is GTotal minus TDown. The grand total is TSales plus misc, official
 				// fees, vehicle insurance, credit disability and smog certificate.
-				sReturn += "([TAskingPrice]+[TAssessories]+[DocFee]+[DealerSmog]+[TTax]+[TServiceCon1]+[TServiceCon2]+[TPaidOther]+[TMisc]+[TOfficiaFees]+[TVehIns]+[TCreditDisability]+[SmogCert])-([TDefeeredDown]+[TCashDown]+[TMFRRebates]+[TNetTrade]) AS TBalance,  ";
+				sReturn += "([TAskingPrice]+[TAssessories]+ISNULL([DocFee],0)+ISNULL([DealerSmog],0)+[TTax]+[TServiceCon1]+[TServiceCon2]+[TPaidOther]+[TMisc]+ISNULL([TOfficiaFees],0)+[TVehIns]+[TCreditDisability]+ISNULL([SmogCert],0))-([TDefeeredDown]+[TCashDown]+[TMFRRebates]+[TNetTrade]) AS TBalance,  ";
 				sReturn += "[TVehIns]+[TCreditDisability] AS InsTotal, tblDealMain.TotalCashPrice, tblDealMain.TSalesGross,  ";
 				sReturn += "tblDealMain.TVehIns, tblDealMain.TMisc,  ";
-				sReturn += "[TAskingPrice]+[TAssessories]+[DocFee]+[DealerSmog]+[TTax]+[TServiceCon1]+[TServiceCon2]+[TPaidOther]+[TMisc]+[TOfficiaFees]+[TVehIns]+[TCreditDisability]+[SmogCert] AS GTotal ";
+				sReturn += "[TAskingPrice]+[TAssessories]+ISNULL([DocFee],0)+ISNULL([DealerSmog],0)+[TTax]+[TServiceCon1]+[TServiceCon2]+[TPaidOther]+[TMisc]+ISNULL([TOfficiaFees],0)+[TVehIns]+[TCreditDisability]+ISNULL([SmogCert],0) AS GTotal ";
 				// LEFT JOINs keep the deal row even when the co-buyer, vehicle or a fee record is
 				// absent; those columns then come back NULL.
 				sReturn += "FROM (((((tblDealMain LEFT JOIN tblCustomers ON tblDealMain.CustomerID = tblCustomers.CustomerID)  ";

@@ -324,6 +324,8 @@ namespace VistaDB.Provider
 					l[i] = "'" + (IsoDate(t.Substring(1, t.Length - 2)) ?? t.Substring(1, t.Length - 2)) + "'";
 				else if (t.Equals("@@IDENTITY", StringComparison.OrdinalIgnoreCase))
 					l[i] = "last_insert_rowid()";
+				else if (t.Equals("ISNULL", StringComparison.OrdinalIgnoreCase) && Neighbour(l, i, 1) == "(")
+					l[i] = "IFNULL";
 				else if (t == "&")
 					l[i] = "||";
 				else if (t == "+" && (IsString(Neighbour(l, i, -1)) || IsString(Neighbour(l, i, 1))))
