@@ -1,5 +1,6 @@
 using System;
 using System.Data;
+using System.Globalization;
 
 namespace CalvaLia
 {
@@ -107,11 +108,11 @@ namespace CalvaLia
                 strSQL = "Update ";
                 strSQL = strSQL + "tblDealSellerFees ";
                 strSQL = strSQL + "Set ";
-                strSQL = strSQL + "DocFee = " + dDocFee;
-                strSQL = strSQL + ", DealerSmog = " + dDealerSmog;
-                strSQL = strSQL + ", SmogCert = " + dSmogCert;
-                strSQL = strSQL + ", SellerOther = " + dSellerOther;
-                strSQL = strSQL + ", SellerTotal = " + dSellerTotal;
+                strSQL = strSQL + "DocFee = " + dDocFee.ToString(CultureInfo.InvariantCulture);
+                strSQL = strSQL + ", DealerSmog = " + dDealerSmog.ToString(CultureInfo.InvariantCulture);
+                strSQL = strSQL + ", SmogCert = " + dSmogCert.ToString(CultureInfo.InvariantCulture);
+                strSQL = strSQL + ", SellerOther = " + dSellerOther.ToString(CultureInfo.InvariantCulture);
+                strSQL = strSQL + ", SellerTotal = " + dSellerTotal.ToString(CultureInfo.InvariantCulture);
                 strSQL = strSQL + " Where DealSellerID = " + lDealSellerID;
 
 				return strSQL;
@@ -139,11 +140,11 @@ namespace CalvaLia
                 strSQL = strSQL + " Values ";
                 strSQL = strSQL + "( ";
                 // The first value has no leading comma. Each later value adds its own comma.
-                strSQL = strSQL + dDocFee;
-                strSQL = strSQL + ", " + dDealerSmog;
-                strSQL = strSQL + ", " + dSmogCert;
-                strSQL = strSQL + ", " + dSellerOther;
-                strSQL = strSQL + ", " + dSellerTotal;
+                strSQL = strSQL + dDocFee.ToString(CultureInfo.InvariantCulture);
+                strSQL = strSQL + ", " + dDealerSmog.ToString(CultureInfo.InvariantCulture);
+                strSQL = strSQL + ", " + dSmogCert.ToString(CultureInfo.InvariantCulture);
+                strSQL = strSQL + ", " + dSellerOther.ToString(CultureInfo.InvariantCulture);
+                strSQL = strSQL + ", " + dSellerTotal.ToString(CultureInfo.InvariantCulture);
                 strSQL = strSQL + ") ";
 
 				return strSQL;
