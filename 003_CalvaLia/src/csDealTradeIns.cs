@@ -1,5 +1,6 @@
 using System;
 using System.Data;
+using System.Globalization;
 
 namespace CalvaLia
 {
@@ -129,15 +130,15 @@ namespace CalvaLia
 
 				sReturn +=  " DealID = " + lDealID;
 				sReturn +=  ", TrdStock1 = " + lTrdStock1;
-				// Doubles are turned into text with the current culture, so the number format of
-				// the running machine decides what reaches the SQL.
-				sReturn +=  ", TrdAllowance1 = " + dTrdAllowance1;
-				sReturn +=  ", TrdPayOff1 = " + dTrdPayOff1;
-				sReturn +=  ", TrdACV1 = " + dTrdACV1;
+				// Doubles are turned into text with the invariant culture, so the SQL always
+				// uses a decimal point whatever the running machine's number format.
+				sReturn +=  ", TrdAllowance1 = " + dTrdAllowance1.ToString(CultureInfo.InvariantCulture);
+				sReturn +=  ", TrdPayOff1 = " + dTrdPayOff1.ToString(CultureInfo.InvariantCulture);
+				sReturn +=  ", TrdACV1 = " + dTrdACV1.ToString(CultureInfo.InvariantCulture);
 				sReturn +=  ", TrdStock2 = " + lTrdStock2;
-				sReturn +=  ", TrdAllowance2 = " + dTrdAllowance2;
-				sReturn +=  ", TrdPayOff2 = " + dTrdPayOff2;
-				sReturn +=  ", TrdACV2 = " + dTrdACV2;
+				sReturn +=  ", TrdAllowance2 = " + dTrdAllowance2.ToString(CultureInfo.InvariantCulture);
+				sReturn +=  ", TrdPayOff2 = " + dTrdPayOff2.ToString(CultureInfo.InvariantCulture);
+				sReturn +=  ", TrdACV2 = " + dTrdACV2.ToString(CultureInfo.InvariantCulture);
 
 				sReturn += " WHERE TradeInID = " + lTradeInID;
 
@@ -172,13 +173,13 @@ namespace CalvaLia
 				sReturn += "( ";
 				sReturn +=  lDealID;
 				sReturn +=  ", " + lTrdStock1;
-				sReturn +=  ", " + dTrdAllowance1;
-				sReturn +=  ", " + dTrdPayOff1;
-				sReturn +=  ", " + dTrdACV1;
+				sReturn +=  ", " + dTrdAllowance1.ToString(CultureInfo.InvariantCulture);
+				sReturn +=  ", " + dTrdPayOff1.ToString(CultureInfo.InvariantCulture);
+				sReturn +=  ", " + dTrdACV1.ToString(CultureInfo.InvariantCulture);
 				sReturn +=  ", " + lTrdStock2;
-				sReturn +=  ", " + dTrdAllowance2;
-				sReturn +=  ", " + dTrdPayOff2;
-				sReturn +=  ", " + dTrdACV2;
+				sReturn +=  ", " + dTrdAllowance2.ToString(CultureInfo.InvariantCulture);
+				sReturn +=  ", " + dTrdPayOff2.ToString(CultureInfo.InvariantCulture);
+				sReturn +=  ", " + dTrdACV2.ToString(CultureInfo.InvariantCulture);
 				sReturn += ") ";
 
 				return sReturn;
