@@ -1,6 +1,7 @@
 #region Using directives
 using System;
 using System.Data;
+using System.Globalization;
 using PrilaNia;
 #endregion
 
@@ -232,17 +233,17 @@ namespace CalvaLia
                 sReturn += "Set ";
                 sReturn = sReturn + " DealID = " + lDealID;
                 sReturn = sReturn + ", WarrantyNum = " + lWarrantyNum;
-                // Doubles are concatenated with the current culture's formatting. In a culture
-                // with a comma decimal separator, 12.5 is written as 12,5.
-                sReturn = sReturn + ", ContractPrice = " + dContractPrice;
-                sReturn = sReturn + ", ContractDeductable = " + dContractDeductable;
+                // Doubles are concatenated with the invariant culture's formatting, so 12.5 is
+                // always written as 12.5.
+                sReturn = sReturn + ", ContractPrice = " + dContractPrice.ToString(CultureInfo.InvariantCulture);
+                sReturn = sReturn + ", ContractDeductable = " + dContractDeductable.ToString(CultureInfo.InvariantCulture);
                 // Only the two text columns go through SqlText. Every other value is numeric and
                 // written unquoted.
                 sReturn = sReturn + ", PolicyNumber = " + "'" + SqlText(sPolicyNumber) + "'";
                 sReturn = sReturn + ", ContractMiles = " + lContractMiles;
                 sReturn = sReturn + ", ContractTerm = " + lContractTerm;
                 sReturn = sReturn + ", Provider = " + "'" + SqlText(sProvider) + "'";
-                sReturn = sReturn + ", ContractCost = " + dContractCost;
+                sReturn = sReturn + ", ContractCost = " + dContractCost.ToString(CultureInfo.InvariantCulture);
 
                 // If WarrantyID is 0, this update changes only rows whose WarrantyID is 0.
                 sReturn = sReturn + " WHERE WarrantyID = " + lWarrantyID;
@@ -278,13 +279,13 @@ namespace CalvaLia
                 // The value order must match the column list above one for one.
                 sReturn = sReturn + lDealID;
                 sReturn = sReturn + ", " + lWarrantyNum;
-                sReturn = sReturn + ", " + dContractPrice;
-                sReturn = sReturn + ", " + dContractDeductable;
+                sReturn = sReturn + ", " + dContractPrice.ToString(CultureInfo.InvariantCulture);
+                sReturn = sReturn + ", " + dContractDeductable.ToString(CultureInfo.InvariantCulture);
                 sReturn = sReturn + ", " + "'" + SqlText(sPolicyNumber) + "' ";
                 sReturn = sReturn + ", " + lContractMiles;
                 sReturn = sReturn + ", " + lContractTerm;
                 sReturn = sReturn + ", " + "'" + SqlText(sProvider) + "' ";
-                sReturn = sReturn + ", " + dContractCost;
+                sReturn = sReturn + ", " + dContractCost.ToString(CultureInfo.InvariantCulture);
                 sReturn += ") ";
 
                 return sReturn;
@@ -346,6 +347,10 @@ namespace CalvaLia
                     if (dr["ContractCost"].ToString() != "") { ContractCost = Convert.ToDouble(dr["ContractCost"].ToString()); }
                 }
 
+            }
+            else
+            {
+                ErrorReturn = oData.ErrorReturn;
             }
             oData = null;
         }
