@@ -125,7 +125,7 @@ namespace CalvaLia
         //------------------------------------------------------------------
         public void SelectDropCounties()
         {
-            // ErrorReturn is not set when the select fails, so a failed read leaves the properties
+            // ErrorReturn is set when the select fails, and a failed read leaves the properties
             // unchanged and DataOut as it was.
             string sSQL = ReturnSelectDropCountiesSQL;
             csGlobal clsGlobal = new csGlobal();
@@ -148,6 +148,10 @@ namespace CalvaLia
                     if (dr["CountyName"].ToString() != "") { CountyName = (dr["CountyName"].ToString()); }
                     if (dr["CountyTaxRate"].ToString() != "") { CountyTaxRate = (dr["CountyTaxRate"].ToString()); }
                 }
+            }
+            else
+            {
+                ErrorReturn = clsData.ErrorReturn;
             }
             clsData = null;
         }
