@@ -146,6 +146,10 @@ namespace CalvaLia
                     }
                 }
             }
+            else
+            {
+                ErrorReturn = myData.ErrorReturn;
+            }
             myData = null;
         }
         public void UpdateDropCyl()
