@@ -158,6 +158,10 @@ namespace CalvaLia
                     }
                 }
             }
+            else
+            {
+                ErrorReturn = myData.ErrorReturn;
+            }
             myData = null;
         }
         public void UpdateDropRepairItems()
