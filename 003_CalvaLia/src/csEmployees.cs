@@ -1,5 +1,6 @@
 using System;
 using System.Data;
+using System.Globalization;
 using PrilaNia;
 
 namespace CalvaLia
@@ -317,11 +318,11 @@ namespace CalvaLia
 				strSQL += ", FaxPhone = '" + SqlText(sFaxPhone) + "'";
 				strSQL += ", EmailAddr = '" + SqlText(sEmailAddr) + "'";
 				strSQL += ", SexMale = " + bSexMale;
-				strSQL += ", BirthDate = '" + dBirthDate + "'";
-				strSQL += ", HireDate = '" + dHireDate + "'";
-				strSQL += ", TerminationDate = '" + dTerminationDate + "'";
-				strSQL += ", LastReview = '" + dLastReview + "'";
-				strSQL += ", NextReview = '" + dNextReview + "'";
+				strSQL += ", BirthDate = '" + dBirthDate.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "'";
+				strSQL += ", HireDate = '" + dHireDate.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "'";
+				strSQL += ", TerminationDate = '" + dTerminationDate.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "'";
+				strSQL += ", LastReview = '" + dLastReview.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "'";
+				strSQL += ", NextReview = '" + dNextReview.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "'";
 				strSQL += ", EmergNotify = '" + SqlText(sEmergNotify) + "'";
 				strSQL += ", Pay = " + dPay;
 				strSQL += ", CurrentStatus = '" + SqlText(sCurrentStatus) + "'";
@@ -402,11 +403,11 @@ namespace CalvaLia
 				strSQL += ", '" + SqlText(sFaxPhone) + "' ";
 				strSQL += ", '" + SqlText(sEmailAddr) + "' ";
 				strSQL += ", " + bSexMale;
-				strSQL += ", '" + dBirthDate + "' ";
-				strSQL += ", '" + dHireDate + "' ";
-				strSQL += ", '" + dTerminationDate + "' ";
-				strSQL += ", '" + dLastReview + "' ";
-				strSQL += ", '" + dNextReview + "' ";
+				strSQL += ", '" + dBirthDate.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "' ";
+				strSQL += ", '" + dHireDate.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "' ";
+				strSQL += ", '" + dTerminationDate.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "' ";
+				strSQL += ", '" + dLastReview.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "' ";
+				strSQL += ", '" + dNextReview.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "' ";
 				strSQL += ", '" + SqlText(sEmergNotify) + "' ";
 				strSQL += ", " + dPay;
 				strSQL += ", '" + SqlText(sCurrentStatus) + "' ";
@@ -507,6 +508,10 @@ namespace CalvaLia
 					if(RowData["EmpPassword"].ToString() != ""){EmpPassword = RowData["EmpPassword"].ToString();}
 					if(RowData["Title"].ToString() != ""){Title = RowData["Title"].ToString();}
 				}
+			}
+			else
+			{
+				sErrorReturn = objData.ErrorReturn;
 			}
 
 			objData = null;
