@@ -1,6 +1,7 @@
 using System;
 using System.Data;
 using System.Data.SqlClient;
+using System.Globalization;
 
 namespace CalvaLia
 {
@@ -231,12 +232,10 @@ namespace CalvaLia
 				sSQL += "Update tblAcctLateFees ";
 				sSQL += "Set ";
 				sSQL += "AcctID = " + lAcctId;
-				// The date is written with the current culture's default format, so the database
-				// has to parse that same format.
-				sSQL += ", DTApplied = '" + dDTApplied + "' ";
-				// The double also uses the current culture, so a comma decimal separator such as
-				// 12,5 would break the SQL.
-				sSQL += ", FeeAmount = " + dFeeAmount  ;
+				// The date is written in ISO form, whatever the current culture.
+				sSQL += ", DTApplied = '" + dDTApplied.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "' ";
+				// The double uses the invariant culture, so the decimal separator is always a point.
+				sSQL += ", FeeAmount = " + dFeeAmount.ToString(CultureInfo.InvariantCulture)  ;
 				sSQL += " Where AcctLateFeeID = " + lAcctLateFeeID;
 				return sSQL;
 			}
@@ -254,8 +253,8 @@ namespace CalvaLia
 				sSQL += ", FeeAmount";
 				sSQL += ") Values (";
 				sSQL += " " + lAcctId;
-				sSQL += ", '" + dDTApplied + "' ";
-				sSQL += ", " + dFeeAmount ;
+				sSQL += ", '" + dDTApplied.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "' ";
+				sSQL += ", " + dFeeAmount.ToString(CultureInfo.InvariantCulture) ;
 				sSQL += ")";
 				return sSQL;
 			}
