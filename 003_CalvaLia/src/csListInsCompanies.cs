@@ -1,5 +1,6 @@
 using System;
 using System.Data;
+using System.Globalization;
 
 
 namespace CalvaLia
@@ -246,11 +247,11 @@ namespace CalvaLia
 			sReturn = sReturn + ", ContractNumber = '" + EscapeSql(sContractNumber) + "'";
 			sReturn = sReturn + ", ContractMiles = " + lContractMiles;
 			sReturn = sReturn + ", ContractTerm = " + lContractTerm;
-			// A double joined into a string takes the current culture's format. Example: 99.95
-			// under en-US, or 99,95 where the comma is the decimal separator.
-			sReturn = sReturn + ", ContractCost = " + dContractCost;
-			sReturn = sReturn + ", ContractPrice = " + dContractPrice;
-			sReturn = sReturn + ", ContractDeductable = " + dContractDeductable;
+			// Each double is written with the invariant culture, so 99.95 keeps its point even
+			// where the comma is the decimal separator.
+			sReturn = sReturn + ", ContractCost = " + dContractCost.ToString(CultureInfo.InvariantCulture);
+			sReturn = sReturn + ", ContractPrice = " + dContractPrice.ToString(CultureInfo.InvariantCulture);
+			sReturn = sReturn + ", ContractDeductable = " + dContractDeductable.ToString(CultureInfo.InvariantCulture);
 			sReturn = sReturn + ", FedTaxNum = '" + EscapeSql(sFedTaxNum) + "'";
 			sReturn = sReturn + ", StateTaxNum = '" + EscapeSql(sStateTaxNum) + "'";
 			sReturn = sReturn + ", Notes = '" + EscapeSql(sNotes) + "'";
@@ -312,9 +313,9 @@ namespace CalvaLia
 			sReturn = sReturn + ", '" + EscapeSql(sContractNumber) + "' ";
 			sReturn = sReturn + ", " + lContractMiles;
 			sReturn = sReturn + ", " + lContractTerm;
-			sReturn = sReturn + ", " + dContractCost;
-			sReturn = sReturn + ", " + dContractPrice;
-			sReturn = sReturn + ", " + dContractDeductable;
+			sReturn = sReturn + ", " + dContractCost.ToString(CultureInfo.InvariantCulture);
+			sReturn = sReturn + ", " + dContractPrice.ToString(CultureInfo.InvariantCulture);
+			sReturn = sReturn + ", " + dContractDeductable.ToString(CultureInfo.InvariantCulture);
 			sReturn = sReturn + ", '" + EscapeSql(sFedTaxNum) + "' ";
 			sReturn = sReturn + ", '" + EscapeSql(sStateTaxNum) + "' ";
 			sReturn = sReturn + ", '" + EscapeSql(sNotes) + "' ";
@@ -377,6 +378,10 @@ namespace CalvaLia
 			me.ConnVistaDB = csGlobals.Conn.ToString();
 			me.SQL = sSQL;
 			me.FillDataTableVistaDB();
+			if (me.ErrorReturn != "")
+			{
+				this.sErrorReturn = me.ErrorReturn;
+			}
 			// DataOut and the properties are replaced only when csData reports no error.
 			if (me.ErrorReturn == "")
 			{
@@ -464,7 +469,7 @@ namespace CalvaLia
 					if (r["ContractCost"].ToString() != "") 
 					{
 						// The amount is parsed with the current culture, matching the format the
-						// Update and Insert statements wrote it in.
+						// ToString call above gave it.
 						this.ContractCost = Convert.ToDouble(r["ContractCost"].ToString()); 
 					}
 					if (r["ContractPrice"].ToString() != "") 
