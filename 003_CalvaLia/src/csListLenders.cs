@@ -1,5 +1,6 @@
 using System;
 using System.Data;
+using System.Globalization;
 namespace CalvaLia
 {
     /// <summary>
@@ -311,13 +312,12 @@ namespace CalvaLia
                 sReturn = sReturn + ", FedTaxNo = " + lFedTaxNo;
                 sReturn = sReturn + ", StateTaxNo = " + lStateTaxNo;
                 sReturn = sReturn + ", LastCrg = '" + dLastCrg + "'";
-                // Doubles are written with the current culture's number format. Under a culture
-                // that uses a comma as the decimal separator, 12.5 comes out as "12,5" and splits
-                // the value list.
-                sReturn = sReturn + ", AmtLastCrg = " + dAmtLastCrg;
+                // Doubles are written with the invariant number format, so 12.5 always comes out
+                // as "12.5" whatever the current culture's decimal separator is.
+                sReturn = sReturn + ", AmtLastCrg = " + dAmtLastCrg.ToString(CultureInfo.InvariantCulture);
                 sReturn = sReturn + ", LastPayment = '" + dLastPayment + "'";
-                sReturn = sReturn + ", AmtLastPayment = " + dAmtLastPayment;
-                sReturn = sReturn + ", CreditLimit = " + dCreditLimit;
+                sReturn = sReturn + ", AmtLastPayment = " + dAmtLastPayment.ToString(CultureInfo.InvariantCulture);
+                sReturn = sReturn + ", CreditLimit = " + dCreditLimit.ToString(CultureInfo.InvariantCulture);
                 // No space follows the closing quote, so the WHERE clause comes straight after it
                 // as '...'WHERE.
                 sReturn = sReturn + ", Comments = '" + SqlQuote(sComments) + "'";
@@ -388,10 +388,10 @@ namespace CalvaLia
                 sReturn = sReturn + ", " + lFedTaxNo;
                 sReturn = sReturn + ", " + lStateTaxNo;
                 sReturn = sReturn + ", '" + dLastCrg + "' ";
-                sReturn = sReturn + ", " + dAmtLastCrg;
+                sReturn = sReturn + ", " + dAmtLastCrg.ToString(CultureInfo.InvariantCulture);
                 sReturn = sReturn + ", '" + dLastPayment + "' ";
-                sReturn = sReturn + ", " + dAmtLastPayment;
-                sReturn = sReturn + ", " + dCreditLimit;
+                sReturn = sReturn + ", " + dAmtLastPayment.ToString(CultureInfo.InvariantCulture);
+                sReturn = sReturn + ", " + dCreditLimit.ToString(CultureInfo.InvariantCulture);
                 sReturn = sReturn + ", '" + SqlQuote(sComments) + "' ";
                 
                 sReturn = sReturn + ") ";
