@@ -290,17 +290,17 @@ namespace CalvaLia
 				sReturn = sReturn + ", Fax = '" + SqlQuote(sFax) + "'" ;
 				sReturn = sReturn + ", email = '" + SqlQuote(semail) + "'" ;
 				sReturn = sReturn + ", WebSite = '" + SqlQuote(sWebSite) + "'" ;
-				// Dates and doubles are turned into text with the current culture, so the stored
-				// format depends on the machine's regional settings; a comma decimal separator
-				// would turn 1.5 into "1,5" and split the value list.
+				// Dates are turned into text with the current culture, so the stored
+				// format depends on the machine's regional settings; doubles use the invariant
+				// culture so the decimal separator is always a point.
 				sReturn = sReturn + ", DateStarted = '" + dDateStarted + "'" ;
         sReturn = sReturn + ", FedTaxNo = " + lFedTaxNo  ;
         sReturn = sReturn + ", StateTaxNo = " + lStateTaxNo  ;
 				sReturn = sReturn + ", LastCrg = '" + dLastCrg + "'" ;
-        sReturn = sReturn + ", AmtLastCrg = " + dAmtLastCrg  ;
+        sReturn = sReturn + ", AmtLastCrg = " + dAmtLastCrg.ToString(System.Globalization.CultureInfo.InvariantCulture)  ;
 				sReturn = sReturn + ", LastPayment = '" + dLastPayment + "'" ;
-        sReturn = sReturn + ", AmtLastPayment = " + dAmtLastPayment  ;
-        sReturn = sReturn + ", CreditLimit = " + dCreditLimit  ;
+        sReturn = sReturn + ", AmtLastPayment = " + dAmtLastPayment.ToString(System.Globalization.CultureInfo.InvariantCulture)  ;
+        sReturn = sReturn + ", CreditLimit = " + dCreditLimit.ToString(System.Globalization.CultureInfo.InvariantCulture)  ;
 				sReturn = sReturn + ", Comments = '" + SqlQuote(sComments) + "'" ;
 	      sReturn = sReturn + " WHERE OtherID = " + lOtherID;
 			  return sReturn;}
@@ -361,10 +361,10 @@ namespace CalvaLia
         sReturn = sReturn + ", " + lFedTaxNo  ;
         sReturn = sReturn + ", " + lStateTaxNo  ;
 				sReturn = sReturn + ", '" + dLastCrg + "' " ;
-        sReturn = sReturn + ", " + dAmtLastCrg  ;
+        sReturn = sReturn + ", " + dAmtLastCrg.ToString(System.Globalization.CultureInfo.InvariantCulture)  ;
 				sReturn = sReturn + ", '" + dLastPayment + "' " ;
-        sReturn = sReturn + ", " + dAmtLastPayment  ;
-        sReturn = sReturn + ", " + dCreditLimit  ;
+        sReturn = sReturn + ", " + dAmtLastPayment.ToString(System.Globalization.CultureInfo.InvariantCulture)  ;
+        sReturn = sReturn + ", " + dCreditLimit.ToString(System.Globalization.CultureInfo.InvariantCulture)  ;
 				sReturn = sReturn + ", '" + SqlQuote(sComments) + "' " ;  
 				sReturn = sReturn + ") ";
 			  return sReturn;}
@@ -396,8 +396,8 @@ namespace CalvaLia
 			dd.ConnVistaDB = global.Conn.ToString() ;
 			dd.SQL = sSql;
 			dd.FillDataTableVistaDB();
-			// On failure DataOut keeps whatever it held before and ErrorReturn is not set here, so
-			// a failed select can't be told apart from a missing row.
+			// On failure DataOut keeps whatever it held before and ErrorReturn is set from the
+			// data layer, so a failed select can be told apart from a missing row.
 			if (dd.ErrorReturn == "")
 			{
 			  dtDataOut = dd.DataOut;
@@ -513,6 +513,10 @@ namespace CalvaLia
 				}
 			  }
 			}
+			else
+			{
+			  ErrorReturn = dd.ErrorReturn;
+			}
 			dd = null;
 		}
 		public void UpdateListOthers()
@@ -597,6 +601,10 @@ namespace CalvaLia
 			if (dd.ErrorReturn == "")
 			{
 			  dtDataOut = dd.DataOut;
+			}
+			else
+			{
+			  ErrorReturn = dd.ErrorReturn;
 			}
 			dd = null;
 		}
