@@ -1,5 +1,6 @@
 using System;
 using System.Data;
+using System.Globalization;
 
 namespace CalvaLia
 {
@@ -472,17 +473,16 @@ namespace CalvaLia
 				DDlsSQL = DDlsSQL + ", Fax = '" + EscapeSqlText(sFax) + "'";
 				DDlsSQL = DDlsSQL + ", email = '" + EscapeSqlText(semail) + "'";
 				DDlsSQL = DDlsSQL + ", WebSite = '" + EscapeSqlText(sWebSite) + "'";
-				// DateTime and double values are formatted with the current culture here, so the
-				// SQL text for dates and amounts depends on the machine's regional settings, e.g.
-				// a decimal comma in 12,5.
+				// DateTime values are formatted with the current culture here, so the SQL text for
+				// dates depends on the machine's regional settings; amounts use the invariant culture.
 				DDlsSQL = DDlsSQL + ", DateStarted = '" + dDateStarted + "'";
 				DDlsSQL = DDlsSQL + ", FedTaxNo = " + lFedTaxNo ;
 				DDlsSQL = DDlsSQL + ", StateTaxNo = " + lStateTaxNo ;
 				DDlsSQL = DDlsSQL + ", LastCrg = '" + dLastCrg + "'";
-				DDlsSQL = DDlsSQL + ", AmtLastCrg = " + dAmtLastCrg ;
+				DDlsSQL = DDlsSQL + ", AmtLastCrg = " + dAmtLastCrg.ToString(CultureInfo.InvariantCulture) ;
 				DDlsSQL = DDlsSQL + ", LastPayment = '" + dLastPayment + "'";
-				DDlsSQL = DDlsSQL + ", AmtLastPayment = " + dAmtLastPayment ;
-				DDlsSQL = DDlsSQL + ", CreditLimit = " + dCreditLimit ;
+				DDlsSQL = DDlsSQL + ", AmtLastPayment = " + dAmtLastPayment.ToString(CultureInfo.InvariantCulture) ;
+				DDlsSQL = DDlsSQL + ", CreditLimit = " + dCreditLimit.ToString(CultureInfo.InvariantCulture) ;
 				DDlsSQL = DDlsSQL + ", Comments = '" + EscapeSqlText(sComments) + "'";
 				// Without this WHERE every supplier row would be overwritten; ReconSupID must be
 				// set to the target row before calling.
@@ -549,10 +549,10 @@ namespace CalvaLia
 				DDlsSQL = DDlsSQL + ", " + lFedTaxNo ;
 				DDlsSQL = DDlsSQL + ", " + lStateTaxNo ;
 				DDlsSQL = DDlsSQL + ", '" + dLastCrg + "' ";
-				DDlsSQL = DDlsSQL + ", " + dAmtLastCrg ;
+				DDlsSQL = DDlsSQL + ", " + dAmtLastCrg.ToString(CultureInfo.InvariantCulture) ;
 				DDlsSQL = DDlsSQL + ", '" + dLastPayment + "' ";
-				DDlsSQL = DDlsSQL + ", " + dAmtLastPayment ;
-				DDlsSQL = DDlsSQL + ", " + dCreditLimit ;
+				DDlsSQL = DDlsSQL + ", " + dAmtLastPayment.ToString(CultureInfo.InvariantCulture) ;
+				DDlsSQL = DDlsSQL + ", " + dCreditLimit.ToString(CultureInfo.InvariantCulture) ;
 				DDlsSQL = DDlsSQL + ", '" + EscapeSqlText(sComments) + "' ";
 				DDlsSQL = DDlsSQL + ") ";
 				return DDlsSQL;
@@ -697,6 +697,10 @@ namespace CalvaLia
 				}
 
 			}
+			else
+			{
+				this.ErrorReturn = oRead.ErrorReturn;
+			}
 			oRead = null;
 		}
 
@@ -779,6 +783,10 @@ namespace CalvaLia
 			if (oRead.ErrorReturn == "")
 			{
 				dtDataOut = oRead.DataOut;
+			}
+			else
+			{
+				this.ErrorReturn = oRead.ErrorReturn;
 			}
 			oRead = null;
 		}
@@ -998,6 +1006,10 @@ namespace CalvaLia
 					}
 				}
 
+			}
+			else
+			{
+				this.ErrorReturn = oReadPrilaNia.ErrorReturn;
 			}
 			oReadPrilaNia = null;
 		}
