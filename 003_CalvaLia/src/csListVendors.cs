@@ -1,5 +1,6 @@
 using System;
 using System.Data;
+using System.Globalization;
 
 
 namespace CalvaLia
@@ -293,12 +294,12 @@ namespace CalvaLia
       sReturn = sReturn + ", FedTaxNo = " + lFedTaxNo;
       sReturn = sReturn + ", StateTaxNo = " + lStateTaxNo;
       sReturn = sReturn + ", LastCrg = '" + dLastCrg + "'";
-      // A double joined into a string also uses the current culture. Example: 1234.5 prints as
-      // 1234.5 under en-US, or as 1234,5 where the comma is the decimal separator.
-      sReturn = sReturn + ", AmtLastCrg = " + dAmtLastCrg;
+      // Doubles are written with the invariant culture, so 1234.5 always prints as 1234.5
+      // whatever the current culture's decimal separator is.
+      sReturn = sReturn + ", AmtLastCrg = " + dAmtLastCrg.ToString(CultureInfo.InvariantCulture);
       sReturn = sReturn + ", LastPayment = '" + dLastPayment + "'";
-      sReturn = sReturn + ", AmtLastPayment = " + dAmtLastPayment;
-      sReturn = sReturn + ", CreditLimit = " + dCreditLimit;
+      sReturn = sReturn + ", AmtLastPayment = " + dAmtLastPayment.ToString(CultureInfo.InvariantCulture);
+      sReturn = sReturn + ", CreditLimit = " + dCreditLimit.ToString(CultureInfo.InvariantCulture);
       sReturn = sReturn + ", Comments = '" + EscapeSql(sComments) + "'";
       sReturn = sReturn + ", UserID = '" + EscapeSql(sUserID) + "'";
       // The WHERE clause limits the update to one VendorID. Every column is overwritten, so any
@@ -363,10 +364,10 @@ namespace CalvaLia
       sReturn = sReturn + ", " + lFedTaxNo;
       sReturn = sReturn + ", " + lStateTaxNo;
       sReturn = sReturn + ", '" + dLastCrg + "' ";
-      sReturn = sReturn + ", " + dAmtLastCrg;
+      sReturn = sReturn + ", " + dAmtLastCrg.ToString(CultureInfo.InvariantCulture);
       sReturn = sReturn + ", '" + dLastPayment + "' ";
-      sReturn = sReturn + ", " + dAmtLastPayment;
-      sReturn = sReturn + ", " + dCreditLimit;
+      sReturn = sReturn + ", " + dAmtLastPayment.ToString(CultureInfo.InvariantCulture);
+      sReturn = sReturn + ", " + dCreditLimit.ToString(CultureInfo.InvariantCulture);
       sReturn = sReturn + ", '" + EscapeSql(sComments) + "' ";
       sReturn = sReturn + ", '" + EscapeSql(sUserID) + "' ";
 			sReturn = sReturn + ") ";
@@ -398,7 +399,11 @@ namespace CalvaLia
 			me.FillDataTableVistaDB();
             
 			// DataOut and the properties are replaced only when csData reports no error. Otherwise
-			// they keep their earlier values.
+			// they keep their earlier values and ErrorReturn carries the error.
+			if (me.ErrorReturn != "")
+			{
+				this.ErrorReturn = me.ErrorReturn;
+			}
 			if (me.ErrorReturn == "")
 			{
 				this.dtDataOut = me.DataOut;
@@ -593,8 +598,12 @@ namespace CalvaLia
 			me.ConnVistaDB = csGlobals.Conn.ToString();
 			me.SQL = sSQL;
 			me.FillDataTableVistaDB();
-			// When the query fails, DataOut keeps its previous table and ErrorReturn is not set in
-			// this method.
+			// When the query fails, DataOut keeps its previous table and ErrorReturn carries the
+			// error.
+			if (me.ErrorReturn != "")
+			{
+				this.ErrorReturn = me.ErrorReturn;
+			}
 			if (me.ErrorReturn == "")
 			{
 				this.dtDataOut = me.DataOut;
