@@ -1,5 +1,6 @@
 using System;
 using System.Data;
+using System.Globalization;
 
 namespace CalvaLia
 {
@@ -148,7 +149,7 @@ namespace CalvaLia
         }
         /// <summary>
         /// Numeric contract fields are written into the SQL without quotes. They go in through
-        /// their default string form.
+        /// their invariant-culture string form.
         /// </summary>
         public long ContractMiles
         {
@@ -314,9 +315,9 @@ namespace CalvaLia
                 // Numbers are not quoted and not passed through SqlText.
                 strSQL = strSQL + ", ContractMiles = " + lContractMiles;
                 strSQL = strSQL + ", ContractTerm = " + lContractTerm;
-                strSQL = strSQL + ", ContractCost = " + dContractCost;
-                strSQL = strSQL + ", ContractPrice = " + dContractPrice;
-                strSQL = strSQL + ", ContractDeductable = " + dContractDeductable;
+                strSQL = strSQL + ", ContractCost = " + dContractCost.ToString(CultureInfo.InvariantCulture);
+                strSQL = strSQL + ", ContractPrice = " + dContractPrice.ToString(CultureInfo.InvariantCulture);
+                strSQL = strSQL + ", ContractDeductable = " + dContractDeductable.ToString(CultureInfo.InvariantCulture);
                 strSQL = strSQL + ", FedTaxNum = '" + SqlText(sFedTaxNum) + "'";
                 strSQL = strSQL + ", StateTaxNum = '" + SqlText(sStateTaxNum) + "'";
                 strSQL = strSQL + ", Notes = '" + SqlText(sNotes) + "'";
@@ -383,9 +384,9 @@ namespace CalvaLia
                 strSQL = strSQL + ", '" + SqlText(sContractNumber) + "' ";
                 strSQL = strSQL + ", " + lContractMiles;
                 strSQL = strSQL + ", " + lContractTerm;
-                strSQL = strSQL + ", " + dContractCost;
-                strSQL = strSQL + ", " + dContractPrice;
-                strSQL = strSQL + ", " + dContractDeductable;
+                strSQL = strSQL + ", " + dContractCost.ToString(CultureInfo.InvariantCulture);
+                strSQL = strSQL + ", " + dContractPrice.ToString(CultureInfo.InvariantCulture);
+                strSQL = strSQL + ", " + dContractDeductable.ToString(CultureInfo.InvariantCulture);
                 strSQL = strSQL + ", '" + SqlText(sFedTaxNum) + "' ";
                 strSQL = strSQL + ", '" + SqlText(sStateTaxNum) + "' ";
                 strSQL = strSQL + ", '" + SqlText(sNotes) + "' ";
