@@ -167,10 +167,10 @@ namespace CalvaLia
 				sUpdateSQL += "WarrantyPlanBuyerGuide = " + lWarrantyPlanBuyerGuide;
 				sUpdateSQL += ", WarrantyPlanService = '" + EscapeSql(sWarrantyPlanService) + "'";
 				sUpdateSQL += ", WarrantyPlanOptions = " + lWarrantyPlanOptions;
-				// Doubles are turned into text using the current culture. With a comma decimal
-				// separator, 12.5 becomes "12,5", which changes how the statement parses.
-				sUpdateSQL += ", WarrantyPlanLabor = " + dWarrantyPlanLabor;
-				sUpdateSQL += ", WarrantyPlanParts = " + dWarrantyPlanParts;
+				// Doubles are turned into text using the invariant culture, so 12.5 is always
+				// written as "12.5" whatever the machine's decimal separator.
+				sUpdateSQL += ", WarrantyPlanLabor = " + dWarrantyPlanLabor.ToString(System.Globalization.CultureInfo.InvariantCulture);
+				sUpdateSQL += ", WarrantyPlanParts = " + dWarrantyPlanParts.ToString(System.Globalization.CultureInfo.InvariantCulture);
 				sUpdateSQL += ", WarrantyPlanSystems = '" + EscapeSql(sWarrantyPlanSystems) + "'";
 				sUpdateSQL += ", WarrantyPlanDuration = '" + EscapeSql(sWarrantyPlanDuration) + "'";
 				sUpdateSQL += " WHERE WarrantyPlanID = " + lWarrantyPlanID;
@@ -203,8 +203,8 @@ namespace CalvaLia
 				sInsertSQL += "" + lWarrantyPlanBuyerGuide;
 				sInsertSQL += ", '" + EscapeSql(sWarrantyPlanService) + "' ";
 				sInsertSQL += ", " + lWarrantyPlanOptions;
-				sInsertSQL += ", " + dWarrantyPlanLabor;
-				sInsertSQL += ", " + dWarrantyPlanParts;
+				sInsertSQL += ", " + dWarrantyPlanLabor.ToString(System.Globalization.CultureInfo.InvariantCulture);
+				sInsertSQL += ", " + dWarrantyPlanParts.ToString(System.Globalization.CultureInfo.InvariantCulture);
 				sInsertSQL += ", '" + EscapeSql(sWarrantyPlanSystems) + "' ";
 				sInsertSQL += ", '" + EscapeSql(sWarrantyPlanDuration) + "' ";
 				sInsertSQL += ") ";
