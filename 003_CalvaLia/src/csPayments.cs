@@ -343,22 +343,24 @@ namespace CalvaLia
 			{
 				string sSQL="";
 				// Builds the first day of this month as M/01/YYYY and relies on Convert.ToDateTime
-				// parsing it month-first. For example, on 14 March the range runs from 3/01 to
-				// 4/30, covering this month and the next.
+				// parsing it month-first. For example, on 14 March the range runs from 3/14 to
+				// 4/30, covering the rest of this month and the next.
 				string sStart = System.DateTime.Now.Month.ToString() + "/01/" + System.DateTime.Now.Year.ToString();
+				string sToday = System.DateTime.Now.Month.ToString() + "/" + System.DateTime.Now.Day.ToString() + "/" + System.DateTime.Now.Year.ToString();
 				System.DateTime d1 = Convert.ToDateTime(sStart);
 				System.DateTime d2 = d1.AddMonths(2);
 				System.DateTime d3 = d2.AddDays(-1);
 				string sEnd = d3.ToShortDateString();
-				// TOP 1 without ORDER BY does not pick the earliest due date.
+				// TOP 1 with ORDER BY picks the earliest due date from today on.
 				sSQL+="SELECT TOP 1 ";
 				sSQL+="DueDate ";
 				sSQL+="FROM tblAcctAmort ";
 				sSQL+="Where AcctID = " + lAcctID + " and ";
 				sSQL+="DueDate Between ";
-				sSQL+="#" + sStart.ToString() + "# ";
+				sSQL+="#" + sToday + "# ";
 				sSQL+="And ";
-				sSQL+="#" + sEnd.ToString() + "#";
+				sSQL+="#" + sEnd.ToString() + "# ";
+				sSQL+="ORDER BY DueDate";
 				return sSQL;
 			}
 		}

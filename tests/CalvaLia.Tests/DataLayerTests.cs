@@ -83,5 +83,26 @@ namespace CalvaLia.Tests
 			cReports.FinanceDealXML("3/15/2009", "3/31/2009", "Make");
 			Assert.Empty(cReports.DataReturned.Rows);
 		}
+
+		[Fact]
+		public void Next_payment_is_the_earliest_due_date_from_today_on()
+		{
+			// The schedule's rows go in out of order, and one is already past.
+			DateTime dToday = DateTime.Today;
+			foreach (DateTime dDue in new[] { dToday.AddDays(20), dToday.AddDays(1), dToday.AddDays(-1) })
+			{
+				PrilaNia.csData oData = new PrilaNia.csData();
+				oData.ConnVistaDB = new csGlobal().Conn;
+				oData.SQL = "INSERT INTO tblAcctAmort (AcctID, DueDate) VALUES (1, @DueDate)";
+				oData.SetSQLParameter("@DueDate", dDue.ToString("M/d/yyyy", System.Globalization.CultureInfo.InvariantCulture));
+				oData.UpdateDataParams();
+				Assert.Equal("", oData.ErrorReturn);
+			}
+
+			csPayments cPayment = new csPayments();
+			cPayment.AcctID = 1;
+			cPayment.LoadNextPayment();
+			Assert.Equal(dToday.AddDays(1), cPayment.NextPayment);
+		}
 	}
 }
