@@ -127,8 +127,7 @@ namespace CalvaLia
         /// <summary>
         /// Returns a positive monthly payment for a loan of NPV over NumPay months. IntRate is an
         /// annual percent, so 6 becomes a monthly rate of 0.005. For example, 10000 over 60 months
-        /// at 6 is about 193.33. IntRate must not be zero, because the annuity factor divides by
-        /// the monthly rate.
+        /// at 6 is about 193.33. A zero IntRate spreads the amount evenly over the months.
         /// </summary>
         private double MKCalcPayment(int NumPay, double IntRate, double NPV, double FV)
         {
@@ -137,7 +136,10 @@ namespace CalvaLia
             IntRate = IntRate / 1200;
             // The "* 0" terms set the payment timing to the end of each period. Replacing them
             // with 1 would make this an annuity-due formula.
-            dPayment = (( -NPV * System.Math.Pow(1 + IntRate, NumPay) + FV) / ((1 + IntRate * 0) * (((System.Math.Pow(1 + IntRate, NumPay) - 1)) / IntRate)));
+            if (IntRate == 0)
+                dPayment = (-NPV + FV) / NumPay;
+            else
+                dPayment = (( -NPV * System.Math.Pow(1 + IntRate, NumPay) + FV) / ((1 + IntRate * 0) * (((System.Math.Pow(1 + IntRate, NumPay) - 1)) / IntRate)));
             dPayment = dPayment * -1;
             return dPayment;
         }

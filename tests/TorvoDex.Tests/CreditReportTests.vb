@@ -32,6 +32,22 @@ Public Class CreditReportTests
         Dim rate As Double = CDbl(Query("SELECT LoanIntRate FROM tblDealMain WHERE DealID = " & f.DealID).Rows(0)(0))
         Assert.InRange(rate, 5.98, 6.0)
         Assert.Equal("R-7", Query("SELECT Refference FROM tblDealMain WHERE DealID = " & f.DealID).Rows(0)(0).ToString)
+
+        ' At a 0 % rate the payment is the amount over the months, so the term search still stops
+        ' where the payment fits.
+        Answer(Sub()
+                   [Get](Of TextBox)(f, "txtDealAPR").Text = "0.000%"
+                   Click(f, "cmdPayment")
+               End Sub)
+        amt = FieldToDouble([Get](Of TextBox)(f, "txtFinanceAmt").Text)
+        Answer(Of frmDealRollBack)(Sub() Raise([Get](Of Button)(f, "cmdRollBackPayment"), "OnClick"),
+            Sub(r)
+                [Get](Of UltraOptionSet)(r, "uosLimitTo").CheckedIndex = 4
+                [Get](Of UltraCurrencyEditor)(r, "txtDesiredPmt").Value = Math.Ceiling(amt / (term + 12) * 100) / 100
+                Click(r, "cmdOK")
+            End Sub)
+        Answer(Sub() Click(f, "cmdSave"))
+        Assert.Equal(term + 12, CInt(Query("SELECT LoanTerm FROM tblDealMain WHERE DealID = " & f.DealID).Rows(0)(0)))
     End Sub
 
     ''' <summary>
