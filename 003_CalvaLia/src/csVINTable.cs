@@ -214,8 +214,7 @@ namespace CalvaLia
 		}
 	
 		/// <summary>
-		/// Filters on VINRoot alone, so every year row sharing that root is overwritten with the
-		/// same values, VINYear included.
+		/// Filters on both VINRoot and VINYear, so only the row for that model year is overwritten.
 		/// </summary>
 		public string ReturnUpdateVINTableSQL
 		{
@@ -248,7 +247,7 @@ namespace CalvaLia
 				sSQL = sSQL + ", DriveWheels = '" + SqlText(sDriveWheels) + "'";
 				// A leading space is needed here because the last Set value ends with a closing
 				// quote and no space.
-				sSQL = sSQL + " WHERE VINRoot = '" + SqlText(sVINRoot) + "'";
+				sSQL = sSQL + " WHERE VINRoot = '" + SqlText(sVINRoot) + "' and VINYear = '" + SqlText(sVINYear) + "'";
 				return sSQL;
 			}
 		}
@@ -316,7 +315,7 @@ namespace CalvaLia
 		}
 
 		/// <summary>
-		/// Deletes every year row for the VINRoot, not just the one matching VINYear.
+		/// Deletes only the row matching both VINRoot and VINYear.
 		/// </summary>
 		public string ReturnDeleteVINTableSQL
 		{
@@ -325,7 +324,7 @@ namespace CalvaLia
 				string sSQL = "";
 				sSQL = sSQL + "Delete ";
 				sSQL = sSQL + "FROM tblVINTable ";
-				sSQL = sSQL + "WHERE VINRoot = '" + SqlText(sVINRoot) + "'";
+				sSQL = sSQL + "WHERE VINRoot = '" + SqlText(sVINRoot) + "' and VINYear = '" + SqlText(sVINYear) + "'";
 				return sSQL;
 			}
 		}
@@ -414,8 +413,8 @@ namespace CalvaLia
 		}
 
 		/// <summary>
-		/// Writes the current property values over every row for VINRoot. ErrorReturn is set only
-		/// on failure.
+		/// Writes the current property values over the row for VINRoot and VINYear. ErrorReturn is
+		/// set only on failure.
 		/// </summary>
 		public void UpdateVINTable ()
 		{           
@@ -478,7 +477,7 @@ namespace CalvaLia
 			oueData = null;
 		}
 		/// <summary>
-		/// Removes every year row for VINRoot. The delete runs through the same update call as
+		/// Removes the row for VINRoot and VINYear. The delete runs through the same update call as
 		/// UpdateVINTable.
 		/// </summary>
 		public void DeleteVINTable()
