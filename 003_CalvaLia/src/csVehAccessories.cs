@@ -913,9 +913,13 @@ namespace CalvaLia
             VehAccessoriesData.SQL = strSQL;
             VehAccessoriesData.FillDataTableVistaDB();
 
-            // On a failed query, ErrorReturn is not copied here, unlike in update, insert and
+            // On a failed query, ErrorReturn is copied here, as in update, insert and
             // delete. The failure leaves the properties untouched, and dtDataOut keeps its
             // previous table.
+            if (VehAccessoriesData.ErrorReturn != "")
+            {
+                this.ErrorReturn = VehAccessoriesData.ErrorReturn;
+            }
             if (VehAccessoriesData.ErrorReturn == "")
             {
                 dtDataOut = VehAccessoriesData.DataOut;
