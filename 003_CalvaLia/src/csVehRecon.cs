@@ -94,8 +94,7 @@ namespace CalvaLia
             {
                 string sqlStr = "";
                 // With no recon rows for the vehicle, SUM yields a single null row.
-                // SelectVehReconTotal then leaves ReconTotal at its previous value instead of
-                // zero.
+                // SelectVehReconTotal then sets ReconTotal to zero.
                 sqlStr = "Select sum(ReconCost) as ReconTotal ";
                 sqlStr += "From tblVehRecon ";
                 sqlStr += "Where VehID = " + lVehID;
@@ -198,7 +197,7 @@ namespace CalvaLia
                 sqlStr += lVehID;
                 sqlStr += ", '" + EscapeSql(sReconDesc) + "' ";
                 sqlStr += ", '" + EscapeSql(sReconSup) + "' ";
-                sqlStr += ", " + dReconCost;
+                sqlStr += ", " + dReconCost.ToString(System.Globalization.CultureInfo.InvariantCulture);
                 sqlStr += ", '" + dReconDate + "' ";
                 sqlStr += ", '" + EscapeSql(sReconInvNum) + "' ";
                 sqlStr += ", '" + EscapeSql(sReconHowPaid) + "' ";
@@ -298,6 +297,7 @@ namespace CalvaLia
                     dr = dtDataOut.Rows[0];
 
                     if (dr["ReconTotal"].ToString() != "") { ReconTotal = Convert.ToDouble(dr["ReconTotal"].ToString()); }
+                    else { ReconTotal = 0; }
                 }
             }
 
