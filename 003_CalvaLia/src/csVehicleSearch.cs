@@ -109,9 +109,8 @@ namespace CalvaLia
 		}
 
 		/// <summary>
-		/// Builds the search and fills DataOut. On a read error DataOut keeps its previous value
-		/// and ErrorReturn is not set, so callers cannot tell a failed search from an unchanged
-		/// one.
+		/// Builds the search and fills DataOut. On a read error DataOut is set to null and
+		/// ErrorReturn holds the error text.
 		/// </summary>
 		public void SearchVehicles()
 		{
@@ -121,9 +120,14 @@ namespace CalvaLia
 			oRead.ConnVistaDB = oData.Conn.ToString();
 			oRead.SQL = DDlsSQL;
 			oRead.FillDataTableVistaDB();
+			sErrorReturn = oRead.ErrorReturn;
 			if (oRead.ErrorReturn == "")
 			{
 				dtDataOut = oRead.DataOut;
+			}
+			else
+			{
+				dtDataOut = null;
 			}
 		}
 		#endregion
