@@ -1064,11 +1064,9 @@ namespace CalvaLia
                 sSQL += ", GapInsID = " + lGapInsID;
                 sSQL += ", DealType = " + "'" + SqlText(sDealType) + "'";
                 sSQL += ", DealStatus = " + "'" + SqlText(sDealStatus) + "'";
-                // The date is put into the statement through DateTime's default ToString, so it
-                // follows the current culture's short date and long time pattern. The database has
-                // to be able to read that same pattern back. SelectDealMain parses it with
-                // Convert.ToDateTime under the same culture.
-                sSQL += ", SalesDate = " + "'" + dSalesDate + "'";
+                // The date is put into the statement as invariant yyyy-MM-dd HH:mm:ss text,
+                // whatever the current culture.
+                sSQL += ", SalesDate = " + "'" + dSalesDate.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "'";
                 // Longs are placed into the statement through their default ToString. Doubles go
                 // through SqlNum, which always writes a period as the decimal separator. The
                 // same applies to every numeric value in the update and insert statements.
@@ -1078,7 +1076,7 @@ namespace CalvaLia
                 sSQL += ", LienHolder = " + "'" + SqlText(sLienHolder) + "'";
                 sSQL += ", ToWhom = " + "'" + SqlText(sToWhom) + "'";
                 sSQL += ", Refference = " + "'" + SqlText(sRefference) + "'";
-                sSQL += ", LoanFirstDueDate = " + "'" + dLoanFirstDueDate + "'";
+                sSQL += ", LoanFirstDueDate = " + "'" + dLoanFirstDueDate.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "'";
                 sSQL += ", LoanFreq = " + "'" + SqlText(sLoanFreq) + "'";
                 sSQL += ", LoanTerm = " + "'" + SqlText(sLoanTerm) + "'";
                 sSQL += ", LoanIntRate = " + SqlNum(dLoanIntRate);
@@ -1396,16 +1394,16 @@ namespace CalvaLia
                 // closing quote does not affect the value stored.
                 sSQL += ", " + "'" + SqlText(sDealType) + "' ";
                 sSQL += ", " + "'" + SqlText(sDealStatus) + "' ";
-                // Dates are quoted but not passed through SqlText. Their text comes from
-                // DateTime's default formatting.
-                sSQL += ", " + "'" + dSalesDate + "' ";
+                // Dates are quoted but not passed through SqlText. Their text is invariant
+                // yyyy-MM-dd HH:mm:ss.
+                sSQL += ", " + "'" + dSalesDate.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "' ";
                 sSQL += ", " + SqlNum(dTaxRate);
                 sSQL += ", " + "'" + SqlText(sTaxCounty) + "' ";
                 sSQL += ", " + SqlNum(dTTax);
                 sSQL += ", " + "'" + SqlText(sLienHolder) + "' ";
                 sSQL += ", " + "'" + SqlText(sToWhom) + "' ";
                 sSQL += ", " + "'" + SqlText(sRefference) + "' ";
-                sSQL += ", " + "'" + dLoanFirstDueDate + "' ";
+                sSQL += ", " + "'" + dLoanFirstDueDate.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "' ";
                 sSQL += ", " + "'" + SqlText(sLoanFreq) + "' ";
                 sSQL += ", " + "'" + SqlText(sLoanTerm) + "' ";
                 sSQL += ", " + SqlNum(dLoanIntRate);

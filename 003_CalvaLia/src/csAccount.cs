@@ -262,7 +262,7 @@ namespace CalvaLia
 				sSQL += sAcctID+" ";
 				// Doubling single quotes keeps a quote in the text from ending the SQL string
 				// literal early.
-				sSQL += ", '"+Convert.ToString(dr["Date Due"]).Replace("'","''")+"' ";
+				sSQL += ", '"+Convert.ToDateTime(dr["Date Due"]).ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture).Replace("'","''")+"' ";
 				sSQL += ", "+Convert.ToInt64(dr["Payment Number"])+" ";
 				sSQL += ", "+AmountLiteral(dr["Payment Amount"])+" ";
 				sSQL += ", "+AmountLiteral(dr["Principal"])+" ";
@@ -402,17 +402,17 @@ namespace CalvaLia
 				sSQL += ", CustomerID = "+CustomerID+" ";
 				sSQL += ", CoCustomerID = "+CoCustomerID+" ";
 				sSQL += ", AcctStatus = "+AcctStatus+" ";
-				// The date is formatted with the current culture's default DateTime text.
-				sSQL += ", SalesDate = '"+SalesDate+"' ";
+				// The date is written as invariant yyyy-MM-dd HH:mm:ss text.
+				sSQL += ", SalesDate = '"+SalesDate.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture)+"' ";
 				sSQL += ", LoanFreq = '"+(LoanFreq ?? "").Replace("'","''")+"' ";
 				sSQL += ", LoanTerm = '"+LoanTerm+"' ";
-				sSQL += ", LoanIntRate = "+LoanIntRate+" ";
-				sSQL += ", LoanAddOnRate = "+LoanAddOnRate+" ";
-				sSQL += ", TDefeeredDown = "+TDefeeredDown+" ";
-				sSQL += ", TotalAmtFinanced = "+TotalAmtFinanced+" ";
-				sSQL += ", TotalFinanceCharge = "+TotalFinanceCharge+" ";
-				sSQL += ", PaymentAmount = "+PaymentAmount+" ";
-				sSQL += ", TotalofPayments = "+TotalofPayments+" ";
+				sSQL += ", LoanIntRate = "+LoanIntRate.ToString(CultureInfo.InvariantCulture)+" ";
+				sSQL += ", LoanAddOnRate = "+LoanAddOnRate.ToString(CultureInfo.InvariantCulture)+" ";
+				sSQL += ", TDefeeredDown = "+TDefeeredDown.ToString(CultureInfo.InvariantCulture)+" ";
+				sSQL += ", TotalAmtFinanced = "+TotalAmtFinanced.ToString(CultureInfo.InvariantCulture)+" ";
+				sSQL += ", TotalFinanceCharge = "+TotalFinanceCharge.ToString(CultureInfo.InvariantCulture)+" ";
+				sSQL += ", PaymentAmount = "+PaymentAmount.ToString(CultureInfo.InvariantCulture)+" ";
+				sSQL += ", TotalofPayments = "+TotalofPayments.ToString(CultureInfo.InvariantCulture)+" ";
                 sSQL += "Where AcctID = " + AcctID + " ";
 
                 return sSQL;

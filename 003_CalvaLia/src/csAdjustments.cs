@@ -251,9 +251,8 @@ namespace CalvaLia
                 sSQL += "Set ";
                 sSQL += "AcctID = " + lAcctId.ToString() + " ";
                 sSQL += ", AdjDesc = '" + sAdjDesc.ToString().Replace("'", "''") + "' ";
-                // The date goes in as a culture-formatted string literal; the database must read
-                // it in the same format.
-                sSQL += ", AdjDTApplied = '" + dAdjDTApplied.ToString() + "' ";
+                // The date goes in as an invariant yyyy-MM-dd HH:mm:ss string literal.
+                sSQL += ", AdjDTApplied = '" + dAdjDTApplied.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "' ";
                 // Amount is written with the invariant culture so the decimal separator is always
                 // a period.
                 sSQL += ", AdjAmount = " + dAdjAmount.ToString(System.Globalization.CultureInfo.InvariantCulture);
@@ -283,7 +282,7 @@ namespace CalvaLia
                 // the column must accept both.
                 sSQL += " '" + lAcctId.ToString() + "' ";
                 sSQL += ", '" + sAdjDesc.ToString().Replace("'", "''") + "' ";
-                sSQL += ", '" + dAdjDTApplied.ToString() + "' ";
+                sSQL += ", '" + dAdjDTApplied.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "' ";
                 sSQL += ", " + dAdjAmount.ToString(System.Globalization.CultureInfo.InvariantCulture);
                 sSQL += ", '" + sAdjRONumber.ToString().Replace("'", "''") + "' ";
                 sSQL += ", '" + sAdjRefNumber.ToString().Replace("'", "''") + "' ";

@@ -1,5 +1,6 @@
 using System;
 using System.Data;
+using System.Globalization;
 
 namespace CalvaLia
 {
@@ -123,11 +124,10 @@ namespace CalvaLia
                 sqlStr += "Set ";
                 sqlStr += " DealID = " + lDealID;
                 // Text values go through EscapeSql because they sit inside single quotes. Numeric
-                // values are written with the current culture's ToString, so a culture that uses a
-                // comma decimal separator would give "12,5" here.
+                // values are written with the invariant culture, so 12.5 is always "12.5".
                 sqlStr += ", AccDesc = '" + EscapeSql(sAccDesc) + "'";
-                sqlStr += ", AccCost = " + dAccCost;
-                sqlStr += ", AccRetail = " + dAccRetail;
+                sqlStr += ", AccCost = " + dAccCost.ToString(CultureInfo.InvariantCulture);
+                sqlStr += ", AccRetail = " + dAccRetail.ToString(CultureInfo.InvariantCulture);
                 sqlStr += ", AccTaxable = '" + EscapeSql(sAccTaxable) + "'";
                 // Every column is overwritten from the current fields, so load the row first with
                 // SelectDealAccessories, or any field not set is written back as its default.
@@ -155,8 +155,8 @@ namespace CalvaLia
                 // InsertDealAccessories reads it back afterwards.
                 sqlStr += lDealID;
                 sqlStr += ", '" + EscapeSql(sAccDesc) + "' ";
-                sqlStr += ", " + dAccCost;
-                sqlStr += ", " + dAccRetail;
+                sqlStr += ", " + dAccCost.ToString(CultureInfo.InvariantCulture);
+                sqlStr += ", " + dAccRetail.ToString(CultureInfo.InvariantCulture);
                 sqlStr += ", '" + EscapeSql(sAccTaxable) + "' ";
                 sqlStr += ") ";
                 return sqlStr;

@@ -1,5 +1,6 @@
 using System;
 using System.Data;
+using System.Globalization;
 
 namespace CalvaLia
 {
@@ -96,12 +97,10 @@ namespace CalvaLia
                 sSQL += "Set ";
                 sSQL += " DisCompany  = '" + (DisCompany ?? "").Replace("'", "''") + "' ";
                 sSQL += ", DisType = '" + (DisType ?? "").Replace("'", "''") + "' ";
-                // The doubles are written with the current culture's ToString. Under a culture
-                // that uses a comma decimal separator, 12.5 becomes "12,5", which would break the
-                // SQL.
-                sSQL += ", DisCredit = " + DisCredit.ToString();
-                sSQL += ", DisAmt = " + DisAmt.ToString();
-                sSQL += ", DisPremium = " + DisPremium.ToString();
+                // The doubles are written with the invariant culture, so 12.5 is always "12.5".
+                sSQL += ", DisCredit = " + DisCredit.ToString(CultureInfo.InvariantCulture);
+                sSQL += ", DisAmt = " + DisAmt.ToString(CultureInfo.InvariantCulture);
+                sSQL += ", DisPremium = " + DisPremium.ToString(CultureInfo.InvariantCulture);
                 sSQL += " Where CreditDisabilityID = " + lCreditDisabilityID;
                 return sSQL;
             }
@@ -129,9 +128,9 @@ namespace CalvaLia
                 // Quotes are doubled and a null is treated as "", as in the update.
                 sSQL += " '" + (DisCompany ?? "").Replace("'", "''") + "' ";
                 sSQL += ", '" + (DisType ?? "").Replace("'", "''") + "' ";
-                sSQL += ", " + DisCredit.ToString();
-                sSQL += ", " + DisAmt.ToString();
-                sSQL += ", " + DisPremium.ToString();
+                sSQL += ", " + DisCredit.ToString(CultureInfo.InvariantCulture);
+                sSQL += ", " + DisAmt.ToString(CultureInfo.InvariantCulture);
+                sSQL += ", " + DisPremium.ToString(CultureInfo.InvariantCulture);
                 sSQL += " )";
                 return sSQL;
             }

@@ -1,6 +1,7 @@
 #region Using directives
 using System;
 using System.Data;
+using System.Globalization;
 using PrilaNia;
 #endregion
 
@@ -376,28 +377,27 @@ namespace CalvaLia
                 sReturn += "Update ";
                 sReturn += "tblDealInsurance ";
                 sReturn += "Set ";
-                // Every value here is numeric and written unquoted. Doubles use the current
-                // culture's formatting, so in a culture with a comma decimal separator 1234.5 is
-                // written as 1234,5.
+                // Every value here is numeric and written unquoted. Doubles use the invariant
+                // culture's formatting, so 1234.5 is always written as 1234.5.
                 sReturn = sReturn + "TermComFireTheft = " + lTermComFireTheft;
                 sReturn = sReturn + ", TermCollision = " + lTermCollision;
                 sReturn = sReturn + ", TermBodilyInjry = " + lTermBodilyInjry;
                 sReturn = sReturn + ", TermProperty = " + lTermProperty;
                 sReturn = sReturn + ", TermMedical = " + lTermMedical;
                 sReturn = sReturn + ", TermOther = " + lTermOther;
-                sReturn = sReturn + ", PremiumComFireTheft = " + dPremiumComFireTheft;
-                sReturn = sReturn + ", PremiumCollision = " + dPremiumCollision;
-                sReturn = sReturn + ", PremiumBodilyInjry = " + dPremiumBodilyInjry;
-                sReturn = sReturn + ", PremiumProperty = " + dPremiumProperty;
-                sReturn = sReturn + ", PremiumMedical = " + dPremiumMedical;
-                sReturn = sReturn + ", PremiumOther = " + dPremiumOther;
-                sReturn = sReturn + ", PremiumTotal = " + dPremiumTotal;
-                sReturn = sReturn + ", DeductComFireTheft = " + dDeductComFireTheft;
-                sReturn = sReturn + ", DeductCollision = " + dDeductCollision;
-                sReturn = sReturn + ", LimitBodilyInjry = " + dLimitBodilyInjry;
-                sReturn = sReturn + ", LimitProperty = " + dLimitProperty;
-                sReturn = sReturn + ", LimitMedical = " + dLimitMedical;
-                sReturn = sReturn + ", LimitOther = " + dLimitOther;
+                sReturn = sReturn + ", PremiumComFireTheft = " + dPremiumComFireTheft.ToString(CultureInfo.InvariantCulture);
+                sReturn = sReturn + ", PremiumCollision = " + dPremiumCollision.ToString(CultureInfo.InvariantCulture);
+                sReturn = sReturn + ", PremiumBodilyInjry = " + dPremiumBodilyInjry.ToString(CultureInfo.InvariantCulture);
+                sReturn = sReturn + ", PremiumProperty = " + dPremiumProperty.ToString(CultureInfo.InvariantCulture);
+                sReturn = sReturn + ", PremiumMedical = " + dPremiumMedical.ToString(CultureInfo.InvariantCulture);
+                sReturn = sReturn + ", PremiumOther = " + dPremiumOther.ToString(CultureInfo.InvariantCulture);
+                sReturn = sReturn + ", PremiumTotal = " + dPremiumTotal.ToString(CultureInfo.InvariantCulture);
+                sReturn = sReturn + ", DeductComFireTheft = " + dDeductComFireTheft.ToString(CultureInfo.InvariantCulture);
+                sReturn = sReturn + ", DeductCollision = " + dDeductCollision.ToString(CultureInfo.InvariantCulture);
+                sReturn = sReturn + ", LimitBodilyInjry = " + dLimitBodilyInjry.ToString(CultureInfo.InvariantCulture);
+                sReturn = sReturn + ", LimitProperty = " + dLimitProperty.ToString(CultureInfo.InvariantCulture);
+                sReturn = sReturn + ", LimitMedical = " + dLimitMedical.ToString(CultureInfo.InvariantCulture);
+                sReturn = sReturn + ", LimitOther = " + dLimitOther.ToString(CultureInfo.InvariantCulture);
 
                 // If DealInsuranceID is 0, this update changes only rows whose key is 0.
                 sReturn = sReturn + " WHERE DealInsuranceID = " + lDealInsuranceID;
@@ -449,19 +449,19 @@ namespace CalvaLia
                 sReturn = sReturn + ", " + lTermProperty;
                 sReturn = sReturn + ", " + lTermMedical;
                 sReturn = sReturn + ", " + lTermOther;
-                sReturn = sReturn + ", " + dPremiumComFireTheft;
-                sReturn = sReturn + ", " + dPremiumCollision;
-                sReturn = sReturn + ", " + dPremiumBodilyInjry;
-                sReturn = sReturn + ", " + dPremiumProperty;
-                sReturn = sReturn + ", " + dPremiumMedical;
-                sReturn = sReturn + ", " + dPremiumOther;
-                sReturn = sReturn + ", " + dPremiumTotal;
-                sReturn = sReturn + ", " + dDeductComFireTheft;
-                sReturn = sReturn + ", " + dDeductCollision;
-                sReturn = sReturn + ", " + dLimitBodilyInjry;
-                sReturn = sReturn + ", " + dLimitProperty;
-                sReturn = sReturn + ", " + dLimitMedical;
-                sReturn = sReturn + ", " + dLimitOther;
+                sReturn = sReturn + ", " + dPremiumComFireTheft.ToString(CultureInfo.InvariantCulture);
+                sReturn = sReturn + ", " + dPremiumCollision.ToString(CultureInfo.InvariantCulture);
+                sReturn = sReturn + ", " + dPremiumBodilyInjry.ToString(CultureInfo.InvariantCulture);
+                sReturn = sReturn + ", " + dPremiumProperty.ToString(CultureInfo.InvariantCulture);
+                sReturn = sReturn + ", " + dPremiumMedical.ToString(CultureInfo.InvariantCulture);
+                sReturn = sReturn + ", " + dPremiumOther.ToString(CultureInfo.InvariantCulture);
+                sReturn = sReturn + ", " + dPremiumTotal.ToString(CultureInfo.InvariantCulture);
+                sReturn = sReturn + ", " + dDeductComFireTheft.ToString(CultureInfo.InvariantCulture);
+                sReturn = sReturn + ", " + dDeductCollision.ToString(CultureInfo.InvariantCulture);
+                sReturn = sReturn + ", " + dLimitBodilyInjry.ToString(CultureInfo.InvariantCulture);
+                sReturn = sReturn + ", " + dLimitProperty.ToString(CultureInfo.InvariantCulture);
+                sReturn = sReturn + ", " + dLimitMedical.ToString(CultureInfo.InvariantCulture);
+                sReturn = sReturn + ", " + dLimitOther.ToString(CultureInfo.InvariantCulture);
                  sReturn += ") ";
 
                 return sReturn;
@@ -510,7 +510,7 @@ namespace CalvaLia
                 {
                     dr = dtDataOut.Rows[0];
                     // Each value is converted from its text form, so the conversion depends on the
-                    // current culture, as when the SQL was written.
+                    // current culture.
                     if (dr["DealInsuranceID"].ToString() != "") { DealInsuranceID = Convert.ToInt64(dr["DealInsuranceID"].ToString()); }
                     if (dr["TermComFireTheft"].ToString() != "") { TermComFireTheft = Convert.ToInt64(dr["TermComFireTheft"].ToString()); }
                     if (dr["TermCollision"].ToString() != "") { TermCollision = Convert.ToInt64(dr["TermCollision"].ToString()); }

@@ -113,16 +113,16 @@ namespace CalvaLia
 			  sReturn = sReturn + "Update ";
 				sReturn = sReturn + "tblDealOffialFees ";
 				sReturn = sReturn + "Set ";
-				// Doubles go in unquoted with the current culture's format, so a comma decimal
-				// separator would make 12.5 come out as "12,5" and break the statement.
-				sReturn = sReturn + " LicenseFee = " + LicenseFee ;
-				sReturn = sReturn + ", RegistrationFee = " + RegistrationFee ;
-				sReturn = sReturn + ", WeightFee = " + WeightFee ;
-				sReturn = sReturn + ", TitleFee = " + TitleFee ;
-				sReturn = sReturn + ", FilingFee = " + FilingFee ;
-				sReturn = sReturn + ", TireWasteFee = " + TireWasteFee ;
-				sReturn = sReturn + ", SmogExemptFee = " + SmogExemptFee ;
-				sReturn = sReturn + ", FeeTotal = " + FeeTotal ;
+				// Doubles go in unquoted with the invariant culture's format, so 12.5 is always
+				// written as "12.5".
+				sReturn = sReturn + " LicenseFee = " + LicenseFee.ToString(System.Globalization.CultureInfo.InvariantCulture) ;
+				sReturn = sReturn + ", RegistrationFee = " + RegistrationFee.ToString(System.Globalization.CultureInfo.InvariantCulture) ;
+				sReturn = sReturn + ", WeightFee = " + WeightFee.ToString(System.Globalization.CultureInfo.InvariantCulture) ;
+				sReturn = sReturn + ", TitleFee = " + TitleFee.ToString(System.Globalization.CultureInfo.InvariantCulture) ;
+				sReturn = sReturn + ", FilingFee = " + FilingFee.ToString(System.Globalization.CultureInfo.InvariantCulture) ;
+				sReturn = sReturn + ", TireWasteFee = " + TireWasteFee.ToString(System.Globalization.CultureInfo.InvariantCulture) ;
+				sReturn = sReturn + ", SmogExemptFee = " + SmogExemptFee.ToString(System.Globalization.CultureInfo.InvariantCulture) ;
+				sReturn = sReturn + ", FeeTotal = " + FeeTotal.ToString(System.Globalization.CultureInfo.InvariantCulture) ;
 				sReturn = sReturn + " Where DealOfficeID = " + lDealOfficeID ;
 	      return sReturn;}
 		}
@@ -149,14 +149,14 @@ namespace CalvaLia
 				sReturn = sReturn + ") ";
 				sReturn = sReturn + " Values ";
 				sReturn = sReturn + "( ";
-				sReturn = sReturn + LicenseFee ;
-				sReturn = sReturn + ", " + RegistrationFee ;
-				sReturn = sReturn + ", " + WeightFee ;
-				sReturn = sReturn + ", " + TitleFee ;
-				sReturn = sReturn + ", " + FilingFee ;
-				sReturn = sReturn + ", " + TireWasteFee ;
-				sReturn = sReturn + ", " + SmogExemptFee ;
-				sReturn = sReturn + ", " + FeeTotal ;
+				sReturn = sReturn + LicenseFee.ToString(System.Globalization.CultureInfo.InvariantCulture) ;
+				sReturn = sReturn + ", " + RegistrationFee.ToString(System.Globalization.CultureInfo.InvariantCulture) ;
+				sReturn = sReturn + ", " + WeightFee.ToString(System.Globalization.CultureInfo.InvariantCulture) ;
+				sReturn = sReturn + ", " + TitleFee.ToString(System.Globalization.CultureInfo.InvariantCulture) ;
+				sReturn = sReturn + ", " + FilingFee.ToString(System.Globalization.CultureInfo.InvariantCulture) ;
+				sReturn = sReturn + ", " + TireWasteFee.ToString(System.Globalization.CultureInfo.InvariantCulture) ;
+				sReturn = sReturn + ", " + SmogExemptFee.ToString(System.Globalization.CultureInfo.InvariantCulture) ;
+				sReturn = sReturn + ", " + FeeTotal.ToString(System.Globalization.CultureInfo.InvariantCulture) ;
 				sReturn = sReturn + ") ";
 			  return sReturn;}
 		}

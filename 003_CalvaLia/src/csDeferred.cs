@@ -2,6 +2,7 @@ using System;
 using PrilaNia;
 using System.Data;
 using System.Data.SqlClient;
+using System.Globalization;
 
 namespace CalvaLia
 {
@@ -356,10 +357,10 @@ namespace CalvaLia
                 strSQL += " DealID = " + lDealID;
                 strSQL += ", AcctID = " + lAcctID;
                 strSQL += ", DefInDays = " + iDefInDays;
-                // The due date is written in the current culture's format inside quotes, and the
-                // amount uses its decimal separator. Both must be readable by the database.
-                strSQL += ", DefDateDue = '" + dtDefDateDue + "'";
-                strSQL += ", DefAmount = " + dDefAmount;
+                // The due date is written as invariant yyyy-MM-dd HH:mm:ss inside quotes, and the
+                // amount with the invariant culture's decimal point.
+                strSQL += ", DefDateDue = '" + dtDefDateDue.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "'";
+                strSQL += ", DefAmount = " + dDefAmount.ToString(CultureInfo.InvariantCulture);
                 strSQL += ", DefStatus = '" + SqlText(sDefStatus) + "'";
                 strSQL += " WHERE DefferedDownID = " + lDefferedDownID;
 
@@ -391,8 +392,8 @@ namespace CalvaLia
                 strSQL += lDealID;
                 strSQL += ", " + lAcctID;
                 strSQL += ", " + iDefInDays;
-                strSQL += ", '" + dtDefDateDue + "' ";
-                strSQL += ", " + dDefAmount;
+                strSQL += ", '" + dtDefDateDue.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "' ";
+                strSQL += ", " + dDefAmount.ToString(CultureInfo.InvariantCulture);
                 strSQL += ", '" + SqlText(sDefStatus) + "' ";
                 strSQL += ") ";
 

@@ -1,6 +1,7 @@
 using System;
 using System.Data;
 using System.Data.OleDb;
+using System.Globalization;
 namespace CalvaLia {
 	/// <summary>
 	/// One deferred payment row in tblAcctDefPayments; single-row calls use AcctDefPayID, while
@@ -276,12 +277,10 @@ namespace CalvaLia {
 				sRetVal += "Update tblAcctDefPayments ";
 				sRetVal += "Set ";
 				sRetVal += "AcctID = " + lAcctId;
-				// The date is written with the current culture's default text form, so the
-				// database must accept that format.
-				sRetVal += ", DefDTApplied = '" + dDefDTApplied + "' ";
-				// The amount is put in with the current culture's number format, so a decimal
-				// comma would turn 12,5 into two values.
-				sRetVal += ", DefAmount = " + dDefAmount;
+				// The date is written as invariant yyyy-MM-dd HH:mm:ss text.
+				sRetVal += ", DefDTApplied = '" + dDefDTApplied.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "' ";
+				// The amount is put in with the invariant culture's number format.
+				sRetVal += ", DefAmount = " + dDefAmount.ToString(CultureInfo.InvariantCulture);
 				sRetVal += ", DefStatus = '" + (sDefStatus ?? "").Replace("'", "''") + "' ";
 				sRetVal += ", DefRefNumber = '" + (sDefRefNumber ?? "").Replace("'", "''") + "' ";
 				sRetVal += "Where AcctDefPayID = " + lAcctDefPayID;
@@ -302,8 +301,8 @@ namespace CalvaLia {
 				sRetVal += ", DefRefNumber ";
 				sRetVal += " ) Values ( ";
 				sRetVal += " " + lAcctId;
-				sRetVal += ", '" + dDefDTApplied + "' ";
-				sRetVal += ", " + dDefAmount;
+				sRetVal += ", '" + dDefDTApplied.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "' ";
+				sRetVal += ", " + dDefAmount.ToString(CultureInfo.InvariantCulture);
 				sRetVal += ", '" + (sDefStatus ?? "").Replace("'", "''") + "' ";
 				sRetVal += ", '" + (sDefRefNumber ?? "").Replace("'", "''") + "' )";
 				return sRetVal;

@@ -2,6 +2,7 @@ using System;
 using PrilaNia;
 using System.Data;
 using System.Data.SqlClient;
+using System.Globalization;
 
 namespace CalvaLia
 
@@ -489,19 +490,18 @@ namespace CalvaLia
                 strSQL += ", Fax = " + "'" + SqlText(sFax) + "'";
                 strSQL += ", email = " + "'" + SqlText(semail) + "'";
                 strSQL += ", WebSite = " + "'" + SqlText(sWebSite) + "'";
-                // Dates are formatted by the current culture and quoted. The database has to read
-                // that format, so a machine with a different date order can store the wrong day or
-                // fail.
-                strSQL += ", DateStarted = " + "'" + dDateStarted + "'";
+                // Dates are written as invariant yyyy-MM-dd HH:mm:ss and quoted, whatever the
+                // machine's date order.
+                strSQL += ", DateStarted = " + "'" + dDateStarted.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "'";
                 strSQL += ", FedTaxNo = " + lFedTaxNo;
                 strSQL += ", StateTaxNo = " + lStateTaxNo;
-                strSQL += ", LastCrg = " + "'" + dLastCrg + "'";
-                // Doubles are formatted by the current culture too. Where the decimal separator is
-                // a comma, 12,5 breaks the statement.
-                strSQL += ", AmtLastCrg = " + dAmtLastCrg;
-                strSQL += ", LastPayment = " + "'" + dLastPayment + "'";
-                strSQL += ", AmtLastPayment = " + dAmtLastPayment;
-                strSQL += ", CreditLimit = " + dCreditLimit ;
+                strSQL += ", LastCrg = " + "'" + dLastCrg.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "'";
+                // Doubles are formatted by the invariant culture, so the decimal separator is
+                // always a period.
+                strSQL += ", AmtLastCrg = " + dAmtLastCrg.ToString(CultureInfo.InvariantCulture);
+                strSQL += ", LastPayment = " + "'" + dLastPayment.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "'";
+                strSQL += ", AmtLastPayment = " + dAmtLastPayment.ToString(CultureInfo.InvariantCulture);
+                strSQL += ", CreditLimit = " + dCreditLimit.ToString(CultureInfo.InvariantCulture) ;
                 strSQL += ", Comments = " + "'" + SqlText(sComments) + "'";
                 strSQL += " WHERE AdvertiserID = " + lAdvertiserID;
   
@@ -566,14 +566,14 @@ namespace CalvaLia
                 strSQL += ", " + "'" + SqlText(sFax) + "'"  + " ";
                 strSQL += ", " + "'" + SqlText(semail) + "'"  + " ";
                 strSQL += ", " + "'" + SqlText(sWebSite) + "'"  + " ";
-                strSQL += ", " + "'" + dDateStarted + "'"  + " ";
+                strSQL += ", " + "'" + dDateStarted.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "'"  + " ";
                 strSQL += ", " + lFedTaxNo ;
                 strSQL += ", " + lStateTaxNo ;
-                strSQL += ", " + "'" + dLastCrg + "'"  + " ";
-                strSQL += ", " + dAmtLastCrg ;
-                strSQL += ", " + "'" + dLastPayment + "'"  + " ";
-                strSQL += ", " + dAmtLastPayment ;
-                strSQL += ", " + dCreditLimit ;
+                strSQL += ", " + "'" + dLastCrg.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "'"  + " ";
+                strSQL += ", " + dAmtLastCrg.ToString(CultureInfo.InvariantCulture) ;
+                strSQL += ", " + "'" + dLastPayment.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "'"  + " ";
+                strSQL += ", " + dAmtLastPayment.ToString(CultureInfo.InvariantCulture) ;
+                strSQL += ", " + dCreditLimit.ToString(CultureInfo.InvariantCulture) ;
                 strSQL += ", " + "'" + SqlText(sComments) + "'"  + " " ;
                 strSQL += ") ";
   

@@ -1,5 +1,6 @@
 using System;
 using System.Data;
+using System.Globalization;
 using PrilaNia;
 namespace CalvaLia
 {
@@ -448,19 +449,17 @@ namespace CalvaLia
                 sSql = sSql + ", Fax = '" + SqlText(sFax) + "'";
                 sSql = sSql + ", email = '" + SqlText(semail) + "'";
                 sSql = sSql + ", Website = '" + SqlText(sWebsite) + "'";
-                // Dates are embedded through DateTime's default ToString, which follows the
-                // current culture. The database must parse that same format or the statement fails
-                // or stores a different date.
-                sSql = sSql + ", DateStarted = '" + dDateStarted + "'";
+                // Dates are embedded as invariant yyyy-MM-dd HH:mm:ss text, whatever the current
+                // culture.
+                sSql = sSql + ", DateStarted = '" + dDateStarted.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "'";
                 sSql = sSql + ", FedTaxNo = " + lFedTaxNo;
                 sSql = sSql + ", StateTaxNo = " + lStateTaxNo;
-                sSql = sSql + ", LastCrg = '" + dLastCrg + "'";
-                // Doubles also use culture formatting; under a culture with a decimal comma, a
-                // value like 12.5 becomes 12,5 and adds an extra value to the statement.
-                sSql = sSql + ", AmtLastCrg = " + dAmtLastCrg;
-                sSql = sSql + ", LastPayment = '" + dLastPayment + "'";
-                sSql = sSql + ", AmtLastPayment = " + dAmtLastPayment;
-                sSql = sSql + ", CreditLimit = " + dCreditLimit;
+                sSql = sSql + ", LastCrg = '" + dLastCrg.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "'";
+                // Doubles use the invariant culture, so 12.5 is always written as 12.5.
+                sSql = sSql + ", AmtLastCrg = " + dAmtLastCrg.ToString(CultureInfo.InvariantCulture);
+                sSql = sSql + ", LastPayment = '" + dLastPayment.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "'";
+                sSql = sSql + ", AmtLastPayment = " + dAmtLastPayment.ToString(CultureInfo.InvariantCulture);
+                sSql = sSql + ", CreditLimit = " + dCreditLimit.ToString(CultureInfo.InvariantCulture);
                 sSql = sSql + ", Comments = '" + SqlText(sComments) + "'";
                 sSql = sSql + " WHERE DealerID = " + lDealerID;
                 return sSql;
@@ -521,14 +520,14 @@ namespace CalvaLia
                 sSql = sSql + ", '" + SqlText(sFax) + "' ";
                 sSql = sSql + ", '" + SqlText(semail) + "' ";
                 sSql = sSql + ", '" + SqlText(sWebsite) + "' ";
-                sSql = sSql + ", '" + dDateStarted + "' ";
+                sSql = sSql + ", '" + dDateStarted.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "' ";
                 sSql = sSql + ", " + lFedTaxNo;
                 sSql = sSql + ", " + lStateTaxNo;
-                sSql = sSql + ", '" + dLastCrg + "' ";
-                sSql = sSql + ", " + dAmtLastCrg;
-                sSql = sSql + ", '" + dLastPayment + "' ";
-                sSql = sSql + ", " + dAmtLastPayment;
-                sSql = sSql + ", " + dCreditLimit;
+                sSql = sSql + ", '" + dLastCrg.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "' ";
+                sSql = sSql + ", " + dAmtLastCrg.ToString(CultureInfo.InvariantCulture);
+                sSql = sSql + ", '" + dLastPayment.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "' ";
+                sSql = sSql + ", " + dAmtLastPayment.ToString(CultureInfo.InvariantCulture);
+                sSql = sSql + ", " + dCreditLimit.ToString(CultureInfo.InvariantCulture);
                 sSql = sSql + ", '" + SqlText(sComments) + "' ";
                 sSql = sSql + ") ";
                 return sSql;

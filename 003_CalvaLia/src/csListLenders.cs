@@ -305,17 +305,16 @@ namespace CalvaLia
                 sReturn = sReturn + ", Fax = '" + SqlQuote(sFax) + "'";
                 sReturn = sReturn + ", email = '" + SqlQuote(semail) + "'";
                 sReturn = sReturn + ", WebSite = '" + SqlQuote(sWebSite) + "'";
-                // The DateTime is turned into text with the current culture's format, so the
-                // database has to accept that format. The same applies to every date in this
-                // statement and in the insert.
-                sReturn = sReturn + ", DateStarted = '" + dDateStarted + "'";
+                // The DateTime is turned into invariant yyyy-MM-dd HH:mm:ss text. The same applies
+                // to every date in this statement and in the insert.
+                sReturn = sReturn + ", DateStarted = '" + dDateStarted.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "'";
                 sReturn = sReturn + ", FedTaxNo = " + lFedTaxNo;
                 sReturn = sReturn + ", StateTaxNo = " + lStateTaxNo;
-                sReturn = sReturn + ", LastCrg = '" + dLastCrg + "'";
+                sReturn = sReturn + ", LastCrg = '" + dLastCrg.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "'";
                 // Doubles are written with the invariant number format, so 12.5 always comes out
                 // as "12.5" whatever the current culture's decimal separator is.
                 sReturn = sReturn + ", AmtLastCrg = " + dAmtLastCrg.ToString(CultureInfo.InvariantCulture);
-                sReturn = sReturn + ", LastPayment = '" + dLastPayment + "'";
+                sReturn = sReturn + ", LastPayment = '" + dLastPayment.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "'";
                 sReturn = sReturn + ", AmtLastPayment = " + dAmtLastPayment.ToString(CultureInfo.InvariantCulture);
                 sReturn = sReturn + ", CreditLimit = " + dCreditLimit.ToString(CultureInfo.InvariantCulture);
                 // No space follows the closing quote, so the WHERE clause comes straight after it
@@ -384,12 +383,12 @@ namespace CalvaLia
                 sReturn = sReturn + ", '" + SqlQuote(sFax) + "' ";
                 sReturn = sReturn + ", '" + SqlQuote(semail) + "' ";
                 sReturn = sReturn + ", '" + SqlQuote(sWebSite) + "' ";
-                sReturn = sReturn + ", '" + dDateStarted + "' ";
+                sReturn = sReturn + ", '" + dDateStarted.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "' ";
                 sReturn = sReturn + ", " + lFedTaxNo;
                 sReturn = sReturn + ", " + lStateTaxNo;
-                sReturn = sReturn + ", '" + dLastCrg + "' ";
+                sReturn = sReturn + ", '" + dLastCrg.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "' ";
                 sReturn = sReturn + ", " + dAmtLastCrg.ToString(CultureInfo.InvariantCulture);
-                sReturn = sReturn + ", '" + dLastPayment + "' ";
+                sReturn = sReturn + ", '" + dLastPayment.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "' ";
                 sReturn = sReturn + ", " + dAmtLastPayment.ToString(CultureInfo.InvariantCulture);
                 sReturn = sReturn + ", " + dCreditLimit.ToString(CultureInfo.InvariantCulture);
                 sReturn = sReturn + ", '" + SqlQuote(sComments) + "' ";

@@ -290,15 +290,14 @@ namespace CalvaLia
 				sReturn = sReturn + ", Fax = '" + SqlQuote(sFax) + "'" ;
 				sReturn = sReturn + ", email = '" + SqlQuote(semail) + "'" ;
 				sReturn = sReturn + ", WebSite = '" + SqlQuote(sWebSite) + "'" ;
-				// Dates are turned into text with the current culture, so the stored
-				// format depends on the machine's regional settings; doubles use the invariant
-				// culture so the decimal separator is always a point.
-				sReturn = sReturn + ", DateStarted = '" + dDateStarted + "'" ;
+				// Dates are turned into invariant yyyy-MM-dd HH:mm:ss text; doubles use the
+				// invariant culture so the decimal separator is always a point.
+				sReturn = sReturn + ", DateStarted = '" + dDateStarted.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "'" ;
         sReturn = sReturn + ", FedTaxNo = " + lFedTaxNo  ;
         sReturn = sReturn + ", StateTaxNo = " + lStateTaxNo  ;
-				sReturn = sReturn + ", LastCrg = '" + dLastCrg + "'" ;
+				sReturn = sReturn + ", LastCrg = '" + dLastCrg.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "'" ;
         sReturn = sReturn + ", AmtLastCrg = " + dAmtLastCrg.ToString(System.Globalization.CultureInfo.InvariantCulture)  ;
-				sReturn = sReturn + ", LastPayment = '" + dLastPayment + "'" ;
+				sReturn = sReturn + ", LastPayment = '" + dLastPayment.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "'" ;
         sReturn = sReturn + ", AmtLastPayment = " + dAmtLastPayment.ToString(System.Globalization.CultureInfo.InvariantCulture)  ;
         sReturn = sReturn + ", CreditLimit = " + dCreditLimit.ToString(System.Globalization.CultureInfo.InvariantCulture)  ;
 				sReturn = sReturn + ", Comments = '" + SqlQuote(sComments) + "'" ;
@@ -357,12 +356,12 @@ namespace CalvaLia
 				sReturn = sReturn + ", '" + SqlQuote(sFax) + "' " ;
 				sReturn = sReturn + ", '" + SqlQuote(semail) + "' " ;
 				sReturn = sReturn + ", '" + SqlQuote(sWebSite) + "' " ;
-				sReturn = sReturn + ", '" + dDateStarted + "' " ;
+				sReturn = sReturn + ", '" + dDateStarted.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "' " ;
         sReturn = sReturn + ", " + lFedTaxNo  ;
         sReturn = sReturn + ", " + lStateTaxNo  ;
-				sReturn = sReturn + ", '" + dLastCrg + "' " ;
+				sReturn = sReturn + ", '" + dLastCrg.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "' " ;
         sReturn = sReturn + ", " + dAmtLastCrg.ToString(System.Globalization.CultureInfo.InvariantCulture)  ;
-				sReturn = sReturn + ", '" + dLastPayment + "' " ;
+				sReturn = sReturn + ", '" + dLastPayment.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "' " ;
         sReturn = sReturn + ", " + dAmtLastPayment.ToString(System.Globalization.CultureInfo.InvariantCulture)  ;
         sReturn = sReturn + ", " + dCreditLimit.ToString(System.Globalization.CultureInfo.InvariantCulture)  ;
 				sReturn = sReturn + ", '" + SqlQuote(sComments) + "' " ;  

@@ -473,14 +473,14 @@ namespace CalvaLia
 				DDlsSQL = DDlsSQL + ", Fax = '" + EscapeSqlText(sFax) + "'";
 				DDlsSQL = DDlsSQL + ", email = '" + EscapeSqlText(semail) + "'";
 				DDlsSQL = DDlsSQL + ", WebSite = '" + EscapeSqlText(sWebSite) + "'";
-				// DateTime values are formatted with the current culture here, so the SQL text for
-				// dates depends on the machine's regional settings; amounts use the invariant culture.
-				DDlsSQL = DDlsSQL + ", DateStarted = '" + dDateStarted + "'";
+				// DateTime values are written as invariant yyyy-MM-dd HH:mm:ss text; amounts use the
+				// invariant culture.
+				DDlsSQL = DDlsSQL + ", DateStarted = '" + dDateStarted.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "'";
 				DDlsSQL = DDlsSQL + ", FedTaxNo = " + lFedTaxNo ;
 				DDlsSQL = DDlsSQL + ", StateTaxNo = " + lStateTaxNo ;
-				DDlsSQL = DDlsSQL + ", LastCrg = '" + dLastCrg + "'";
+				DDlsSQL = DDlsSQL + ", LastCrg = '" + dLastCrg.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "'";
 				DDlsSQL = DDlsSQL + ", AmtLastCrg = " + dAmtLastCrg.ToString(CultureInfo.InvariantCulture) ;
-				DDlsSQL = DDlsSQL + ", LastPayment = '" + dLastPayment + "'";
+				DDlsSQL = DDlsSQL + ", LastPayment = '" + dLastPayment.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "'";
 				DDlsSQL = DDlsSQL + ", AmtLastPayment = " + dAmtLastPayment.ToString(CultureInfo.InvariantCulture) ;
 				DDlsSQL = DDlsSQL + ", CreditLimit = " + dCreditLimit.ToString(CultureInfo.InvariantCulture) ;
 				DDlsSQL = DDlsSQL + ", Comments = '" + EscapeSqlText(sComments) + "'";
@@ -545,12 +545,12 @@ namespace CalvaLia
 				DDlsSQL = DDlsSQL + ", '" + EscapeSqlText(sFax) + "' ";
 				DDlsSQL = DDlsSQL + ", '" + EscapeSqlText(semail) + "' ";
 				DDlsSQL = DDlsSQL + ", '" + EscapeSqlText(sWebSite) + "' ";
-				DDlsSQL = DDlsSQL + ", '" + dDateStarted + "' ";
+				DDlsSQL = DDlsSQL + ", '" + dDateStarted.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "' ";
 				DDlsSQL = DDlsSQL + ", " + lFedTaxNo ;
 				DDlsSQL = DDlsSQL + ", " + lStateTaxNo ;
-				DDlsSQL = DDlsSQL + ", '" + dLastCrg + "' ";
+				DDlsSQL = DDlsSQL + ", '" + dLastCrg.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "' ";
 				DDlsSQL = DDlsSQL + ", " + dAmtLastCrg.ToString(CultureInfo.InvariantCulture) ;
-				DDlsSQL = DDlsSQL + ", '" + dLastPayment + "' ";
+				DDlsSQL = DDlsSQL + ", '" + dLastPayment.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "' ";
 				DDlsSQL = DDlsSQL + ", " + dAmtLastPayment.ToString(CultureInfo.InvariantCulture) ;
 				DDlsSQL = DDlsSQL + ", " + dCreditLimit.ToString(CultureInfo.InvariantCulture) ;
 				DDlsSQL = DDlsSQL + ", '" + EscapeSqlText(sComments) + "' ";
@@ -922,7 +922,7 @@ namespace CalvaLia
 				DDlsSQL = DDlsSQL + "tblDropAfterMarket ";
 				DDlsSQL = DDlsSQL + "Set ";
 				DDlsSQL = DDlsSQL + "AfterMarketDesc = '" + EscapeSqlText(sAfterMarketDesc) + "' ";
-				DDlsSQL = DDlsSQL + ", AfterMarketCost = " + dAfterMarketCost ;
+				DDlsSQL = DDlsSQL + ", AfterMarketCost = " + dAfterMarketCost.ToString(CultureInfo.InvariantCulture) ;
 				// The bool is written as the text True or False inside quotes in the update, but
 				// unquoted in the insert, so the column must accept both forms.
 				DDlsSQL = DDlsSQL + ", AfterMarketTaxable = '" + bAfterMarketTaxable + "' ";
@@ -948,7 +948,7 @@ namespace CalvaLia
 				DDlsSQL = DDlsSQL + "Values ";
 				DDlsSQL = DDlsSQL + "( ";
 				DDlsSQL = DDlsSQL + " '" + EscapeSqlText(sAfterMarketDesc) +"' ";
-				DDlsSQL = DDlsSQL + ", " + dAfterMarketCost ;
+				DDlsSQL = DDlsSQL + ", " + dAfterMarketCost.ToString(CultureInfo.InvariantCulture) ;
 				DDlsSQL = DDlsSQL + ", " + bAfterMarketTaxable ;
 				DDlsSQL = DDlsSQL + ") ";
 				return DDlsSQL;

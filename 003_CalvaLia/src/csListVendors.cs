@@ -288,16 +288,15 @@ namespace CalvaLia
       sReturn = sReturn + ", Fax = '" + EscapeSql(sFax) + "'";
       sReturn = sReturn + ", email = '" + EscapeSql(semail) + "'";
       sReturn = sReturn + ", website = '" + EscapeSql(swebsite) + "'";
-      // A DateTime joined into a string takes the current culture's default format. Example:
-      // 3/4/2021 12:00:00 AM under en-US. The database has to accept that text as a date.
-      sReturn = sReturn + ", DateStarted = '" + dDateStarted + "'";
+      // A DateTime is written as invariant yyyy-MM-dd HH:mm:ss text, e.g. 2021-03-04 00:00:00.
+      sReturn = sReturn + ", DateStarted = '" + dDateStarted.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "'";
       sReturn = sReturn + ", FedTaxNo = " + lFedTaxNo;
       sReturn = sReturn + ", StateTaxNo = " + lStateTaxNo;
-      sReturn = sReturn + ", LastCrg = '" + dLastCrg + "'";
+      sReturn = sReturn + ", LastCrg = '" + dLastCrg.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "'";
       // Doubles are written with the invariant culture, so 1234.5 always prints as 1234.5
       // whatever the current culture's decimal separator is.
       sReturn = sReturn + ", AmtLastCrg = " + dAmtLastCrg.ToString(CultureInfo.InvariantCulture);
-      sReturn = sReturn + ", LastPayment = '" + dLastPayment + "'";
+      sReturn = sReturn + ", LastPayment = '" + dLastPayment.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "'";
       sReturn = sReturn + ", AmtLastPayment = " + dAmtLastPayment.ToString(CultureInfo.InvariantCulture);
       sReturn = sReturn + ", CreditLimit = " + dCreditLimit.ToString(CultureInfo.InvariantCulture);
       sReturn = sReturn + ", Comments = '" + EscapeSql(sComments) + "'";
@@ -360,12 +359,12 @@ namespace CalvaLia
       sReturn = sReturn + ", '" + EscapeSql(sFax) + "' ";
       sReturn = sReturn + ", '" + EscapeSql(semail) + "' ";
       sReturn = sReturn + ", '" + EscapeSql(swebsite) + "' ";
-      sReturn = sReturn + ", '" + dDateStarted + "' ";
+      sReturn = sReturn + ", '" + dDateStarted.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "' ";
       sReturn = sReturn + ", " + lFedTaxNo;
       sReturn = sReturn + ", " + lStateTaxNo;
-      sReturn = sReturn + ", '" + dLastCrg + "' ";
+      sReturn = sReturn + ", '" + dLastCrg.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "' ";
       sReturn = sReturn + ", " + dAmtLastCrg.ToString(CultureInfo.InvariantCulture);
-      sReturn = sReturn + ", '" + dLastPayment + "' ";
+      sReturn = sReturn + ", '" + dLastPayment.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "' ";
       sReturn = sReturn + ", " + dAmtLastPayment.ToString(CultureInfo.InvariantCulture);
       sReturn = sReturn + ", " + dCreditLimit.ToString(CultureInfo.InvariantCulture);
       sReturn = sReturn + ", '" + EscapeSql(sComments) + "' ";

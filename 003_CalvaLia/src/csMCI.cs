@@ -1,5 +1,6 @@
 using System;
 using System.Data;
+using System.Globalization;
 using PrilaNia;
 
 namespace CalvaLia
@@ -599,12 +600,11 @@ namespace CalvaLia
                     sSQL = sSQL + "Update ";
                     sSQL = sSQL + "tblMCI ";
                     sSQL = sSQL + "Set ";
-                    // Numbers and booleans are appended without quotes using their default
-                    // ToString, which follows the current culture. For example, a rate of 0.075 is
-                    // written as 0.075 where the period is the decimal separator, and a bool is
+                    // Numbers and booleans are appended without quotes. Doubles use the invariant
+                    // culture, so a rate of 0.075 is always written as 0.075, and a bool is
                     // written as True or False.
-                    sSQL = sSQL + "SalesTaxRate = " + dSalesTaxRate;
-                    sSQL = sSQL + ", SalesTaxRate2 = " + dSalesTaxRate2; 
+                    sSQL = sSQL + "SalesTaxRate = " + dSalesTaxRate.ToString(CultureInfo.InvariantCulture);
+                    sSQL = sSQL + ", SalesTaxRate2 = " + dSalesTaxRate2.ToString(CultureInfo.InvariantCulture); 
                     sSQL = sSQL + ", SalesTaxRateTxt = '" + SqlText(sSalesTaxRateTxt) + "'"; 
                     sSQL = sSQL + ", SalesTaxRate2Txt = '" + SqlText(sSalesTaxRate2Txt) + "'"; 
                     sSQL = sSQL + ", CompanyName = '" + SqlText(sCompanyName) + "'"; 
@@ -639,7 +639,7 @@ namespace CalvaLia
                     sSQL = sSQL + ", UseSec = " + bUseSec;
                     sSQL = sSQL + ", DefInvoice = '" + SqlText(sDefInvoice) + "'"; 
                     sSQL = sSQL + ", UseDefaultMarkup = " + bUseDefaultMarkup;
-                    sSQL = sSQL + ", DefaultMarkup = " + dDefaultMarkup;
+                    sSQL = sSQL + ", DefaultMarkup = " + dDefaultMarkup.ToString(CultureInfo.InvariantCulture);
                     sSQL = sSQL + ", InventoryWarning = " + bInventoryWarning;
                     sSQL = sSQL + ", UseShopCharge = " + bUseShopCharge;
                     sSQL = sSQL + ", ShowHT = " + bShowHT;
@@ -663,8 +663,8 @@ namespace CalvaLia
                     sSQL = sSQL + ", HowTax = '" + SqlText(sHowTax) + "'"; 
                     sSQL = sSQL + ", HowTaxCharge = '" + SqlText(sHowTaxCharge) + "'"; 
                     sSQL = sSQL + ", CurrencyFormat = '" + SqlText(sCurrencyFormat) + "'"; 
-                    sSQL = sSQL + ", BHPHLateCharge = " + dBHPHLateCharge;
-                    sSQL = sSQL + ", BHPHLatePercent = " + dBHPHLatePercent;
+                    sSQL = sSQL + ", BHPHLateCharge = " + dBHPHLateCharge.ToString(CultureInfo.InvariantCulture);
+                    sSQL = sSQL + ", BHPHLatePercent = " + dBHPHLatePercent.ToString(CultureInfo.InvariantCulture);
                     sSQL = sSQL + ", BHPHGracePerion = " + lBHPHGracePerion;
                     sSQL = sSQL + ", BHPHStartInvNum = " + lBHPHStartInvNum;
                     // The leading space keeps WHERE apart from the last value. Without it the
@@ -759,8 +759,8 @@ namespace CalvaLia
                     sSQL = sSQL + "( ";
                     // The first value has no leading comma because it matches the first column,
                     // SalesTaxRate.
-                    sSQL = sSQL + dSalesTaxRate;
-                    sSQL = sSQL + ", " + dSalesTaxRate2;
+                    sSQL = sSQL + dSalesTaxRate.ToString(CultureInfo.InvariantCulture);
+                    sSQL = sSQL + ", " + dSalesTaxRate2.ToString(CultureInfo.InvariantCulture);
                     // Text values are quoted through SqlText. Numeric and boolean values in this
                     // list are not quoted.
                     sSQL = sSQL + ", '" + SqlText(sSalesTaxRateTxt) + "' "; 
@@ -795,7 +795,7 @@ namespace CalvaLia
                     sSQL = sSQL + ", " + bUseSec;
                     sSQL = sSQL + ", '" + SqlText(sDefInvoice) + "' "; 
                     sSQL = sSQL + ", " + bUseDefaultMarkup;
-                    sSQL = sSQL + ", " + dDefaultMarkup;
+                    sSQL = sSQL + ", " + dDefaultMarkup.ToString(CultureInfo.InvariantCulture);
                     sSQL = sSQL + ", " + bInventoryWarning;
                     sSQL = sSQL + ", " + bUseShopCharge;
                     sSQL = sSQL + ", " + bShowHT;
@@ -819,8 +819,8 @@ namespace CalvaLia
                     sSQL = sSQL + ", '" + SqlText(sHowTax) + "' "; 
                     sSQL = sSQL + ", '" + SqlText(sHowTaxCharge) + "' "; 
                     sSQL = sSQL + ", '" + SqlText(sCurrencyFormat) + "' "; 
-                    sSQL = sSQL + ", " + dBHPHLateCharge;
-                    sSQL = sSQL + ", " + dBHPHLatePercent;
+                    sSQL = sSQL + ", " + dBHPHLateCharge.ToString(CultureInfo.InvariantCulture);
+                    sSQL = sSQL + ", " + dBHPHLatePercent.ToString(CultureInfo.InvariantCulture);
                     sSQL = sSQL + ", " + lBHPHGracePerion;
                     sSQL = sSQL + ", " + lBHPHStartInvNum;
  

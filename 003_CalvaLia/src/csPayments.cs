@@ -1,5 +1,6 @@
 using System;
 using System.Data;
+using System.Globalization;
 
 namespace CalvaLia
 {
@@ -253,20 +254,19 @@ namespace CalvaLia
 				sSQL+="( ";
 				sSQL+= lAcctID.ToString() + " ";
 				sSQL+= ", " + iUserRecNum.ToString() + " ";
-				// The date is written with the current culture's format, so the database must
-				// parse that same format.
-				sSQL+= ", '" + dDatePaid.ToString() + "' ";
+				// The date is written as invariant yyyy-MM-dd HH:mm:ss text.
+				sSQL+= ", '" + dDatePaid.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "' ";
 				sSQL+= ", '" + sReceiptNo.Replace("'", "''") + "' ";
 				sSQL+= ", '" + sCheckNo.Replace("'", "''") + "' ";
 				sSQL+= ", '" + sMethod.Replace("'", "''") + "' ";
 				// Inserted payments always get status OK, whatever PmtStatus holds. Only an update
 				// can change the status.
 				sSQL+= ", 'OK' ";
-				sSQL+= ", " + dAmtPaid.ToString() + " ";
-				sSQL+= ", " + dPrincipalPaid.ToString() + " ";
-				sSQL+= ", " + dInterestPaid.ToString() + " ";
-				sSQL+= ", " + dLateFeePaid.ToString() + " ";
-				sSQL+= ", " + dAdjFeePaid.ToString() + " ";
+				sSQL+= ", " + dAmtPaid.ToString(CultureInfo.InvariantCulture) + " ";
+				sSQL+= ", " + dPrincipalPaid.ToString(CultureInfo.InvariantCulture) + " ";
+				sSQL+= ", " + dInterestPaid.ToString(CultureInfo.InvariantCulture) + " ";
+				sSQL+= ", " + dLateFeePaid.ToString(CultureInfo.InvariantCulture) + " ";
+				sSQL+= ", " + dAdjFeePaid.ToString(CultureInfo.InvariantCulture) + " ";
 				sSQL+=") ";
 				return sSQL;
 			}
@@ -280,16 +280,16 @@ namespace CalvaLia
 				sSQL+="Set ";
 				sSQL+= "AcctID = " + lAcctID.ToString() + " ";
 				sSQL+= ", UserRecNum = " + iUserRecNum.ToString() + " ";
-				sSQL+= ", DatePaid = '" + dDatePaid.ToString() + "' ";
+				sSQL+= ", DatePaid = '" + dDatePaid.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "' ";
 				sSQL+= ", ReceiptNo = '" + sReceiptNo.Replace("'", "''") + "' ";
 				sSQL+= ", CheckNo = '" + sCheckNo.Replace("'", "''") + "' ";
 				sSQL+= ", Method = '" + sMethod.Replace("'", "''") + "' ";
 				sSQL+= ", PmtStatus = '" + sPmtStatus.Replace("'", "''") + "' ";
-				sSQL+= ", AmtPaid = " + dAmtPaid.ToString() + " ";
-				sSQL+= ", PrincipalPaid = " + dPrincipalPaid.ToString() + " ";
-				sSQL+= ", InterestPaid = " + dInterestPaid.ToString() + " ";
-				sSQL+= ", LateFeePaid = " + dLateFeePaid.ToString() + " ";
-				sSQL+= ", AdjFeePaid = " + dAdjFeePaid.ToString() + " ";
+				sSQL+= ", AmtPaid = " + dAmtPaid.ToString(CultureInfo.InvariantCulture) + " ";
+				sSQL+= ", PrincipalPaid = " + dPrincipalPaid.ToString(CultureInfo.InvariantCulture) + " ";
+				sSQL+= ", InterestPaid = " + dInterestPaid.ToString(CultureInfo.InvariantCulture) + " ";
+				sSQL+= ", LateFeePaid = " + dLateFeePaid.ToString(CultureInfo.InvariantCulture) + " ";
+				sSQL+= ", AdjFeePaid = " + dAdjFeePaid.ToString(CultureInfo.InvariantCulture) + " ";
 				//where
 				sSQL+="Where PaymentID = " + lPaymentID + " ";
 				return sSQL;
@@ -350,7 +350,7 @@ namespace CalvaLia
 				System.DateTime d1 = Convert.ToDateTime(sStart);
 				System.DateTime d2 = d1.AddMonths(2);
 				System.DateTime d3 = d2.AddDays(-1);
-				string sEnd = d3.ToShortDateString();
+				string sEnd = d3.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture);
 				// TOP 1 with ORDER BY picks the earliest due date from today on.
 				sSQL+="SELECT TOP 1 ";
 				sSQL+="DueDate ";
@@ -636,7 +636,7 @@ namespace CalvaLia
 			sSQL = "";
 				sSQL+="SELECT Sum([PaymentAmount]) AS TotalDue, Sum([Interest]) AS IntDue ";
 				sSQL+="FROM tblAcctAmort ";
-				sSQL+="Where AcctID = " + lAcctID + " AND DueDate<=#" + System.DateTime.Today.ToShortDateString() + "#";
+				sSQL+="Where AcctID = " + lAcctID + " AND DueDate<=#" + System.DateTime.Today.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "#";
 			//prepare connection
 			dd = new PrilaNia.csData();
 			dd.ConnVistaDB = globals.Conn.ToString();

@@ -159,11 +159,10 @@ namespace CalvaLia
                 sqlStr += " VehID = '" + lVehID + "'";
                 sqlStr += ", ReconDesc = '" + EscapeSql(sReconDesc) + "'";
                 sqlStr += ", ReconSup = '" + EscapeSql(sReconSup) + "'";
-                sqlStr += ", ReconCost = " + dReconCost;
-                // The date goes in as DateTime.ToString under the current culture, inside quotes.
-                // The database must parse that format, so a change of culture changes the literal,
-                // e.g. 03/04/2024 can be read as either March or April.
-                sqlStr += ", ReconDate = '" + dReconDate + "'";
+                sqlStr += ", ReconCost = " + dReconCost.ToString(System.Globalization.CultureInfo.InvariantCulture);
+                // The date goes in as invariant yyyy-MM-dd HH:mm:ss text inside quotes, so the
+                // culture cannot change the literal.
+                sqlStr += ", ReconDate = '" + dReconDate.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "'";
                 sqlStr += ", ReconInvNum = '" + EscapeSql(sReconInvNum) + "'";
                 sqlStr += ", ReconHowPaid = '" + EscapeSql(sReconHowPaid) + "'";
                 sqlStr += ", ReconPayCheck = '" + EscapeSql(sReconPayCheck) + "'";
@@ -198,7 +197,7 @@ namespace CalvaLia
                 sqlStr += ", '" + EscapeSql(sReconDesc) + "' ";
                 sqlStr += ", '" + EscapeSql(sReconSup) + "' ";
                 sqlStr += ", " + dReconCost.ToString(System.Globalization.CultureInfo.InvariantCulture);
-                sqlStr += ", '" + dReconDate + "' ";
+                sqlStr += ", '" + dReconDate.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "' ";
                 sqlStr += ", '" + EscapeSql(sReconInvNum) + "' ";
                 sqlStr += ", '" + EscapeSql(sReconHowPaid) + "' ";
                 sqlStr += ", '" + EscapeSql(sReconPayCheck) + "' ";

@@ -1023,44 +1023,43 @@ namespace CalvaLia
 						SQL = SQL + ", MileageOut = '" + this.MileageOut + "'";
 						SQL = SQL + ", License = " + SqlText(this.License);
 						SQL = SQL + ", LicState = " + SqlText(this.LicState);
-						// DateTime.ToString uses the current culture's short date and long time
-						// pattern. The database must parse that same format, so a change of
-						// culture on the client changes the literal that is sent.
-						SQL = SQL + ", RegExpDate = '" + this.RegExpDate + "'";
+						// Dates are sent as invariant yyyy-MM-dd HH:mm:ss text, so the client's
+						// culture does not change the literal that is sent.
+						SQL = SQL + ", RegExpDate = '" + this.RegExpDate.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "'";
 						SQL = SQL + ", Cylinders = '" + this.Cylinders + "'";
 						SQL = SQL + ", Trans = " + SqlText(this.Trans);
 						SQL = SQL + ", FuelType = " + SqlText(this.FuelType);
 						SQL = SQL + ", Engine = " + SqlText(this.Engine);
 						SQL = SQL + ", DriveTrain = " + SqlText(this.DriveTrain);
-						SQL = SQL + ", DateIn = '" + this.DateIn + "'";
+						SQL = SQL + ", DateIn = '" + this.DateIn.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "'";
 						SQL = SQL + ", Age = '" + this.Age + "'";
-						SQL = SQL + ", RetailBook = '" + this.RetailBook + "'";
-						SQL = SQL + ", WholesaleBook = '" + this.WholesaleBook + "'";
-						SQL = SQL + ", MSRP = '" + this.MSRP + "'";
-						SQL = SQL + ", AskingPrice = '" + this.AskingPrice + "'";
-						SQL = SQL + ", WebRetailPrice = '" + this.WebRetailPrice + "'";
-						SQL = SQL + ", WebWholesalePrice = '" + this.WebWholesalePrice + "'";
+						SQL = SQL + ", RetailBook = '" + this.RetailBook.ToString(System.Globalization.CultureInfo.InvariantCulture) + "'";
+						SQL = SQL + ", WholesaleBook = '" + this.WholesaleBook.ToString(System.Globalization.CultureInfo.InvariantCulture) + "'";
+						SQL = SQL + ", MSRP = '" + this.MSRP.ToString(System.Globalization.CultureInfo.InvariantCulture) + "'";
+						SQL = SQL + ", AskingPrice = '" + this.AskingPrice.ToString(System.Globalization.CultureInfo.InvariantCulture) + "'";
+						SQL = SQL + ", WebRetailPrice = '" + this.WebRetailPrice.ToString(System.Globalization.CultureInfo.InvariantCulture) + "'";
+						SQL = SQL + ", WebWholesalePrice = '" + this.WebWholesalePrice.ToString(System.Globalization.CultureInfo.InvariantCulture) + "'";
 						SQL = SQL + ", VehicleSource = " + SqlText(this.VehicleSource);
-						SQL = SQL + ", PurchaseAmount = '" + this.PurchaseAmount + "'";
-						SQL = SQL + ", PurchaseDateDue = '" + this.PurchaseDateDue + "'";
-						SQL = SQL + ", PurchaseDatePaid = '" + this.PurchaseDatePaid + "'";
-						SQL = SQL + ", VehicleCost = '" + this.VehicleCost + "'";
-						SQL = SQL + ", ROTotals = '" + this.ROTotals + "'";
-						SQL = SQL + ", TotalCost = '" + this.TotalCost + "'";
+						SQL = SQL + ", PurchaseAmount = '" + this.PurchaseAmount.ToString(System.Globalization.CultureInfo.InvariantCulture) + "'";
+						SQL = SQL + ", PurchaseDateDue = '" + this.PurchaseDateDue.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "'";
+						SQL = SQL + ", PurchaseDatePaid = '" + this.PurchaseDatePaid.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "'";
+						SQL = SQL + ", VehicleCost = '" + this.VehicleCost.ToString(System.Globalization.CultureInfo.InvariantCulture) + "'";
+						SQL = SQL + ", ROTotals = '" + this.ROTotals.ToString(System.Globalization.CultureInfo.InvariantCulture) + "'";
+						SQL = SQL + ", TotalCost = '" + this.TotalCost.ToString(System.Globalization.CultureInfo.InvariantCulture) + "'";
 						SQL = SQL + ", ROS = '" + this.ROS + "'";
-						SQL = SQL + ", LicenseFee = '" + this.LicenseFee + "'";
-						SQL = SQL + ", WeightFee = '" + this.WeightFee + "'";
-						SQL = SQL + ", TireWasteFee = '" + this.TireWasteFee + "'";
+						SQL = SQL + ", LicenseFee = '" + this.LicenseFee.ToString(System.Globalization.CultureInfo.InvariantCulture) + "'";
+						SQL = SQL + ", WeightFee = '" + this.WeightFee.ToString(System.Globalization.CultureInfo.InvariantCulture) + "'";
+						SQL = SQL + ", TireWasteFee = '" + this.TireWasteFee.ToString(System.Globalization.CultureInfo.InvariantCulture) + "'";
 						SQL = SQL + ", LienHolder = " + SqlText(this.LienHolder);
 						SQL = SQL + ", ContactPhone = " + SqlText(this.ContactPhone);
 						SQL = SQL + ", Tires = " + SqlText(this.Tires);
 						SQL = SQL + ", IgnitionKeyNumber = " + SqlText(this.IgnitionKeyNumber);
-						SQL = SQL + ", FloorAmount = '" + this.FloorAmount + "'";
-						SQL = SQL + ", FloorDate = '" + this.FloorDate + "'";
-						SQL = SQL + ", FloorDateDue = '" + this.FloorDateDue + "'";
-						SQL = SQL + ", FloorDatePaid = '" + this.FloorDatePaid + "'";
+						SQL = SQL + ", FloorAmount = '" + this.FloorAmount.ToString(System.Globalization.CultureInfo.InvariantCulture) + "'";
+						SQL = SQL + ", FloorDate = '" + this.FloorDate.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "'";
+						SQL = SQL + ", FloorDateDue = '" + this.FloorDateDue.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "'";
+						SQL = SQL + ", FloorDatePaid = '" + this.FloorDatePaid.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "'";
 						SQL = SQL + ", BuyHowPaid = " + SqlText(this.BuyHowPaid);
-						SQL = SQL + ", BuyDatePaid = '" + this.BuyDatePaid + "'";
+						SQL = SQL + ", BuyDatePaid = '" + this.BuyDatePaid.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "'";
 						// Concatenating with "" turns the bool into "True" or "False", and the
 						// flag is then stored as '1' or '0'.
 						SQL = SQL + ((""+this.NotActMiles) == "False" ? ", NotActMiles = '0'" : ", NotActMiles = '1'");
@@ -1069,7 +1068,7 @@ namespace CalvaLia
 						SQL = SQL + ", Location = " + SqlText(this.Location);
 						SQL = SQL + ", DealerBuyer = " + SqlText(this.DealerBuyer);
 						SQL = SQL + ((""+this.TitleIn) == "False" ? ", TitleIn = '0'" : ", TitleIn = '1'");
-						SQL = SQL + ", TitleInDate = '" + this.TitleInDate + "'";
+						SQL = SQL + ", TitleInDate = '" + this.TitleInDate.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "'";
 						SQL = SQL + ", TitleNumber = " + SqlText(this.TitleNumber);
 						SQL = SQL + ", Sold = " + SqlText(this.Sold);
 						SQL = SQL + ", VehWarrantyPlanBuyerGuide = '" + this.VehWarrantyPlanBuyerGuide + "'";
@@ -1133,11 +1132,11 @@ namespace CalvaLia
 						sqlFields += "DriveTrain, ";
 						sqlValues += SqlTextOrNull(this.DriveTrain) + ", ";
 						sqlFields += "DateIn, ";
-						sqlValues += "'" + this.DateIn.ToString() + "', ";
+						sqlValues += "'" + this.DateIn.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "', ";
 						sqlFields += "LicState, ";
 						sqlValues += SqlTextOrNull(this.LicState) + ", ";
 						sqlFields += "RegExpDate, ";
-						sqlValues += "'" + this.RegExpDate.ToString() + "', ";
+						sqlValues += "'" + this.RegExpDate.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "', ";
 						sqlFields += "MileageOut, ";
 						sqlValues += "'" + this.MileageOut.ToString() + "', ";
 						sqlFields += "VehicleType, ";
@@ -1149,43 +1148,43 @@ namespace CalvaLia
 						sqlFields += "Age, ";
 						sqlValues += "'" + this.Age.ToString() + "', ";
 						sqlFields += "RetailBook, ";
-						// Money is written unquoted, unlike the update. Double.ToString follows
-						// the current culture, and any "$" or "," is then removed, so 1234.5 goes
+						// Money is written unquoted, unlike the update. Double.ToString uses the
+						// invariant culture, and any "$" or "," is then removed, so 1234.5 goes
 						// in as 1234.5. Because the value is not quoted, the text left after this
 						// cleanup must read as a plain number.
-						sqlValues += System.Convert.ToString(this.RetailBook.ToString()).Replace("$","").Replace(",","") + ", ";
+						sqlValues += System.Convert.ToString(this.RetailBook.ToString(System.Globalization.CultureInfo.InvariantCulture)).Replace("$","").Replace(",","") + ", ";
 						sqlFields += "WholesaleBook, ";
-						sqlValues += System.Convert.ToString(this.WholesaleBook.ToString()).Replace("$","").Replace(",","") + ", ";
+						sqlValues += System.Convert.ToString(this.WholesaleBook.ToString(System.Globalization.CultureInfo.InvariantCulture)).Replace("$","").Replace(",","") + ", ";
 						sqlFields += "MSRP, ";
-						sqlValues += System.Convert.ToString(this.MSRP.ToString()).Replace("$","").Replace(",","") + ", ";
+						sqlValues += System.Convert.ToString(this.MSRP.ToString(System.Globalization.CultureInfo.InvariantCulture)).Replace("$","").Replace(",","") + ", ";
 						sqlFields += "AskingPrice, ";
-						sqlValues += System.Convert.ToString(this.AskingPrice.ToString()).Replace("$","").Replace(",","") + ", ";
+						sqlValues += System.Convert.ToString(this.AskingPrice.ToString(System.Globalization.CultureInfo.InvariantCulture)).Replace("$","").Replace(",","") + ", ";
 						sqlFields += "WebRetailPrice, ";
-						sqlValues += System.Convert.ToString(this.WebRetailPrice.ToString()).Replace("$","").Replace(",","") + ", ";
+						sqlValues += System.Convert.ToString(this.WebRetailPrice.ToString(System.Globalization.CultureInfo.InvariantCulture)).Replace("$","").Replace(",","") + ", ";
 						sqlFields += "WebWholesalePrice, ";
-						sqlValues += System.Convert.ToString(this.WebWholesalePrice.ToString()).Replace("$","").Replace(",","") + ", ";
+						sqlValues += System.Convert.ToString(this.WebWholesalePrice.ToString(System.Globalization.CultureInfo.InvariantCulture)).Replace("$","").Replace(",","") + ", ";
 						sqlFields += "VehicleSource, ";
 						sqlValues += SqlTextOrNull(this.VehicleSource) + ", ";
 						sqlFields += "PurchaseAmount, ";
-						sqlValues += System.Convert.ToString(this.PurchaseAmount.ToString()).Replace("$","").Replace(",","") + ", ";
+						sqlValues += System.Convert.ToString(this.PurchaseAmount.ToString(System.Globalization.CultureInfo.InvariantCulture)).Replace("$","").Replace(",","") + ", ";
 						sqlFields += "PurchaseDateDue, ";
-						sqlValues += "'" + this.PurchaseDateDue.ToString() + "', ";
+						sqlValues += "'" + this.PurchaseDateDue.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "', ";
 						sqlFields += "PurchaseDatePaid, ";
-						sqlValues += "'" + this.PurchaseDatePaid.ToString() + "', ";
+						sqlValues += "'" + this.PurchaseDatePaid.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "', ";
 						sqlFields += "VehicleCost, ";
-						sqlValues += System.Convert.ToString(this.VehicleCost.ToString()).Replace("$","").Replace(",","") + ", ";
+						sqlValues += System.Convert.ToString(this.VehicleCost.ToString(System.Globalization.CultureInfo.InvariantCulture)).Replace("$","").Replace(",","") + ", ";
 						sqlFields += "ROTotals, ";
-						sqlValues += System.Convert.ToString(this.ROTotals.ToString()).Replace("$","").Replace(",","") + ", ";
+						sqlValues += System.Convert.ToString(this.ROTotals.ToString(System.Globalization.CultureInfo.InvariantCulture)).Replace("$","").Replace(",","") + ", ";
 						sqlFields += "TotalCost, ";
-						sqlValues += System.Convert.ToString(this.TotalCost.ToString()).Replace("$","").Replace(",","") + ", ";
+						sqlValues += System.Convert.ToString(this.TotalCost.ToString(System.Globalization.CultureInfo.InvariantCulture)).Replace("$","").Replace(",","") + ", ";
 						sqlFields += "ROS, ";
 						sqlValues += "'" + this.ROS.ToString() + "', ";
 						sqlFields += "LicenseFee, ";
-						sqlValues += System.Convert.ToString(this.LicenseFee.ToString()).Replace("$","").Replace(",","") + ", ";
+						sqlValues += System.Convert.ToString(this.LicenseFee.ToString(System.Globalization.CultureInfo.InvariantCulture)).Replace("$","").Replace(",","") + ", ";
 						sqlFields += "WeightFee, ";
-						sqlValues += System.Convert.ToString(this.WeightFee.ToString()).Replace("$","").Replace(",","") + ", ";
+						sqlValues += System.Convert.ToString(this.WeightFee.ToString(System.Globalization.CultureInfo.InvariantCulture)).Replace("$","").Replace(",","") + ", ";
 						sqlFields += "TireWasteFee, ";
-						sqlValues += System.Convert.ToString(this.TireWasteFee.ToString()).Replace("$","").Replace(",","") + ", ";
+						sqlValues += System.Convert.ToString(this.TireWasteFee.ToString(System.Globalization.CultureInfo.InvariantCulture)).Replace("$","").Replace(",","") + ", ";
 						sqlFields += "LienHolder, ";
 						sqlValues += SqlTextOrNull(this.LienHolder) + ", ";
 						sqlFields += "ContactPhone, ";
@@ -1195,17 +1194,17 @@ namespace CalvaLia
 						sqlFields += "IgnitionKeyNumber, ";
 						sqlValues += SqlTextOrNull(this.IgnitionKeyNumber) + ", ";
 						sqlFields += "FloorAmount, ";
-						sqlValues += System.Convert.ToString(this.FloorAmount.ToString()).Replace("$","").Replace(",","") + ", ";
+						sqlValues += System.Convert.ToString(this.FloorAmount.ToString(System.Globalization.CultureInfo.InvariantCulture)).Replace("$","").Replace(",","") + ", ";
 						sqlFields += "FloorDate, ";
-						sqlValues += "'" + this.FloorDate.ToString() + "', ";
+						sqlValues += "'" + this.FloorDate.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "', ";
 						sqlFields += "FloorDateDue, ";
-						sqlValues += "'" + this.FloorDateDue.ToString() + "', ";
+						sqlValues += "'" + this.FloorDateDue.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "', ";
 						sqlFields += "FloorDatePaid, ";
-						sqlValues += "'" + this.FloorDatePaid.ToString() + "', ";
+						sqlValues += "'" + this.FloorDatePaid.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "', ";
 						sqlFields += "BuyHowPaid, ";
 						sqlValues += SqlTextOrNull(this.BuyHowPaid) + ", ";
 						sqlFields += "BuyDatePaid, ";
-						sqlValues += "'" + this.BuyDatePaid.ToString() + "', ";
+						sqlValues += "'" + this.BuyDatePaid.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "', ";
 						sqlFields += "NotActMiles, ";
 						// bool.ToString gives "True" or "False", and the Replace calls turn these
 						// into 1 or 0 unquoted.
@@ -1221,7 +1220,7 @@ namespace CalvaLia
 						sqlFields += "TitleIn, ";
 						sqlValues += System.Convert.ToString(this.TitleIn.ToString()).Replace("False","0").Replace("True","1") + ", ";
 						sqlFields += "TitleInDate, ";
-						sqlValues += "'" + this.TitleInDate.ToString() + "', ";
+						sqlValues += "'" + this.TitleInDate.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "', ";
 						sqlFields += "TitleNumber, ";
 						sqlValues += SqlTextOrNull(this.TitleNumber) + ", ";
 						// This is the last field, so it has no trailing comma. Each sqlFields
