@@ -167,8 +167,8 @@ namespace CalvaLia
             set { dtDataOut = value; }
         }
         /// <summary>
-        /// ErrorReturn starts as an empty string. The save, insert and delete methods set it when
-        /// the data layer reports an error, and nothing in this class clears it again.
+        /// ErrorReturn starts as an empty string. The select, save, insert and delete methods set
+        /// it when the data layer reports an error, and nothing in this class clears it again.
         /// </summary>
         public string ErrorReturn
         {
@@ -1547,7 +1547,7 @@ namespace CalvaLia
         /// through ToString, leaves its field unchanged. That field then keeps whatever it held
         /// before: the starting value, or a value from an earlier load or assignment. When no row
         /// comes back, or the read reports an error, every field stays as it was. On an error
-        /// dtDataOut also keeps its earlier table, and ErrorReturn is not set by this method.
+        /// dtDataOut also keeps its earlier table, and ErrorReturn gets the error.
         /// </summary>
         public void SelectDealMain()
         {
@@ -1852,6 +1852,10 @@ namespace CalvaLia
                     if (dr["TNetProfit"].ToString() != "")
                         { TNetProfit = Convert.ToDouble(dr["TNetProfit"].ToString()); }
                 }
+            }
+            else
+            {
+                ErrorReturn = oData.ErrorReturn;
             }
             // Releases the reference. The data object is created anew for each call, so nothing is
             // shared between calls.

@@ -2,7 +2,7 @@ namespace CalvaLia
 {
     using System.Data; 
     /// <summary>
-    /// Looks up account statuses by ID. This class only reads; errors leave ErrorReturn untouched.
+    /// Looks up account statuses by ID. This class only reads; errors are copied to ErrorReturn.
     /// </summary>
     public class csAcctStatus
     {
@@ -62,6 +62,10 @@ namespace CalvaLia
 				
 			  }
 			}
+			else
+			{
+			  ErrorReturn = dd.ErrorReturn;
+			}
 		}
 
         public void LoadStatusAll()
@@ -77,6 +81,10 @@ namespace CalvaLia
             if (dd.ErrorReturn == "")
             {
                 dtDataOut = dd.DataOut;
+            }
+            else
+            {
+                ErrorReturn = dd.ErrorReturn;
             }
         }
 

@@ -117,6 +117,10 @@ namespace CalvaLia
                         if (dr["AdjPurchFrom"].ToString() != "") { AdjPurchFrom = dr["AdjPurchFrom"].ToString(); }
                 }
             }
+            else
+            {
+                ErrorReturn = clsData.ErrorReturn;
+            }
             clsData = null;
         }
 
@@ -136,6 +140,10 @@ namespace CalvaLia
             if (clsData.ErrorReturn == "")
             {
                 dtDataOut = clsData.DataOut;
+            }
+            else
+            {
+                ErrorReturn = clsData.ErrorReturn;
             }
             clsData = null;
         }
@@ -324,13 +332,13 @@ namespace CalvaLia
                 clsData.SQL = sSQL;
                 clsData.FillDataTableVistaDB();
 
-                // An error or an empty result returns 0, so a failed query cannot be told apart
-                // from an account with no adjustments.
+                // An error or an empty result returns 0; an error also sets ErrorReturn.
                 if (clsData.ErrorReturn == "" && clsData.DataOut.Rows.Count != 0)
                 {
                     dr = clsData.DataOut.Rows[0];
                     if (dr[0].ToString() != "") { dReturn = Convert.ToDouble(dr[0].ToString()); }
                 }
+                if (clsData.ErrorReturn != "") { ErrorReturn = clsData.ErrorReturn; }
                 return dReturn;
             }
         }

@@ -26,7 +26,7 @@ namespace CalvaLia
 		private System.Data.DataTable dtDataOut;
 		/// <summary>
 		/// Stays empty on success. Update, insert and delete copy the data layer's error text here,
-		/// but most select methods leave it unchanged on failure.
+		/// and so do the select methods.
 		/// </summary>
 		private string sErrorReturn = ""; //captures the SQL string error from any returns
 		//Columns
@@ -208,6 +208,10 @@ namespace CalvaLia
 			{
 				this.dtDataOut = myData.DataOut;
 			}
+			else
+			{
+				this.ErrorReturn = myData.ErrorReturn;
+			}
 			
 			myData = null;
 		}
@@ -230,6 +234,10 @@ namespace CalvaLia
 			if (myData.ErrorReturn == "")
 			{
 				this.dtDataOut = myData.DataOut;
+			}
+			else
+			{
+				this.ErrorReturn = myData.ErrorReturn;
 			}
 			
 			myData = null;
@@ -254,6 +262,10 @@ namespace CalvaLia
 			{
 				this.dtDataOut = myData.DataOut;
 			}
+			else
+			{
+				this.ErrorReturn = myData.ErrorReturn;
+			}
 			
 			myData = null;
 		}
@@ -272,6 +284,10 @@ namespace CalvaLia
 			if (myData.ErrorReturn == "")
 			{
 				this.dtDataOut = myData.DataOut;
+			}
+			else
+			{
+				this.ErrorReturn = myData.ErrorReturn;
 			}
 			
 			myData = null;
@@ -339,6 +355,10 @@ namespace CalvaLia
 					}
 
 				}
+			}
+			else
+			{
+				this.ErrorReturn = myData.ErrorReturn;
 			}
 			
 			myData = null;

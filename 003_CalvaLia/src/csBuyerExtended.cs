@@ -20,7 +20,7 @@ namespace CalvaLia
 		#endregion
 		#region Properties
 		/// <summary>
-		/// Holds the last database error message. It is empty until a write fails, and it is never
+		/// Holds the last database error message. It is empty until a call fails, and it is never
 		/// reset by this class.
 		/// </summary>
 		private string sErrorReturn = "";
@@ -1001,7 +1001,7 @@ namespace CalvaLia
 		/// DataOut. Only the first row is read, even if more rows share the same CustomerID. When
 		/// the query returns no rows, every property keeps its current value, so an object reused
 		/// between customers still carries the previous customer's data. When the data layer
-		/// reports an error, DataOut is left unchanged and ErrorReturn is not set.
+		/// reports an error, DataOut is left unchanged and ErrorReturn gets the error.
 		/// </summary>
 		public void SelectCustomersExtended()
 		{
@@ -1118,6 +1118,10 @@ namespace CalvaLia
                         if (oRow["PFMonths1"].ToString() != "") PFMonths1 = oRow["PFMonths1"].ToString();
 				}
 			}
+			else
+			{
+				ErrorReturn = oDataClass.ErrorReturn;
+			}
 
 			// **Cleanup**
 			oDataClass = null;
@@ -1125,7 +1129,7 @@ namespace CalvaLia
 		/// <summary>
 		/// Fetches the raw row or rows for CustomerID into DataOut without copying them into the
 		/// properties. With SELECT *, the columns follow the table's own order. On error DataOut
-		/// stays as it was and ErrorReturn is not set.
+		/// stays as it was and ErrorReturn gets the error.
 		/// </summary>
 		public void FillCustomersExtendedTable()
 		{
@@ -1143,6 +1147,10 @@ namespace CalvaLia
 			if (oDataClass.ErrorReturn == "")
 			{
 				dtDataOut = oDataClass.DataOut;
+			}
+			else
+			{
+				ErrorReturn = oDataClass.ErrorReturn;
 			}
 		}
 		/// <summary>

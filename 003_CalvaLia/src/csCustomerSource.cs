@@ -154,8 +154,7 @@ namespace CalvaLia
             lcldata.ConnVistaDB = lclGlobal.Conn.ToString();
 			lcldata.SQL = sASQL;	
 			lcldata.FillDataTableVistaDB();
-			// A failure here leaves ErrorReturn unset, and the properties keep their earlier
-			// values.
+			// A failure here sets ErrorReturn, and the properties keep their earlier values.
 			if ( lcldata.ErrorReturn == "")
 			{
 				dtDataOut = lcldata.DataOut;
@@ -167,6 +166,10 @@ namespace CalvaLia
 					if ( drw["SourceOfCustomer"].ToString() != "") { SourceOfCustomer = drw["SourceOfCustomer"].ToString();}
 					if ( drw["UserID"].ToString() != "") { UserID = drw["UserID"].ToString();}
 				}
+			}
+			else
+			{
+				ErrorReturn = lcldata.ErrorReturn;
 			}
             lcldata = null;
         }
@@ -182,11 +185,15 @@ namespace CalvaLia
 			lcldata.ConnVistaDB = lclGlobal.Conn.ToString();
 			lcldata.SQL = sASQL;	
 			lcldata.FillDataTableVistaDB();
-			// The error text from csData is dropped, so on failure DataOut still holds the
+			// On failure the error text goes to ErrorReturn, and DataOut still holds the
 			// previous result or null.
 			if ( lcldata.ErrorReturn == "")
 			{
 				dtDataOut = lcldata.DataOut;
+			}
+			else
+			{
+				ErrorReturn = lcldata.ErrorReturn;
 			}
             lcldata = null;
         }

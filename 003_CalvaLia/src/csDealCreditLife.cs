@@ -151,8 +151,7 @@ namespace CalvaLia
         //  Main Table Select/Update/Insert/Delete Methods
         public void SelectDealCreditLife()
         {
-            // A failed fill leaves DataOut and all properties unchanged and does not set
-            // ErrorReturn.
+            // A failed fill leaves DataOut and all properties unchanged and sets ErrorReturn.
             string sSQL = ReturnSelectDealCreditLife;
             csGlobal clsGlobal = new csGlobal();
             PrilaNia.csData clsData = new PrilaNia.csData();
@@ -175,6 +174,10 @@ namespace CalvaLia
                     if (dr["DisAmt"].ToString() != "") { DisAmt = Convert.ToDouble(dr["DisAmt"].ToString()); }
                     if (dr["DisPremium"].ToString() != "") { DisPremium = Convert.ToDouble(dr["DisPremium"].ToString()); }
                 }
+            }
+            else
+            {
+                ErrorReturn = clsData.ErrorReturn;
             }
             clsData = null;
         }

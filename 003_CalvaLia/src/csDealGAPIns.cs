@@ -164,6 +164,10 @@ namespace CalvaLia
 				}
 
 			}
+			else
+			{
+				ErrorReturn = dd.ErrorReturn;
+			}
 			dd = null;
 		}
 		public void UpdateDealGAPIns()

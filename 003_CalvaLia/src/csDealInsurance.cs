@@ -534,6 +534,10 @@ namespace CalvaLia
                 }
 
             }
+            else
+            {
+                ErrorReturn = oData.ErrorReturn;
+            }
             oData = null;
         }
 

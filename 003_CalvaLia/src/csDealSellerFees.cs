@@ -182,7 +182,7 @@ namespace CalvaLia
             clsData.SQL = strSQL;
             clsData.FillDataTableVistaDB();
 
-            // As with makes, an error from the data layer is not copied into ErrorReturn here.
+            // As with makes, an error from the data layer is copied into ErrorReturn here.
             if (clsData.ErrorReturn == "")
             {
                 dtDataOut = clsData.DataOut;
@@ -205,6 +205,8 @@ namespace CalvaLia
                         this.SellerTotal = Convert.ToDouble(dr["SellerTotal"].ToString());
                 }
             }
+            else
+                this.ErrorReturn = clsData.ErrorReturn;
             clsData = null;
         }
         /// <summary>

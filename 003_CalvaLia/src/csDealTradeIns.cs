@@ -215,8 +215,8 @@ namespace CalvaLia
 			data.SQL = sSQL;
 			data.FillDataTableVistaDB();
 
-			// ErrorReturn from the data layer is not copied to this object on a failed read;
-			// callers see only that the properties did not change.
+			// ErrorReturn from the data layer is copied to this object on a failed read, and the
+			// properties do not change.
 			if (data.ErrorReturn == "")
 			{
 				dtDataOut = data.DataOut;
@@ -258,6 +258,8 @@ namespace CalvaLia
 						this.TrdACV2 = Convert.ToDouble(dataRow["TrdACV2"].ToString());
 				}
 			}
+			else
+				this.ErrorReturn = data.ErrorReturn;
 
 			data = null;
 		}

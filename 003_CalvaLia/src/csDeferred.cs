@@ -143,6 +143,10 @@ namespace CalvaLia
 
                 }
             }
+            else
+            {
+                ErrorReturn = objData.ErrorReturn;
+            }
 
             objData = null;
         }
@@ -166,6 +170,10 @@ namespace CalvaLia
             {
                 dtDataOut = objData.DataOut;
             }
+            else
+            {
+                ErrorReturn = objData.ErrorReturn;
+            }
 
             objData = null;
         }
@@ -187,6 +195,10 @@ namespace CalvaLia
             if (objData.ErrorReturn == "")
             {
                 dtDataOut = objData.DataOut;
+            }
+            else
+            {
+                ErrorReturn = objData.ErrorReturn;
             }
 
             objData = null;

@@ -126,7 +126,7 @@ namespace CalvaLia {
 
 		/// <summary>
 		/// Loads by AcctDefPayID; empty columns keep the current field values, and select errors
-		/// are not copied to ErrorReturn.
+		/// are copied to ErrorReturn.
 		/// </summary>
 		public void SelectDefPayment()
 		{
@@ -152,6 +152,10 @@ namespace CalvaLia {
 					if(objRow["DefRefNumber"].ToString() != "")sDefRefNumber = objRow["DefRefNumber"].ToString();
 				}
 			}
+			else
+			{
+				ErrorReturn = oData.ErrorReturn;
+			}
 			oData = null;
 		}
 		/// <summary>
@@ -169,6 +173,10 @@ namespace CalvaLia {
 			if(oData.ErrorReturn == "")
 			{
 				dtDataOut = oData.DataOut;
+			}
+			else
+			{
+				ErrorReturn = oData.ErrorReturn;
 			}
 			oData = null;
 		}
@@ -321,7 +329,7 @@ namespace CalvaLia {
 		}
 		/// <summary>
 		/// Runs a query on every read. Sum over no rows gives an empty value, which leaves the
-		/// total at 0; errors also return 0.
+		/// total at 0; errors also return 0 and set ErrorReturn.
 		/// </summary>
 		public double GetDefPayTotal
 		{
@@ -342,6 +350,10 @@ namespace CalvaLia {
 						objRow = oData.DataOut.Rows[0];
 						if(objRow[0].ToString() != "")dRetVal = System.Convert.ToDouble(objRow[0].ToString());
 					}
+				}
+				else
+				{
+					ErrorReturn = oData.ErrorReturn;
 				}
 				return dRetVal;
 			}

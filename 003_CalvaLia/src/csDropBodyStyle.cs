@@ -147,7 +147,7 @@ namespace CalvaLia {
 			oData.ConnVistaDB = oGlobal.Conn.ToString();
 			oData.SQL = sSQL;
 			oData.FillDataTableVistaDB();
-			// Errors from the select are not reported through ErrorReturn.
+			// Errors from the select are reported through ErrorReturn.
 			if(oData.ErrorReturn == "")
 			{
 				dtDataOut = oData.DataOut;
@@ -157,6 +157,10 @@ namespace CalvaLia {
 					if(objRow["BodyStyleID"].ToString() != "")lBodyStyleID = System.Convert.ToInt64(objRow["BodyStyleID"].ToString());
 					if(objRow["BodyStyleDesc"].ToString() != "")sBodyStyleDesc = objRow["BodyStyleDesc"].ToString();
 				}
+			}
+			else
+			{
+				ErrorReturn = oData.ErrorReturn;
 			}
 			oData = null;
 		}

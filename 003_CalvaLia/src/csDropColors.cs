@@ -143,7 +143,7 @@ namespace CalvaLia {
 			oData.ConnVistaDB = oGlobal.Conn.ToString();
 			oData.SQL = sSQL;
 			oData.FillDataTableVistaDB();
-			// A select failure is not passed on to ErrorReturn.
+			// A select failure is passed on to ErrorReturn.
 			if(oData.ErrorReturn == "")
 			{
 				dtDataOut = oData.DataOut;
@@ -153,6 +153,10 @@ namespace CalvaLia {
 					if(objRow["ColorID"].ToString() != "")lColorID = System.Convert.ToInt64(objRow["ColorID"].ToString());
 					if(objRow["ColorDesc"].ToString() != "")sColorDesc = objRow["ColorDesc"].ToString();
 				}
+			}
+			else
+			{
+				ErrorReturn = oData.ErrorReturn;
 			}
 			oData = null;
 		}

@@ -145,7 +145,7 @@ namespace CalvaLia {
 			oData.ConnVistaDB = oGlobal.Conn.ToString();
 			oData.SQL = sSQL;
 			oData.FillDataTableVistaDB();
-			// Select errors are not copied to ErrorReturn.
+			// Select errors are copied to ErrorReturn.
 			if(oData.ErrorReturn == "")
 			{
 				dtDataOut = oData.DataOut;
@@ -155,6 +155,10 @@ namespace CalvaLia {
 					if(objRow["FuelTypeID"].ToString() != "")lFuelTypeID = System.Convert.ToInt64(objRow["FuelTypeID"].ToString());
 					if(objRow["FuelTypeDesc"].ToString() != "")sFuelTypeDesc = objRow["FuelTypeDesc"].ToString();
 				}
+			}
+			else
+			{
+				ErrorReturn = oData.ErrorReturn;
 			}
 			oData = null;
 		}

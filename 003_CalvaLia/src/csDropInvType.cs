@@ -115,6 +115,10 @@ namespace CalvaLia
 					if(RowData["InvTypeDesc"].ToString() != ""){InvTypeDesc = RowData["InvTypeDesc"].ToString();}
 				}
 			}
+			else
+			{
+				ErrorReturn = objData.ErrorReturn;
+			}
 
 			objData = null;
 		}

@@ -138,6 +138,10 @@ namespace CalvaLia
 				}
 
 			}
+			else
+			{
+				ErrorReturn = dd.ErrorReturn;
+			}
 			dd = null;
 		}
 		/// <summary>

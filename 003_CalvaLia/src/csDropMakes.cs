@@ -146,8 +146,7 @@ namespace CalvaLia
 			clsData.SQL = strSQL;
 			clsData.FillDataTableVistaDB();
 
-			// When the data layer reports an error, this method does not copy it into ErrorReturn,
-			// so a failed select and a missing row look the same to the caller.
+			// When the data layer reports an error, this method copies it into ErrorReturn.
 			if (clsData.ErrorReturn == "")
 			{
 				dtDataOut = clsData.DataOut;
@@ -164,6 +163,8 @@ namespace CalvaLia
                         this.MakeAbv = dr["MakeAbv"].ToString();
 				}
 			}
+			else
+				this.ErrorReturn = clsData.ErrorReturn;
 			clsData = null;
 		}
 		/// <summary>

@@ -125,7 +125,7 @@ namespace CalvaLia
 
 		/// <summary>
 		/// Loads by ModelID. When no row matches, or the read fails, the properties stay as they
-		/// were and ErrorReturn is not set.
+		/// were; a failed read sets ErrorReturn.
 		/// </summary>
 		public void SelectDropModels()
 		{
@@ -158,6 +158,8 @@ namespace CalvaLia
 						this.Model = dataRow["Model"].ToString();
 				}
 			}
+			else
+				this.ErrorReturn = data.ErrorReturn;
 
 			data = null;
 		}

@@ -122,8 +122,7 @@ namespace CalvaLia
 			lcldata.ConnVistaDB = lclGlobal.Conn.ToString();
 			lcldata.SQL = sASQL;	
 			lcldata.FillDataTableVistaDB();
-			// On failure this method does not copy csData's error into ErrorReturn, so a failed
-			// read looks the same as one that found no row.
+			// On failure this method copies csData's error into ErrorReturn.
 			if ( lcldata.ErrorReturn == "")
 			{
 				dtDataOut = lcldata.DataOut;
@@ -135,6 +134,10 @@ namespace CalvaLia
                     if ( drw["TransmissionID"].ToString() != "")	{ TransmissionID = Convert.ToInt64(drw["TransmissionID"].ToString());}
 					if ( drw["TransmissionDesc"].ToString() != "") { TransmissionDesc = drw["TransmissionDesc"].ToString();}
 				}
+			}
+			else
+			{
+				ErrorReturn = lcldata.ErrorReturn;
 			}
             lcldata = null;
         }

@@ -112,8 +112,7 @@ namespace CalvaLia
         //------------------------------------------------------------------
         public void SelectDropTrimColors()
         {
-            // A failed select leaves the properties and DataOut unchanged without setting
-            // ErrorReturn.
+            // A failed select leaves the properties and DataOut unchanged and sets ErrorReturn.
             string sSQL = ReturnSelectDropTrimColorsSQL;
             csGlobal clsGlobal = new csGlobal();
             PrilaNia.csData clsData = new PrilaNia.csData();
@@ -131,6 +130,10 @@ namespace CalvaLia
                     if (dr["TrimColorID"].ToString() != "") { TrimColorID = Convert.ToInt64(dr["TrimColorID"].ToString()); }
                     if (dr["TrimColorDesc"].ToString() != "") { TrimColorDesc = dr["TrimColorDesc"].ToString(); }
                 }
+            }
+            else
+            {
+                ErrorReturn = clsData.ErrorReturn;
             }
             clsData = null;
         }

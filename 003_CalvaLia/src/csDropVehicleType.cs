@@ -142,6 +142,10 @@ namespace CalvaLia
 				}
 			  }
 			}
+			else
+			{
+			  ErrorReturn = dd.ErrorReturn;
+			}
 			dd = null;
 		}
 		public void UpdateDropVehicleType()

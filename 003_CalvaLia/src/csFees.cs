@@ -69,8 +69,7 @@ namespace CalvaLia
 			oueData.SQL = strSQL;
 			oueData.FillDataTableVistaDB();
 
-			// A failed read is not copied into ErrorReturn, so the caller only sees unchanged
-			// values.
+			// A failed read is copied into ErrorReturn, and the values stay unchanged.
 			if (oueData.ErrorReturn == "")
 			{
 				dtDataOut = oueData.DataOut;
@@ -86,13 +85,17 @@ namespace CalvaLia
 					{dFeeAmount = Convert.ToDouble(dr["FeeAmount"].ToString());}
 				}
 			}
+			else
+			{
+				ErrorReturn = oueData.ErrorReturn;
+			}
 
 			oueData = null;
 		}
 
 		/// <summary>
-		/// Returns display-ready columns for every fee on AcctId in DataOut. Errors are not
-		/// reported.
+		/// Returns display-ready columns for every fee on AcctId in DataOut. Errors are
+		/// reported in ErrorReturn.
 		/// </summary>
 		public void SelectAllFess()
 		{
@@ -109,6 +112,10 @@ namespace CalvaLia
 			if (oueData.ErrorReturn == "")
 			{
 				dtDataOut = oueData.DataOut;
+			}
+			else
+			{
+				ErrorReturn = oueData.ErrorReturn;
 			}
 			oueData = null;
 		}
@@ -291,7 +298,7 @@ namespace CalvaLia
 				oueData.SQL = strSQL;
 				oueData.FillDataTableVistaDB();
 
-				// Errors are not reported; a failed query also gives 0.
+				// A failed query gives 0 and sets ErrorReturn.
 				if (oueData.ErrorReturn == "")
 				{
 					if (oueData.DataOut.Rows.Count != 0)
@@ -301,6 +308,10 @@ namespace CalvaLia
 						if (dr[0].ToString() != "")
 						{dLateFeesTotal = Convert.ToDouble(dr[0].ToString());}
 					}
+				}
+				else
+				{
+					ErrorReturn = oueData.ErrorReturn;
 				}
 
 				return dLateFeesTotal;

@@ -59,8 +59,8 @@ namespace CalvaLia
         }
 
         /// <summary>
-        /// Update, insert and delete copy the data layer's message here only on failure and never
-        /// clear it, so a message from an earlier call stays until the caller resets it.
+        /// Select, update, insert and delete copy the data layer's message here only on failure and
+        /// never clear it, so a message from an earlier call stays until the caller resets it.
         /// </summary>
         public System.String ErrorReturn
         {
@@ -598,8 +598,8 @@ namespace CalvaLia
   
         /// <summary>
         /// Loads the row for AdvertiserID into the properties and also leaves the table in DataOut.
-        /// With no matching row the properties keep their values. On a select failure DataOut and
-        /// ErrorReturn are both left untouched.
+        /// With no matching row the properties keep their values. On a select failure DataOut is
+        /// left untouched and ErrorReturn gets the error.
         /// </summary>
         public void SelectListAdvertisers()
         {
@@ -724,6 +724,10 @@ namespace CalvaLia
           
                 }
             }
+            else
+            {
+                ErrorReturn = objData.ErrorReturn;
+            }
             
             objData = null;
         }
@@ -828,6 +832,10 @@ namespace CalvaLia
             if (objData.ErrorReturn == "") 
             {
                 dtDataOut = objData.DataOut;
+            }
+            else
+            {
+                ErrorReturn = objData.ErrorReturn;
             }
             
             objData = null;

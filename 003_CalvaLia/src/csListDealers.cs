@@ -12,8 +12,8 @@ namespace CalvaLia
     public class csListDealers
     {
         /// <summary>
-        /// Starts empty and is only ever set, never cleared, by Update, Insert and Delete. A
-        /// failure stays visible after later successful calls on the same instance, so clear it
+        /// Starts empty and is only ever set, never cleared, by Select, Update, Insert and Delete.
+        /// A failure stays visible after later successful calls on the same instance, so clear it
         /// before reusing the object.
         /// </summary>
         private string sErrorReturn = "";
@@ -560,7 +560,7 @@ namespace CalvaLia
             myData.ConnVistaDB = myGlobal.Conn.ToString();
             myData.SQL = sSql;
             myData.FillDataTableVistaDB();
-            // A failed fill is not copied to ErrorReturn here; on failure DataOut and the
+            // A failed fill is copied to ErrorReturn here; on failure DataOut and the
             // properties are simply left unchanged.
             if (myData.ErrorReturn == "")
             {
@@ -669,6 +669,10 @@ namespace CalvaLia
                     }
                 }
             }
+            else
+            {
+                ErrorReturn = myData.ErrorReturn;
+            }
             myData = null;
         }
         public void UpdateListDealers()
@@ -747,6 +751,10 @@ namespace CalvaLia
             if (myData.ErrorReturn == "")
             {
                 dtDataOut = myData.DataOut;
+            }
+            else
+            {
+                ErrorReturn = myData.ErrorReturn;
             }
             myData = null;
         }

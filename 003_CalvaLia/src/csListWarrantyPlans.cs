@@ -26,8 +26,7 @@ namespace CalvaLia
 		private System.Data.DataTable dtDataOut;
 
 		/// <summary>
-		/// Holds the data layer's error text from a failed call. The single-plan select does not
-		/// set it.
+		/// Holds the data layer's error text from a failed call.
 		/// </summary>
 		private string sErrorReturn = "";
 
@@ -298,11 +297,15 @@ namespace CalvaLia
 
 				}
 			}
+			else
+			{
+				this.ErrorReturn = myData.ErrorReturn;
+			}
 			
 			myData = null;
 		}
 		/// <summary>
-		/// Unlike the single select, this method copies the data layer's error into ErrorReturn
+		/// Like the single select, this method copies the data layer's error into ErrorReturn
 		/// when the fill fails.
 		/// </summary>
 		public void SelectALLListWarrantyPlans( ) 

@@ -855,7 +855,7 @@ namespace CalvaLia
             /// <summary>
             /// Fills dtDataOut with the contact columns of at most one row, with no WHERE and no
             /// ORDER BY. The class fields are not set. On an error dtDataOut keeps its old value,
-            /// and the error text is not copied into ErrorReturn.
+            /// and the error text is copied into ErrorReturn.
             /// </summary>
             public void FilleMCITable()
             {
@@ -888,6 +888,10 @@ namespace CalvaLia
 
                     dtDataOut = daData.DataOut;
                 }
+                else
+                {
+                    ErrorReturn = daData.ErrorReturn;
+                }
 
             }
 
@@ -895,8 +899,7 @@ namespace CalvaLia
 
             /// <summary>
             /// Loads the row for lSetupID into the properties. If the query fails or returns no
-            /// rows, every property keeps its current value, and a failure does not set
-            /// ErrorReturn.
+            /// rows, every property keeps its current value, and a failure sets ErrorReturn.
             /// </summary>
             public void SelectMCI()
             {
@@ -1187,6 +1190,10 @@ namespace CalvaLia
                             BHPHStartInvNum = Convert.ToInt64(dr["BHPHStartInvNum"].ToString());
                         }
                     }
+                }
+                else
+                {
+                    ErrorReturn = daData.ErrorReturn;
                 }
                 // Dropping the reference is all that happens here; csData is not closed or
                 // disposed in this class.

@@ -759,6 +759,10 @@ namespace CalvaLia
 					}
 				}
 			}
+			else
+			{
+				ErrorReturn = PrilaNia.ErrorReturn;
+			}
 		
 			PrilaNia = null;
 		}

@@ -176,6 +176,10 @@ namespace CalvaLia
 			
 				}	
 			}			
+			else
+			{
+				ErrorReturn = objData.ErrorReturn;
+			}
 			objData = null;
 		}
  

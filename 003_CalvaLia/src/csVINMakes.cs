@@ -147,8 +147,8 @@ public class csVINMakes
 			oData.DatabaseName = "DDVins.vdb3";
 			oData.SQL = sSQL;
 			oData.FillDataTableVistaDB();
-			// A failed select is not copied into ErrorReturn, so callers cannot tell a failure
-			// from an empty result here.
+			// A failed select is copied into ErrorReturn, so callers can tell a failure from an
+			// empty result here.
 			if(oData.ErrorReturn == "")
 			{
 				dtDataOut = oData.DataOut;
@@ -158,6 +158,10 @@ public class csVINMakes
 					if(objRow["MakeAbrev"].ToString() != "")sMakeAbrev = objRow["MakeAbrev"].ToString();
 					if(objRow["Make"].ToString() != "")sMake = objRow["Make"].ToString();
 				}
+			}
+			else
+			{
+				ErrorReturn = oData.ErrorReturn;
 			}
 			oData = null;
 		}

@@ -162,6 +162,8 @@ namespace CalvaLia
 						this.StyleName = dataRow["StyleName"].ToString();
 				}
 			}
+			else
+				this.ErrorReturn = data.ErrorReturn;
 
 			data = null;
 		}

@@ -351,8 +351,8 @@ namespace CalvaLia
 			oueData.SQL = strSQL;
 			oueData.FillDataTableVistaDB();
 
-			// A failed read is not copied into ErrorReturn here, unlike the other methods. The
-			// caller only sees that DataOut and the properties did not change.
+			// A failed read is copied into ErrorReturn here, like the other methods. DataOut and
+			// the properties do not change.
 			if (oueData.ErrorReturn == "")
 			{
 					dtDataOut = oueData.DataOut;
@@ -408,6 +408,10 @@ namespace CalvaLia
 						if (dr["DriveWheels"].ToString() != "")
 						{sDriveWheels = dr["DriveWheels"].ToString();}
 					}
+			}
+			else
+			{
+				ErrorReturn = oueData.ErrorReturn;
 			}
 			oueData = null;
 		}

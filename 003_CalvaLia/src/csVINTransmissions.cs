@@ -146,7 +146,7 @@ namespace CalvaLia
             cData.SQL = sSQL;
             cData.FillDataTableVistaDB();
 
-            // On a failed read DataOut is left as it was and ErrorReturn is not copied, unlike the
+            // On a failed read DataOut is left as it was and ErrorReturn is copied, like the
             // other data methods.
             if (cData.ErrorReturn == "")
             {
@@ -167,6 +167,8 @@ namespace CalvaLia
                         LWTrans = drHold["LWTrans"].ToString();
                 }
             }
+            else
+                ErrorReturn = cData.ErrorReturn;
 
             cData = null;
         }

@@ -253,9 +253,13 @@ namespace CalvaLia
                     if (dr["ReconPayCheck"].ToString() != "") { ReconPayCheck = dr["ReconPayCheck"].ToString(); }
                 }
             }
+            else
+            {
+                this.ErrorReturn = clsData.ErrorReturn;
+            }
 
-            // Unlike csDealAccessories, a select failure here is not copied into ErrorReturn.
-            // Callers see only an unchanged DataOut and unchanged fields.
+            // As in csDealAccessories, a select failure here is copied into ErrorReturn.
+            // DataOut and the fields stay unchanged.
             clsData = null;
         }
         public void SelectAllVehRecon()
@@ -272,6 +276,10 @@ namespace CalvaLia
             {
                 // On failure DataOut keeps whatever table the last successful call left in it.
                 dtDataOut = clsData.DataOut;
+            }
+            else
+            {
+                this.ErrorReturn = clsData.ErrorReturn;
             }
 
             clsData = null;
@@ -298,6 +306,10 @@ namespace CalvaLia
                     if (dr["ReconTotal"].ToString() != "") { ReconTotal = Convert.ToDouble(dr["ReconTotal"].ToString()); }
                     else { ReconTotal = 0; }
                 }
+            }
+            else
+            {
+                this.ErrorReturn = clsData.ErrorReturn;
             }
 
             clsData = null;
