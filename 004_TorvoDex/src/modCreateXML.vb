@@ -10,9 +10,9 @@ Module modCreateXML
 
         Dim dr1 As DataRow
         Dim dr2 As DataRow
-        Dim tm1 As New DataTable("MCI")
-        Dim tb1 As New DataTable("Buyer")
-        Dim tb2 As New DataTable("BuyerExt")
+        Dim dtMCI As New DataTable("MCI")
+        Dim dtBuyer As New DataTable("Buyer")
+        Dim dtBuyerExt As New DataTable("BuyerExt")
         Dim ds As New DataSet("Structure")
         Dim ds2 As New DataSet("CustomerInfo")
 
@@ -24,17 +24,17 @@ Module modCreateXML
         oCust.LoadCustomer()
         oCustExtended.SelectCustomersExtended()
 
-        tm1 = oMCI.DataOut
-        tb1 = oCust.DataOut
-        tb2 = oCustExtended.DataOut
+        dtMCI = oMCI.DataOut
+        dtBuyer = oCust.DataOut
+        dtBuyerExt = oCustExtended.DataOut
 
-        tm1.TableName = "MCI"
-        tb1.TableName = "Customer"
-        tb2.TableName = "CustomerExt"
+        dtMCI.TableName = "MCI"
+        dtBuyer.TableName = "Customer"
+        dtBuyerExt.TableName = "CustomerExt"
 
-        ds.Tables.Add(tb1)
-        ds.Tables.Add(tb2)
-        ds.Tables.Add(tm1)
+        ds.Tables.Add(dtBuyer)
+        ds.Tables.Add(dtBuyerExt)
+        ds.Tables.Add(dtMCI)
 
         Dim dt1 As New DataTable("Results")
         Dim col As Integer = 0
@@ -93,13 +93,13 @@ Module modCreateXML
         Dim dr2 As DataRow
         Dim dt1 As DataTable = Nothing
         Dim dt2 As DataTable = Nothing
-        Dim dt4 As DataTable = Nothing
+        Dim dtCompany As DataTable = Nothing
         Dim ds As New DataSet("Structure")
         Dim ds2 As New DataSet("Vehicle")
 
         oMCI.SetupID = 1
         oMCI.SelectMCI()
-        dt4 = oMCI.DataOut
+        dtCompany = oMCI.DataOut
 
         oVehicle.VehicleID = iVehID
         oVehicle.LoadVehicle()
@@ -110,13 +110,13 @@ Module modCreateXML
         dt2 = oAccd.DataOut
 
 
-        dt4.TableName = "CompanyInformation"
+        dtCompany.TableName = "CompanyInformation"
         dt1.TableName = "VehicleInfo"
         dt2.TableName = "VehicleAccessories"
 
         ds.Tables.Add(dt1)
         ds.Tables.Add(dt2)
-        ds.Tables.Add(dt4)
+        ds.Tables.Add(dtCompany)
 
         Dim dt5 As New DataTable("Results")
         Dim col As Integer = 0
@@ -284,25 +284,25 @@ Module modCreateXML
         End If
 
         If oDeal.ServiceCon1ID <> 0 Then
-            Dim oWara As New CalvaLia.csDealWarranties
-            Dim dtWara As DataTable = Nothing
-            oWara.WarrantyID = oDeal.ServiceCon1ID
-            oWara.SelectDealWarranty()
-            dtWara = oWara.DataOut
-            dtWara.TableName = "ServiceContract1"
-            ds1.Tables.Add(dtWara)
-            oWara = Nothing
+            Dim oWarranty As New CalvaLia.csDealWarranties
+            Dim dtWarranty As DataTable = Nothing
+            oWarranty.WarrantyID = oDeal.ServiceCon1ID
+            oWarranty.SelectDealWarranty()
+            dtWarranty = oWarranty.DataOut
+            dtWarranty.TableName = "ServiceContract1"
+            ds1.Tables.Add(dtWarranty)
+            oWarranty = Nothing
         End If
 
         If oDeal.ServiceCon2ID <> 0 Then
-            Dim oWara As New CalvaLia.csDealWarranties
-            Dim dtWara As DataTable = Nothing
-            oWara.WarrantyID = oDeal.ServiceCon2ID
-            oWara.SelectDealWarranty()
-            dtWara = oWara.DataOut
-            dtWara.TableName = "ServiceContract2"
-            ds1.Tables.Add(dtWara)
-            oWara = Nothing
+            Dim oWarranty As New CalvaLia.csDealWarranties
+            Dim dtWarranty As DataTable = Nothing
+            oWarranty.WarrantyID = oDeal.ServiceCon2ID
+            oWarranty.SelectDealWarranty()
+            dtWarranty = oWarranty.DataOut
+            dtWarranty.TableName = "ServiceContract2"
+            ds1.Tables.Add(dtWarranty)
+            oWarranty = Nothing
         End If
 
         If oDeal.SellerFeeID <> 0 Then
@@ -374,7 +374,7 @@ Module modCreateXML
         Dim col As Integer = 0
         Dim tbl As Integer = 0
         Dim tblcol As String
-        Dim idvar As String
+        Dim sDealID As String
         Dim Row As DataRow
 
         While tbl <> ds1.Tables.Count
@@ -390,8 +390,8 @@ Module modCreateXML
 
                     If tblcol = "DealDataDealID" Then
                         'assign primary key
-                        idvar = CStr(Row(ds1.Tables(tbl).Columns(col)))
-                        dt.Rows.Add(New Object() {idvar})
+                        sDealID = CStr(Row(ds1.Tables(tbl).Columns(col)))
+                        dt.Rows.Add(New Object() {sDealID})
 
                     Else
                         Dim dtRow As DataRow = dt.Rows(0)
@@ -435,40 +435,40 @@ Module modCreateXML
         dt.Columns.Add("TodaysDate")
 
         Dim dtrow2 As DataRow = dt.Rows(0)
-        Dim smile As String
+        Dim sPadded As String
         Dim iyear As Date
-        smile = dtrow2("VehicleInfoMileageOut").ToString
-        While Len(smile) < 6
-            smile = "0" & smile
+        sPadded = dtrow2("VehicleInfoMileageOut").ToString
+        While Len(sPadded) < 6
+            sPadded = "0" & sPadded
         End While
-        dtrow2("VehicleInfoMileage6") = smile.Substring(0, 1)
-        dtrow2("VehicleInfoMileage5") = smile.Substring(1, 1)
-        dtrow2("VehicleInfoMileage4") = smile.Substring(2, 1)
-        dtrow2("VehicleInfoMileage3") = smile.Substring(3, 1)
-        dtrow2("VehicleInfoMileage2") = smile.Substring(4, 1)
-        dtrow2("VehicleInfoMileage1") = smile.Substring(5, 1)
+        dtrow2("VehicleInfoMileage6") = sPadded.Substring(0, 1)
+        dtrow2("VehicleInfoMileage5") = sPadded.Substring(1, 1)
+        dtrow2("VehicleInfoMileage4") = sPadded.Substring(2, 1)
+        dtrow2("VehicleInfoMileage3") = sPadded.Substring(3, 1)
+        dtrow2("VehicleInfoMileage2") = sPadded.Substring(4, 1)
+        dtrow2("VehicleInfoMileage1") = sPadded.Substring(5, 1)
 
-        smile = dtrow2("VehicleInfoVinNumber").ToString
-        While Len(smile) < 17
-            smile = " " & smile
+        sPadded = dtrow2("VehicleInfoVinNumber").ToString
+        While Len(sPadded) < 17
+            sPadded = " " & sPadded
         End While
-        dtrow2("VehicleInfoVin17") = smile.Substring(0, 1)
-        dtrow2("VehicleInfoVin16") = smile.Substring(1, 1)
-        dtrow2("VehicleInfoVin15") = smile.Substring(2, 1)
-        dtrow2("VehicleInfoVin14") = smile.Substring(3, 1)
-        dtrow2("VehicleInfoVin13") = smile.Substring(4, 1)
-        dtrow2("VehicleInfoVin12") = smile.Substring(5, 1)
-        dtrow2("VehicleInfoVin11") = smile.Substring(6, 1)
-        dtrow2("VehicleInfoVin10") = smile.Substring(7, 1)
-        dtrow2("VehicleInfoVin9") = smile.Substring(8, 1)
-        dtrow2("VehicleInfoVin8") = smile.Substring(9, 1)
-        dtrow2("VehicleInfoVin7") = smile.Substring(10, 1)
-        dtrow2("VehicleInfoVin6") = smile.Substring(11, 1)
-        dtrow2("VehicleInfoVin5") = smile.Substring(12, 1)
-        dtrow2("VehicleInfoVin4") = smile.Substring(13, 1)
-        dtrow2("VehicleInfoVin3") = smile.Substring(14, 1)
-        dtrow2("VehicleInfoVin2") = smile.Substring(15, 1)
-        dtrow2("VehicleInfoVin1") = smile.Substring(16, 1)
+        dtrow2("VehicleInfoVin17") = sPadded.Substring(0, 1)
+        dtrow2("VehicleInfoVin16") = sPadded.Substring(1, 1)
+        dtrow2("VehicleInfoVin15") = sPadded.Substring(2, 1)
+        dtrow2("VehicleInfoVin14") = sPadded.Substring(3, 1)
+        dtrow2("VehicleInfoVin13") = sPadded.Substring(4, 1)
+        dtrow2("VehicleInfoVin12") = sPadded.Substring(5, 1)
+        dtrow2("VehicleInfoVin11") = sPadded.Substring(6, 1)
+        dtrow2("VehicleInfoVin10") = sPadded.Substring(7, 1)
+        dtrow2("VehicleInfoVin9") = sPadded.Substring(8, 1)
+        dtrow2("VehicleInfoVin8") = sPadded.Substring(9, 1)
+        dtrow2("VehicleInfoVin7") = sPadded.Substring(10, 1)
+        dtrow2("VehicleInfoVin6") = sPadded.Substring(11, 1)
+        dtrow2("VehicleInfoVin5") = sPadded.Substring(12, 1)
+        dtrow2("VehicleInfoVin4") = sPadded.Substring(13, 1)
+        dtrow2("VehicleInfoVin3") = sPadded.Substring(14, 1)
+        dtrow2("VehicleInfoVin2") = sPadded.Substring(15, 1)
+        dtrow2("VehicleInfoVin1") = sPadded.Substring(16, 1)
 
         iyear = CType(dtrow2("DealDataSalesDate").ToString, Date)
         dtrow2("DealSaleMonth") = iyear.Month.ToString
