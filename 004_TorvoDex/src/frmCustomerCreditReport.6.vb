@@ -317,41 +317,41 @@ Partial Public Class frmCustomerCreditReport
 	''' alimony "$500.00" and other left empty give a total of "$3,500.00".
 	''' </summary>
 	Private Sub CalcIncome()
-		Dim gi As Double
-		Dim oi As Double
-		Dim ai As Double
-		gi = 0
-		oi = 0
-		ai = 0
+		Dim dGrossIncome As Double
+		Dim dOtherIncome As Double
+		Dim dAlimonyIncome As Double
+		dGrossIncome = 0
+		dOtherIncome = 0
+		dAlimonyIncome = 0
 		If txtBuyMonthlyGrossIncome.Text <> "" Then
 			' CDbl parses the box text under the current culture, so a currency string such as
 			' "$1,200.50" becomes 1200.5.
-			gi = CDbl(String.Format(txtBuyMonthlyGrossIncome.Text, "C"))
+			dGrossIncome = CDbl(String.Format(txtBuyMonthlyGrossIncome.Text, "C"))
 		End If
 		If txtBuyMonthlyAlimonyIncome.Text <> "" Then
-			ai = CDbl(String.Format(txtBuyMonthlyAlimonyIncome.Text, "C"))
+			dAlimonyIncome = CDbl(String.Format(txtBuyMonthlyAlimonyIncome.Text, "C"))
         End If
 		If txtBuyMonthlyOtherIncome.Text <> "" Then
-			oi = CDbl(String.Format(txtBuyMonthlyOtherIncome.Text, "C"))
+			dOtherIncome = CDbl(String.Format(txtBuyMonthlyOtherIncome.Text, "C"))
 		End If
 		' The total is written back as currency text. MoveBuyertoObject later reads this box as
 		' the stored MonthlyTotalIncome, so this box has to be current before that copy runs.
-		txtBuyMonthlyTotalIncome.Text = Format(gi + ai + oi, "Currency")
+		txtBuyMonthlyTotalIncome.Text = Format(dGrossIncome + dAlimonyIncome + dOtherIncome, "Currency")
 		' The same locals are reused for the co-buyer, so they are reset here to keep the buyer's
 		' amounts out of the co-buyer total.
-		gi = 0
-		oi = 0
-		ai = 0
+		dGrossIncome = 0
+		dOtherIncome = 0
+		dAlimonyIncome = 0
 		If txtCoBuyMonthlyGrossIncome.Text <> "" Then
-			gi = CDbl(String.Format(txtCoBuyMonthlyGrossIncome.Text, "C"))
+			dGrossIncome = CDbl(String.Format(txtCoBuyMonthlyGrossIncome.Text, "C"))
 		End If
 		If txtCoBuyMonthlyAlimonyIncome.Text <> "" Then
-			ai = CDbl(String.Format(txtCoBuyMonthlyAlimonyIncome.Text, "C"))
+			dAlimonyIncome = CDbl(String.Format(txtCoBuyMonthlyAlimonyIncome.Text, "C"))
 		End If
 		If txtCoBuyMonthlyOtherIncome.Text <> "" Then
-			oi = CDbl(String.Format(txtCoBuyMonthlyOtherIncome.Text, "C"))
+			dOtherIncome = CDbl(String.Format(txtCoBuyMonthlyOtherIncome.Text, "C"))
 		End If
-		txtCoBuyMonthlyTotalIncome.Text = Format(gi + ai + oi, "Currency")
+		txtCoBuyMonthlyTotalIncome.Text = Format(dGrossIncome + dAlimonyIncome + dOtherIncome, "Currency")
 	End Sub
 	Private Sub txtBuyMonthlyGrossIncome_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtBuyMonthlyGrossIncome.LostFocus
 		' An emptied box becomes a zero amount so the box always shows an amount and the totals
