@@ -1,13 +1,13 @@
 Public Class frmCompanySetup
 
     Private Sub frmCompanySetup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        Dim xMCI As CalvaLia.csMCI = New CalvaLia.csMCI
-        With xMCI
+        Dim oMCI As CalvaLia.csMCI = New CalvaLia.csMCI
+        With oMCI
             ' Both load and save use record 1. Keep the two IDs the same, or the form will save to
             ' a different record than it shows.
             .SetupID = 1
             .SelectMCI()
-            With xMCI
+            With oMCI
                 txtCompanyName.Text = (.CompanyName.ToString)
                 txtCompanyAddr1.Text = (.Address.ToString)
                 txtCompanyCity.Text = (.City.ToString)
@@ -19,17 +19,17 @@ Public Class frmCompanySetup
                 txtCompanyWebSite.Text = (.Website.ToString)
             End With
         End With
-        xMCI = Nothing
+        oMCI = Nothing
     End Sub
 
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
-        Dim xMCI As CalvaLia.csMCI = New CalvaLia.csMCI
-        With xMCI
+        Dim oMCI As CalvaLia.csMCI = New CalvaLia.csMCI
+        With oMCI
             .SetupID = 1
             ' The record is selected first, so only the nine fields below change on the loaded
             ' object before UpdateMCI.
             .SelectMCI()
-            With xMCI
+            With oMCI
                 .CompanyName = txtCompanyName.Text
                 .Address = txtCompanyAddr1.Text
                 .City = txtCompanyCity.Text
@@ -44,7 +44,7 @@ Public Class frmCompanySetup
             End With
             .UpdateMCI()
         End With
-        xMCI = Nothing
+        oMCI = Nothing
         ' This shows as soon as UpdateMCI returns. Nothing here checks its result.
         MessageBox.Show("Update Complete")
     End Sub

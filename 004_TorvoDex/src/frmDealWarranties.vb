@@ -33,11 +33,11 @@ Public Class frmDealWarranties
     End Function
 
     Public Sub LoadDealWarranty()
-        Dim objDD As New CalvaLia.csListWarranty
+        Dim objWarranty As New CalvaLia.csListWarranty
         Try
             ' The providers set up under Warranty Providers fill the list.
-            objDD.SelectAllListWarranty()
-            ucProvider.DataSource = objDD.DataOut
+            objWarranty.SelectAllListWarranty()
+            ucProvider.DataSource = objWarranty.DataOut
             npDealWarranties.HeaderText = "Service Contract " & iWhichContract
             Me.Text = npDealWarranties.HeaderText
             With Contract()
@@ -53,7 +53,7 @@ Public Class frmDealWarranties
         Catch
             MessageBox.Show(Err.Number & " " & Err.Description)
         End Try
-        objDD = Nothing
+        objWarranty = Nothing
     End Sub
 
     Private Sub cmdOK_ClickEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click

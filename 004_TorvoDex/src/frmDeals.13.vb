@@ -36,12 +36,12 @@ Partial Public Class frmDeals
 
     Private Sub cmdDealRecap_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDealRecap.Click
         If lDealID <> 0 Then
-            Dim frmREcap As New frmDealRecap
+            Dim frmRecap As New frmDealRecap
             ' Both steps run on the current screen values before the recap opens.
             Call MoveDealToObject()
             Call DealDetails()
-            frmREcap.ShowDialog()
-            frmREcap = Nothing
+            frmRecap.ShowDialog()
+            frmRecap = Nothing
         Else
             MessageBox.Show("You must first save this deal before continuing.")
         End If

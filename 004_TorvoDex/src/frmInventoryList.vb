@@ -7,7 +7,7 @@ Public Class frmInventoryList
     End Sub
 
     Private Sub refreshdb(Optional ByVal sSort As String = "")
-        Dim vesSearch As New CalvaLia.csVehicleSearch
+        Dim vehSearch As New CalvaLia.csVehicleSearch
 
         ' Falls back to the first option (Stock Number) so that CheckedItem is not Nothing when
         ' read below.
@@ -15,17 +15,17 @@ Public Class frmInventoryList
             Me.uosSearchBy.CheckedIndex = 0
         End If
 
-        vesSearch.SearchLimitBy = Me.uosLimitTo.CheckedItem.DataValue.ToString
-        vesSearch.SearchBy = Me.uosSearchBy.CheckedItem.DataValue.ToString
-        vesSearch.SearchVehicles()
+        vehSearch.SearchLimitBy = Me.uosLimitTo.CheckedItem.DataValue.ToString
+        vehSearch.SearchBy = Me.uosSearchBy.CheckedItem.DataValue.ToString
+        vehSearch.SearchVehicles()
 
         ' An empty ErrorReturn means success. On error the grid keeps its previous DataSource.
-        If vesSearch.ErrorReturn = "" Then
-            Me.lvResults.DataSource = vesSearch.DataOut
+        If vehSearch.ErrorReturn = "" Then
+            Me.lvResults.DataSource = vehSearch.DataOut
         Else
-            MessageBox.Show(vesSearch.ErrorReturn)
+            MessageBox.Show(vehSearch.ErrorReturn)
         End If
-        vesSearch = Nothing
+        vehSearch = Nothing
 
         'Hide All sort indicators and set active one
         Try

@@ -105,61 +105,61 @@ Public Class frmPreviewReport
     End Sub
 
     Private Sub mnuPDFExport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuPDFExport.Click
-        Dim fclass As New System.Diagnostics.Process
+        Dim proc As New System.Diagnostics.Process
         ' Every PDF export writes to the same fixed path, so each export replaces the file from
         ' the previous one. The other formats follow the same pattern with their own extensions.
         PdfExport1.Export(_rpt.Document, "c:\preview.pdf")
         'Code to preview
-        fclass.EnableRaisingEvents = False
-        fclass.StartInfo.FileName = "c:\preview.pdf"
+        proc.EnableRaisingEvents = False
+        proc.StartInfo.FileName = "c:\preview.pdf"
         ' Starting a process with a document path opens the file in whatever program Windows
         ' associates with that extension.
-        fclass.Start()
+        proc.Start()
     End Sub
 
     Private Sub mnuHtmlExport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuHtmlExport.Click
-        Dim fclass As New System.Diagnostics.Process
+        Dim proc As New System.Diagnostics.Process
         HtmlExport1.Export(_rpt.Document, "c:\preview.html")
         'Code to preview
-        fclass.EnableRaisingEvents = False
-        fclass.StartInfo.FileName = "c:\preview.html"
-        fclass.Start()
+        proc.EnableRaisingEvents = False
+        proc.StartInfo.FileName = "c:\preview.html"
+        proc.Start()
     End Sub
 
     Private Sub mnuRTFExport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuRTFExport.Click
-        Dim fclass As New System.Diagnostics.Process
+        Dim proc As New System.Diagnostics.Process
         RtfExport1.Export(_rpt.Document, "c:\preview.rtf")
         'Code to preview
-        fclass.EnableRaisingEvents = False
-        fclass.StartInfo.FileName = "c:\preview.rtf"
-        fclass.Start()
+        proc.EnableRaisingEvents = False
+        proc.StartInfo.FileName = "c:\preview.rtf"
+        proc.Start()
     End Sub
 
     Private Sub mnuTextExport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuTextExport.Click
-        Dim fclass As New System.Diagnostics.Process
+        Dim proc As New System.Diagnostics.Process
         TextExport1.Export(_rpt.Document, "c:\preview.txt")
         'Code to preview
-        fclass.EnableRaisingEvents = False
-        fclass.StartInfo.FileName = "c:\preview.txt"
-        fclass.Start()
+        proc.EnableRaisingEvents = False
+        proc.StartInfo.FileName = "c:\preview.txt"
+        proc.Start()
     End Sub
 
     Private Sub mnuTiffExport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuTiffExport.Click
-        Dim fclass As New System.Diagnostics.Process
+        Dim proc As New System.Diagnostics.Process
         TiffExport1.Export(_rpt.Document, "c:\preview.tiff")
         'Code to preview
-        fclass.EnableRaisingEvents = False
-        fclass.StartInfo.FileName = "c:\preview.tiff"
-        fclass.Start()
+        proc.EnableRaisingEvents = False
+        proc.StartInfo.FileName = "c:\preview.tiff"
+        proc.Start()
     End Sub
 
     Private Sub mnuXLSExport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuXLSExport.Click
-        Dim fclass As New System.Diagnostics.Process
+        Dim proc As New System.Diagnostics.Process
         XlsExport1.Export(_rpt.Document, "c:\preview.xls")
         'Code to preview
-        fclass.EnableRaisingEvents = False
-        fclass.StartInfo.FileName = "c:\preview.xls"
-        fclass.Start()
+        proc.EnableRaisingEvents = False
+        proc.StartInfo.FileName = "c:\preview.xls"
+        proc.Start()
     End Sub
 
 

@@ -65,17 +65,17 @@ Public Class frmSDealTradeIns
     ''' "Trade1" instead.
     ''' </summary>
     Private Sub cmdTrade1_ClickEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTrade1.Click
-        Dim oSFrmNV As New frmVehDetails
+        Dim frmVeh As New frmVehDetails
 
         ' Load Vehicle If..
         If frmDeals.GlobalForm.cDealTrades.TrdStock1 <> 0 Then
-            oSFrmNV.VehID = frmDeals.GlobalForm.cDealTrades.TrdStock1
-            oSFrmNV.vdLoadVehicle()
+            frmVeh.VehID = frmDeals.GlobalForm.cDealTrades.TrdStock1
+            frmVeh.vdLoadVehicle()
         Else
-            oSFrmNV.SetTradeNumber("Trade1")
+            frmVeh.SetTradeNumber("Trade1")
         End If
-        oSFrmNV.ShowDialog()
-        oSFrmNV = Nothing
+        frmVeh.ShowDialog()
+        frmVeh = Nothing
     End Sub
 
     Private Sub cmdCancel_ClickEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
@@ -84,17 +84,17 @@ Public Class frmSDealTradeIns
     End Sub
 
     Private Sub cmdTrade2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTrade2.Click
-        Dim oSFrmNV As New frmVehDetails
+        Dim frmVeh As New frmVehDetails
 
         ' Load Vehicle If..
         If frmDeals.GlobalForm.cDealTrades.TrdStock2 <> 0 Then
-            oSFrmNV.VehID = frmDeals.GlobalForm.cDealTrades.TrdStock2
-            oSFrmNV.vdLoadVehicle()
+            frmVeh.VehID = frmDeals.GlobalForm.cDealTrades.TrdStock2
+            frmVeh.vdLoadVehicle()
         Else
-            oSFrmNV.SetTradeNumber("Trade2")
+            frmVeh.SetTradeNumber("Trade2")
         End If
-        oSFrmNV.ShowDialog()
-        oSFrmNV = Nothing
+        frmVeh.ShowDialog()
+        frmVeh = Nothing
     End Sub
 
 End Class

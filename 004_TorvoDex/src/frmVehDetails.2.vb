@@ -160,7 +160,7 @@ Partial Public Class frmVehDetails
     ''' it hands its ID to the deal.
     ''' </summary>
     Public Sub SetTradeNumber(ByVal sTrade As String)
-        sIncomming = sTrade
+        sIncoming = sTrade
         SetCombo(cbovdInventoryType, "Trade")
     End Sub
 
@@ -344,7 +344,7 @@ Partial Public Class frmVehDetails
                         cSys.StartingStockNumber += 1
                         cSys.UpdateSystemSettings()
                     End If
-                    Select Case sIncomming
+                    Select Case sIncoming
                         Case "Trade1"
                             frmDeals.GlobalForm.cDealTrades.TrdStock1 = lVehID
                         Case "Trade2"
@@ -374,7 +374,7 @@ Partial Public Class frmVehDetails
     End Sub
 
     Private Sub cmdNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNew.Click
-        sIncomming = ""
+        sIncoming = ""
         vdNewVehicle()
     End Sub
 

@@ -27,10 +27,9 @@ Partial Public Class frmVehDetails
     ''' </summary>
     Private lVehImgID As Long
     ''' <summary>
-    ''' The name sIncomming is used as spelled. Any other part of this class that refers to it must
-    ''' use the same spelling.
+    ''' Which trade-in ("Trade1" or "Trade2") the form was opened for, if any.
     ''' </summary>
-    Private sIncomming As String
+    Private sIncoming As String
     ''' <summary>
     ''' Friend WithEvents lets handlers bind through Handles clauses on these fields. Assigning a
     ''' new control to one of them moves those handlers to the new instance. Renaming one breaks
