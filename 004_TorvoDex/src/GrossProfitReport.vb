@@ -1,7 +1,7 @@
 Imports DataDynamics.ActiveReports
 Imports DataDynamics.ActiveReports.DataSources
 
-Public Class GrossPrifitReport
+Public Class GrossProfitReport
     Inherits DataDynamics.ActiveReports.ActiveReport
 
     ' Declare report controls
