@@ -4,7 +4,6 @@ Imports VB = Microsoft.VisualBasic
 Imports System
 Imports CalvaLia
 Imports System.Data
-Imports ActiveReports
 Imports Infragistics.Win.UltraWinGrid
 Partial Public Class frmCustomerCreditReport
 	Inherits System.Windows.Forms.Form

@@ -1,4 +1,3 @@
-Imports ActiveReports
 Partial Public Class frmDeals
     Inherits System.Windows.Forms.Form
 
