@@ -52,7 +52,7 @@ Public Class frmCustomerList
 				' Cell 0 is the column hidden at layout time and must hold the numeric customer
 				' ID. If its text does not convert to Integer, the Catch swallows the error and
 				' nothing opens.
-				lfrmCustomerList.LoadCustomer(CType(lvResults.Selected.Rows.Item(0).Cells.Item(0).Text.ToString, Integer))
+				lfrmCustomerList.LoadCustomer(CType(lvResults.Selected.Rows.Item(0).Cells.Item(0).Text, Integer))
 				lfrmCustomerList.ShowDialog()
 				lfrmCustomerList = Nothing
 			End If

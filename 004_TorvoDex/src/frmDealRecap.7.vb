@@ -138,35 +138,35 @@ Partial Public Class frmDealRecap
     ''' </summary>
     Private Sub cboSalesRep1_RowSelected(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinGrid.RowSelectedEventArgs) Handles cboSalesRep1.RowSelected
         Try
-            txtSalesMan1.Text = cboSalesRep1.SelectedRow.Cells(1).Text.ToString
+            txtSalesMan1.Text = cboSalesRep1.SelectedRow.Cells(1).Text
         Catch
             Err.Clear()
         End Try
     End Sub
     Private Sub cboSalesRep2_RowSelected(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinGrid.RowSelectedEventArgs) Handles cboSalesRep2.RowSelected
         Try
-            txtSalesMan2.Text = cboSalesRep2.SelectedRow.Cells(1).Text.ToString
+            txtSalesMan2.Text = cboSalesRep2.SelectedRow.Cells(1).Text
         Catch
             Err.Clear()
         End Try
     End Sub
     Private Sub cboCloser1_RowSelected(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinGrid.RowSelectedEventArgs) Handles cboCloser1.RowSelected
         Try
-            txtCloser1.Text = cboCloser1.SelectedRow.Cells(1).Text.ToString
+            txtCloser1.Text = cboCloser1.SelectedRow.Cells(1).Text
         Catch
             Err.Clear()
         End Try
     End Sub
     Private Sub cboCloser2_RowSelected(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinGrid.RowSelectedEventArgs) Handles cboCloser2.RowSelected
         Try
-            txtCloser2.Text = cboCloser2.SelectedRow.Cells(1).Text.ToString
+            txtCloser2.Text = cboCloser2.SelectedRow.Cells(1).Text
         Catch
             Err.Clear()
         End Try
     End Sub
     Private Sub cboFIManager_RowSelected(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinGrid.RowSelectedEventArgs) Handles cboFIManager.RowSelected
         Try
-            txtFIManager.Text = cboFIManager.SelectedRow.Cells(1).Text.ToString
+            txtFIManager.Text = cboFIManager.SelectedRow.Cells(1).Text
         Catch
             Err.Clear()
         End Try

@@ -51,16 +51,16 @@ Public Class frmDealRecon
             If lvRecon.Selected.Rows.Count <> 0 Then
                 ' The cell text is converted implicitly to Long; a value that cannot convert
                 ' throws and lands in the Catch below.
-                lReconID = lvRecon.Selected.Rows(0).Cells(0).Text.ToString
-                cbovdReconDesc.Text = lvRecon.Selected.Rows(0).Cells(1).Text.ToString
-                cbovdReconSupplier.Text = lvRecon.Selected.Rows(0).Cells(2).Text.ToString
+                lReconID = lvRecon.Selected.Rows(0).Cells(0).Text
+                cbovdReconDesc.Text = lvRecon.Selected.Rows(0).Cells(1).Text
+                cbovdReconSupplier.Text = lvRecon.Selected.Rows(0).Cells(2).Text
                 ' Cell Text carries the "$#,##0.00" display format set in InitializeLayout, so the
                 ' "$" is stripped before the value goes back into the currency editor.
-                txtvdReconCost.Value = Replace(lvRecon.Selected.Rows(0).Cells(3).Text.ToString, "$", "")
-                dtvdReconDatePaid.Value = lvRecon.Selected.Rows(0).Cells(4).Text.ToString
-                txtvdReconInvNumber.Text = lvRecon.Selected.Rows(0).Cells(5).Text.ToString
-                cbovdReconPayMethod.Text = lvRecon.Selected.Rows(0).Cells(6).Text.ToString
-                txtvdReconCheckNumber.Text = lvRecon.Selected.Rows(0).Cells(7).Text.ToString
+                txtvdReconCost.Value = Replace(lvRecon.Selected.Rows(0).Cells(3).Text, "$", "")
+                dtvdReconDatePaid.Value = lvRecon.Selected.Rows(0).Cells(4).Text
+                txtvdReconInvNumber.Text = lvRecon.Selected.Rows(0).Cells(5).Text
+                cbovdReconPayMethod.Text = lvRecon.Selected.Rows(0).Cells(6).Text
+                txtvdReconCheckNumber.Text = lvRecon.Selected.Rows(0).Cells(7).Text
             End If
         Catch
             MessageBox.Show("You must first select a Recon item in the list before editing it.")
@@ -73,14 +73,14 @@ Public Class frmDealRecon
     Private Sub cmdReconEdit_ClickEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdReconEdit.Click
         Try
             If lvRecon.Selected.Rows.Count <> 0 Then
-                lReconID = lvRecon.Selected.Rows(0).Cells(0).Text.ToString
-                cbovdReconDesc.Text = lvRecon.Selected.Rows(0).Cells(1).Text.ToString
-                cbovdReconSupplier.Text = lvRecon.Selected.Rows(0).Cells(2).Text.ToString
-                txtvdReconCost.Value = Replace(lvRecon.Selected.Rows(0).Cells(3).Text.ToString, "$", "")
-                dtvdReconDatePaid.Value = lvRecon.Selected.Rows(0).Cells(4).Text.ToString
-                txtvdReconInvNumber.Text = lvRecon.Selected.Rows(0).Cells(5).Text.ToString
-                cbovdReconPayMethod.Text = lvRecon.Selected.Rows(0).Cells(6).Text.ToString
-                txtvdReconCheckNumber.Text = lvRecon.Selected.Rows(0).Cells(7).Text.ToString
+                lReconID = lvRecon.Selected.Rows(0).Cells(0).Text
+                cbovdReconDesc.Text = lvRecon.Selected.Rows(0).Cells(1).Text
+                cbovdReconSupplier.Text = lvRecon.Selected.Rows(0).Cells(2).Text
+                txtvdReconCost.Value = Replace(lvRecon.Selected.Rows(0).Cells(3).Text, "$", "")
+                dtvdReconDatePaid.Value = lvRecon.Selected.Rows(0).Cells(4).Text
+                txtvdReconInvNumber.Text = lvRecon.Selected.Rows(0).Cells(5).Text
+                cbovdReconPayMethod.Text = lvRecon.Selected.Rows(0).Cells(6).Text
+                txtvdReconCheckNumber.Text = lvRecon.Selected.Rows(0).Cells(7).Text
             End If
         Catch
             MessageBox.Show("You must first select a Recon item in the list before editing it.")
@@ -94,7 +94,7 @@ Public Class frmDealRecon
     Private Sub cmdReconDelete_ClickEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdReconDelete.Click
         Dim cData As New csVehRecon
         Try
-            cData.ReconID = lvRecon.Selected.Rows(0).Cells(0).Text.ToString
+            cData.ReconID = lvRecon.Selected.Rows(0).Cells(0).Text
             cData.DeleteVehRecon()
             If cData.ErrorReturn <> "" Then
                 MessageBox.Show(cData.ErrorReturn)

@@ -60,8 +60,8 @@ Public Class frmDealSearch
         If lvResults.Selected.Rows.Count <> 0 Then
             ' Cell 0 is the deal ID column hidden in InitializeLayout, so it must stay the first
             ' column of DataOut.
-            frmDeals.GlobalForm.DealID = Convert.ToInt64(lvResults.Selected.Rows(0).Cells(0).Text.ToString)
-            frmDeals.GlobalForm.LoadDeal(CInt(lvResults.Selected.Rows(0).Cells(0).Text.ToString))
+            frmDeals.GlobalForm.DealID = Convert.ToInt64(lvResults.Selected.Rows(0).Cells(0).Text)
+            frmDeals.GlobalForm.LoadDeal(CInt(lvResults.Selected.Rows(0).Cells(0).Text))
             frmDeals.GlobalForm.DealDetails()
             GlobalForm = Nothing
             Me.Close()

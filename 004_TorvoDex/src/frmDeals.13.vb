@@ -262,7 +262,7 @@ Partial Public Class frmDeals
         Try
             ' If no row is selected or the hidden cell is not a whole number, the exception is
             ' swallowed and lLenderID keeps its previous value.
-            lLenderID = Convert.ToInt64(cboLender.SelectedRow.Cells(1).Text.ToString)
+            lLenderID = Convert.ToInt64(cboLender.SelectedRow.Cells(1).Text)
         Catch
             Err.Clear()
         End Try
@@ -272,7 +272,7 @@ Partial Public Class frmDeals
         Try
             ' If no row is selected or the hidden cell is not a whole number, the exception is
             ' swallowed and lSourceID keeps its previous value.
-            lSourceID = Convert.ToInt64(cboCustomerSource.SelectedRow.Cells(1).Text.ToString)
+            lSourceID = Convert.ToInt64(cboCustomerSource.SelectedRow.Cells(1).Text)
         Catch
             Err.Clear()
         End Try

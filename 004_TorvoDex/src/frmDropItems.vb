@@ -265,8 +265,8 @@ Public Class frmDropItems
         If ugEditDrops.Selected.Rows.Count <> 0 Then
             ' Text is the displayed value of the hidden ID cell. It is kept as a string and given
             ' back as text to the ID properties on Save and Delete.
-            txtCurrentID.Text = ugEditDrops.Selected.Rows(0).Cells(1).Text.ToString
-            txtDescription.Text = ugEditDrops.Selected.Rows(0).Cells(0).Text.ToString
+            txtCurrentID.Text = ugEditDrops.Selected.Rows(0).Cells(1).Text
+            txtDescription.Text = ugEditDrops.Selected.Rows(0).Cells(0).Text
         End If
     End Sub
 

@@ -218,7 +218,7 @@ Public Class frmEditContacts
     Private Sub GetContact(ByVal sWhat As String)
         If ugEditContacts.Selected.Rows.Count = 0 Then Exit Sub
         ' The ID is kept in txtCurrentID because Save and Delete read it from there later.
-        txtCurrentID.Text = ugEditContacts.Selected.Rows(0).Cells(0).Text.ToString
+        txtCurrentID.Text = ugEditContacts.Selected.Rows(0).Cells(0).Text
 
         Try
             Select Case sWhat
@@ -279,7 +279,7 @@ Public Class frmEditContacts
     Private Sub SaveContact(ByVal sWhat As String)
         If ugEditContacts.Selected.Rows.Count = 0 Then
         Else
-            txtCurrentID.Text = ugEditContacts.Selected.Rows(0).Cells(0).Text.ToString
+            txtCurrentID.Text = ugEditContacts.Selected.Rows(0).Cells(0).Text
         End If
         Try
             Select Case sWhat

@@ -44,7 +44,7 @@ Public Class frmEmployees
 
             ' Cells(0) is the ID column hidden in InitializeLayout, so the hidden first column
             ' must stay the employee ID or the wrong record loads.
-            Me.txtEmployeeID.Text = Me.ugEditEmployees.Selected.Rows(0).Cells(0).Text.ToString
+            Me.txtEmployeeID.Text = Me.ugEditEmployees.Selected.Rows(0).Cells(0).Text
             cEmp.EmployeeId = Me.txtEmployeeID.Text
             cEmp.SelectEmployees()
 

@@ -81,7 +81,7 @@ Public Class frmInventoryList
                 Dim frmVehDet As New frmVehDetails
                 ' Column 0 holds the vehicle ID and is hidden in InitializeLayout. CLng throws on
                 ' non-numeric text; the Catch only writes to the console, so no detail form opens.
-                frmVehDet.VehID = CLng(Me.lvResults.Selected.Rows(0).Cells(0).Text.ToString)
+                frmVehDet.VehID = CLng(Me.lvResults.Selected.Rows(0).Cells(0).Text)
                 frmVehDet.vdLoadVehicle()
                 ' The list stays open but blocked until the detail form closes.
                 frmVehDet.ShowDialog()

@@ -58,9 +58,9 @@ Public Class frmListCounties
 
             ' Assumes the columns run ID, name, rate. The ID column is hidden in InitializeLayout
             ' but can still be read here.
-            txtCountiesID.Text = lvCounties.Selected.Rows(0).Cells(0).Text.ToString
-            txtCounty.Text = lvCounties.Selected.Rows(0).Cells(1).Text.ToString
-            txtTaxRate.Text = lvCounties.Selected.Rows(0).Cells(2).Text.ToString
+            txtCountiesID.Text = lvCounties.Selected.Rows(0).Cells(0).Text
+            txtCounty.Text = lvCounties.Selected.Rows(0).Cells(1).Text
+            txtTaxRate.Text = lvCounties.Selected.Rows(0).Cells(2).Text
 
         End If
 

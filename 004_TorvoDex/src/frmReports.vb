@@ -72,30 +72,30 @@ Public Class frmReports
             ' Cells(4) names the XML builder to run, and only the names listed below do anything.
             ' Cells(0), (3) and (5) are read by position, so the report list's column order must
             ' not change.
-            Select Case lvResults.Selected.Rows(0).Cells(4).Text.ToString
+            Select Case lvResults.Selected.Rows(0).Cells(4).Text
                 Case "CreateVehReportXML"
                     ' Dates pass through DateTime.ToString, so they follow the current culture and
                     ' include the time. SelectedRow must be set, or reading the sort value throws.
-                    modReportXML.CreateVehReportXML(dtFrom.Value.ToString, dtTo.Value.ToString, Me.ucSortOrder.SelectedRow.GetCellValue(Me.ucSortOrder.Rows.Band.Columns(1)).ToString, lvResults.Selected.Rows(0).Cells(0).Text.ToString, lvResults.Selected.Rows(0).Cells(5).Text.ToString)
-                    rpt.LoadLayout(modTools.AppPath() & "\DDReports\" & lvResults.Selected.Rows(0).Cells(3).Text.ToString)
+                    modReportXML.CreateVehReportXML(dtFrom.Value.ToString, dtTo.Value.ToString, Me.ucSortOrder.SelectedRow.GetCellValue(Me.ucSortOrder.Rows.Band.Columns(1)).ToString, lvResults.Selected.Rows(0).Cells(0).Text, lvResults.Selected.Rows(0).Cells(5).Text)
+                    rpt.LoadLayout(modTools.AppPath() & "\DDReports\" & lvResults.Selected.Rows(0).Cells(3).Text)
                     ' LoadLayout has to come first because it supplies the DataSource. That source
                     ' must be an XMLDataSource, or the CType throws. The file name must match what
                     ' the builder writes.
                     CType(rpt.DataSource, DataDynamics.ActiveReports.DataSources.XMLDataSource).FileURL = modTools.AppPath() & "\DDReports\" & "vehReport.xml"
                     ' RecordsetPattern selects which XML nodes become report rows.
                     CType(rpt.DataSource, DataDynamics.ActiveReports.DataSources.XMLDataSource).RecordsetPattern = "//Vehicles"
-                    frmPreviewReport.txtFileLocation.Text = modTools.AppPath() & "\DDReports\" & lvResults.Selected.Rows(0).Cells(3).Text.ToString
+                    frmPreviewReport.txtFileLocation.Text = modTools.AppPath() & "\DDReports\" & lvResults.Selected.Rows(0).Cells(3).Text
                     frmPreviewReport.Report = rpt
                     ' ShowDialog blocks until the preview is closed.
                     frmPreviewReport.ShowDialog()
                 Case "CreateCustomerReportXML"
                     modReportXML.CreateCustomerReportXML(dtFrom.Value.ToString, dtTo.Value.ToString, Me.ucSortOrder.SelectedRow.GetCellValue(Me.ucSortOrder.Rows.Band.Columns(1)).ToString, 0)
                 Case "CreateFinDealXML"
-                    modReportXML.CreateFinDealXML(dtFrom.Value.ToString, dtTo.Value.ToString, Me.ucSortOrder.SelectedRow.GetCellValue(Me.ucSortOrder.Rows.Band.Columns(1)).ToString, lvResults.Selected.Rows(0).Cells(0).Text.ToString)
-                    rpt.LoadLayout(modTools.AppPath() & "\DDReports\" & lvResults.Selected.Rows(0).Cells(3).Text.ToString)
+                    modReportXML.CreateFinDealXML(dtFrom.Value.ToString, dtTo.Value.ToString, Me.ucSortOrder.SelectedRow.GetCellValue(Me.ucSortOrder.Rows.Band.Columns(1)).ToString, lvResults.Selected.Rows(0).Cells(0).Text)
+                    rpt.LoadLayout(modTools.AppPath() & "\DDReports\" & lvResults.Selected.Rows(0).Cells(3).Text)
                     CType(rpt.DataSource, DataDynamics.ActiveReports.DataSources.XMLDataSource).FileURL = modTools.AppPath() & "\DDReports\" & "DealFinReport.xml"
                     CType(rpt.DataSource, DataDynamics.ActiveReports.DataSources.XMLDataSource).RecordsetPattern = "//DealFin"
-                    frmPreviewReport.txtFileLocation.Text = modTools.AppPath() & "\DDReports\" & lvResults.Selected.Rows(0).Cells(3).Text.ToString
+                    frmPreviewReport.txtFileLocation.Text = modTools.AppPath() & "\DDReports\" & lvResults.Selected.Rows(0).Cells(3).Text
                     frmPreviewReport.Report = rpt
                     frmPreviewReport.ShowDialog()
             End Select

@@ -73,7 +73,7 @@ Public Class frmSDealAccessories
 
             ' Cells(3) must stay the retail column, the same one InitializeLayout formats as
             ' currency.
-            Dim lvValue As String = lvAccessories.Rows(x).Cells(3).Text.ToString
+            Dim lvValue As String = lvAccessories.Rows(x).Cells(3).Text
             nValue = CDbl(String.Format(lvValue, "C"))
             ' For example, rows with retail values of 100.00 and 250.50 give a total of 350.50.
             nTotal = nTotal + nValue
@@ -183,11 +183,11 @@ Public Class frmSDealAccessories
     Private Sub cmdEdit_ClickEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEdit.Click
         If Not lvAccessories.Selected.Rows.Count = 0 Then
             ' The cell text is converted to the Long field implicitly.
-            lAccId = lvAccessories.Selected.Rows(0).Cells(0).Text.ToString
-            cboDescription.Text = lvAccessories.Selected.Rows(0).Cells(1).Text.ToString
-            txtItemCost.Value = CDec(Replace(lvAccessories.Selected.Rows(0).Cells(2).Text.ToString, "$", ""))
-            txtItemRetail.Value = CDec(Replace(lvAccessories.Selected.Rows(0).Cells(3).Text.ToString, "$", ""))
-            cboItemTaxable.Text = lvAccessories.Selected.Rows(0).Cells(4).Text.ToString
+            lAccId = lvAccessories.Selected.Rows(0).Cells(0).Text
+            cboDescription.Text = lvAccessories.Selected.Rows(0).Cells(1).Text
+            txtItemCost.Value = CDec(Replace(lvAccessories.Selected.Rows(0).Cells(2).Text, "$", ""))
+            txtItemRetail.Value = CDec(Replace(lvAccessories.Selected.Rows(0).Cells(3).Text, "$", ""))
+            cboItemTaxable.Text = lvAccessories.Selected.Rows(0).Cells(4).Text
         End If
 
     End Sub
@@ -235,11 +235,11 @@ Public Class frmSDealAccessories
 
         ' This is the same load as cmdEdit, and the two must read the same cell order.
         If Not lvAccessories.Selected.Rows.Count = 0 Then
-            lAccId = lvAccessories.Selected.Rows(0).Cells(0).Text.ToString
-            cboDescription.Text = lvAccessories.Selected.Rows(0).Cells(1).Text.ToString
-            txtItemCost.Value = CDec(Replace(lvAccessories.Selected.Rows(0).Cells(2).Text.ToString, "$", ""))
-            txtItemRetail.Value = CDec(Replace(lvAccessories.Selected.Rows(0).Cells(3).Text.ToString, "$", ""))
-            cboItemTaxable.Text = lvAccessories.Selected.Rows(0).Cells(4).Text.ToString
+            lAccId = lvAccessories.Selected.Rows(0).Cells(0).Text
+            cboDescription.Text = lvAccessories.Selected.Rows(0).Cells(1).Text
+            txtItemCost.Value = CDec(Replace(lvAccessories.Selected.Rows(0).Cells(2).Text, "$", ""))
+            txtItemRetail.Value = CDec(Replace(lvAccessories.Selected.Rows(0).Cells(3).Text, "$", ""))
+            cboItemTaxable.Text = lvAccessories.Selected.Rows(0).Cells(4).Text
         End If
 
     End Sub

@@ -87,7 +87,7 @@ Public Class frmSDealBuyer
                             ' Column 0 must hold the customer ID. It is hidden from view but still
                             ' read here.
                             frmDeals.GlobalForm.CustomerID = Convert.ToInt64 _
-                                (lvResults.Selected.Rows(0).Cells(0).Text.ToString)
+                                (lvResults.Selected.Rows(0).Cells(0).Text)
 
                             frmDeals.GlobalForm.LoadCustomer()
 
@@ -96,7 +96,7 @@ Public Class frmSDealBuyer
                         Case "Search Co-Buyer Database"
 
                             frmDeals.GlobalForm.CoCustomerID = Convert.ToInt64 _
-                                (lvResults.Selected.Rows(0).Cells(0).Text.ToString)
+                                (lvResults.Selected.Rows(0).Cells(0).Text)
 
                             frmDeals.GlobalForm.LoadCoCustomer()
 
@@ -111,7 +111,7 @@ Public Class frmSDealBuyer
                     Dim MyForm As New frmCustomerInfo
 
                     MyForm.LoadCustomer _
-                        (CInt(lvResults.Selected.Rows(0).Cells(0).Text.ToString))
+                        (CInt(lvResults.Selected.Rows(0).Cells(0).Text))
 
                     MyForm.ShowDialog()
                     MyForm = Nothing
@@ -121,7 +121,7 @@ Public Class frmSDealBuyer
                     Dim MyForm As New frmCustomerInfo
 
                     MyForm.LoadCustomer _
-                        (CInt(lvResults.Selected.Rows(0).Cells(0).Text.ToString))
+                        (CInt(lvResults.Selected.Rows(0).Cells(0).Text))
 
                     MyForm.ShowDialog()
 

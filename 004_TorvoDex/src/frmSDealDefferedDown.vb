@@ -91,10 +91,10 @@ Public Class frmSDealDefferedDown
     Private Sub lvDeffered_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvDeffered.DoubleClick
         If lvDeffered.Selected.Rows.Count <> 0 Then
 
-            lDefID = lvDeffered.Selected.Rows(0).Cells(0).Text.ToString
-            txtInDays.Value = lvDeffered.Selected.Rows(0).Cells(1).Text.ToString
-            txtDateDue.Value = CDate(lvDeffered.Selected.Rows(0).Cells(2).Text.ToString)
-            txtDefAmt.Value = lvDeffered.Selected.Rows(0).Cells(3).Text.ToString
+            lDefID = lvDeffered.Selected.Rows(0).Cells(0).Text
+            txtInDays.Value = lvDeffered.Selected.Rows(0).Cells(1).Text
+            txtDateDue.Value = CDate(lvDeffered.Selected.Rows(0).Cells(2).Text)
+            txtDefAmt.Value = lvDeffered.Selected.Rows(0).Cells(3).Text
         End If
     End Sub
 
@@ -119,10 +119,10 @@ Public Class frmSDealDefferedDown
     Private Sub cmdEdit_ClickEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEdit.Click
         If lvDeffered.Selected.Rows.Count <> 0 Then
 
-            lDefID = lvDeffered.Selected.Rows(0).Cells(0).Text.ToString
-            txtInDays.Value = lvDeffered.Selected.Rows(0).Cells(1).Text.ToString
-            txtDateDue.Value = CDate(lvDeffered.Selected.Rows(0).Cells(2).Text.ToString)
-            txtDefAmt.Value = lvDeffered.Selected.Rows(0).Cells(3).Text.ToString
+            lDefID = lvDeffered.Selected.Rows(0).Cells(0).Text
+            txtInDays.Value = lvDeffered.Selected.Rows(0).Cells(1).Text
+            txtDateDue.Value = CDate(lvDeffered.Selected.Rows(0).Cells(2).Text)
+            txtDefAmt.Value = lvDeffered.Selected.Rows(0).Cells(3).Text
         End If
     End Sub
 

@@ -30,8 +30,8 @@ Public Class frmSDealTax
         frmDeals.GlobalForm.txtTaxPercent.Text = Replace(frmDeals.GlobalForm.txtTaxPercent.Text, "%", "")
         ' Any "%" in the grid text is dropped before one is appended, so "6.5" and "6.5%" both
         ' become "6.5%".
-        frmDeals.GlobalForm.txtTaxPercent.Text = Replace(Me.lvResults.Selected.Rows(0).Cells(2).Text.ToString, "%", "") & "%"
-        frmDeals.GlobalForm.txtTaxCounty.Text = Me.lvResults.Selected.Rows(0).Cells(1).Text.ToString
+        frmDeals.GlobalForm.txtTaxPercent.Text = Replace(Me.lvResults.Selected.Rows(0).Cells(2).Text, "%", "") & "%"
+        frmDeals.GlobalForm.txtTaxCounty.Text = Me.lvResults.Selected.Rows(0).Cells(1).Text
         frmDeals.GlobalForm.txtSalesTaxAmt.Text = frmDeals.GlobalForm.CalcTax
         frmDeals.GlobalForm.DealDetails()
         Me.Close()

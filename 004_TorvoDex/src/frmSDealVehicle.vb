@@ -71,24 +71,24 @@ Public Class frmSDealVehicle
             Select Case sOwner
                 Case "frmMain"
                     fmVeh = New frmVehDetails
-                    fmVeh.VehID = lvResults.Selected.Rows(0).Cells(0).Text.ToString
+                    fmVeh.VehID = lvResults.Selected.Rows(0).Cells(0).Text
                     fmVeh.vdLoadVehicle()
                     fmVeh.ShowDialog()
                     fmVeh = Nothing
                 Case "frmDeals"
                     ' The ID cell must hold a whole number, or Convert.ToInt64 throws.
-                    frmDeals.GlobalForm.VehID = Convert.ToInt64(lvResults.Selected.Rows(0).Cells(0).Text.ToString)
+                    frmDeals.GlobalForm.VehID = Convert.ToInt64(lvResults.Selected.Rows(0).Cells(0).Text)
                     frmDeals.GlobalForm.LoadVehicle()
                     Me.Close()
                 ' This owner needs fVeh set before the form is shown.
                 Case "frmVehDetails"
-                    fmVeh.VehID = lvResults.Selected.Rows(0).Cells(0).Text.ToString
+                    fmVeh.VehID = lvResults.Selected.Rows(0).Cells(0).Text
                     fmVeh.vdLoadVehicle()
                     fmVeh = Nothing
                     Me.Close()
                 ' This owner needs fQuickDeal set before the form is shown.
                 Case "frmQuickDeal"
-                    fmQuickDeal.GetVehInfo(lvResults.Selected.Rows(0).Cells(0).Text.ToString)
+                    fmQuickDeal.GetVehInfo(lvResults.Selected.Rows(0).Cells(0).Text)
                     fmQuickDeal = Nothing
                     Me.Close()
             End Select

@@ -48,7 +48,7 @@ Partial Public Class frmSystemDefaults
             ' The lender number is read from the row's second cell (index 1). If no row is
             ' selected or the text is not a whole number, the exception is caught and lLenderID
             ' keeps its previous value.
-            lLenderID = Convert.ToInt64(cboDefaultLender.SelectedRow.Cells(1).Text.ToString())
+            lLenderID = Convert.ToInt64(cboDefaultLender.SelectedRow.Cells(1).Text)
         Catch b As Exception
             Err.Clear()
         End Try

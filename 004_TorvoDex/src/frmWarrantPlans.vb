@@ -199,7 +199,7 @@ Public Class frmWarrantPlans
         Else
             ' lPlanID is set before the load. A failed load still leaves it pointing at this plan,
             ' so a later save updates it.
-            lPlanID = CLng(ugWarrantyPlans.Selected.Rows(0).Cells(0).Text.ToString)
+            lPlanID = CLng(ugWarrantyPlans.Selected.Rows(0).Cells(0).Text)
             Try
 
                 cWPlans.WarrantyPlanID = lPlanID

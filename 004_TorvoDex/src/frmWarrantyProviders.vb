@@ -32,7 +32,7 @@ Public Class frmWarrantyProviders
         End If
         ' Column 1 holds the provider ID. InitializeLayout hides it, but it must stay at index 1
         ' in DataOut for this lookup to work.
-        txtWarrantyID.Text = Me.ugEditWarranty.Selected.Rows(0).Cells(1).Text.ToString
+        txtWarrantyID.Text = Me.ugEditWarranty.Selected.Rows(0).Cells(1).Text
         ' This conversion sits before the Try, so a failure here is not handled by the Catch
         ' below.
         Dim MyPart As Integer = CInt(txtWarrantyID.Text)
