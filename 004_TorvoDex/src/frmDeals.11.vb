@@ -591,7 +591,7 @@ Partial Public Class frmDeals
                 tblBuyConJrSr.Text = .ContactJrSr.ToString
                 tblBuyConSSN.Text = .ContactSSN.ToString
                 tblBuyConBDay.Value = .ContactBDay
-                tblBuyConAge.Value = CStr(.ContactAge.ToString)
+                tblBuyConAge.Value = .ContactAge.ToString
                 tblBuyCurAddr1.Text = .Address1.ToString
                 tblBuyCurAddr2.Text = .Address2.ToString
                 tblBuyCurCity.Text = .City.ToString

@@ -10,7 +10,7 @@ Module modTools
         If dbvalue Is DBNull.Value Then
             Return ""
         Else
-            Return CStr(dbvalue.ToString)
+            Return dbvalue.ToString
         End If
 
     End Function
@@ -23,7 +23,7 @@ Module modTools
         If dbvalue Is DBNull.Value Then
             Return 0
         Else
-            If CStr(dbvalue.ToString) = "" Then
+            If dbvalue.ToString = "" Then
                 Return 0
             Else
                 Return CInt(dbvalue.ToString)
@@ -39,7 +39,7 @@ Module modTools
         If dbvalue Is DBNull.Value Then
             Return "0.000%"
         Else
-            Return CStr(dbvalue.ToString)
+            Return dbvalue.ToString
         End If
 
     End Function
@@ -79,7 +79,7 @@ Module modTools
         If CStr(dbvalue) = "" Then
             Return "0.00"
         Else
-            Return CStr(dbvalue.ToString)
+            Return dbvalue.ToString
         End If
 
     End Function
@@ -266,7 +266,7 @@ Module modTools
         End If
         sFieldData = Replace(sFieldData, "$", "")
 
-        sNewCurrency = Format(CType(sFieldData, Object), "Currency")
+        sNewCurrency = Format(sFieldData, "Currency")
 
         Return sNewCurrency
 
