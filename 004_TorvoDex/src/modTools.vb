@@ -237,7 +237,6 @@ Module modTools
     ''' gives "12.250%".
     ''' </summary>
     Public Function FieldToPercent(ByVal sFieldData As String) As String
-        Dim sNewPercent As String
         Dim dMortBaseAmount As Double
 
         If sFieldData = "" Then
@@ -247,9 +246,7 @@ Module modTools
 
         dMortBaseAmount = CDbl(Replace(sFieldData, "%", ""))
         dMortBaseAmount = dMortBaseAmount / 100
-        sNewPercent = FormatPercent(dMortBaseAmount, 3, TriState.UseDefault, TriState.True, TriState.True)
-
-        Return sNewPercent
+        Return FormatPercent(dMortBaseAmount, 3, TriState.UseDefault, TriState.True, TriState.True)
 
     End Function
     ''' <summary>
@@ -259,16 +256,13 @@ Module modTools
     Public Function FieldToCurrency(ByVal sFieldData As String) As String
 
         'Displays as currency
-        Dim sNewCurrency As String
 
         If sFieldData = "" Then
             sFieldData = "0.00"
         End If
         sFieldData = Replace(sFieldData, "$", "")
 
-        sNewCurrency = Format(sFieldData, "Currency")
-
-        Return sNewCurrency
+        Return Format(sFieldData, "Currency")
 
     End Function
 
