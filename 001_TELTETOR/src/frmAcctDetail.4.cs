@@ -681,11 +681,11 @@ namespace TELTETOR
         {
             CalvaLia.csDataFormat cFormat = new csDataFormat();
 
-            double hLoanTotal = 0;
-            double hFinChrgTotal = 0;
-            double hAdjTotal = 0;
-            double hLateFeeTotal = 0;
-            double hPickTotal = 0;
+            double dLoanTotal = 0;
+            double dFinChrgTotal = 0;
+            double dAdjTotal = 0;
+            double dLateFeeTotal = 0;
+            double dPickTotal = 0;
 
             cFormat.DataFormat = "Currency";
 
@@ -695,55 +695,55 @@ namespace TELTETOR
             // Text without a leading "(" is parsed after removing "$" only.
             if (txtAFLoanTotal.Text.Substring(0, 1) != "(")
             {
-                hLoanTotal = Convert.ToDouble(txtAFLoanTotal.Text.Replace("$", ""));
+                dLoanTotal = Convert.ToDouble(txtAFLoanTotal.Text.Replace("$", ""));
             }
             else
             {
-                hLoanTotal = (Convert.ToDouble(txtAFLoanTotal.Text.Replace("$", "").Replace("(", "").Replace(")", "")) * -1);
+                dLoanTotal = (Convert.ToDouble(txtAFLoanTotal.Text.Replace("$", "").Replace("(", "").Replace(")", "")) * -1);
             }
 
 
             if (txtAFFinChargeTotals.Text.Substring(0, 1) != "(")
             {
-                hFinChrgTotal = Convert.ToDouble(txtAFFinChargeTotals.Text.Replace("$", ""));
+                dFinChrgTotal = Convert.ToDouble(txtAFFinChargeTotals.Text.Replace("$", ""));
             }
             else
             {
-                hFinChrgTotal = (Convert.ToDouble(txtAFFinChargeTotals.Text.Replace("$", "").Replace("(", "").Replace(")", "")) * -1);
+                dFinChrgTotal = (Convert.ToDouble(txtAFFinChargeTotals.Text.Replace("$", "").Replace("(", "").Replace(")", "")) * -1);
             }
 
             if (txtAFAdjTotal.Text.Substring(0, 1) != "(")
             {
-                hAdjTotal = Convert.ToDouble(txtAFAdjTotal.Text.Replace("$", ""));
+                dAdjTotal = Convert.ToDouble(txtAFAdjTotal.Text.Replace("$", ""));
             }
             else
             {
-                hAdjTotal = (Convert.ToDouble(txtAFAdjTotal.Text.Replace("$", "").Replace("(", "").Replace(")", "")) * -1);
+                dAdjTotal = (Convert.ToDouble(txtAFAdjTotal.Text.Replace("$", "").Replace("(", "").Replace(")", "")) * -1);
             }
 
             if (txtAFLateFeesTotals.Text.Substring(0, 1) != "(")
             {
-                hLateFeeTotal = Convert.ToDouble(txtAFLateFeesTotals.Text.Replace("$", ""));
+                dLateFeeTotal = Convert.ToDouble(txtAFLateFeesTotals.Text.Replace("$", ""));
             }
             else
             {
-                hLateFeeTotal = (Convert.ToDouble(txtAFLateFeesTotals.Text.Replace("$", "").Replace("(", "").Replace(")", "")) * -1);
+                dLateFeeTotal = (Convert.ToDouble(txtAFLateFeesTotals.Text.Replace("$", "").Replace("(", "").Replace(")", "")) * -1);
             }
 
             if (txtAFPickupTotal.Text.Substring(0, 1) != "(")
             {
-                hPickTotal = Convert.ToDouble(txtAFPickupTotal.Text.Replace("$", ""));
+                dPickTotal = Convert.ToDouble(txtAFPickupTotal.Text.Replace("$", ""));
             }
             else
             {
-                hPickTotal = (Convert.ToDouble(txtAFPickupTotal.Text.Replace("$", "").Replace("(", "").Replace(")", "")) * -1);
+                dPickTotal = (Convert.ToDouble(txtAFPickupTotal.Text.Replace("$", "").Replace("(", "").Replace(")", "")) * -1);
             }
             #endregion
 
 
 
             // Example: 5000 + 1500 + 0 + 25 + 500 = 7025, shown as the grand total.
-            cFormat.DataIn = Convert.ToString(hLoanTotal + hFinChrgTotal + hAdjTotal + hLateFeeTotal + hPickTotal);
+            cFormat.DataIn = Convert.ToString(dLoanTotal + dFinChrgTotal + dAdjTotal + dLateFeeTotal + dPickTotal);
 
             txtAFTotalsGrand.Text = cFormat.DataOut.ToString();
 
@@ -754,53 +754,53 @@ namespace TELTETOR
             // them, so no section's values leak into the next.
             if (txtAFLoanPaidtoDate.Text.Substring(0, 1) != "(")
             {
-                hLoanTotal = Convert.ToDouble(txtAFLoanPaidtoDate.Text.Replace("$", ""));
+                dLoanTotal = Convert.ToDouble(txtAFLoanPaidtoDate.Text.Replace("$", ""));
             }
             else
             {
-                hLoanTotal = (Convert.ToDouble(txtAFLoanPaidtoDate.Text.Replace("$", "").Replace("(", "").Replace(")", "")) * -1);
+                dLoanTotal = (Convert.ToDouble(txtAFLoanPaidtoDate.Text.Replace("$", "").Replace("(", "").Replace(")", "")) * -1);
             }
 
             if (txtAFFinChargePaidToDate.Text.Substring(0, 1) != "(")
             {
-                hFinChrgTotal = Convert.ToDouble(txtAFFinChargePaidToDate.Text.Replace("$", ""));
+                dFinChrgTotal = Convert.ToDouble(txtAFFinChargePaidToDate.Text.Replace("$", ""));
             }
             else
             {
-                hFinChrgTotal = (Convert.ToDouble(txtAFFinChargePaidToDate.Text.Replace("$", "").Replace("(", "").Replace(")", "")) * -1);
+                dFinChrgTotal = (Convert.ToDouble(txtAFFinChargePaidToDate.Text.Replace("$", "").Replace("(", "").Replace(")", "")) * -1);
             }
 
             if (txtAFAdjPaidtoDate.Text.Substring(0, 1) != "(")
             {
-                hAdjTotal = Convert.ToDouble(txtAFAdjPaidtoDate.Text.Replace("$", ""));
+                dAdjTotal = Convert.ToDouble(txtAFAdjPaidtoDate.Text.Replace("$", ""));
             }
             else
             {
-                hAdjTotal = (Convert.ToDouble(txtAFAdjPaidtoDate.Text.Replace("$", "").Replace("(", "").Replace(")", "")) * -1);
+                dAdjTotal = (Convert.ToDouble(txtAFAdjPaidtoDate.Text.Replace("$", "").Replace("(", "").Replace(")", "")) * -1);
             }
 
             if (txtAFLateFessPaidtoDate.Text.Substring(0, 1) != "(")
             {
-                hLateFeeTotal = Convert.ToDouble(txtAFLateFessPaidtoDate.Text.Replace("$", ""));
+                dLateFeeTotal = Convert.ToDouble(txtAFLateFessPaidtoDate.Text.Replace("$", ""));
             }
             else
             {
-                hLateFeeTotal = (Convert.ToDouble(txtAFLateFessPaidtoDate.Text.Replace("$", "").Replace("(", "").Replace(")", "")) * -1);
+                dLateFeeTotal = (Convert.ToDouble(txtAFLateFessPaidtoDate.Text.Replace("$", "").Replace("(", "").Replace(")", "")) * -1);
             }
 
             if (txtAFPickPaidtoDate.Text.Substring(0, 1) != "(")
             {
-                hPickTotal = Convert.ToDouble(txtAFPickPaidtoDate.Text.Replace("$", ""));
+                dPickTotal = Convert.ToDouble(txtAFPickPaidtoDate.Text.Replace("$", ""));
             }
             else
             {
-                hPickTotal = (Convert.ToDouble(txtAFPickPaidtoDate.Text.Replace("$", "").Replace("(", "").Replace(")", "")) * -1);
+                dPickTotal = (Convert.ToDouble(txtAFPickPaidtoDate.Text.Replace("$", "").Replace("(", "").Replace(")", "")) * -1);
             }
             #endregion
 
 
 
-            cFormat.DataIn = Convert.ToString(hLoanTotal + hFinChrgTotal + hAdjTotal + hLateFeeTotal + hPickTotal);
+            cFormat.DataIn = Convert.ToString(dLoanTotal + dFinChrgTotal + dAdjTotal + dLateFeeTotal + dPickTotal);
 
             txtAFPaidtoDateGrand.Text = cFormat.DataOut.ToString();
 
@@ -808,52 +808,52 @@ namespace TELTETOR
             #region  E: REMAINDER
             if (txtAFLoanRemainder.Text.Substring(0, 1) != "(")
             {
-                hLoanTotal = Convert.ToDouble(txtAFLoanRemainder.Text.Replace("$", ""));
+                dLoanTotal = Convert.ToDouble(txtAFLoanRemainder.Text.Replace("$", ""));
             }
             else
             {
-                hLoanTotal = (Convert.ToDouble(txtAFLoanRemainder.Text.Replace("$", "").Replace("(", "").Replace(")", "")) * -1);
+                dLoanTotal = (Convert.ToDouble(txtAFLoanRemainder.Text.Replace("$", "").Replace("(", "").Replace(")", "")) * -1);
             }
 
             if (txtAFFinChargeRemainder.Text.Substring(0, 1) != "(")
             {
-                hFinChrgTotal = Convert.ToDouble(txtAFFinChargeRemainder.Text.Replace("$", ""));
+                dFinChrgTotal = Convert.ToDouble(txtAFFinChargeRemainder.Text.Replace("$", ""));
             }
             else
             {
-                hFinChrgTotal = (Convert.ToDouble(txtAFFinChargeRemainder.Text.Replace("$", "").Replace("(", "").Replace(")", "")) * -1);
+                dFinChrgTotal = (Convert.ToDouble(txtAFFinChargeRemainder.Text.Replace("$", "").Replace("(", "").Replace(")", "")) * -1);
             }
 
             if (txtAFAdjRemainder.Text.Substring(0, 1) != "(")
             {
-                hAdjTotal = Convert.ToDouble(txtAFAdjRemainder.Text.Replace("$", ""));
+                dAdjTotal = Convert.ToDouble(txtAFAdjRemainder.Text.Replace("$", ""));
             }
             else
             {
-                hAdjTotal = (Convert.ToDouble(txtAFAdjRemainder.Text.Replace("$", "").Replace("(", "").Replace(")", "")) * -1);
+                dAdjTotal = (Convert.ToDouble(txtAFAdjRemainder.Text.Replace("$", "").Replace("(", "").Replace(")", "")) * -1);
             }
 
             if (txtAFLateFeesRemainder.Text.Substring(0, 1) != "(")
             {
-                hLateFeeTotal = Convert.ToDouble(txtAFLateFeesRemainder.Text.Replace("$", ""));
+                dLateFeeTotal = Convert.ToDouble(txtAFLateFeesRemainder.Text.Replace("$", ""));
             }
             else
             {
-                hLateFeeTotal = (Convert.ToDouble(txtAFLateFeesRemainder.Text.Replace("$", "").Replace("(", "").Replace(")", "")) * -1);
+                dLateFeeTotal = (Convert.ToDouble(txtAFLateFeesRemainder.Text.Replace("$", "").Replace("(", "").Replace(")", "")) * -1);
             }
 
             if (txtAFPickupRemainder.Text.Substring(0, 1) != "(")
             {
-                hPickTotal = Convert.ToDouble(txtAFPickupRemainder.Text.Replace("$", ""));
+                dPickTotal = Convert.ToDouble(txtAFPickupRemainder.Text.Replace("$", ""));
             }
             else
             {
-                hPickTotal = (Convert.ToDouble(txtAFPickupRemainder.Text.Replace("$", "").Replace("(", "").Replace(")", "")) * -1);
+                dPickTotal = (Convert.ToDouble(txtAFPickupRemainder.Text.Replace("$", "").Replace("(", "").Replace(")", "")) * -1);
             }
             #endregion
 
 
-            cFormat.DataIn = Convert.ToString(hLoanTotal + hFinChrgTotal + hAdjTotal + hLateFeeTotal + hPickTotal);
+            cFormat.DataIn = Convert.ToString(dLoanTotal + dFinChrgTotal + dAdjTotal + dLateFeeTotal + dPickTotal);
             txtAFRemainderGrand.Text = cFormat.DataOut.ToString();
 
             cFormat = null;
