@@ -55,17 +55,17 @@ namespace TELTETOR
 		}
 		private void LoadSearch()
 		{
-			Form ReportPreview = TELTETOR.frmFindAccount.IsOpen();
-			if (ReportPreview != null)
+			Form frmSearch = TELTETOR.frmFindAccount.IsOpen();
+			if (frmSearch != null)
 			{
-				ReportPreview.Close();
-				ReportPreview = null;
+				frmSearch.Close();
+				frmSearch = null;
 			}
-			ReportPreview = TELTETOR.frmFindAccount.GetChildInstance();
+			frmSearch = TELTETOR.frmFindAccount.GetChildInstance();
 
 			// This needs IsMdiContainer to be true on this form.
-			ReportPreview.MdiParent = this;
-			ReportPreview.Show();
+			frmSearch.MdiParent = this;
+			frmSearch.Show();
 
 		}
 
