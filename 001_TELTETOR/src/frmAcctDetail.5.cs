@@ -121,8 +121,8 @@ namespace TELTETOR
 		{
 			// The status dialog is modal and gets this form, so it can act on this account before
 			// control returns here.
-			Form F = new frmStatus(this);
-			if (F.ShowDialog() == DialogResult.OK)
+			Form StatusDialog = new frmStatus(this);
+			if (StatusDialog.ShowDialog() == DialogResult.OK)
 			{
 				UpdateAcctStatus();
 				GetStatus();
