@@ -3,7 +3,6 @@
 using System;
 using CalvaLia;
 using System.Windows.Forms;
-using ActiveReports.Viewer;
 using Infragistics.Win.UltraWinGrid;
 
 namespace TELTETOR
