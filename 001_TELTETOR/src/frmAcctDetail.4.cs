@@ -293,9 +293,9 @@ namespace TELTETOR
                      lVehID = Convert.ToInt64(cAcct.VehicleID.ToString());
                 }
 
-                if(cAcct.AcctNumber.ToString() != "")
+                if(cAcct.AcctNumber != "")
                 {
-                    txtAccountNumber.Text = cAcct.AcctNumber.ToString();
+                    txtAccountNumber.Text = cAcct.AcctNumber;
                 }
 
 
@@ -306,7 +306,7 @@ namespace TELTETOR
                 if(cAcct.SalesDate.ToString() != "")
                 {
                     cFormat.DataIn = cAcct.SalesDate.ToString();
-                    udLoanDate.Text = cFormat.DataOut.ToString();
+                    udLoanDate.Text = cFormat.DataOut;
                 }
 
                 if (cAcct.AcctStatus.ToString() != "")
@@ -318,18 +318,18 @@ namespace TELTETOR
                 if(cAcct.TotalAmtFinanced.ToString() != "")
                 {
                     cFormat.DataIn = cAcct.TotalAmtFinanced.ToString();
-                    txtAFLoanTotal.Text = cFormat.DataOut.ToString();
+                    txtAFLoanTotal.Text = cFormat.DataOut;
                 }
 
                 if(cAcct.TotalFinanceCharge.ToString() != "")
                 {
                     cFormat.DataIn = cAcct.TotalFinanceCharge.ToString();
-                    txtAFFinChargeTotals.Text = cFormat.DataOut.ToString();
+                    txtAFFinChargeTotals.Text = cFormat.DataOut;
                 }
                 if(cAcct.TDefeeredDown.ToString() != "")
                 {
                     cFormat.DataIn = cAcct.TDefeeredDown.ToString();
-                    txtAFPickupTotal.Text = cFormat.DataOut.ToString();
+                    txtAFPickupTotal.Text = cFormat.DataOut;
                 }
 
                 cFormat.DataFormat = "Percent";
@@ -339,11 +339,11 @@ namespace TELTETOR
                     txtApr.Text = cAcct.LoanIntRate.ToString();
                 }
                 ucLoanTerm.Text = cAcct.LoanTerm.ToString();
-                ucLoanFrequincy.Text = cAcct.LoanFreq.ToString();
+                ucLoanFrequincy.Text = cAcct.LoanFreq;
             }
             else
             {
-                System.Windows.Forms.MessageBox.Show(cAcct.ErrorReturn.ToString());
+                System.Windows.Forms.MessageBox.Show(cAcct.ErrorReturn);
             }
 
 
@@ -367,29 +367,29 @@ namespace TELTETOR
             if (cVeh.ErrorReturn == "")
             {
 
-                txtVehVIN.Text = cVeh.VinNumber.ToString();
-                txtVehYear.Text = cVeh.VehicleYear.ToString();
-                txtVehMake.Text = cVeh.Make.ToString();
-                txtVehModel.Text = cVeh.Model.ToString();
-                txtVehBodyStyle.Text = cVeh.BodyStyle.ToString();
-                txtVehExColor.Text = cVeh.Color.ToString();
-                txtVehTrimColor.Text = cVeh.TrimColor.ToString();
+                txtVehVIN.Text = cVeh.VinNumber;
+                txtVehYear.Text = cVeh.VehicleYear;
+                txtVehMake.Text = cVeh.Make;
+                txtVehModel.Text = cVeh.Model;
+                txtVehBodyStyle.Text = cVeh.BodyStyle;
+                txtVehExColor.Text = cVeh.Color;
+                txtVehTrimColor.Text = cVeh.TrimColor;
                 txtVehMileOut.Text = cVeh.MileageOut.ToString();
 
-                txtVehLicense.Text = cVeh.License.ToString();
+                txtVehLicense.Text = cVeh.License;
                 txtVehCylinders.Text = cVeh.Cylinders.ToString();
-                txtVehTrans.Text = cVeh.Trans.ToString();
-                txtVehFueldType.Text = cVeh.FuelType.ToString();
-                txtVehEngine.Text = cVeh.Engine.ToString();
-                txtVehDriveTrain.Text = cVeh.DriveTrain.ToString();
+                txtVehTrans.Text = cVeh.Trans;
+                txtVehFueldType.Text = cVeh.FuelType;
+                txtVehEngine.Text = cVeh.Engine;
+                txtVehDriveTrain.Text = cVeh.DriveTrain;
 
 
 
-                txtVehicleYMM.Text = cVeh.VehicleYear.ToString() + " " + cVeh.Make.ToString() + " " + cVeh.Model.ToString();
+                txtVehicleYMM.Text = cVeh.VehicleYear + " " + cVeh.Make + " " + cVeh.Model;
             }
             else
             {
-                System.Windows.Forms.MessageBox.Show(cVeh.ErrorReturn.ToString());
+                System.Windows.Forms.MessageBox.Show(cVeh.ErrorReturn);
             }
 
 
@@ -410,47 +410,47 @@ namespace TELTETOR
             if (cBuyer.ErrorReturn == "")
             {
 
-                tblBuyConFirst.Text = cBuyer.ContactFirstName.ToString();
-                tblBuyConLast.Text = cBuyer.ContactLastName.ToString();
-                tblBuyConMI.Text = cBuyer.CustomerMI.ToString();
-                tblBuyCurAddr1.Text = cBuyer.Address1.ToString();
-                tblBuyCurAddr2.Text = cBuyer.Address2.ToString();
-                tblBuyCurCity.Text = cBuyer.City.ToString();
-                tblBuyCurState.Text = cBuyer.State.ToString();
-                tblBuyCurPostal.Text = cBuyer.PostalCode.ToString();
-                tblBuyConSSN.Text = cBuyer.ContactSSN.ToString();
+                tblBuyConFirst.Text = cBuyer.ContactFirstName;
+                tblBuyConLast.Text = cBuyer.ContactLastName;
+                tblBuyConMI.Text = cBuyer.CustomerMI;
+                tblBuyCurAddr1.Text = cBuyer.Address1;
+                tblBuyCurAddr2.Text = cBuyer.Address2;
+                tblBuyCurCity.Text = cBuyer.City;
+                tblBuyCurState.Text = cBuyer.State;
+                tblBuyCurPostal.Text = cBuyer.PostalCode;
+                tblBuyConSSN.Text = cBuyer.ContactSSN;
                 tblBuyConBDay.Text = cBuyer.ContactBDay.Date.ToShortDateString();
                 tblBuyConAge.Text = cBuyer.ContactAge.ToString();
                 tblBuyCurSince.Text = cBuyer.AddrSince.Date.ToShortDateString();
-                tblBuyConDLNo.Text = cBuyer.ContactDLNo.ToString();
-                tblBuyConDLState.Text = cBuyer.ContactDLNoSt.ToString();
+                tblBuyConDLNo.Text = cBuyer.ContactDLNo;
+                tblBuyConDLState.Text = cBuyer.ContactDLNoSt;
                 tblBuyConDLExp.Text = cBuyer.ContactDLExp.Date.ToShortDateString();
-                tblBuyConPhone.Text = cBuyer.PhoneNumber.ToString();
-                tblBuyConOffice.Text = cBuyer.WorkPhone.ToString();
-                tblBuyConEmail.Text = cBuyer.EmailAddr.ToString();
-                txtBuyerFullName.Text = cBuyer.ContactLastName.ToString() + ", " + cBuyer.ContactFirstName.ToString();
-                txtBuyerHomePh.Text = cBuyer.PhoneNumber.ToString();
-                txtBuyerWorkPh.Text = cBuyer.WorkPhone.ToString();
-                txtBuyerEmailAddr.Text = cBuyer.EmailAddr.ToString();
+                tblBuyConPhone.Text = cBuyer.PhoneNumber;
+                tblBuyConOffice.Text = cBuyer.WorkPhone;
+                tblBuyConEmail.Text = cBuyer.EmailAddr;
+                txtBuyerFullName.Text = cBuyer.ContactLastName + ", " + cBuyer.ContactFirstName;
+                txtBuyerHomePh.Text = cBuyer.PhoneNumber;
+                txtBuyerWorkPh.Text = cBuyer.WorkPhone;
+                txtBuyerEmailAddr.Text = cBuyer.EmailAddr;
     
 
                 // The buyer's spouse fills the co-buyer name box here. LoadAccount replaces it
                 // when the account has its own co-buyer.
-                tblBuySpouseFirst.Text = cBuyer.SpouseFirstName.ToString();
-                tblBuySpouseMI.Text = cBuyer.SpouseMI.ToString();
-                tblBuySpouseLast.Text = cBuyer.SpouseLastName.ToString();
-                tblBuySpouseJrSr.Text = cBuyer.SpouseJrSr.ToString();
-                tblBuySpouseSSN.Text = cBuyer.SpouseSSN.ToString();
+                tblBuySpouseFirst.Text = cBuyer.SpouseFirstName;
+                tblBuySpouseMI.Text = cBuyer.SpouseMI;
+                tblBuySpouseLast.Text = cBuyer.SpouseLastName;
+                tblBuySpouseJrSr.Text = cBuyer.SpouseJrSr;
+                tblBuySpouseSSN.Text = cBuyer.SpouseSSN;
                 tblBuySpouseBDay.Text = cBuyer.SpouseBDay.Date.ToShortDateString();
                 tblBuySpouseAge.Text = cBuyer.SpouseAge.ToString();
-                tblBuySpouseDLNo.Text = cBuyer.SpouseDLNo.ToString();
-                tblBuySpouseDLState.Text = cBuyer.SpouseDLNoSt.ToString();
+                tblBuySpouseDLNo.Text = cBuyer.SpouseDLNo;
+                tblBuySpouseDLState.Text = cBuyer.SpouseDLNoSt;
                 tblBuySpouseDLExp.Text = cBuyer.SpouseDLExp.Date.ToShortDateString();
-                txtCoBuyerFullName.Text = cBuyer.SpouseLastName.ToString() + ", " + cBuyer.SpouseFirstName.ToString();
+                txtCoBuyerFullName.Text = cBuyer.SpouseLastName + ", " + cBuyer.SpouseFirstName;
             }
             else
             {
-                System.Windows.Forms.MessageBox.Show(cBuyer.ErrorReturn.ToString());
+                System.Windows.Forms.MessageBox.Show(cBuyer.ErrorReturn);
             }
 
         }
@@ -466,30 +466,30 @@ namespace TELTETOR
             if (cCoBuyer.ErrorReturn == "")
             {
 
-                txtCoBuyFirst.Text = cCoBuyer.ContactFirstName.ToString();
-                txtCoBuyLast.Text = cCoBuyer.ContactLastName.ToString();
-                txtCoBuyMI.Text = cCoBuyer.CustomerMI.ToString();
-                txtCoBuyCurAddr1.Text = cCoBuyer.Address1.ToString();
-                txtCoBuyCurAddr2.Text = cCoBuyer.Address2.ToString();
-                txtCoBuyCurCity.Text = cCoBuyer.City.ToString();
-                txtCoBuyCurState.Text = cCoBuyer.State.ToString();
-                txtCoBuyCurPostal.Text = cCoBuyer.PostalCode.ToString();
-                txtCoBuySSN.Text = cCoBuyer.ContactSSN.ToString();
+                txtCoBuyFirst.Text = cCoBuyer.ContactFirstName;
+                txtCoBuyLast.Text = cCoBuyer.ContactLastName;
+                txtCoBuyMI.Text = cCoBuyer.CustomerMI;
+                txtCoBuyCurAddr1.Text = cCoBuyer.Address1;
+                txtCoBuyCurAddr2.Text = cCoBuyer.Address2;
+                txtCoBuyCurCity.Text = cCoBuyer.City;
+                txtCoBuyCurState.Text = cCoBuyer.State;
+                txtCoBuyCurPostal.Text = cCoBuyer.PostalCode;
+                txtCoBuySSN.Text = cCoBuyer.ContactSSN;
                 txtCoBuyBDay.Text = cCoBuyer.ContactBDay.Date.ToShortDateString();
                 txtCoBuyAge.Text = cCoBuyer.ContactAge.ToString();
                 txtCoBuyCurSince.Text = cCoBuyer.AddrSince.Date.ToShortDateString();
-                txtCoBuyDLNo.Text = cCoBuyer.ContactDLNo.ToString();
-                txtCoBuyDLState.Text = cCoBuyer.ContactDLNoSt.ToString();
+                txtCoBuyDLNo.Text = cCoBuyer.ContactDLNo;
+                txtCoBuyDLState.Text = cCoBuyer.ContactDLNoSt;
                 txtCoBuyDLExp.Text = cCoBuyer.ContactDLExp.Date.ToShortDateString();
-                txtCoBuyPhone.Text = cCoBuyer.PhoneNumber.ToString();
-                txtCoBuyOffice.Text = cCoBuyer.WorkPhone.ToString();
-                txtCoBuyEmail.Text = cCoBuyer.EmailAddr.ToString();
-                txtCoBuyerFullName.Text = cCoBuyer.ContactLastName.ToString() + ", " + cCoBuyer.ContactFirstName.ToString();
+                txtCoBuyPhone.Text = cCoBuyer.PhoneNumber;
+                txtCoBuyOffice.Text = cCoBuyer.WorkPhone;
+                txtCoBuyEmail.Text = cCoBuyer.EmailAddr;
+                txtCoBuyerFullName.Text = cCoBuyer.ContactLastName + ", " + cCoBuyer.ContactFirstName;
 
             }
             else
             {
-                System.Windows.Forms.MessageBox.Show(cCoBuyer.ErrorReturn.ToString());
+                System.Windows.Forms.MessageBox.Show(cCoBuyer.ErrorReturn);
             }
 
         }
@@ -548,14 +548,14 @@ namespace TELTETOR
             curPickupPaid = cDefPay.GetDefPayTotal;
 
             cFormat.DataIn = Convert.ToString(curPickupPaid.ToString());
-            txtAFPickPaidtoDate.Text = cFormat.DataOut.ToString();
+            txtAFPickPaidtoDate.Text = cFormat.DataOut;
 
             cFormat.DataIn = Convert.ToString(curPickupTotal - curPickupPaid);
-            txtAFPickupRemainder.Text = cFormat.DataOut.ToString();
+            txtAFPickupRemainder.Text = cFormat.DataOut;
 
             // DataOut still holds the pickup remainder, so the summary pickup box shows the same
             // value as txtAFPickupRemainder.
-            txtASPickup.Text = cFormat.DataOut.ToString();
+            txtASPickup.Text = cFormat.DataOut;
 
             //LATE FEES//
             cFees.AcctId = lAcctID;
@@ -594,35 +594,35 @@ namespace TELTETOR
             if (cPayment.TPrincipalPaid.ToString() != "")
             {
                 cFormat.DataIn = Convert.ToString(curLoanTotal - curPrincipalPaid);
-                txtAFLoanRemainder.Text = cFormat.DataOut.ToString();
+                txtAFLoanRemainder.Text = cFormat.DataOut;
 
                 // The summary's unpaid-principal box is what LoadLoanPayoff later parses as
                 // principal still owed.
-                txtASUnpaidPrincipal.Text = cFormat.DataOut.ToString();
+                txtASUnpaidPrincipal.Text = cFormat.DataOut;
 
 
 
 
                 cFormat.DataIn = cPayment.TPrincipalPaid.ToString();
-                txtAFLoanPaidtoDate.Text = cFormat.DataOut.ToString();
+                txtAFLoanPaidtoDate.Text = cFormat.DataOut;
             }
             if (cPayment.TInterestPaid.ToString() != "")
             {
                 cFormat.DataIn = Convert.ToString(curFinChrgTotal - curInterestPaid);
-                txtAFFinChargeRemainder.Text = cFormat.DataOut.ToString();
+                txtAFFinChargeRemainder.Text = cFormat.DataOut;
 
                 cFormat.DataIn = cPayment.TInterestPaid.ToString();
-                txtAFFinChargePaidToDate.Text = cFormat.DataOut.ToString();
+                txtAFFinChargePaidToDate.Text = cFormat.DataOut;
             }
 
             if (cPayment.TAdjFeePaid.ToString() != "")
             {
 
                 cFormat.DataIn = Convert.ToString(curAdjTotal - curAdjPaid);
-                txtAFAdjRemainder.Text = cFormat.DataOut.ToString();
+                txtAFAdjRemainder.Text = cFormat.DataOut;
 
                 cFormat.DataIn = cPayment.TAdjFeePaid.ToString();
-                txtAFAdjPaidtoDate.Text = cFormat.DataOut.ToString();
+                txtAFAdjPaidtoDate.Text = cFormat.DataOut;
 
             }
 
@@ -630,10 +630,10 @@ namespace TELTETOR
             {
 
                 cFormat.DataIn = Convert.ToString(curLateFeeTotal - curLateFeePaid);
-                txtAFLateFeesRemainder.Text = cFormat.DataOut.ToString();
+                txtAFLateFeesRemainder.Text = cFormat.DataOut;
 
                 cFormat.DataIn = cPayment.TLateFeePaid.ToString();
-                txtAFLateFessPaidtoDate.Text = cFormat.DataOut.ToString();
+                txtAFLateFessPaidtoDate.Text = cFormat.DataOut;
 
             }
 
@@ -642,13 +642,13 @@ namespace TELTETOR
             if (cPayment.AmtPastDue.ToString() != "")
             {
                 cFormat.DataIn = cPayment.AmtPastDue.ToString();
-                txtAmtPastDue.Text = cFormat.DataOut.ToString();
+                txtAmtPastDue.Text = cFormat.DataOut;
             }
 
             if (cPayment.InterestDue.ToString() != "")
             {
                 cFormat.DataIn = cPayment.InterestDue.ToString();
-                txtASIntDue.Text = cFormat.DataOut.ToString();
+                txtASIntDue.Text = cFormat.DataOut;
             }
 
             // The format switches to Date here, so every currency value above must be set before
@@ -657,12 +657,12 @@ namespace TELTETOR
             if (cPayment.LastPaymentDate.ToString() != "")
             {
                 cFormat.DataIn = cPayment.LastPaymentDate.ToString();
-                txtPreviousPmtDate.Text = cFormat.DataOut.ToString();
+                txtPreviousPmtDate.Text = cFormat.DataOut;
             }
             if (cPayment.NextPayment.ToString() != "")
             {
                 cFormat.DataIn = cPayment.NextPayment.ToString();
-                txtNextDueDate.Text = cFormat.DataOut.ToString();
+                txtNextDueDate.Text = cFormat.DataOut;
             }
 
 
@@ -745,7 +745,7 @@ namespace TELTETOR
             // Example: 5000 + 1500 + 0 + 25 + 500 = 7025, shown as the grand total.
             cFormat.DataIn = Convert.ToString(dLoanTotal + dFinChrgTotal + dAdjTotal + dLateFeeTotal + dPickTotal);
 
-            txtAFTotalsGrand.Text = cFormat.DataOut.ToString();
+            txtAFTotalsGrand.Text = cFormat.DataOut;
 
 
             #region  D: PAID TO DATE
@@ -802,7 +802,7 @@ namespace TELTETOR
 
             cFormat.DataIn = Convert.ToString(dLoanTotal + dFinChrgTotal + dAdjTotal + dLateFeeTotal + dPickTotal);
 
-            txtAFPaidtoDateGrand.Text = cFormat.DataOut.ToString();
+            txtAFPaidtoDateGrand.Text = cFormat.DataOut;
 
 
             #region  E: REMAINDER
@@ -854,7 +854,7 @@ namespace TELTETOR
 
 
             cFormat.DataIn = Convert.ToString(dLoanTotal + dFinChrgTotal + dAdjTotal + dLateFeeTotal + dPickTotal);
-            txtAFRemainderGrand.Text = cFormat.DataOut.ToString();
+            txtAFRemainderGrand.Text = cFormat.DataOut;
 
             cFormat = null;
 
@@ -897,7 +897,7 @@ namespace TELTETOR
 
             // Adjustments and late fees are combined into the single unpaid-adjustments box.
             cFormat.DataIn = Convert.ToString(dPayOffAdj + dPayOffLateFees).ToString();
-            txtASUnpaidAdj.Text = cFormat.DataOut.ToString();
+            txtASUnpaidAdj.Text = cFormat.DataOut;
 
             // These are cleared because the combined value is read back from txtASUnpaidAdj below,
             // as it appears after formatting.
@@ -942,7 +942,7 @@ namespace TELTETOR
 
             cFormat.DataIn = Convert.ToString(dPayOffUnpaidPrinc + dPayOffInterest + dPayOffAdj + dPayOffPickup);
 
-            txtASLoanPayoff.Text = cFormat.DataOut.ToString();
+            txtASLoanPayoff.Text = cFormat.DataOut;
 
             // The payoff is dated today, since interest due comes from the current load.
             txtASPayoffAsOf.Text = System.DateTime.Today.ToShortDateString();
@@ -1163,7 +1163,7 @@ namespace TELTETOR
                 // CleanPercent and CleanCurrency turn the displayed text back into plain numbers
                 // for parsing.
                 cFormat.DataFormat = "CleanPercent";
-                cFormat.DataIn = txtApr.Text.ToString();
+                cFormat.DataIn = txtApr.Text;
                 dblIntRate = Convert.ToDouble(cFormat.DataOut);
             }
 

@@ -151,7 +151,7 @@ namespace TELTETOR
 			csAcctStatus AcctStatus     = new csAcctStatus();
 			AcctStatus.AcctStatusID     = lAcctStatusID;
 			AcctStatus.LoadStatus();
-			txtAcctStatus.Text          = AcctStatus.AcctStatus.ToString();
+			txtAcctStatus.Text          = AcctStatus.AcctStatus;
 			AcctStatus = null;
 		}
 		
@@ -170,7 +170,7 @@ namespace TELTETOR
 						// Only the first selected row is used. Cell 0 holds the payment ID and is
 						// hidden in the grid layout, so the grid's column order must keep the ID
 						// at index 0.
-						paymentInfo.PaymentID = Convert.ToInt64(ugAllPayments.Selected.Rows[0].Cells[0].Text.ToString());
+						paymentInfo.PaymentID = Convert.ToInt64(ugAllPayments.Selected.Rows[0].Cells[0].Text);
 						paymentInfo.LoadPaymentInfo();
 
 						// The record is kept with status VOID and all its amounts zeroed, so it
@@ -201,7 +201,7 @@ namespace TELTETOR
 				}
 				else
 				{
-					MessageBox.Show(ex.Message.ToString());
+					MessageBox.Show(ex.Message);
 				}
 			}
 		}
@@ -220,7 +220,7 @@ namespace TELTETOR
 						csPayments paymentInfo = new csPayments();
 						// Same selection rule as the void handler: hidden cell 0 of the first
 						// selected row must hold the payment ID.
-						paymentInfo.PaymentID = Convert.ToInt64(ugAllPayments.Selected.Rows[0].Cells[0].Text.ToString());
+						paymentInfo.PaymentID = Convert.ToInt64(ugAllPayments.Selected.Rows[0].Cells[0].Text);
 						paymentInfo.LoadPaymentInfo();
 						//Mark the payment as BAD and zero its amounts. 
 						paymentInfo.PmtStatus = "BAD";
@@ -246,7 +246,7 @@ namespace TELTETOR
 				}
 				else
 				{
-					MessageBox.Show(ex.Message.ToString());
+					MessageBox.Show(ex.Message);
 				}
 			}
 		}

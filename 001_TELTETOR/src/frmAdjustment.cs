@@ -83,7 +83,7 @@ namespace TELTETOR
 			}
 			CalvaLia.csAdjustments cAdj = new csAdjustments();
 			// Cell 0 holds the hidden AcctAdjID.
-			cAdj.AcctAdjID = Convert.ToInt64(ugAdjustments.Selected.Rows[0].Cells[0].Text.ToString());
+			cAdj.AcctAdjID = Convert.ToInt64(ugAdjustments.Selected.Rows[0].Cells[0].Text);
 			cAdj.SelectAdjustment();
 			lAcctAdjID = cAdj.AcctAdjID;
 			txtAdjDesc.Text = cAdj.AdjDesc;

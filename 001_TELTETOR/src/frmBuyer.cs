@@ -76,11 +76,11 @@ namespace TELTETOR
                 // is treated as the co-buyer.
                 if (fAcctDetail.BuyerID == lBuyerID)
                 {
-                    sMessage = fAcctDetail.LoadBuyer.ToString();
+                    sMessage = fAcctDetail.LoadBuyer;
                 }
                 else
                 {
-                    sMessage = fAcctDetail.LoadCoBuyer.ToString();
+                    sMessage = fAcctDetail.LoadCoBuyer;
                 }
                 MessageBox.Show(sMessage);
             }
@@ -97,40 +97,40 @@ namespace TELTETOR
 
         private void MoveObjectToForm()
         {
-            tblBuyConFirst.Text = cBuyer.ContactFirstName.ToString();
-            tblBuyConLast.Text = cBuyer.ContactLastName.ToString();
-            tblBuyConMI.Text = cBuyer.CustomerMI.ToString();
-            tblBuyCurAddr1.Text = cBuyer.Address1.ToString();
-            tblBuyCurAddr2.Text = cBuyer.Address2.ToString();
-            tblBuyCurCity.Text = cBuyer.City.ToString();
-            tblBuyCurState.Text = cBuyer.State.ToString();
-            tblBuyCurPostal.Text = cBuyer.PostalCode.ToString();
+            tblBuyConFirst.Text = cBuyer.ContactFirstName;
+            tblBuyConLast.Text = cBuyer.ContactLastName;
+            tblBuyConMI.Text = cBuyer.CustomerMI;
+            tblBuyCurAddr1.Text = cBuyer.Address1;
+            tblBuyCurAddr2.Text = cBuyer.Address2;
+            tblBuyCurCity.Text = cBuyer.City;
+            tblBuyCurState.Text = cBuyer.State;
+            tblBuyCurPostal.Text = cBuyer.PostalCode;
             // .Date drops the time of day before it is shown in the picker.
             tblBuyCurSince.Value = cBuyer.AddrSince.Date;
-            tblBuyPrevAddr1.Text = cBuyer.PrevAddress1.ToString();
-            tblBuyPrevAddr2.Text = cBuyer.PrevAddress2.ToString();
-            tblBuyPrevCity.Text = cBuyer.PrevCity.ToString();
-            tblBuyPrevState.Text = cBuyer.PrevState.ToString();
-            tblBuyPrevPostal.Text = cBuyer.PrevPostalCode.ToString();
+            tblBuyPrevAddr1.Text = cBuyer.PrevAddress1;
+            tblBuyPrevAddr2.Text = cBuyer.PrevAddress2;
+            tblBuyPrevCity.Text = cBuyer.PrevCity;
+            tblBuyPrevState.Text = cBuyer.PrevState;
+            tblBuyPrevPostal.Text = cBuyer.PrevPostalCode;
             tblBuyPrevSince.Value = cBuyer.PrevAddrSince.Date;
-            tblBuyConSSN.Text = cBuyer.ContactSSN.ToString();
+            tblBuyConSSN.Text = cBuyer.ContactSSN;
             tblBuyConBDay.Value = cBuyer.ContactBDay.Date;
             tblBuyConAge.Text = cBuyer.ContactAge.ToString();
-            tblBuyConDLNo.Text = cBuyer.ContactDLNo.ToString();
-            tblBuyConDLState.Text = cBuyer.ContactDLNoSt.ToString();
+            tblBuyConDLNo.Text = cBuyer.ContactDLNo;
+            tblBuyConDLState.Text = cBuyer.ContactDLNoSt;
             tblBuyConDLExp.Value = cBuyer.ContactDLExp.Date;
-            tblBuyConPhone.Text = cBuyer.PhoneNumber.ToString();
-            tblBuyConOffice.Text = cBuyer.WorkPhone.ToString();
-            tblBuyConEmail.Text = cBuyer.EmailAddr.ToString();
-            tblBuySpouseFirst.Text = cBuyer.SpouseFirstName.ToString();
-            tblBuySpouseMI.Text = cBuyer.SpouseMI.ToString();
-            tblBuySpouseLast.Text = cBuyer.SpouseLastName.ToString();
-            tblBuySpouseJrSr.Text = cBuyer.SpouseJrSr.ToString();
-            tblBuySpouseSSN.Text = cBuyer.SpouseSSN.ToString();
+            tblBuyConPhone.Text = cBuyer.PhoneNumber;
+            tblBuyConOffice.Text = cBuyer.WorkPhone;
+            tblBuyConEmail.Text = cBuyer.EmailAddr;
+            tblBuySpouseFirst.Text = cBuyer.SpouseFirstName;
+            tblBuySpouseMI.Text = cBuyer.SpouseMI;
+            tblBuySpouseLast.Text = cBuyer.SpouseLastName;
+            tblBuySpouseJrSr.Text = cBuyer.SpouseJrSr;
+            tblBuySpouseSSN.Text = cBuyer.SpouseSSN;
             tblBuySpouseBDay.Value = cBuyer.SpouseBDay.Date;
             tblBuySpouseAge.Text = cBuyer.SpouseAge.ToString();
-            tblBuySpouseDLNo.Text = cBuyer.SpouseDLNo.ToString();
-            tblBuySpouseDLState.Text = cBuyer.SpouseDLNoSt.ToString();
+            tblBuySpouseDLNo.Text = cBuyer.SpouseDLNo;
+            tblBuySpouseDLState.Text = cBuyer.SpouseDLNoSt;
             tblBuySpouseDLExp.Value = cBuyer.SpouseDLExp.Date;
         }
 

@@ -51,7 +51,7 @@ namespace TELTETOR
             if (lvResults.Selected.Rows.Count != 0)
             {
                 frmNewAccount f = (frmNewAccount)NewAccount;
-                long lID = Convert.ToInt64(lvResults.Selected.Rows[0].Cells[0].Text.ToString());
+                long lID = Convert.ToInt64(lvResults.Selected.Rows[0].Cells[0].Text);
                 if (sRole == "Buyer") { f.BuyerID = lID; }
                 else { f.CoBuyerID = lID; }
                 this.Close();

@@ -133,7 +133,7 @@ namespace TELTETOR
 			}
 
 			// Cell 0 holds the hidden AcctID.
-			long lAcctID = Convert.ToInt64(ugAccounts.Selected.Rows[0].Cells[0].Text.ToString());
+			long lAcctID = Convert.ToInt64(ugAccounts.Selected.Rows[0].Cells[0].Text);
 
 			Form AcctDetail = frmAcctDetail.IsOpen();
 			if (AcctDetail != null)

@@ -71,7 +71,7 @@ namespace TELTETOR
 			}
 			CalvaLia.csFees cFees = new csFees();
 			// Cell 0 holds the hidden AcctLateFeeID.
-			cFees.AcctLateFeeID = Convert.ToInt64(ugLateFees.Selected.Rows[0].Cells[0].Text.ToString());
+			cFees.AcctLateFeeID = Convert.ToInt64(ugLateFees.Selected.Rows[0].Cells[0].Text);
 			cFees.SelectFees();
 			lAcctLateFeeID = cFees.AcctLateFeeID;
 			dtDTApplied.Value = cFees.DTApplied;

@@ -29,11 +29,11 @@ namespace TELTETOR
                 this.txtvdStockNumber.ReadOnly = true;
                 this.txtvdStockNumber.BackColor = System.Drawing.Color.Blue;
                 this.txtvdStockNumber.ForeColor = System.Drawing.Color.White;
-                this.txtvdVIN.Text = cVeh.VinNumber.ToString();
-                this.txtvdYear.Text = cVeh.VehicleYear.ToString();
-                this.txtvdLicPlateNo.Text = cVeh.License.ToString();
-                this.txtvdEngine.Text = cVeh.Engine.ToString();
-                this.txtvdDriveTrain.Text = cVeh.DriveTrain.ToString();
+                this.txtvdVIN.Text = cVeh.VinNumber;
+                this.txtvdYear.Text = cVeh.VehicleYear;
+                this.txtvdLicPlateNo.Text = cVeh.License;
+                this.txtvdEngine.Text = cVeh.Engine;
+                this.txtvdDriveTrain.Text = cVeh.DriveTrain;
                 this.txtvdMileageIn.Text =  cVeh.MileageIn.ToString();
                 this.txtvdAge.Text = cVeh.Age.ToString();
                 // Each price is copied only when its text form is not empty, so a blank value
@@ -54,41 +54,41 @@ namespace TELTETOR
                 this.cboMake.SelectedRow = null;
                 // The text is set before the row search so the box is never blank when the list
                 // lacks the stored value.
-                if (this.cboMake.SelectedRow == null) { this.cboMake.Text = cVeh.Make.ToString(); }
+                if (this.cboMake.SelectedRow == null) { this.cboMake.Text = cVeh.Make; }
                 for (i = 0; i < this.cboMake.Rows.Count; i++)
                 {
                     // The match is an exact, case-sensitive string compare against column 0, the
                     // column left visible by the layout handlers. The loop does not stop at the
                     // first match.
-                    if (this.cboMake.Rows[i].Cells[0].Text.ToString() == cVeh.Make.ToString()) { this.cboMake.Rows[i].Selected = true; }
+                    if (this.cboMake.Rows[i].Cells[0].Text == cVeh.Make) { this.cboMake.Rows[i].Selected = true; }
                 }
 
                 this.cboModel.SelectedRow = null;
-                if (this.cboModel.SelectedRow == null) { this.cboModel.Text = cVeh.Model.ToString(); }
+                if (this.cboModel.SelectedRow == null) { this.cboModel.Text = cVeh.Model; }
                 for (i = 0; i < this.cboModel.Rows.Count; i++)
                 {
-                    if (this.cboModel.Rows[i].Cells[0].Text.ToString() == cVeh.Model.ToString()) { this.cboModel.Rows[i].Selected = true; }
+                    if (this.cboModel.Rows[i].Cells[0].Text == cVeh.Model) { this.cboModel.Rows[i].Selected = true; }
                 }
 
                 this.cboBodyStyle.SelectedRow = null;
-                if (this.cboBodyStyle.SelectedRow == null) { this.cboBodyStyle.Text = cVeh.BodyStyle.ToString(); }
+                if (this.cboBodyStyle.SelectedRow == null) { this.cboBodyStyle.Text = cVeh.BodyStyle; }
                 for (i = 0; i < this.cboBodyStyle.Rows.Count; i++)
                 {
-                    if (this.cboBodyStyle.Rows[i].Cells[0].Text == cVeh.BodyStyle.ToString()) { this.cboBodyStyle.Rows[i].Selected = true; }
+                    if (this.cboBodyStyle.Rows[i].Cells[0].Text == cVeh.BodyStyle) { this.cboBodyStyle.Rows[i].Selected = true; }
                 }
 
                 this.cboColor.SelectedRow = null;
-                if (this.cboColor.SelectedRow == null) { this.cboColor.Text = cVeh.Color.ToString(); }
+                if (this.cboColor.SelectedRow == null) { this.cboColor.Text = cVeh.Color; }
                 for (i = 0; i < this.cboColor.Rows.Count; i++)
                 {
-                    if (this.cboColor.Rows[i].Cells[0].Text == cVeh.Color.ToString()) { this.cboColor.Rows[i].Selected = true; }
+                    if (this.cboColor.Rows[i].Cells[0].Text == cVeh.Color) { this.cboColor.Rows[i].Selected = true; }
                 }
 
                 this.cboTrimColor.SelectedRow = null;
-                if (this.cboTrimColor.SelectedRow == null) { this.cboTrimColor.Text = cVeh.TrimColor.ToString(); }
+                if (this.cboTrimColor.SelectedRow == null) { this.cboTrimColor.Text = cVeh.TrimColor; }
                 for (i = 0; i < this.cboTrimColor.Rows.Count; i++)
                 {
-                    if (this.cboTrimColor.Rows[i].Cells[0].Text == cVeh.TrimColor.ToString()) { this.cboTrimColor.Rows[i].Selected = true; }
+                    if (this.cboTrimColor.Rows[i].Cells[0].Text == cVeh.TrimColor) { this.cboTrimColor.Rows[i].Selected = true; }
                 }
 
                 this.cboCylinders.SelectedRow = null;
@@ -97,56 +97,56 @@ namespace TELTETOR
                 // same as the number's ToString, for example "6".
                 for (i = 0; i < this.cboCylinders.Rows.Count; i++)
                 {
-                    if(this.cboCylinders.Rows[i].Cells[0].Text.ToString() == cVeh.Cylinders.ToString()) {this.cboCylinders.Rows[i].Selected = true;}
+                    if(this.cboCylinders.Rows[i].Cells[0].Text == cVeh.Cylinders.ToString()) {this.cboCylinders.Rows[i].Selected = true;}
                 }
 
                 this.cboTransMission.SelectedRow = null;
-                if (this.cboTransMission.SelectedRow == null) { this.cboTransMission.Text = cVeh.Trans.ToString(); }
+                if (this.cboTransMission.SelectedRow == null) { this.cboTransMission.Text = cVeh.Trans; }
                 for (i = 0; i < this.cboTransMission.Rows.Count; i++)
                 {
-                    if (this.cboTransMission.Rows[i].Cells[0].Text == cVeh.Trans.ToString()) { this.cboTransMission.Rows[i].Selected = true; }
+                    if (this.cboTransMission.Rows[i].Cells[0].Text == cVeh.Trans) { this.cboTransMission.Rows[i].Selected = true; }
                 }
 
                 this.cboFuelType.SelectedRow = null;
-                if (this.cboFuelType.SelectedRow == null) { this.cboFuelType.Text = cVeh.FuelType.ToString(); }
+                if (this.cboFuelType.SelectedRow == null) { this.cboFuelType.Text = cVeh.FuelType; }
                 for (i = 0; i < this.cboFuelType.Rows.Count; i++)
                 {
-                    if (this.cboFuelType.Rows[i].Cells[0].Text == cVeh.FuelType.ToString()) { this.cboFuelType.Rows[i].Selected = true; }
+                    if (this.cboFuelType.Rows[i].Cells[0].Text == cVeh.FuelType) { this.cboFuelType.Rows[i].Selected = true; }
                 }
 
                 this.cboVehType.SelectedRow = null;
-                if (this.cboVehType.SelectedRow == null) { this.cboVehType.Text = cVeh.VehicleType.ToString(); }
+                if (this.cboVehType.SelectedRow == null) { this.cboVehType.Text = cVeh.VehicleType; }
                 for (i = 0; i < this.cboVehType.Rows.Count; i++)
                 {
-                    if (this.cboVehType.Rows[i].Cells[0].Text == cVeh.VehicleType.ToString()) { this.cboVehType.Rows[i].Selected = true; }
+                    if (this.cboVehType.Rows[i].Cells[0].Text == cVeh.VehicleType) { this.cboVehType.Rows[i].Selected = true; }
                 }
 
                 this.cboInvType.SelectedRow = null;
-                if (this.cboInvType.SelectedRow == null) { this.cboInvType.Text = cVeh.InventoryType.ToString(); }
+                if (this.cboInvType.SelectedRow == null) { this.cboInvType.Text = cVeh.InventoryType; }
                 for (i = 0; i < this.cboInvType.Rows.Count; i++)
                 {
-                    if (this.cboInvType.Rows[i].Cells[0].Text == cVeh.InventoryType.ToString()) { this.cboInvType.Rows[i].Selected = true; }
+                    if (this.cboInvType.Rows[i].Cells[0].Text == cVeh.InventoryType) { this.cboInvType.Rows[i].Selected = true; }
                 }
 
                 this.cboNewUsed.SelectedRow = null;
-                if (this.cboNewUsed.SelectedRow == null) { this.cboNewUsed.Text = cVeh.NewUsed.ToString(); }
+                if (this.cboNewUsed.SelectedRow == null) { this.cboNewUsed.Text = cVeh.NewUsed; }
                 for (i = 0; i < this.cboNewUsed.Rows.Count; i++)
                 {
-                    if (this.cboNewUsed.Rows[i].Cells[0].Text == cVeh.NewUsed.ToString()) { this.cboNewUsed.Rows[i].Selected = true; }
+                    if (this.cboNewUsed.Rows[i].Cells[0].Text == cVeh.NewUsed) { this.cboNewUsed.Rows[i].Selected = true; }
                 }
 
                 this.cboState.SelectedRow = null;
-                if (this.cboState.SelectedRow == null) { this.cboState.Text = cVeh.LicState.ToString(); }
+                if (this.cboState.SelectedRow == null) { this.cboState.Text = cVeh.LicState; }
                 for (i = 0; i < this.cboState.Rows.Count; i++)
                 {
-                    if (this.cboState.Rows[i].Cells[0].Text == cVeh.LicState.ToString()) { this.cboState.Rows[i].Selected = true; }
+                    if (this.cboState.Rows[i].Cells[0].Text == cVeh.LicState) { this.cboState.Rows[i].Selected = true; }
                 }
 
                 this.cboVehSource.SelectedRow = null;
-                if (this.cboVehSource.SelectedRow == null) { this.cboVehSource.Text = cVeh.VehicleSource.ToString(); }
+                if (this.cboVehSource.SelectedRow == null) { this.cboVehSource.Text = cVeh.VehicleSource; }
                 for (i = 0; i < this.cboVehSource.Rows.Count; i++)
                 {
-                    if (this.cboVehSource.Rows[i].Cells[0].Text == cVeh.VehicleSource.ToString()) { this.cboVehSource.Rows[i].Selected = true; }
+                    if (this.cboVehSource.Rows[i].Cells[0].Text == cVeh.VehicleSource) { this.cboVehSource.Rows[i].Selected = true; }
                 }
 
                 // The four dates are assigned straight from the record with no empty check, unlike
@@ -158,10 +158,10 @@ namespace TELTETOR
                 this.dtvdExpDate.Value = cVeh.RegExpDate;
                 // Builds a one-line summary as year, make and model joined by single spaces. For
                 // example, year 2015, make "MakeA" and model "ModelB" give "2015 MakeA ModelB".
-                this.txtVehicleYMM.Text = cVeh.VehicleYear.ToString() + " " + cVeh.Make.ToString() + " " + cVeh.Model.ToString();
+                this.txtVehicleYMM.Text = cVeh.VehicleYear + " " + cVeh.Make + " " + cVeh.Model;
              
             }
-            else { System.Windows.Forms.MessageBox.Show(cVeh.ErrorReturn.ToString()); }
+            else { System.Windows.Forms.MessageBox.Show(cVeh.ErrorReturn); }
         }
 
         /// <summary>
@@ -197,21 +197,21 @@ namespace TELTETOR
             // A list value is saved only when a row is actually selected. Text typed into the box
             // without picking a row is not stored, even though LoadVehicle can show such unmatched
             // text.
-            if (this.cboMake.SelectedRow != null) { cVeh.Make = this.cboMake.SelectedRow.Cells[0].Text.ToString(); }
-            if (this.cboModel.SelectedRow != null) { cVeh.Model = this.cboModel.SelectedRow.Cells[0].Text.ToString(); }
-            if (this.cboBodyStyle.SelectedRow != null) { cVeh.BodyStyle = this.cboBodyStyle.SelectedRow.Cells[0].Text.ToString(); }
-            if (this.cboColor.SelectedRow != null) { cVeh.Color = this.cboColor.SelectedRow.Cells[0].Text.ToString(); }
-            if (this.cboTrimColor.SelectedRow != null) { cVeh.TrimColor = this.cboTrimColor.SelectedRow.Cells[0].Text.ToString(); }
+            if (this.cboMake.SelectedRow != null) { cVeh.Make = this.cboMake.SelectedRow.Cells[0].Text; }
+            if (this.cboModel.SelectedRow != null) { cVeh.Model = this.cboModel.SelectedRow.Cells[0].Text; }
+            if (this.cboBodyStyle.SelectedRow != null) { cVeh.BodyStyle = this.cboBodyStyle.SelectedRow.Cells[0].Text; }
+            if (this.cboColor.SelectedRow != null) { cVeh.Color = this.cboColor.SelectedRow.Cells[0].Text; }
+            if (this.cboTrimColor.SelectedRow != null) { cVeh.TrimColor = this.cboTrimColor.SelectedRow.Cells[0].Text; }
             // Cylinders is stored as an integer, so the selected row's first cell must hold
             // whole-number text.
-            if (this.cboCylinders.SelectedRow != null) { cVeh.Cylinders = System.Convert.ToInt32(this.cboCylinders.SelectedRow.Cells[0].Text.ToString()); }
-            if (this.cboTransMission.SelectedRow != null) { cVeh.Trans = this.cboTransMission.SelectedRow.Cells[0].Text.ToString(); }
-            if (this.cboFuelType.SelectedRow != null) { cVeh.FuelType = this.cboFuelType.SelectedRow.Cells[0].Text.ToString(); }
-            if (this.cboVehType.SelectedRow != null) { cVeh.VehicleType = this.cboVehType.SelectedRow.Cells[0].Text.ToString(); }
-            if (this.cboInvType.SelectedRow != null) { cVeh.InventoryType = this.cboInvType.SelectedRow.Cells[0].Text.ToString(); }
-            if (this.cboNewUsed.SelectedRow != null) { cVeh.NewUsed = this.cboNewUsed.SelectedRow.Cells[0].Text.ToString(); }
-            if (this.cboState.SelectedRow != null) { cVeh.LicState = this.cboState.SelectedRow.Cells[0].Text.ToString(); }
-            if (this.cboVehSource.SelectedRow != null) { cVeh.VehicleSource = this.cboVehSource.SelectedRow.Cells[0].Text.ToString(); }
+            if (this.cboCylinders.SelectedRow != null) { cVeh.Cylinders = System.Convert.ToInt32(this.cboCylinders.SelectedRow.Cells[0].Text); }
+            if (this.cboTransMission.SelectedRow != null) { cVeh.Trans = this.cboTransMission.SelectedRow.Cells[0].Text; }
+            if (this.cboFuelType.SelectedRow != null) { cVeh.FuelType = this.cboFuelType.SelectedRow.Cells[0].Text; }
+            if (this.cboVehType.SelectedRow != null) { cVeh.VehicleType = this.cboVehType.SelectedRow.Cells[0].Text; }
+            if (this.cboInvType.SelectedRow != null) { cVeh.InventoryType = this.cboInvType.SelectedRow.Cells[0].Text; }
+            if (this.cboNewUsed.SelectedRow != null) { cVeh.NewUsed = this.cboNewUsed.SelectedRow.Cells[0].Text; }
+            if (this.cboState.SelectedRow != null) { cVeh.LicState = this.cboState.SelectedRow.Cells[0].Text; }
+            if (this.cboVehSource.SelectedRow != null) { cVeh.VehicleSource = this.cboVehSource.SelectedRow.Cells[0].Text; }
 
             // The insert must run before the ID is read back. The new VehicleID is only meaningful
             // after the record exists.
@@ -230,38 +230,38 @@ namespace TELTETOR
             cBuyer.LoadCustomer();
             if (cBuyer.ErrorReturn == "")
             {
-                this.tblBuyConFirst.Text = cBuyer.ContactFirstName.ToString();
-                this.tblBuyConMI.Text = cBuyer.CustomerMI.ToString();
-                this.tblBuyConLast.Text = cBuyer.ContactLastName.ToString();
-                this.tblBuyConJrSr.Text = cBuyer.ContactJrSr.ToString();
-                this.tblBuyConSSN.Text = cBuyer.ContactSSN.ToString();
+                this.tblBuyConFirst.Text = cBuyer.ContactFirstName;
+                this.tblBuyConMI.Text = cBuyer.CustomerMI;
+                this.tblBuyConLast.Text = cBuyer.ContactLastName;
+                this.tblBuyConJrSr.Text = cBuyer.ContactJrSr;
+                this.tblBuyConSSN.Text = cBuyer.ContactSSN;
                 this.tblBuyConBDay.Value = cBuyer.ContactBDay.Date;
                 this.tblBuyConAge.Value = cBuyer.ContactAge;
-                this.tblBuyCurAddr1.Text = cBuyer.Address1.ToString();
-                this.tblBuyCurAddr2.Text = cBuyer.Address2.ToString();
-                this.tblBuyCurCity.Text = cBuyer.City.ToString();
-                this.tblBuyCurState.Text = cBuyer.State.ToString();
-                this.tblBuyCurPostal.Text = cBuyer.PostalCode.ToString();
+                this.tblBuyCurAddr1.Text = cBuyer.Address1;
+                this.tblBuyCurAddr2.Text = cBuyer.Address2;
+                this.tblBuyCurCity.Text = cBuyer.City;
+                this.tblBuyCurState.Text = cBuyer.State;
+                this.tblBuyCurPostal.Text = cBuyer.PostalCode;
                 this.tblBuyCurSince.Value = cBuyer.AddrSince.Date;
-                this.tblBuyConDLNo.Text = cBuyer.ContactDLNo.ToString();
-                this.tblBuyConDLState.Text = cBuyer.ContactDLNoSt.ToString();
+                this.tblBuyConDLNo.Text = cBuyer.ContactDLNo;
+                this.tblBuyConDLState.Text = cBuyer.ContactDLNoSt;
                 this.tblBuyConDLExp.Value = cBuyer.ContactDLExp.Date;
-                this.tblBuyConPhone.Text = cBuyer.PhoneNumber.ToString();
-                this.tblBuyConOffice.Text = cBuyer.WorkPhone.ToString();
-                this.tblBuyConEmail.Text = cBuyer.EmailAddr.ToString();
-                this.tblBuySpouseFirst.Text = cBuyer.SpouseFirstName.ToString();
-                this.tblBuySpouseMI.Text = cBuyer.SpouseMI.ToString();
-                this.tblBuySpouseLast.Text = cBuyer.SpouseLastName.ToString();
-                this.tblBuySpouseJrSr.Text = cBuyer.SpouseJrSr.ToString();
-                this.tblBuySpouseSSN.Text = cBuyer.SpouseSSN.ToString();
+                this.tblBuyConPhone.Text = cBuyer.PhoneNumber;
+                this.tblBuyConOffice.Text = cBuyer.WorkPhone;
+                this.tblBuyConEmail.Text = cBuyer.EmailAddr;
+                this.tblBuySpouseFirst.Text = cBuyer.SpouseFirstName;
+                this.tblBuySpouseMI.Text = cBuyer.SpouseMI;
+                this.tblBuySpouseLast.Text = cBuyer.SpouseLastName;
+                this.tblBuySpouseJrSr.Text = cBuyer.SpouseJrSr;
+                this.tblBuySpouseSSN.Text = cBuyer.SpouseSSN;
                 this.tblBuySpouseBDay.Value = cBuyer.SpouseBDay.Date;
                 this.tblBuySpouseAge.Value = cBuyer.SpouseAge;
-                this.tblBuySpouseDLNo.Text = cBuyer.SpouseDLNo.ToString();
-                this.tblBuySpouseDLState.Text = cBuyer.SpouseDLNoSt.ToString();
+                this.tblBuySpouseDLNo.Text = cBuyer.SpouseDLNo;
+                this.tblBuySpouseDLState.Text = cBuyer.SpouseDLNoSt;
                 this.tblBuySpouseDLExp.Value = cBuyer.SpouseDLExp.Date;
                 FillBlueFields(this, System.EventArgs.Empty);
             }
-            else { System.Windows.Forms.MessageBox.Show(cBuyer.ErrorReturn.ToString()); }
+            else { System.Windows.Forms.MessageBox.Show(cBuyer.ErrorReturn); }
         }
 
         /// <summary>
@@ -274,28 +274,28 @@ namespace TELTETOR
             cCoBuyer.LoadCustomer();
             if (cCoBuyer.ErrorReturn == "")
             {
-                this.txtCoBuyFirst.Text = cCoBuyer.ContactFirstName.ToString();
-                this.txtCoBuyMI.Text = cCoBuyer.CustomerMI.ToString();
-                this.txtCoBuyLast.Text = cCoBuyer.ContactLastName.ToString();
-                this.txtCoBuyJrSr.Text = cCoBuyer.ContactJrSr.ToString();
-                this.txtCoBuySSN.Text = cCoBuyer.ContactSSN.ToString();
+                this.txtCoBuyFirst.Text = cCoBuyer.ContactFirstName;
+                this.txtCoBuyMI.Text = cCoBuyer.CustomerMI;
+                this.txtCoBuyLast.Text = cCoBuyer.ContactLastName;
+                this.txtCoBuyJrSr.Text = cCoBuyer.ContactJrSr;
+                this.txtCoBuySSN.Text = cCoBuyer.ContactSSN;
                 this.txtCoBuyBDay.Value = cCoBuyer.ContactBDay.Date;
                 this.txtCoBuyAge.Value = cCoBuyer.ContactAge;
-                this.txtCoBuyCurAddr1.Text = cCoBuyer.Address1.ToString();
-                this.txtCoBuyCurAddr2.Text = cCoBuyer.Address2.ToString();
-                this.txtCoBuyCurCity.Text = cCoBuyer.City.ToString();
-                this.txtCoBuyCurState.Text = cCoBuyer.State.ToString();
-                this.txtCoBuyCurPostal.Text = cCoBuyer.PostalCode.ToString();
+                this.txtCoBuyCurAddr1.Text = cCoBuyer.Address1;
+                this.txtCoBuyCurAddr2.Text = cCoBuyer.Address2;
+                this.txtCoBuyCurCity.Text = cCoBuyer.City;
+                this.txtCoBuyCurState.Text = cCoBuyer.State;
+                this.txtCoBuyCurPostal.Text = cCoBuyer.PostalCode;
                 this.txtCoBuyCurSince.Value = cCoBuyer.AddrSince.Date;
-                this.txtCoBuyDLNo.Text = cCoBuyer.ContactDLNo.ToString();
-                this.txtCoBuyDLState.Text = cCoBuyer.ContactDLNoSt.ToString();
+                this.txtCoBuyDLNo.Text = cCoBuyer.ContactDLNo;
+                this.txtCoBuyDLState.Text = cCoBuyer.ContactDLNoSt;
                 this.txtCoBuyDLExp.Value = cCoBuyer.ContactDLExp.Date;
-                this.txtCoBuyPhone.Text = cCoBuyer.PhoneNumber.ToString();
-                this.txtCoBuyOffice.Text = cCoBuyer.WorkPhone.ToString();
-                this.txtCoBuyEmail.Text = cCoBuyer.EmailAddr.ToString();
+                this.txtCoBuyPhone.Text = cCoBuyer.PhoneNumber;
+                this.txtCoBuyOffice.Text = cCoBuyer.WorkPhone;
+                this.txtCoBuyEmail.Text = cCoBuyer.EmailAddr;
                 FillBlueFields(this, System.EventArgs.Empty);
             }
-            else { System.Windows.Forms.MessageBox.Show(cCoBuyer.ErrorReturn.ToString()); }
+            else { System.Windows.Forms.MessageBox.Show(cCoBuyer.ErrorReturn); }
         }
 
         /// <summary>

@@ -464,7 +464,7 @@ namespace TELTETOR
                 // what the user sees before this form closes.
                 frmFindAccount frm = (frmFindAccount)AcctSearch;
                 _results= frm.GetAccounts;
-                MessageBox.Show(_results.ToString());
+                MessageBox.Show(_results);
                 this.Close();
             }
             else
@@ -508,7 +508,7 @@ namespace TELTETOR
             if (this.cboMake.SelectedRow != null)
             {
                 CalvaLia.csDropDowns objDDs = new CalvaLia.csDropDowns();
-                objDDs.FilterMakeID = this.cboMake.SelectedRow.Cells[1].Text.ToString();
+                objDDs.FilterMakeID = this.cboMake.SelectedRow.Cells[1].Text;
                 this.cboModel.DataSource = objDDs.dtModelsOut;
                 objDDs = null;
             }

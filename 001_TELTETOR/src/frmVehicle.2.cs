@@ -81,7 +81,7 @@ namespace TELTETOR
             }
             else
             {
-                MessageBox.Show(cVeh.ErrorReturn.ToString());
+                MessageBox.Show(cVeh.ErrorReturn);
             }
         }
 
@@ -94,17 +94,17 @@ namespace TELTETOR
             CalvaLia.csDataFormat dFormat = new CalvaLia.csDataFormat();
             int i = 0;
 
-            txtvdStockNumber.Text = cVeh.StockNumber.ToString();
+            txtvdStockNumber.Text = cVeh.StockNumber;
             txtvdStockNumber.ReadOnly = true;
             txtvdStockNumber.BackColor = Color.Blue;
             txtvdStockNumber.ForeColor = Color.White;
 
-            txtvdVIN.Text = cVeh.VinNumber.ToString();
-            txtvdYear.Text = cVeh.VehicleYear.ToString();
+            txtvdVIN.Text = cVeh.VinNumber;
+            txtvdYear.Text = cVeh.VehicleYear;
             txtvdMileageOut.Text = cVeh.MileageOut.ToString();
-            txtvdLicPlateNo.Text = cVeh.License.ToString();
-            txtvdEngine.Text = cVeh.Engine.ToString();
-            txtvdDriveTrain.Text = cVeh.DriveTrain.ToString();
+            txtvdLicPlateNo.Text = cVeh.License;
+            txtvdEngine.Text = cVeh.Engine;
+            txtvdDriveTrain.Text = cVeh.DriveTrain;
             txtvdMileageIn.Text = cVeh.MileageIn.ToString();
             txtvdAge.Text = cVeh.Age.ToString();
             txtvdROS.Text = cVeh.ROS.ToString();
@@ -157,12 +157,12 @@ namespace TELTETOR
             cboMake.SelectedRow = null;
             if (cboMake.SelectedRow == null)
             {
-                cboMake.Text = cVeh.Make.ToString();
+                cboMake.Text = cVeh.Make;
             }
 
             for (i=0; i<cboMake.Rows.Count; i++)
             {
-                if (cboMake.Rows[i].Cells[0].Text.ToString() == cVeh.Make.ToString())
+                if (cboMake.Rows[i].Cells[0].Text == cVeh.Make)
                 {
                     cboMake.Rows[i].Selected = true;
                 }
@@ -172,12 +172,12 @@ namespace TELTETOR
             cboModel.SelectedRow = null;
             if (cboModel.SelectedRow == null)
             {
-                cboModel.Text = cVeh.Model.ToString();
+                cboModel.Text = cVeh.Model;
             }
 
             for (i = 0; i < cboModel.Rows.Count; i++)
             {
-                if (cboModel.Rows[i].Cells[0].Text.ToString() == cVeh.Model.ToString())
+                if (cboModel.Rows[i].Cells[0].Text == cVeh.Model)
                 {
                     cboModel.Rows[i].Selected = true;
                 }
@@ -187,12 +187,12 @@ namespace TELTETOR
             cboBodyStyle.SelectedRow = null;
             if (cboBodyStyle.SelectedRow == null)
             {
-                cboBodyStyle.Text = cVeh.BodyStyle.ToString();
+                cboBodyStyle.Text = cVeh.BodyStyle;
             }
 
             for (i = 0; i < cboBodyStyle.Rows.Count; i++)
             {
-                if (cboBodyStyle.Rows[i].Cells[0].Text == cVeh.BodyStyle.ToString())
+                if (cboBodyStyle.Rows[i].Cells[0].Text == cVeh.BodyStyle)
                 {
                     cboBodyStyle.Rows[i].Selected = true;
                 }
@@ -202,12 +202,12 @@ namespace TELTETOR
             cboColor.SelectedRow = null;
             if (cboColor.SelectedRow == null)
             {
-                cboColor.Text = cVeh.Color.ToString();
+                cboColor.Text = cVeh.Color;
             }
 
             for (i = 0; i < cboColor.Rows.Count; i++)
             {
-                if (cboColor.Rows[i].Cells[0].Text == cVeh.Color.ToString())
+                if (cboColor.Rows[i].Cells[0].Text == cVeh.Color)
                 {
                     cboColor.Rows[i].Selected = true;
                 }
@@ -216,12 +216,12 @@ namespace TELTETOR
             cboTrimColor.SelectedRow = null;
             if (cboTrimColor.SelectedRow == null)
             {
-                cboTrimColor.Text = cVeh.TrimColor.ToString();
+                cboTrimColor.Text = cVeh.TrimColor;
             }
 
             for (i = 0; i < cboTrimColor.Rows.Count; i++)
             {
-                if (cboTrimColor.Rows[i].Cells[0].Text == cVeh.TrimColor.ToString())
+                if (cboTrimColor.Rows[i].Cells[0].Text == cVeh.TrimColor)
                 {
                     cboTrimColor.Rows[i].Selected = true;
                 }
@@ -235,7 +235,7 @@ namespace TELTETOR
 
             for (i = 0; i < cboCylinders.Rows.Count; i++)
             {
-                if (cboCylinders.Rows[i].Cells[0].Text.ToString() == cVeh.Cylinders.ToString())
+                if (cboCylinders.Rows[i].Cells[0].Text == cVeh.Cylinders.ToString())
                 {
                     cboCylinders.Rows[i].Selected = true;
                 }
@@ -244,12 +244,12 @@ namespace TELTETOR
             cboTransMission.SelectedRow = null;
             if (cboTransMission.SelectedRow == null)
             {
-                cboTransMission.Text = cVeh.Trans.ToString();
+                cboTransMission.Text = cVeh.Trans;
             }
 
             for (i = 0; i < cboTransMission.Rows.Count; i++)
             {
-                if (cboTransMission.Rows[i].Cells[0].Text == cVeh.Trans.ToString())
+                if (cboTransMission.Rows[i].Cells[0].Text == cVeh.Trans)
                 {
                     cboTransMission.Rows[i].Selected = true;
                 }
@@ -258,12 +258,12 @@ namespace TELTETOR
             cboFuelType.SelectedRow = null;
             if (cboFuelType.SelectedRow == null)
             {
-                cboFuelType.Text = cVeh.FuelType.ToString();
+                cboFuelType.Text = cVeh.FuelType;
             }
 
             for (i = 0; i < cboFuelType.Rows.Count; i++)
             {
-                if (cboFuelType.Rows[i].Cells[0].Text == cVeh.FuelType.ToString())
+                if (cboFuelType.Rows[i].Cells[0].Text == cVeh.FuelType)
                 {
                     cboFuelType.Rows[i].Selected = true;
                 }
@@ -272,12 +272,12 @@ namespace TELTETOR
             cboVehType.SelectedRow = null;
             if (cboVehType.SelectedRow == null)
             {
-                cboVehType.Text = cVeh.VehicleType.ToString();
+                cboVehType.Text = cVeh.VehicleType;
             }
 
             for (i = 0; i < cboVehType.Rows.Count; i++)
             {
-                if (cboVehType.Rows[i].Cells[0].Text == cVeh.VehicleType.ToString())
+                if (cboVehType.Rows[i].Cells[0].Text == cVeh.VehicleType)
                 {
                     cboVehType.Rows[i].Selected = true;
                 }
@@ -286,12 +286,12 @@ namespace TELTETOR
             cboInvType.SelectedRow = null;
             if (cboInvType.SelectedRow == null)
             {
-                cboInvType.Text = cVeh.InventoryType.ToString();
+                cboInvType.Text = cVeh.InventoryType;
             }
 
             for (i = 0; i < cboInvType.Rows.Count; i++)
             {
-                if (cboInvType.Rows[i].Cells[0].Text == cVeh.InventoryType.ToString())
+                if (cboInvType.Rows[i].Cells[0].Text == cVeh.InventoryType)
                 {
                     cboInvType.Rows[i].Selected = true;
                 }
@@ -300,12 +300,12 @@ namespace TELTETOR
             cboNewUsed.SelectedRow = null;
             if (cboNewUsed.SelectedRow == null)
             {
-                cboNewUsed.Text = cVeh.NewUsed.ToString();
+                cboNewUsed.Text = cVeh.NewUsed;
             }
 
             for (i = 0; i < cboNewUsed.Rows.Count; i++)
             {
-                if (cboNewUsed.Rows[i].Cells[0].Text == cVeh.NewUsed.ToString())
+                if (cboNewUsed.Rows[i].Cells[0].Text == cVeh.NewUsed)
                 {
                     cboNewUsed.Rows[i].Selected = true;
                 }
@@ -314,12 +314,12 @@ namespace TELTETOR
             cboState.SelectedRow = null;
             if (cboState.SelectedRow == null)
             {
-                cboState.Text = cVeh.LicState.ToString();
+                cboState.Text = cVeh.LicState;
             }
 
             for (i = 0; i < cboState.Rows.Count; i++)
             {
-                if (cboState.Rows[i].Cells[0].Text == cVeh.LicState.ToString())
+                if (cboState.Rows[i].Cells[0].Text == cVeh.LicState)
                 {
                     cboState.Rows[i].Selected = true;
                 }
@@ -328,12 +328,12 @@ namespace TELTETOR
             cboVehSource.SelectedRow = null;
             if (cboVehSource.SelectedRow == null)
             {
-                cboVehSource.Text = cVeh.VehicleSource.ToString();
+                cboVehSource.Text = cVeh.VehicleSource;
             }
 
             for (i = 0; i < cboVehSource.Rows.Count; i++)
             {
-                if (cboVehSource.Rows[i].Cells[0].Text == cVeh.VehicleSource.ToString())
+                if (cboVehSource.Rows[i].Cells[0].Text == cVeh.VehicleSource)
                 {
                     cboVehSource.Rows[i].Selected = true;
                 }
@@ -370,57 +370,57 @@ namespace TELTETOR
             // leaves whatever default the object holds.
             if (cboMake.SelectedRow != null)
             {
-                cVeh.Make = cboMake.SelectedRow.Cells[0].Text.ToString();
+                cVeh.Make = cboMake.SelectedRow.Cells[0].Text;
             }
             if (cboModel.SelectedRow != null)
             {
-                cVeh.Model = cboModel.SelectedRow.Cells[0].Text.ToString();
+                cVeh.Model = cboModel.SelectedRow.Cells[0].Text;
             }
             if (cboBodyStyle.SelectedRow != null)
             {
-                cVeh.BodyStyle = cboBodyStyle.SelectedRow.Cells[0].Text.ToString();
+                cVeh.BodyStyle = cboBodyStyle.SelectedRow.Cells[0].Text;
             }
             if (cboColor.SelectedRow != null)
             {
-                cVeh.Color = cboColor.SelectedRow.Cells[0].Text.ToString();
+                cVeh.Color = cboColor.SelectedRow.Cells[0].Text;
             }
             if (cboTrimColor.SelectedRow != null)
             {
-                cVeh.TrimColor = cboTrimColor.SelectedRow.Cells[0].Text.ToString();
+                cVeh.TrimColor = cboTrimColor.SelectedRow.Cells[0].Text;
             }
             if (cboCylinders.SelectedRow != null)
             {
                 // The cylinders row text must be an integer, such as "6". Other text makes
                 // Convert.ToInt32 throw.
-                cVeh.Cylinders = Convert.ToInt32(cboCylinders.SelectedRow.Cells[0].Text.ToString());
+                cVeh.Cylinders = Convert.ToInt32(cboCylinders.SelectedRow.Cells[0].Text);
             }
             if (cboTransMission.SelectedRow != null)
             {
-                cVeh.Trans = cboTransMission.SelectedRow.Cells[0].Text.ToString();
+                cVeh.Trans = cboTransMission.SelectedRow.Cells[0].Text;
             }
             if (cboFuelType.SelectedRow != null)
             {
-                cVeh.FuelType = cboFuelType.SelectedRow.Cells[0].Text.ToString();
+                cVeh.FuelType = cboFuelType.SelectedRow.Cells[0].Text;
             }
             if (cboVehType.SelectedRow != null)
             {
-                cVeh.VehicleType = cboVehType.SelectedRow.Cells[0].Text.ToString();
+                cVeh.VehicleType = cboVehType.SelectedRow.Cells[0].Text;
             }
             if (cboInvType.SelectedRow != null)
             {
-                cVeh.InventoryType = cboInvType.SelectedRow.Cells[0].Text.ToString();
+                cVeh.InventoryType = cboInvType.SelectedRow.Cells[0].Text;
             }
             if (cboNewUsed.SelectedRow != null)
             {
-                cVeh.NewUsed = cboNewUsed.SelectedRow.Cells[0].Text.ToString();
+                cVeh.NewUsed = cboNewUsed.SelectedRow.Cells[0].Text;
             }
             if (cboState.SelectedRow != null)
             {
-                cVeh.LicState = cboState.SelectedRow.Cells[0].Text.ToString();
+                cVeh.LicState = cboState.SelectedRow.Cells[0].Text;
             }
             if (cboVehSource.SelectedRow != null)
             {
-                cVeh.VehicleSource = cboVehSource.SelectedRow.Cells[0].Text.ToString();
+                cVeh.VehicleSource = cboVehSource.SelectedRow.Cells[0].Text;
             }
         }
 
@@ -444,12 +444,12 @@ namespace TELTETOR
                 // This throws InvalidCastException if the form passed to the constructor is not an
                 // frmAcctDetail.
                 frmAcctDetail f = (frmAcctDetail)this.AcctDetails;
-                string sVehDesc = f.LoadVeh.ToString();
+                string sVehDesc = f.LoadVeh;
                 MessageBox.Show(sVehDesc);
             }
             else
             {
-                MessageBox.Show(cVeh.ErrorReturn.ToString());
+                MessageBox.Show(cVeh.ErrorReturn);
             }
             cVeh.ErrorReturn = "";
             cVeh = null;

@@ -148,7 +148,7 @@ namespace TELTETOR
 				CalvaLia.csDropDowns objDDs = new CalvaLia.csDropDowns();
 				// Column 1 of the make list holds the make ID. The pick-list layouts hide column
 				// 1, which keeps an ID column out of view.
-				objDDs.FilterMakeID = this.cboMake.SelectedRow.Cells[1].Text.ToString();
+				objDDs.FilterMakeID = this.cboMake.SelectedRow.Cells[1].Text;
 				this.cboModel.DataSource = objDDs.dtModelsOut;
 				objDDs = null;
 			}

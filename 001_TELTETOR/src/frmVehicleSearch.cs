@@ -48,7 +48,7 @@ namespace TELTETOR
             if (lvResults.Selected.Rows.Count != 0)
             {
                 frmNewAccount f = (frmNewAccount)NewAccount;
-                f.VehID = Convert.ToInt64(lvResults.Selected.Rows[0].Cells[0].Text.ToString());
+                f.VehID = Convert.ToInt64(lvResults.Selected.Rows[0].Cells[0].Text);
                 this.Close();
             }
         }
