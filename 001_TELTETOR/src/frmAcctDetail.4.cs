@@ -547,7 +547,7 @@ namespace TELTETOR
 
             curPickupPaid = cDefPay.GetDefPayTotal;
 
-            cFormat.DataIn = Convert.ToString(curPickupPaid.ToString());
+            cFormat.DataIn = curPickupPaid.ToString();
             txtAFPickPaidtoDate.Text = cFormat.DataOut;
 
             cFormat.DataIn = Convert.ToString(curPickupTotal - curPickupPaid);
@@ -561,12 +561,12 @@ namespace TELTETOR
             cFees.AcctId = lAcctID;
             // The late-fee and adjustment totals are written to text boxes first. They are parsed
             // back from those boxes just below.
-            cFormat.DataIn = Convert.ToString(cFees.GetFeesTotal.ToString());
+            cFormat.DataIn = cFees.GetFeesTotal.ToString();
             txtAFLateFeesTotals.Text = cFormat.DataOut;
 
             //ADJUSTMENT FEES//
             cAdj.AcctId = lAcctID;
-            cFormat.DataIn = Convert.ToString(cAdj.GetTotalAdj.ToString());
+            cFormat.DataIn = cAdj.GetTotalAdj.ToString();
             txtAFAdjTotal.Text = cFormat.DataOut;
 
             //PRINCIPLE//
@@ -896,7 +896,7 @@ namespace TELTETOR
             }
 
             // Adjustments and late fees are combined into the single unpaid-adjustments box.
-            cFormat.DataIn = Convert.ToString(dPayOffAdj + dPayOffLateFees).ToString();
+            cFormat.DataIn = Convert.ToString(dPayOffAdj + dPayOffLateFees);
             txtASUnpaidAdj.Text = cFormat.DataOut;
 
             // These are cleared because the combined value is read back from txtASUnpaidAdj below,
@@ -1191,7 +1191,7 @@ namespace TELTETOR
 
             cFormat.DataFormat = "Currency";
             cFormat.DataIn = cFinance.Payment.ToString();
-            txtPaymentAmt.Text = Convert.ToString(cFormat.DataOut);
+            txtPaymentAmt.Text = cFormat.DataOut;
 
             cFinance.Return78AmortSchedule();
 
@@ -1200,7 +1200,7 @@ namespace TELTETOR
 
 
             cFormat.DataIn = cFinance.PaymentFinal.ToString();
-            txtPaymentFinalAmt.Text = Convert.ToString(cFormat.DataOut);
+            txtPaymentFinalAmt.Text = cFormat.DataOut;
 
             cFinance = null;
             cFormat = null;
