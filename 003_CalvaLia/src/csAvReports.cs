@@ -196,12 +196,12 @@ namespace CalvaLia
 		/// </summary>
 		public void SelectAvReportsFieldSorts()
 		{
-			string lsSQL = "SELECT SortFieldDesc, SortFieldName FROM tblReportSorts WHERE ReportSortId = 1 ORDER BY SortFieldDesc";
+			string sSQL = "SELECT SortFieldDesc, SortFieldName FROM tblReportSorts WHERE ReportSortId = 1 ORDER BY SortFieldDesc";
 			csGlobal myGlobals = new csGlobal();
 			PrilaNia.csData myData = new PrilaNia.csData();
 			
 			myData.ConnVistaDB = myGlobals.Conn.ToString();
-			myData.SQL = lsSQL;
+			myData.SQL = sSQL;
 			myData.FillDataTableVistaDB();
 			
 			if (myData.ErrorReturn == "")
@@ -222,13 +222,13 @@ namespace CalvaLia
 		/// </summary>
 		public void SelectAvReportsActiveInventory()
 		{
-			string lsSQL = "SELECT DISTINCT ReportName, ReportID, ReportSortId, ReportFileName, ReportDetailXML, ActiveInv ";
-			lsSQL += " FROM tblAvReports WHERE ReportGroup = 'Active Inventory'";
+			string sSQL = "SELECT DISTINCT ReportName, ReportID, ReportSortId, ReportFileName, ReportDetailXML, ActiveInv ";
+			sSQL += " FROM tblAvReports WHERE ReportGroup = 'Active Inventory'";
 			csGlobal myGlobals = new csGlobal();
 			PrilaNia.csData myData = new PrilaNia.csData();
 			
 			myData.ConnVistaDB = myGlobals.Conn.ToString();
-			myData.SQL = lsSQL;
+			myData.SQL = sSQL;
 			myData.FillDataTableVistaDB();
 			
 			if (myData.ErrorReturn == "")
@@ -249,13 +249,13 @@ namespace CalvaLia
 		/// </summary>
 		public void SelectAvReportsGetGroup()
 		{
-			string lsSQL = "SELECT DISTINCT ReportName, ReportID, ReportSortId, ReportFileName, ReportDetailXML, ActiveInv ";
-			lsSQL += " FROM tblAvReports WHERE ReportGroup = '" + EscapeSql(sReportGroup.ToString()) + "'";
+			string sSQL = "SELECT DISTINCT ReportName, ReportID, ReportSortId, ReportFileName, ReportDetailXML, ActiveInv ";
+			sSQL += " FROM tblAvReports WHERE ReportGroup = '" + EscapeSql(sReportGroup.ToString()) + "'";
 			csGlobal myGlobals = new csGlobal();
 			PrilaNia.csData myData = new PrilaNia.csData();
 			
 			myData.ConnVistaDB = myGlobals.Conn.ToString();
-			myData.SQL = lsSQL;
+			myData.SQL = sSQL;
 			myData.FillDataTableVistaDB();
 			
 			if (myData.ErrorReturn == "")
@@ -273,12 +273,12 @@ namespace CalvaLia
 		public void SelectAvReportsAllGroups()
 		{
 			// The alias 'Report Groups' becomes the column name that callers see in DataOut.
-			string lsSQL = "SELECT DISTINCT ReportGroup as 'Report Groups' FROM tblAvReports";
+			string sSQL = "SELECT DISTINCT ReportGroup as 'Report Groups' FROM tblAvReports";
 			csGlobal myGlobals = new csGlobal();
 			PrilaNia.csData myData = new PrilaNia.csData();
 			
 			myData.ConnVistaDB = myGlobals.Conn.ToString();
-			myData.SQL = lsSQL;
+			myData.SQL = sSQL;
 			myData.FillDataTableVistaDB();
 			
 			if (myData.ErrorReturn == "")
@@ -299,13 +299,13 @@ namespace CalvaLia
 		/// </summary>
 		public void SelectAvReports( ) 
 		{
-			string lsSQL = this.ReturnSelectAvReportsSQL;
+			string sSQL = this.ReturnSelectAvReportsSQL;
 			csGlobal myGlobals = new csGlobal();
 			PrilaNia.csData myData = new PrilaNia.csData();   
 			System.Data.DataRow myRow = null;
 
 			myData.ConnVistaDB = myGlobals.Conn.ToString();
-			myData.SQL = lsSQL;
+			myData.SQL = sSQL;
 			myData.FillDataTableVistaDB();
 			
 			if (myData.ErrorReturn == "")
@@ -365,12 +365,12 @@ namespace CalvaLia
 		}
 		public void UpdateAvReports()
 		{
-			string lsSQL = this.ReturnUpdateAvReportsSQL;
+			string sSQL = this.ReturnUpdateAvReportsSQL;
 			csGlobal myGlobals = new csGlobal();
 			PrilaNia.csData myData = new PrilaNia.csData();
 
 			myData.ConnVistaDB = myGlobals.Conn.ToString();
-			myData.SQL = lsSQL;
+			myData.SQL = sSQL;
 			myData.UpdateDataVistaDB();
 
 			if (myData.ErrorReturn != "")
@@ -387,13 +387,13 @@ namespace CalvaLia
 		/// </summary>
 		public void InsertAvReports()
 		{
-			string lsSQL = this.ReturnInsertAvReportsSQL;
+			string sSQL = this.ReturnInsertAvReportsSQL;
 			csGlobal myGlobals = new csGlobal();
 			PrilaNia.csData myData = new PrilaNia.csData();
 			System.Data.DataRow myRow = null;
 
 			myData.ConnVistaDB = myGlobals.Conn.ToString();
-			myData.SQL = lsSQL;
+			myData.SQL = sSQL;
 			myData.InsertDataVistaDB();
 
 			if (myData.ErrorReturn != "")
@@ -421,12 +421,12 @@ namespace CalvaLia
 		/// </summary>
 		public void DeleteAvReports()
 		{
-			string lsSQL = this.ReturnDeleteAvReportsSQL;
+			string sSQL = this.ReturnDeleteAvReportsSQL;
 			csGlobal myGlobals = new csGlobal();
 			PrilaNia.csData myData = new PrilaNia.csData();
 
 			myData.ConnVistaDB = myGlobals.Conn.ToString();
-			myData.SQL = lsSQL;
+			myData.SQL = sSQL;
 			myData.UpdateDataVistaDB();
 
 			if (myData.ErrorReturn != "")

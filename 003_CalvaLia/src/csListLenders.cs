@@ -418,7 +418,7 @@ namespace CalvaLia
 
 	    public void SelectListLenders()
 	    {
-		    string sASQL = ReturnSelectListLendersSQL;
+		    string sSQL = ReturnSelectListLendersSQL;
 
 		    CalvaLia.csGlobal lclGlobal = new CalvaLia.csGlobal();
 
@@ -426,7 +426,7 @@ namespace CalvaLia
             DataRow drw = null;
 
             lcldata.ConnVistaDB = lclGlobal.Conn.ToString();
-		    lcldata.SQL = sASQL;	
+		    lcldata.SQL = sSQL;	
 		    lcldata.FillDataTableVistaDB();
 		    // An empty ErrorReturn from csData is the only success signal. The row is copied into
 		    // the properties only in that case.
@@ -479,14 +479,14 @@ namespace CalvaLia
 
         public void SelectAllListLenders()
         {
-            string sASQL = ReturnSelectAllListLendersSQL;
+            string sSQL = ReturnSelectAllListLendersSQL;
 
             CalvaLia.csGlobal lclGlobal = new CalvaLia.csGlobal();
 
             PrilaNia.csData lcldata = new PrilaNia.csData();
 
             lcldata.ConnVistaDB = lclGlobal.Conn.ToString();
-            lcldata.SQL = sASQL;
+            lcldata.SQL = sSQL;
             lcldata.FillDataTableVistaDB();
             if (lcldata.ErrorReturn == "")
             {
@@ -506,7 +506,7 @@ namespace CalvaLia
 		/// </summary>
 		private void SelectDropDownLenders()
 		{
-			string sASQL = "";
+			string sSQL = "";
 
 			csGlobal lclGlobal = new csGlobal();
 
@@ -514,14 +514,14 @@ namespace CalvaLia
 		
 			lcldata.ConnVistaDB = lclGlobal.Conn.ToString();
 
-			sASQL = "";
-            sASQL = sASQL + "SELECT ";
-            sASQL = sASQL + "CompanyName ";
-            sASQL = sASQL + ",LenderID ";
-            sASQL = sASQL + "FROM tblListLenders ";
-            sASQL = sASQL + "Order By CompanyName ";
+			sSQL = "";
+            sSQL = sSQL + "SELECT ";
+            sSQL = sSQL + "CompanyName ";
+            sSQL = sSQL + ",LenderID ";
+            sSQL = sSQL + "FROM tblListLenders ";
+            sSQL = sSQL + "Order By CompanyName ";
 
-			lcldata.SQL = sASQL;	
+			lcldata.SQL = sSQL;	
 			lcldata.FillDataTableVistaDB();
 			if ( lcldata.ErrorReturn == "")
 			{
@@ -537,14 +537,14 @@ namespace CalvaLia
 	    public void UpdateListLenders()
 	    {
 
-		    string sASQL = ReturnUpdateListLendersSQL;
+		    string sSQL = ReturnUpdateListLendersSQL;
 
 		    CalvaLia.csGlobal lclGlobal = new CalvaLia.csGlobal();
 
             PrilaNia.csData lcldata = new PrilaNia.csData();
 
 		    lcldata.ConnVistaDB = lclGlobal.Conn.ToString();
-		    lcldata.SQL = sASQL;		
+		    lcldata.SQL = sSQL;		
 		    lcldata.UpdateDataVistaDB();
 		    if ( lcldata.ErrorReturn != "")
 		    {
@@ -555,7 +555,7 @@ namespace CalvaLia
 
 	    public void InsertListLenders()
 	    {
-		    string sASQL = ReturnInsertListLendersSQL;
+		    string sSQL = ReturnInsertListLendersSQL;
 
 		    CalvaLia.csGlobal lclGlobal = new CalvaLia.csGlobal();
 
@@ -563,7 +563,7 @@ namespace CalvaLia
             DataRow drw = null;
 
             lcldata.ConnVistaDB = lclGlobal.Conn.ToString();
-		    lcldata.SQL = sASQL;		
+		    lcldata.SQL = sSQL;		
 		    lcldata.InsertDataVistaDB();
 		    if ( lcldata.ErrorReturn != "")
 		    {
@@ -586,14 +586,14 @@ namespace CalvaLia
 	
 	    public void DeleteListLenders()
 	    {
-		    string sASQL = ReturnDeleteListLendersSQL;
+		    string sSQL = ReturnDeleteListLendersSQL;
 
 		    CalvaLia.csGlobal lclGlobal = new CalvaLia.csGlobal();
 		
 		    PrilaNia.csData lcldata = new PrilaNia.csData();
 
             lcldata.ConnVistaDB = lclGlobal.Conn.ToString();
-		    lcldata.SQL = sASQL;		
+		    lcldata.SQL = sSQL;		
 		    // The delete goes through the same non-query call as the update.
 		    lcldata.UpdateDataVistaDB();
 		    if ( lcldata.ErrorReturn != "")

@@ -377,38 +377,38 @@ namespace CalvaLia
 			get
 			{
 			
-				string DDlsSQL = "";
+				string sSQL = "";
 				
-				DDlsSQL = DDlsSQL + "SELECT ";
-				DDlsSQL = DDlsSQL + "ReconSupID ";
-				DDlsSQL = DDlsSQL + ",PaytermsID ";
-				DDlsSQL = DDlsSQL + ",AcctID ";
-				DDlsSQL = DDlsSQL + ",LookupCode ";
-				DDlsSQL = DDlsSQL + ",CompanyName ";
-				DDlsSQL = DDlsSQL + ",FirstName ";
-				DDlsSQL = DDlsSQL + ",LastName ";
-				DDlsSQL = DDlsSQL + ",Address ";
-				DDlsSQL = DDlsSQL + ",City ";
-				DDlsSQL = DDlsSQL + ",State ";
-				DDlsSQL = DDlsSQL + ",Zip ";
-				DDlsSQL = DDlsSQL + ",Phone ";
-				DDlsSQL = DDlsSQL + ",Fax ";
-				DDlsSQL = DDlsSQL + ",email ";
-				DDlsSQL = DDlsSQL + ",WebSite ";
-				DDlsSQL = DDlsSQL + ",DateStarted ";
-				DDlsSQL = DDlsSQL + ",FedTaxNo ";
-				DDlsSQL = DDlsSQL + ",StateTaxNo ";
-				DDlsSQL = DDlsSQL + ",LastCrg ";
-				DDlsSQL = DDlsSQL + ",AmtLastCrg ";
-				DDlsSQL = DDlsSQL + ",LastPayment ";
-				DDlsSQL = DDlsSQL + ",AmtLastPayment ";
-				DDlsSQL = DDlsSQL + ",CreditLimit ";
-				DDlsSQL = DDlsSQL + ",Comments ";
-				DDlsSQL = DDlsSQL + "FROM tblListReconSupplier ";
+				sSQL = sSQL + "SELECT ";
+				sSQL = sSQL + "ReconSupID ";
+				sSQL = sSQL + ",PaytermsID ";
+				sSQL = sSQL + ",AcctID ";
+				sSQL = sSQL + ",LookupCode ";
+				sSQL = sSQL + ",CompanyName ";
+				sSQL = sSQL + ",FirstName ";
+				sSQL = sSQL + ",LastName ";
+				sSQL = sSQL + ",Address ";
+				sSQL = sSQL + ",City ";
+				sSQL = sSQL + ",State ";
+				sSQL = sSQL + ",Zip ";
+				sSQL = sSQL + ",Phone ";
+				sSQL = sSQL + ",Fax ";
+				sSQL = sSQL + ",email ";
+				sSQL = sSQL + ",WebSite ";
+				sSQL = sSQL + ",DateStarted ";
+				sSQL = sSQL + ",FedTaxNo ";
+				sSQL = sSQL + ",StateTaxNo ";
+				sSQL = sSQL + ",LastCrg ";
+				sSQL = sSQL + ",AmtLastCrg ";
+				sSQL = sSQL + ",LastPayment ";
+				sSQL = sSQL + ",AmtLastPayment ";
+				sSQL = sSQL + ",CreditLimit ";
+				sSQL = sSQL + ",Comments ";
+				sSQL = sSQL + "FROM tblListReconSupplier ";
 				// The long is concatenated straight in, so an unset ID of 0 selects whatever row
 				// has ID 0, usually none.
-				DDlsSQL = DDlsSQL + "WHERE ReconSupID = " + lReconSupID ;
-				return DDlsSQL;
+				sSQL = sSQL + "WHERE ReconSupID = " + lReconSupID ;
+				return sSQL;
 			}
 		}
 
@@ -417,35 +417,35 @@ namespace CalvaLia
 			get
 			{
 
-				string DDlsSQL = "";
+				string sSQL = "";
 				
-				DDlsSQL = DDlsSQL + "SELECT ";
-				DDlsSQL = DDlsSQL + "ReconSupID ";
-				DDlsSQL = DDlsSQL + ",PaytermsID ";
-				DDlsSQL = DDlsSQL + ",AcctID ";
-				DDlsSQL = DDlsSQL + ",LookupCode ";
-				DDlsSQL = DDlsSQL + ",CompanyName ";
-				DDlsSQL = DDlsSQL + ",FirstName ";
-				DDlsSQL = DDlsSQL + ",LastName ";
-				DDlsSQL = DDlsSQL + ",Address ";
-				DDlsSQL = DDlsSQL + ",City ";
-				DDlsSQL = DDlsSQL + ",State ";
-				DDlsSQL = DDlsSQL + ",Zip ";
-				DDlsSQL = DDlsSQL + ",Phone ";
-				DDlsSQL = DDlsSQL + ",Fax ";
-				DDlsSQL = DDlsSQL + ",email ";
-				DDlsSQL = DDlsSQL + ",WebSite ";
-				DDlsSQL = DDlsSQL + ",DateStarted ";
-				DDlsSQL = DDlsSQL + ",FedTaxNo ";
-				DDlsSQL = DDlsSQL + ",StateTaxNo ";
-				DDlsSQL = DDlsSQL + ",LastCrg ";
-				DDlsSQL = DDlsSQL + ",AmtLastCrg ";
-				DDlsSQL = DDlsSQL + ",LastPayment ";
-				DDlsSQL = DDlsSQL + ",AmtLastPayment ";
-				DDlsSQL = DDlsSQL + ",CreditLimit ";
-				DDlsSQL = DDlsSQL + ",Comments ";
-				DDlsSQL = DDlsSQL + "FROM tblListReconSupplier ";
-				return DDlsSQL;
+				sSQL = sSQL + "SELECT ";
+				sSQL = sSQL + "ReconSupID ";
+				sSQL = sSQL + ",PaytermsID ";
+				sSQL = sSQL + ",AcctID ";
+				sSQL = sSQL + ",LookupCode ";
+				sSQL = sSQL + ",CompanyName ";
+				sSQL = sSQL + ",FirstName ";
+				sSQL = sSQL + ",LastName ";
+				sSQL = sSQL + ",Address ";
+				sSQL = sSQL + ",City ";
+				sSQL = sSQL + ",State ";
+				sSQL = sSQL + ",Zip ";
+				sSQL = sSQL + ",Phone ";
+				sSQL = sSQL + ",Fax ";
+				sSQL = sSQL + ",email ";
+				sSQL = sSQL + ",WebSite ";
+				sSQL = sSQL + ",DateStarted ";
+				sSQL = sSQL + ",FedTaxNo ";
+				sSQL = sSQL + ",StateTaxNo ";
+				sSQL = sSQL + ",LastCrg ";
+				sSQL = sSQL + ",AmtLastCrg ";
+				sSQL = sSQL + ",LastPayment ";
+				sSQL = sSQL + ",AmtLastPayment ";
+				sSQL = sSQL + ",CreditLimit ";
+				sSQL = sSQL + ",Comments ";
+				sSQL = sSQL + "FROM tblListReconSupplier ";
+				return sSQL;
 			}
 		}
 
@@ -454,40 +454,40 @@ namespace CalvaLia
 			get
 			{
 			
-				string DDlsSQL = "";
+				string sSQL = "";
 				
-				DDlsSQL = DDlsSQL + "Update ";
-				DDlsSQL = DDlsSQL + "tblListReconSupplier ";
-				DDlsSQL = DDlsSQL + "Set ";
-				DDlsSQL = DDlsSQL + "PaytermsID = '" + EscapeSqlText(sPaytermsID) + "' ";
-				DDlsSQL = DDlsSQL + ", AcctID = " + lAcctID ;
-				DDlsSQL = DDlsSQL + ", LookupCode = '" + EscapeSqlText(sLookupCode) + "'";
-				DDlsSQL = DDlsSQL + ", CompanyName = '" + EscapeSqlText(sCompanyName) + "'";
-				DDlsSQL = DDlsSQL + ", FirstName = '" + EscapeSqlText(sFirstName) + "'";
-				DDlsSQL = DDlsSQL + ", LastName = '" + EscapeSqlText(sLastName) + "'";
-				DDlsSQL = DDlsSQL + ", Address = '" + EscapeSqlText(sAddress) + "'";
-				DDlsSQL = DDlsSQL + ", City = '" + EscapeSqlText(sCity) + "'";
-				DDlsSQL = DDlsSQL + ", State = '" + EscapeSqlText(sState) + "'";
-				DDlsSQL = DDlsSQL + ", Zip = '" + EscapeSqlText(sZip) + "'";
-				DDlsSQL = DDlsSQL + ", Phone = '" + EscapeSqlText(sPhone) + "'";
-				DDlsSQL = DDlsSQL + ", Fax = '" + EscapeSqlText(sFax) + "'";
-				DDlsSQL = DDlsSQL + ", email = '" + EscapeSqlText(semail) + "'";
-				DDlsSQL = DDlsSQL + ", WebSite = '" + EscapeSqlText(sWebSite) + "'";
+				sSQL = sSQL + "Update ";
+				sSQL = sSQL + "tblListReconSupplier ";
+				sSQL = sSQL + "Set ";
+				sSQL = sSQL + "PaytermsID = '" + EscapeSqlText(sPaytermsID) + "' ";
+				sSQL = sSQL + ", AcctID = " + lAcctID ;
+				sSQL = sSQL + ", LookupCode = '" + EscapeSqlText(sLookupCode) + "'";
+				sSQL = sSQL + ", CompanyName = '" + EscapeSqlText(sCompanyName) + "'";
+				sSQL = sSQL + ", FirstName = '" + EscapeSqlText(sFirstName) + "'";
+				sSQL = sSQL + ", LastName = '" + EscapeSqlText(sLastName) + "'";
+				sSQL = sSQL + ", Address = '" + EscapeSqlText(sAddress) + "'";
+				sSQL = sSQL + ", City = '" + EscapeSqlText(sCity) + "'";
+				sSQL = sSQL + ", State = '" + EscapeSqlText(sState) + "'";
+				sSQL = sSQL + ", Zip = '" + EscapeSqlText(sZip) + "'";
+				sSQL = sSQL + ", Phone = '" + EscapeSqlText(sPhone) + "'";
+				sSQL = sSQL + ", Fax = '" + EscapeSqlText(sFax) + "'";
+				sSQL = sSQL + ", email = '" + EscapeSqlText(semail) + "'";
+				sSQL = sSQL + ", WebSite = '" + EscapeSqlText(sWebSite) + "'";
 				// DateTime values are written as invariant yyyy-MM-dd HH:mm:ss text; amounts use the
 				// invariant culture.
-				DDlsSQL = DDlsSQL + ", DateStarted = '" + dDateStarted.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "'";
-				DDlsSQL = DDlsSQL + ", FedTaxNo = " + lFedTaxNo ;
-				DDlsSQL = DDlsSQL + ", StateTaxNo = " + lStateTaxNo ;
-				DDlsSQL = DDlsSQL + ", LastCrg = '" + dLastCrg.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "'";
-				DDlsSQL = DDlsSQL + ", AmtLastCrg = " + dAmtLastCrg.ToString(CultureInfo.InvariantCulture) ;
-				DDlsSQL = DDlsSQL + ", LastPayment = '" + dLastPayment.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "'";
-				DDlsSQL = DDlsSQL + ", AmtLastPayment = " + dAmtLastPayment.ToString(CultureInfo.InvariantCulture) ;
-				DDlsSQL = DDlsSQL + ", CreditLimit = " + dCreditLimit.ToString(CultureInfo.InvariantCulture) ;
-				DDlsSQL = DDlsSQL + ", Comments = '" + EscapeSqlText(sComments) + "'";
+				sSQL = sSQL + ", DateStarted = '" + dDateStarted.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "'";
+				sSQL = sSQL + ", FedTaxNo = " + lFedTaxNo ;
+				sSQL = sSQL + ", StateTaxNo = " + lStateTaxNo ;
+				sSQL = sSQL + ", LastCrg = '" + dLastCrg.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "'";
+				sSQL = sSQL + ", AmtLastCrg = " + dAmtLastCrg.ToString(CultureInfo.InvariantCulture) ;
+				sSQL = sSQL + ", LastPayment = '" + dLastPayment.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "'";
+				sSQL = sSQL + ", AmtLastPayment = " + dAmtLastPayment.ToString(CultureInfo.InvariantCulture) ;
+				sSQL = sSQL + ", CreditLimit = " + dCreditLimit.ToString(CultureInfo.InvariantCulture) ;
+				sSQL = sSQL + ", Comments = '" + EscapeSqlText(sComments) + "'";
 				// Without this WHERE every supplier row would be overwritten; ReconSupID must be
 				// set to the target row before calling.
-				DDlsSQL = DDlsSQL + " WHERE ReconSupID = " + lReconSupID ;
-				return DDlsSQL;
+				sSQL = sSQL + " WHERE ReconSupID = " + lReconSupID ;
+				return sSQL;
 			}
 		}
 
@@ -500,62 +500,62 @@ namespace CalvaLia
 			get
 			{
 			
-				string DDlsSQL = "";
+				string sSQL = "";
 				
-				DDlsSQL = DDlsSQL + "Insert Into ";
-				DDlsSQL = DDlsSQL + "tblListReconSupplier ";
-				DDlsSQL = DDlsSQL + "( ";
-				DDlsSQL = DDlsSQL + "PaytermsID ";
-				DDlsSQL = DDlsSQL + ",AcctID ";
-				DDlsSQL = DDlsSQL + ",LookupCode ";
-				DDlsSQL = DDlsSQL + ",CompanyName ";
-				DDlsSQL = DDlsSQL + ",FirstName ";
-				DDlsSQL = DDlsSQL + ",LastName ";
-				DDlsSQL = DDlsSQL + ",Address ";
-				DDlsSQL = DDlsSQL + ",City ";
-				DDlsSQL = DDlsSQL + ",State ";
-				DDlsSQL = DDlsSQL + ",Zip ";
-				DDlsSQL = DDlsSQL + ",Phone ";
-				DDlsSQL = DDlsSQL + ",Fax ";
-				DDlsSQL = DDlsSQL + ",email ";
-				DDlsSQL = DDlsSQL + ",WebSite ";
-				DDlsSQL = DDlsSQL + ",DateStarted ";
-				DDlsSQL = DDlsSQL + ",FedTaxNo ";
-				DDlsSQL = DDlsSQL + ",StateTaxNo ";
-				DDlsSQL = DDlsSQL + ",LastCrg ";
-				DDlsSQL = DDlsSQL + ",AmtLastCrg ";
-				DDlsSQL = DDlsSQL + ",LastPayment ";
-				DDlsSQL = DDlsSQL + ",AmtLastPayment ";
-				DDlsSQL = DDlsSQL + ",CreditLimit ";
-				DDlsSQL = DDlsSQL + ",Comments ";
-				DDlsSQL = DDlsSQL + ")  ";
-				DDlsSQL = DDlsSQL + "Values ";
-				DDlsSQL = DDlsSQL + "( ";
-				DDlsSQL = DDlsSQL + " '" + EscapeSqlText(sPaytermsID) +"' ";
-				DDlsSQL = DDlsSQL + ", " + lAcctID ;
-				DDlsSQL = DDlsSQL + ", '" + EscapeSqlText(sLookupCode) + "' ";
-				DDlsSQL = DDlsSQL + ", '" + EscapeSqlText(sCompanyName) + "' ";
-				DDlsSQL = DDlsSQL + ", '" + EscapeSqlText(sFirstName) + "' ";
-				DDlsSQL = DDlsSQL + ", '" + EscapeSqlText(sLastName) + "' ";
-				DDlsSQL = DDlsSQL + ", '" + EscapeSqlText(sAddress) + "' ";
-				DDlsSQL = DDlsSQL + ", '" + EscapeSqlText(sCity) + "' ";
-				DDlsSQL = DDlsSQL + ", '" + EscapeSqlText(sState) + "' ";
-				DDlsSQL = DDlsSQL + ", '" + EscapeSqlText(sZip) + "' ";
-				DDlsSQL = DDlsSQL + ", '" + EscapeSqlText(sPhone) + "' ";
-				DDlsSQL = DDlsSQL + ", '" + EscapeSqlText(sFax) + "' ";
-				DDlsSQL = DDlsSQL + ", '" + EscapeSqlText(semail) + "' ";
-				DDlsSQL = DDlsSQL + ", '" + EscapeSqlText(sWebSite) + "' ";
-				DDlsSQL = DDlsSQL + ", '" + dDateStarted.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "' ";
-				DDlsSQL = DDlsSQL + ", " + lFedTaxNo ;
-				DDlsSQL = DDlsSQL + ", " + lStateTaxNo ;
-				DDlsSQL = DDlsSQL + ", '" + dLastCrg.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "' ";
-				DDlsSQL = DDlsSQL + ", " + dAmtLastCrg.ToString(CultureInfo.InvariantCulture) ;
-				DDlsSQL = DDlsSQL + ", '" + dLastPayment.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "' ";
-				DDlsSQL = DDlsSQL + ", " + dAmtLastPayment.ToString(CultureInfo.InvariantCulture) ;
-				DDlsSQL = DDlsSQL + ", " + dCreditLimit.ToString(CultureInfo.InvariantCulture) ;
-				DDlsSQL = DDlsSQL + ", '" + EscapeSqlText(sComments) + "' ";
-				DDlsSQL = DDlsSQL + ") ";
-				return DDlsSQL;
+				sSQL = sSQL + "Insert Into ";
+				sSQL = sSQL + "tblListReconSupplier ";
+				sSQL = sSQL + "( ";
+				sSQL = sSQL + "PaytermsID ";
+				sSQL = sSQL + ",AcctID ";
+				sSQL = sSQL + ",LookupCode ";
+				sSQL = sSQL + ",CompanyName ";
+				sSQL = sSQL + ",FirstName ";
+				sSQL = sSQL + ",LastName ";
+				sSQL = sSQL + ",Address ";
+				sSQL = sSQL + ",City ";
+				sSQL = sSQL + ",State ";
+				sSQL = sSQL + ",Zip ";
+				sSQL = sSQL + ",Phone ";
+				sSQL = sSQL + ",Fax ";
+				sSQL = sSQL + ",email ";
+				sSQL = sSQL + ",WebSite ";
+				sSQL = sSQL + ",DateStarted ";
+				sSQL = sSQL + ",FedTaxNo ";
+				sSQL = sSQL + ",StateTaxNo ";
+				sSQL = sSQL + ",LastCrg ";
+				sSQL = sSQL + ",AmtLastCrg ";
+				sSQL = sSQL + ",LastPayment ";
+				sSQL = sSQL + ",AmtLastPayment ";
+				sSQL = sSQL + ",CreditLimit ";
+				sSQL = sSQL + ",Comments ";
+				sSQL = sSQL + ")  ";
+				sSQL = sSQL + "Values ";
+				sSQL = sSQL + "( ";
+				sSQL = sSQL + " '" + EscapeSqlText(sPaytermsID) +"' ";
+				sSQL = sSQL + ", " + lAcctID ;
+				sSQL = sSQL + ", '" + EscapeSqlText(sLookupCode) + "' ";
+				sSQL = sSQL + ", '" + EscapeSqlText(sCompanyName) + "' ";
+				sSQL = sSQL + ", '" + EscapeSqlText(sFirstName) + "' ";
+				sSQL = sSQL + ", '" + EscapeSqlText(sLastName) + "' ";
+				sSQL = sSQL + ", '" + EscapeSqlText(sAddress) + "' ";
+				sSQL = sSQL + ", '" + EscapeSqlText(sCity) + "' ";
+				sSQL = sSQL + ", '" + EscapeSqlText(sState) + "' ";
+				sSQL = sSQL + ", '" + EscapeSqlText(sZip) + "' ";
+				sSQL = sSQL + ", '" + EscapeSqlText(sPhone) + "' ";
+				sSQL = sSQL + ", '" + EscapeSqlText(sFax) + "' ";
+				sSQL = sSQL + ", '" + EscapeSqlText(semail) + "' ";
+				sSQL = sSQL + ", '" + EscapeSqlText(sWebSite) + "' ";
+				sSQL = sSQL + ", '" + dDateStarted.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "' ";
+				sSQL = sSQL + ", " + lFedTaxNo ;
+				sSQL = sSQL + ", " + lStateTaxNo ;
+				sSQL = sSQL + ", '" + dLastCrg.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "' ";
+				sSQL = sSQL + ", " + dAmtLastCrg.ToString(CultureInfo.InvariantCulture) ;
+				sSQL = sSQL + ", '" + dLastPayment.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "' ";
+				sSQL = sSQL + ", " + dAmtLastPayment.ToString(CultureInfo.InvariantCulture) ;
+				sSQL = sSQL + ", " + dCreditLimit.ToString(CultureInfo.InvariantCulture) ;
+				sSQL = sSQL + ", '" + EscapeSqlText(sComments) + "' ";
+				sSQL = sSQL + ") ";
+				return sSQL;
 			}
 		}
 
@@ -564,14 +564,14 @@ namespace CalvaLia
 			get
 			{
 			
-				string DDlsSQL = "";
+				string sSQL = "";
 				
-				DDlsSQL = DDlsSQL + "Delete ";
-				DDlsSQL = DDlsSQL + "FROM tblListReconSupplier ";
+				sSQL = sSQL + "Delete ";
+				sSQL = sSQL + "FROM tblListReconSupplier ";
 				// Deletes only the row matching ReconSupID; with ID 0 typically nothing is removed
 				// and no error is reported.
-				DDlsSQL = DDlsSQL + "WHERE ReconSupID = " + lReconSupID ;
-				return DDlsSQL;
+				sSQL = sSQL + "WHERE ReconSupID = " + lReconSupID ;
+				return sSQL;
 			}
 		}
 		#endregion
@@ -584,12 +584,12 @@ namespace CalvaLia
 		/// </summary>
 		public void SelectListReconSupplier()
 		{
-			string DDlsSQL = ReturnSelectListReconSupplierSQL;
+			string sSQL = ReturnSelectListReconSupplierSQL;
 			DataRow retDataRow = null;
 			csGlobal oData = new csGlobal();
 			PrilaNia.csData oRead = new PrilaNia.csData();
 			oRead.ConnVistaDB = oData.Conn.ToString();
-			oRead.SQL = DDlsSQL;
+			oRead.SQL = sSQL;
 			oRead.FillDataTableVistaDB();
 			if (oRead.ErrorReturn == "")
 			{
@@ -710,11 +710,11 @@ namespace CalvaLia
 		/// </summary>
 		public void UpdateListReconSupplier()
 		{
-			string DDlsSQL = ReturnUpdateListReconSupplierSQL;
+			string sSQL = ReturnUpdateListReconSupplierSQL;
 			csGlobal oData = new csGlobal();
 			PrilaNia.csData oUpdate = new PrilaNia.csData();
 			oUpdate.ConnVistaDB = oData.Conn.ToString();
-			oUpdate.SQL = DDlsSQL;
+			oUpdate.SQL = sSQL;
 			oUpdate.UpdateDataVistaDB();
 			if(oUpdate.ErrorReturn != "")
 			{
@@ -729,12 +729,12 @@ namespace CalvaLia
 		/// </summary>
 		public void InsertListReconSupplier()
 		{
-			string DDlsSQL = ReturnInsertListReconSupplierSQL;
+			string sSQL = ReturnInsertListReconSupplierSQL;
 			csGlobal oData = new csGlobal();
 			PrilaNia.csData oUpdate = new PrilaNia.csData();
 			DataRow retDataRow = null;
 			oUpdate.ConnVistaDB = oData.Conn.ToString();
-			oUpdate.SQL = DDlsSQL;
+			oUpdate.SQL = sSQL;
 			oUpdate.InsertDataVistaDB();
 			if(oUpdate.ErrorReturn != "")
 			{
@@ -756,11 +756,11 @@ namespace CalvaLia
 
 		public void DeleteListReconSupplier()
 		{
-			string DDlsSQL = ReturnDeleteListReconSupplierSQL;
+			string sSQL = ReturnDeleteListReconSupplierSQL;
 			csGlobal oData = new csGlobal();
 			PrilaNia.csData oDelete = new PrilaNia.csData();
 			oDelete.ConnVistaDB = oData.Conn.ToString();
-			oDelete.SQL = DDlsSQL;
+			oDelete.SQL = sSQL;
 			oDelete.UpdateDataVistaDB();
 			if(oDelete.ErrorReturn != "")
 			{
@@ -774,11 +774,11 @@ namespace CalvaLia
 		/// </summary>
 		public void SelectAllListReconSupplier()
 		{
-			string DDlsSQL = ReturnSelectALLListReconSupplierSQL;
+			string sSQL = ReturnSelectALLListReconSupplierSQL;
 			csGlobal oData = new csGlobal();
 			PrilaNia.csData oRead = new PrilaNia.csData();
 			oRead.ConnVistaDB = oData.Conn.ToString();
-			oRead.SQL = DDlsSQL;
+			oRead.SQL = sSQL;
 			oRead.FillDataTableVistaDB();
 			if (oRead.ErrorReturn == "")
 			{
@@ -898,16 +898,16 @@ namespace CalvaLia
 			get
 			{
 			
-				string DDlsSQL = "";
+				string sSQL = "";
 				
-				DDlsSQL = DDlsSQL + "SELECT ";
-				DDlsSQL = DDlsSQL + "AfterMarketID ";
-				DDlsSQL = DDlsSQL + ",AfterMarketDesc ";
-				DDlsSQL = DDlsSQL + ",AfterMarketCost ";
-				DDlsSQL = DDlsSQL + ",AfterMarketTaxable ";
-				DDlsSQL = DDlsSQL + "FROM tblDropAfterMarket ";
-				DDlsSQL = DDlsSQL + "WHERE AfterMarketID = " + lAfterMarketID ;
-				return DDlsSQL;
+				sSQL = sSQL + "SELECT ";
+				sSQL = sSQL + "AfterMarketID ";
+				sSQL = sSQL + ",AfterMarketDesc ";
+				sSQL = sSQL + ",AfterMarketCost ";
+				sSQL = sSQL + ",AfterMarketTaxable ";
+				sSQL = sSQL + "FROM tblDropAfterMarket ";
+				sSQL = sSQL + "WHERE AfterMarketID = " + lAfterMarketID ;
+				return sSQL;
 			}
 		}
 
@@ -916,18 +916,18 @@ namespace CalvaLia
 			get
 			{
 			
-				string DDlsSQL = "";
+				string sSQL = "";
 				
-				DDlsSQL = DDlsSQL + "Update ";
-				DDlsSQL = DDlsSQL + "tblDropAfterMarket ";
-				DDlsSQL = DDlsSQL + "Set ";
-				DDlsSQL = DDlsSQL + "AfterMarketDesc = '" + EscapeSqlText(sAfterMarketDesc) + "' ";
-				DDlsSQL = DDlsSQL + ", AfterMarketCost = " + dAfterMarketCost.ToString(CultureInfo.InvariantCulture) ;
+				sSQL = sSQL + "Update ";
+				sSQL = sSQL + "tblDropAfterMarket ";
+				sSQL = sSQL + "Set ";
+				sSQL = sSQL + "AfterMarketDesc = '" + EscapeSqlText(sAfterMarketDesc) + "' ";
+				sSQL = sSQL + ", AfterMarketCost = " + dAfterMarketCost.ToString(CultureInfo.InvariantCulture) ;
 				// The bool is written as the text True or False inside quotes in the update, but
 				// unquoted in the insert, so the column must accept both forms.
-				DDlsSQL = DDlsSQL + ", AfterMarketTaxable = '" + bAfterMarketTaxable + "' ";
-				DDlsSQL = DDlsSQL + " WHERE AfterMarketID = " + lAfterMarketID ;
-				return DDlsSQL;
+				sSQL = sSQL + ", AfterMarketTaxable = '" + bAfterMarketTaxable + "' ";
+				sSQL = sSQL + " WHERE AfterMarketID = " + lAfterMarketID ;
+				return sSQL;
 			}
 		}
 
@@ -936,22 +936,22 @@ namespace CalvaLia
 			get
 			{
 			
-				string DDlsSQL = "";
+				string sSQL = "";
 				
-				DDlsSQL = DDlsSQL + "Insert Into ";
-				DDlsSQL = DDlsSQL + "tblDropAfterMarket ";
-				DDlsSQL = DDlsSQL + "( ";
-				DDlsSQL = DDlsSQL + "AfterMarketDesc ";
-				DDlsSQL = DDlsSQL + ",AfterMarketCost ";
-				DDlsSQL = DDlsSQL + ",AfterMarketTaxable ";
-				DDlsSQL = DDlsSQL + ")  ";
-				DDlsSQL = DDlsSQL + "Values ";
-				DDlsSQL = DDlsSQL + "( ";
-				DDlsSQL = DDlsSQL + " '" + EscapeSqlText(sAfterMarketDesc) +"' ";
-				DDlsSQL = DDlsSQL + ", " + dAfterMarketCost.ToString(CultureInfo.InvariantCulture) ;
-				DDlsSQL = DDlsSQL + ", " + bAfterMarketTaxable ;
-				DDlsSQL = DDlsSQL + ") ";
-				return DDlsSQL;
+				sSQL = sSQL + "Insert Into ";
+				sSQL = sSQL + "tblDropAfterMarket ";
+				sSQL = sSQL + "( ";
+				sSQL = sSQL + "AfterMarketDesc ";
+				sSQL = sSQL + ",AfterMarketCost ";
+				sSQL = sSQL + ",AfterMarketTaxable ";
+				sSQL = sSQL + ")  ";
+				sSQL = sSQL + "Values ";
+				sSQL = sSQL + "( ";
+				sSQL = sSQL + " '" + EscapeSqlText(sAfterMarketDesc) +"' ";
+				sSQL = sSQL + ", " + dAfterMarketCost.ToString(CultureInfo.InvariantCulture) ;
+				sSQL = sSQL + ", " + bAfterMarketTaxable ;
+				sSQL = sSQL + ") ";
+				return sSQL;
 			}
 		}
 
@@ -960,12 +960,12 @@ namespace CalvaLia
 			get
 			{
 			
-				string DDlsSQL = "";
+				string sSQL = "";
 				
-				DDlsSQL = DDlsSQL + "Delete ";
-				DDlsSQL = DDlsSQL + "FROM tblDropAfterMarket ";
-				DDlsSQL = DDlsSQL + "WHERE AfterMarketID = " + lAfterMarketID ;
-				return DDlsSQL;
+				sSQL = sSQL + "Delete ";
+				sSQL = sSQL + "FROM tblDropAfterMarket ";
+				sSQL = sSQL + "WHERE AfterMarketID = " + lAfterMarketID ;
+				return sSQL;
 			}
 		}
 		#endregion
@@ -1016,11 +1016,11 @@ namespace CalvaLia
 
 		public void UpdateDropAfterMarket()
 		{
-			string DDlsSQL = ReturnUpdateDropAfterMarketSQL;
+			string sSQL = ReturnUpdateDropAfterMarketSQL;
 			csGlobal oData = new csGlobal();
 			PrilaNia.csData oUpdate = new PrilaNia.csData();
 			oUpdate.ConnVistaDB = oData.Conn.ToString();
-			oUpdate.SQL = DDlsSQL;
+			oUpdate.SQL = sSQL;
 			oUpdate.UpdateDataVistaDB();
 			if(oUpdate.ErrorReturn != "")
 			{
@@ -1035,12 +1035,12 @@ namespace CalvaLia
 		/// </summary>
 		public void InsertDropAfterMarket()
 		{
-			string DDlsSQL = ReturnInsertDropAfterMarketSQL;
+			string sSQL = ReturnInsertDropAfterMarketSQL;
 			csGlobal oData = new csGlobal();
 			PrilaNia.csData oUpdate = new PrilaNia.csData();
 			DataRow retDataRow = null;
 			oUpdate.ConnVistaDB = oData.Conn.ToString();
-			oUpdate.SQL = DDlsSQL;
+			oUpdate.SQL = sSQL;
 			oUpdate.InsertDataVistaDB();
 			if(oUpdate.ErrorReturn != "")
 			{
@@ -1060,11 +1060,11 @@ namespace CalvaLia
 
 		public void DeleteDropAfterMarket()
 		{
-			string DDlsSQL = ReturnDeleteDropAfterMarketSQL;
+			string sSQL = ReturnDeleteDropAfterMarketSQL;
 			csGlobal oData = new csGlobal();
 			PrilaNia.csData oDelete = new PrilaNia.csData();
 			oDelete.ConnVistaDB = oData.Conn.ToString();
-			oDelete.SQL = DDlsSQL;
+			oDelete.SQL = sSQL;
 			oDelete.UpdateDataVistaDB();
 			if(oDelete.ErrorReturn != "")
 			{

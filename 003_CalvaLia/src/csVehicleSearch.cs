@@ -73,22 +73,22 @@ namespace CalvaLia
 		{
 			get
 			{
-				string DDlsSQL = "";
+				string sSQL = "";
 			
-				DDlsSQL = "Select ";
-				DDlsSQL = DDlsSQL + "VehicleID ";
-				DDlsSQL = DDlsSQL + ", StockNumber as [Stock Number] ";
-				DDlsSQL = DDlsSQL + ", VehicleYear as [Vehicle Year] ";
-				DDlsSQL = DDlsSQL + ", make as [Vehicle Make], Model ";
-				DDlsSQL = DDlsSQL + ", BodyStyle as [Body Style] ";
-				DDlsSQL = DDlsSQL + ", VinNumber as VIN ";
-				DDlsSQL = DDlsSQL + ", License  ";
-				DDlsSQL = DDlsSQL + "FROM tblVehicles ";
+				sSQL = "Select ";
+				sSQL = sSQL + "VehicleID ";
+				sSQL = sSQL + ", StockNumber as [Stock Number] ";
+				sSQL = sSQL + ", VehicleYear as [Vehicle Year] ";
+				sSQL = sSQL + ", make as [Vehicle Make], Model ";
+				sSQL = sSQL + ", BodyStyle as [Body Style] ";
+				sSQL = sSQL + ", VinNumber as VIN ";
+				sSQL = sSQL + ", License  ";
+				sSQL = sSQL + "FROM tblVehicles ";
 				// The column name is bracket-quoted and the search text has its quotes doubled
 				// before going into the LIKE pattern, so a value such as O'Brien matches
 				// literally. The search text is wrapped in % on both sides, so an empty text
 				// matches every non-null value in the column.
-				DDlsSQL = DDlsSQL + "WHERE " + QuoteColumnName(sSearchBy.ToString()) + " Like  '%" + EscapeSqlText(sSearchText) + "%' ";
+				sSQL = sSQL + "WHERE " + QuoteColumnName(sSearchBy.ToString()) + " Like  '%" + EscapeSqlText(sSearchText) + "%' ";
 				// Only "Sold" and "InStock" add a filter; any other value besides "ALL" behaves
 				// like "ALL". The comparison is case-sensitive, and a null SearchLimitBy or
 				// SearchBy throws here.
@@ -96,15 +96,15 @@ namespace CalvaLia
 				{
 					if (sSearchLimitBy.ToString() == "Sold")
 					{
-						DDlsSQL = DDlsSQL + " and Sold = 'Yes'";
+						sSQL = sSQL + " and Sold = 'Yes'";
 					}
 					if (sSearchLimitBy.ToString() == "InStock")
 					{
-						DDlsSQL = DDlsSQL + " and Sold = 'No'";
+						sSQL = sSQL + " and Sold = 'No'";
 					}
 
 				}
-				return DDlsSQL;
+				return sSQL;
 			}
 		}
 
@@ -114,11 +114,11 @@ namespace CalvaLia
 		/// </summary>
 		public void SearchVehicles()
 		{
-			string DDlsSQL = ReturnVehicleSearch;
+			string sSQL = ReturnVehicleSearch;
 			csGlobal oData = new csGlobal();
 			PrilaNia.csData oRead = new PrilaNia.csData();
 			oRead.ConnVistaDB = oData.Conn.ToString();
-			oRead.SQL = DDlsSQL;
+			oRead.SQL = sSQL;
 			oRead.FillDataTableVistaDB();
 			sErrorReturn = oRead.ErrorReturn;
 			if (oRead.ErrorReturn == "")
