@@ -70,21 +70,21 @@ namespace CalvaLia
 			string sSQL = ReturnBuyerSearch;
 			csGlobal cGlobals = new csGlobal();
 			
-			csData PrilaNia = new csData();
-			PrilaNia.ConnVistaDB = cGlobals.Conn.ToString();
-			PrilaNia.SQL = sSQL;
-			PrilaNia.FillDataTableVistaDB();
+			csData oData = new csData();
+			oData.ConnVistaDB = cGlobals.Conn.ToString();
+			oData.SQL = sSQL;
+			oData.FillDataTableVistaDB();
 
-			if (PrilaNia.ErrorReturn == "")
+			if (oData.ErrorReturn == "")
 			{
-				dtDataOut = PrilaNia.DataOut;
+				dtDataOut = oData.DataOut;
 			}
 			else
 			{
-				sErrorReturn = PrilaNia.ErrorReturn;
+				sErrorReturn = oData.ErrorReturn;
 			}
 
-			PrilaNia = null;
+			oData = null;
 		}
 	}
 }

@@ -61,18 +61,18 @@ namespace CalvaLia
 			string strSQL = ReturnSelectSQL;
 
 			csGlobal oueGlobal = new csGlobal();
-			PrilaNia.csData oueData = new PrilaNia.csData();
+			PrilaNia.csData oData = new PrilaNia.csData();
 			System.Data.DataRow dr;
 
-			oueData.ConnVistaDB = oueGlobal.Conn.ToString();
+			oData.ConnVistaDB = oueGlobal.Conn.ToString();
 
-			oueData.SQL = strSQL;
-			oueData.FillDataTableVistaDB();
+			oData.SQL = strSQL;
+			oData.FillDataTableVistaDB();
 
 			// A failed read is copied into ErrorReturn, and the values stay unchanged.
-			if (oueData.ErrorReturn == "")
+			if (oData.ErrorReturn == "")
 			{
-				dtDataOut = oueData.DataOut;
+				dtDataOut = oData.DataOut;
 				if (dtDataOut.Rows.Count != 0)
 				{
 					dr = dtDataOut.Rows[0];
@@ -87,10 +87,10 @@ namespace CalvaLia
 			}
 			else
 			{
-				ErrorReturn = oueData.ErrorReturn;
+				ErrorReturn = oData.ErrorReturn;
 			}
 
-			oueData = null;
+			oData = null;
 		}
 
 		/// <summary>
@@ -102,22 +102,22 @@ namespace CalvaLia
 			string strSQL = ReturnSelectAllSQL;
 
 			csGlobal oueGlobal = new csGlobal();
-			PrilaNia.csData oueData = new PrilaNia.csData();
+			PrilaNia.csData oData = new PrilaNia.csData();
 
-			oueData.ConnVistaDB = oueGlobal.Conn.ToString();
+			oData.ConnVistaDB = oueGlobal.Conn.ToString();
 
-			oueData.SQL = strSQL;
-			oueData.FillDataTableVistaDB();
+			oData.SQL = strSQL;
+			oData.FillDataTableVistaDB();
 
-			if (oueData.ErrorReturn == "")
+			if (oData.ErrorReturn == "")
 			{
-				dtDataOut = oueData.DataOut;
+				dtDataOut = oData.DataOut;
 			}
 			else
 			{
-				ErrorReturn = oueData.ErrorReturn;
+				ErrorReturn = oData.ErrorReturn;
 			}
-			oueData = null;
+			oData = null;
 		}
 
 		public void UpdateFee ()
@@ -125,20 +125,20 @@ namespace CalvaLia
 			string strSQL = ReturnUpdateSQL;
 
 			csGlobal oueGlobal = new csGlobal();
-			PrilaNia.csData oueData = new PrilaNia.csData();
+			PrilaNia.csData oData = new PrilaNia.csData();
 			
-			oueData.ConnVistaDB = oueGlobal.Conn.ToString();
+			oData.ConnVistaDB = oueGlobal.Conn.ToString();
 			
-			oueData.SQL = strSQL;
+			oData.SQL = strSQL;
 
-			oueData.UpdateDataVistaDB();
+			oData.UpdateDataVistaDB();
   
-			if (oueData.ErrorReturn != "")
+			if (oData.ErrorReturn != "")
 			{
-			    ErrorReturn = oueData.ErrorReturn;
+			    ErrorReturn = oData.ErrorReturn;
 			}
 			
-			oueData = null;
+			oData = null;
 	        
 		}
 
@@ -151,21 +151,21 @@ namespace CalvaLia
 			string strSQL = ReturnInsertSQL;
 
 			csGlobal oueGlobal = new csGlobal();
-			PrilaNia.csData oueData = new PrilaNia.csData();
+			PrilaNia.csData oData = new PrilaNia.csData();
 			System.Data.DataRow dr;
 
-			oueData.ConnVistaDB = oueGlobal.Conn.ToString();
+			oData.ConnVistaDB = oueGlobal.Conn.ToString();
 			
-			oueData.SQL = strSQL;
-			oueData.InsertDataVistaDB();
+			oData.SQL = strSQL;
+			oData.InsertDataVistaDB();
 
-			if (oueData.ErrorReturn != "")
+			if (oData.ErrorReturn != "")
 			{
-				ErrorReturn = oueData.ErrorReturn;
+				ErrorReturn = oData.ErrorReturn;
 			}
 			else
 			{
-				this.dtDataOut = oueData.DataOut;
+				this.dtDataOut = oData.DataOut;
 							
 				if (dtDataOut.Rows.Count != 0)
 				{
@@ -174,7 +174,7 @@ namespace CalvaLia
 				}
 			}
 
-			oueData = null;
+			oData = null;
 		}
 
 		public void DeleteFee()
@@ -182,18 +182,18 @@ namespace CalvaLia
 			string strSQL = ReturnDeleteSQL;
 
 			csGlobal oueGlobal = new csGlobal();
-			PrilaNia.csData oueData = new PrilaNia.csData();
+			PrilaNia.csData oData = new PrilaNia.csData();
 			
-			oueData.ConnVistaDB = oueGlobal.Conn.ToString();
+			oData.ConnVistaDB = oueGlobal.Conn.ToString();
 			
-			oueData.SQL = strSQL;
-			oueData.UpdateDataVistaDB();
+			oData.SQL = strSQL;
+			oData.UpdateDataVistaDB();
 
-			if (oueData.ErrorReturn != "")
+			if (oData.ErrorReturn != "")
 			{
-				ErrorReturn = oueData.ErrorReturn;
+				ErrorReturn = oData.ErrorReturn;
 			}
-			oueData = null;
+			oData = null;
 		}
 
 		private string ReturnSelectSQL
@@ -290,20 +290,20 @@ namespace CalvaLia
 				double dLateFeesTotal = 0;
 				string strSQL = "Select Sum(FeeAmount) From tblAcctLateFees Where AcctID = " + lAcctId.ToString();
 				csGlobal oueGlobal = new csGlobal();
-				PrilaNia.csData oueData = new PrilaNia.csData();
+				PrilaNia.csData oData = new PrilaNia.csData();
 				System.Data.DataRow dr;
 				
-				oueData.ConnVistaDB = oueGlobal.Conn.ToString();
+				oData.ConnVistaDB = oueGlobal.Conn.ToString();
 				
-				oueData.SQL = strSQL;
-				oueData.FillDataTableVistaDB();
+				oData.SQL = strSQL;
+				oData.FillDataTableVistaDB();
 
 				// A failed query gives 0 and sets ErrorReturn.
-				if (oueData.ErrorReturn == "")
+				if (oData.ErrorReturn == "")
 				{
-					if (oueData.DataOut.Rows.Count != 0)
+					if (oData.DataOut.Rows.Count != 0)
 					{
-						dr = oueData.DataOut.Rows[0];
+						dr = oData.DataOut.Rows[0];
 						
 						if (dr[0].ToString() != "")
 						{dLateFeesTotal = Convert.ToDouble(dr[0].ToString());}
@@ -311,7 +311,7 @@ namespace CalvaLia
 				}
 				else
 				{
-					ErrorReturn = oueData.ErrorReturn;
+					ErrorReturn = oData.ErrorReturn;
 				}
 
 				return dLateFeesTotal;

@@ -372,20 +372,20 @@ namespace CalvaLia
 		{
 			string sSQL = ReturnSelectListInsCompaniesSQL();
 			CalvaLia.csGlobal csGlobals = new CalvaLia.csGlobal();
-			PrilaNia.csData me = new PrilaNia.csData();
+			PrilaNia.csData oData = new PrilaNia.csData();
 			DataRow r = null;
 			//Set the properties
-			me.ConnVistaDB = csGlobals.Conn.ToString();
-			me.SQL = sSQL;
-			me.FillDataTableVistaDB();
-			if (me.ErrorReturn != "")
+			oData.ConnVistaDB = csGlobals.Conn.ToString();
+			oData.SQL = sSQL;
+			oData.FillDataTableVistaDB();
+			if (oData.ErrorReturn != "")
 			{
-				this.sErrorReturn = me.ErrorReturn;
+				this.sErrorReturn = oData.ErrorReturn;
 			}
 			// DataOut and the properties are replaced only when csData reports no error.
-			if (me.ErrorReturn == "")
+			if (oData.ErrorReturn == "")
 			{
-				this.dtDataOut = me.DataOut;
+				this.dtDataOut = oData.DataOut;
 				// An ID with no matching row leaves every property unchanged.
 				if (dtDataOut.Rows.Count > 0)
 				{
@@ -494,45 +494,45 @@ namespace CalvaLia
 					}
 				}
 			}		
-			me = null;	
+			oData = null;	
 		}
 
 		public void UpdateListInsCompanies()
 		{
 			string sSQL = ReturnUpdateListInsCompaniesSQL();
 			CalvaLia.csGlobal csGlobals = new CalvaLia.csGlobal();
-			PrilaNia.csData me = new PrilaNia.csData();
+			PrilaNia.csData oData = new PrilaNia.csData();
 			//Set the properties
-			me.ConnVistaDB = csGlobals.Conn.ToString();
-			me.SQL = sSQL;
-			me.UpdateDataVistaDB();
+			oData.ConnVistaDB = csGlobals.Conn.ToString();
+			oData.SQL = sSQL;
+			oData.UpdateDataVistaDB();
 			// ErrorReturn is only ever set here, never cleared. A message from an earlier call
 			// stays in place after a later success.
-			if (me.ErrorReturn != "")
+			if (oData.ErrorReturn != "")
 			{
-				this.ErrorReturn = me.ErrorReturn;
+				this.ErrorReturn = oData.ErrorReturn;
 			}
-			me = null;				
+			oData = null;				
 		}
 
 		public void InsertListInsCompanies()
 		{
 			string sSQL = ReturnInsertListInsCompaniesSQL();
 			CalvaLia.csGlobal csGlobals = new CalvaLia.csGlobal();
-			PrilaNia.csData me = new PrilaNia.csData();
+			PrilaNia.csData oData = new PrilaNia.csData();
 			DataRow r = null;
 			//Set the properties
-			me.ConnVistaDB = csGlobals.Conn.ToString();
-			me.SQL = sSQL;
-			me.InsertDataVistaDB();
+			oData.ConnVistaDB = csGlobals.Conn.ToString();
+			oData.SQL = sSQL;
+			oData.InsertDataVistaDB();
 			// DataOut is read only on success, because the new ID is taken from it.
-			if (me.ErrorReturn != "")
+			if (oData.ErrorReturn != "")
 			{
-				this.ErrorReturn = me.ErrorReturn;
+				this.ErrorReturn = oData.ErrorReturn;
 			}
 			else
 			{
-				this.dtDataOut = me.DataOut;
+				this.dtDataOut = oData.DataOut;
 				if (dtDataOut.Rows.Count > 0)
 				{
 					r = dtDataOut.Rows[dtDataOut.Rows.Count-1];
@@ -542,24 +542,24 @@ namespace CalvaLia
 					this.lInsCompanyID = Convert.ToInt64(r[0].ToString()); 
 				}
 			}			
-			me = null;	
+			oData = null;	
 		}
 
 		public void DeleteListInsCompanies()
 		{
 			string sSQL = ReturnDeleteListInsCompaniesSQL();
 			CalvaLia.csGlobal csGlobals = new CalvaLia.csGlobal();
-			PrilaNia.csData me = new PrilaNia.csData();
+			PrilaNia.csData oData = new PrilaNia.csData();
 			//Set the properties
-			me.ConnVistaDB = csGlobals.Conn.ToString();
-			me.SQL = sSQL;
+			oData.ConnVistaDB = csGlobals.Conn.ToString();
+			oData.SQL = sSQL;
 			// Delete returns no rows, so it runs through the same call as an update.
-			me.UpdateDataVistaDB();
-			if (me.ErrorReturn != "")
+			oData.UpdateDataVistaDB();
+			if (oData.ErrorReturn != "")
 			{
-				this.ErrorReturn = me.ErrorReturn;
+				this.ErrorReturn = oData.ErrorReturn;
 			}
-			me = null;				
+			oData = null;				
 		}
 
 		public void SelectAllListInsCompanies()
@@ -567,22 +567,22 @@ namespace CalvaLia
 			// Returns every company row in DataOut without filling the single-record properties.
 			string sSQL = ReturnSelectAllListInsCompaniesSQL();
 			CalvaLia.csGlobal csGlobals = new CalvaLia.csGlobal();
-			PrilaNia.csData me = new PrilaNia.csData();
+			PrilaNia.csData oData = new PrilaNia.csData();
 			//Set the properties
-			me.ConnVistaDB = csGlobals.Conn.ToString();
-			me.SQL = sSQL;
-			me.FillDataTableVistaDB();
-			if (me.ErrorReturn == "")
+			oData.ConnVistaDB = csGlobals.Conn.ToString();
+			oData.SQL = sSQL;
+			oData.FillDataTableVistaDB();
+			if (oData.ErrorReturn == "")
 			{
-				this.dtDataOut = me.DataOut;
+				this.dtDataOut = oData.DataOut;
 			}
 			else
 			{
 				// On failure, DataOut keeps its previous table and the error text is copied into
 				// ErrorReturn.
-				this.sErrorReturn = me.ErrorReturn;
+				this.sErrorReturn = oData.ErrorReturn;
 			}
-			me = null;	
+			oData = null;	
 		}
 		#endregion
 

@@ -975,14 +975,14 @@ namespace CalvaLia
 		{
 			string sSQL = ReturnSelectDropAfterMarketSQL;
 			csGlobal oCsGlobal = new csGlobal();
-			PrilaNia.csData oReadPrilaNia = new PrilaNia.csData();
+			PrilaNia.csData oRead = new PrilaNia.csData();
 			DataRow retDataRow = null;
-			oReadPrilaNia.ConnVistaDB = oCsGlobal.Conn.ToString();
-			oReadPrilaNia.SQL = sSQL;
-			oReadPrilaNia.FillDataTableVistaDB();
-			if (oReadPrilaNia.ErrorReturn == "")
+			oRead.ConnVistaDB = oCsGlobal.Conn.ToString();
+			oRead.SQL = sSQL;
+			oRead.FillDataTableVistaDB();
+			if (oRead.ErrorReturn == "")
 			{
-				dtDataOut = oReadPrilaNia.DataOut;
+				dtDataOut = oRead.DataOut;
 				if (dtDataOut.Rows.Count != 0)
 				{
 					retDataRow = dtDataOut.Rows[0];
@@ -1009,9 +1009,9 @@ namespace CalvaLia
 			}
 			else
 			{
-				this.ErrorReturn = oReadPrilaNia.ErrorReturn;
+				this.ErrorReturn = oRead.ErrorReturn;
 			}
-			oReadPrilaNia = null;
+			oRead = null;
 		}
 
 		public void UpdateDropAfterMarket()

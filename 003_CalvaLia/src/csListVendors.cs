@@ -390,22 +390,22 @@ namespace CalvaLia
 		{
 			string sSQL = ReturnSelectListVendorsSQL();
 			CalvaLia.csGlobal csGlobals = new CalvaLia.csGlobal();
-			PrilaNia.csData me = new PrilaNia.csData();
+			PrilaNia.csData oData = new PrilaNia.csData();
 			DataRow r = null;
 			//Set the properties
-			me.ConnVistaDB = csGlobals.Conn.ToString();
-			me.SQL = sSQL;
-			me.FillDataTableVistaDB();
+			oData.ConnVistaDB = csGlobals.Conn.ToString();
+			oData.SQL = sSQL;
+			oData.FillDataTableVistaDB();
             
 			// DataOut and the properties are replaced only when csData reports no error. Otherwise
 			// they keep their earlier values and ErrorReturn carries the error.
-			if (me.ErrorReturn != "")
+			if (oData.ErrorReturn != "")
 			{
-				this.ErrorReturn = me.ErrorReturn;
+				this.ErrorReturn = oData.ErrorReturn;
 			}
-			if (me.ErrorReturn == "")
+			if (oData.ErrorReturn == "")
 			{
-				this.dtDataOut = me.DataOut;
+				this.dtDataOut = oData.DataOut;
 				// An ID with no matching row leaves every property unchanged.
 				if (dtDataOut.Rows.Count > 0)
 				{
@@ -518,45 +518,45 @@ namespace CalvaLia
 					}
 				}
 			}		
-			me = null;	
+			oData = null;	
 		}
 
 		public void UpdateListVendors()
 		{
 			string sSQL = ReturnUpdateListVendorsSQL();
 			CalvaLia.csGlobal csGlobals = new CalvaLia.csGlobal();
-			PrilaNia.csData me = new PrilaNia.csData();
+			PrilaNia.csData oData = new PrilaNia.csData();
 			//Set the properties
-			me.ConnVistaDB = csGlobals.Conn.ToString();
-			me.SQL = sSQL;
-			me.UpdateDataVistaDB();
+			oData.ConnVistaDB = csGlobals.Conn.ToString();
+			oData.SQL = sSQL;
+			oData.UpdateDataVistaDB();
 			// ErrorReturn is only ever set here, never cleared. A message from an earlier call
 			// stays in place after a later success.
-			if (me.ErrorReturn != "")
+			if (oData.ErrorReturn != "")
 			{
-				this.ErrorReturn = me.ErrorReturn;
+				this.ErrorReturn = oData.ErrorReturn;
 			}
-			me = null;				
+			oData = null;				
 		}
 
 		public void InsertListVendors()
 		{
 			string sSQL = ReturnInsertListVendorsSQL();
 			CalvaLia.csGlobal csGlobals = new CalvaLia.csGlobal();
-			PrilaNia.csData me = new PrilaNia.csData();
+			PrilaNia.csData oData = new PrilaNia.csData();
 			DataRow r = null;
 			//Set the properties
-			me.ConnVistaDB = csGlobals.Conn.ToString();
-			me.SQL = sSQL;
-			me.InsertDataVistaDB();
+			oData.ConnVistaDB = csGlobals.Conn.ToString();
+			oData.SQL = sSQL;
+			oData.InsertDataVistaDB();
 			// DataOut is read only on success, because the new ID is taken from it.
-			if (me.ErrorReturn != "")
+			if (oData.ErrorReturn != "")
 			{
-				this.ErrorReturn = me.ErrorReturn;
+				this.ErrorReturn = oData.ErrorReturn;
 			}
 			else
 			{
-				this.dtDataOut = me.DataOut;
+				this.dtDataOut = oData.DataOut;
 				if (dtDataOut.Rows.Count > 0)
 				{
 					r = dtDataOut.Rows[dtDataOut.Rows.Count-1];
@@ -566,25 +566,25 @@ namespace CalvaLia
 					this.lVendorID = Convert.ToInt64(r[0].ToString()); 
 				}
 			}			
-			me = null;	
+			oData = null;	
 		}
 
 		public void DeleteListVendors()
 		{
 			string sSQL = ReturnDeleteListVendorsSQL();
 			CalvaLia.csGlobal csGlobals = new CalvaLia.csGlobal();
-			PrilaNia.csData me = new PrilaNia.csData();
+			PrilaNia.csData oData = new PrilaNia.csData();
 			//Set the properties
-			me.ConnVistaDB = csGlobals.Conn.ToString();
-			me.SQL = sSQL;
+			oData.ConnVistaDB = csGlobals.Conn.ToString();
+			oData.SQL = sSQL;
 			// Delete is a statement that returns no rows, so it runs through the same call as an
 			// update.
-			me.UpdateDataVistaDB();
-			if (me.ErrorReturn != "")
+			oData.UpdateDataVistaDB();
+			if (oData.ErrorReturn != "")
 			{
-				this.ErrorReturn = me.ErrorReturn;
+				this.ErrorReturn = oData.ErrorReturn;
 			}
-			me = null;				
+			oData = null;				
 		}
 
 		public void SelectAllListVendors()
@@ -592,22 +592,22 @@ namespace CalvaLia
 			// Returns every vendor row in DataOut without filling the single-record properties.
 			string sSQL = ReturnSelectALLListVendorsSQL();
 			CalvaLia.csGlobal csGlobals = new CalvaLia.csGlobal();
-			PrilaNia.csData me = new PrilaNia.csData();
+			PrilaNia.csData oData = new PrilaNia.csData();
 			//Set the properties
-			me.ConnVistaDB = csGlobals.Conn.ToString();
-			me.SQL = sSQL;
-			me.FillDataTableVistaDB();
+			oData.ConnVistaDB = csGlobals.Conn.ToString();
+			oData.SQL = sSQL;
+			oData.FillDataTableVistaDB();
 			// When the query fails, DataOut keeps its previous table and ErrorReturn carries the
 			// error.
-			if (me.ErrorReturn != "")
+			if (oData.ErrorReturn != "")
 			{
-				this.ErrorReturn = me.ErrorReturn;
+				this.ErrorReturn = oData.ErrorReturn;
 			}
-			if (me.ErrorReturn == "")
+			if (oData.ErrorReturn == "")
 			{
-				this.dtDataOut = me.DataOut;
+				this.dtDataOut = oData.DataOut;
 			}
-			me = null;	
+			oData = null;	
 		}
 		#endregion
 

@@ -878,19 +878,19 @@ namespace CalvaLia
 
                 csGlobal goGlobal = new csGlobal();
                 
-                csData daData = new csData();
-                daData.ConnVistaDB = goGlobal.Conn.ToString();
-                daData.SQL = sSQL;
-                daData.FillDataTableVistaDB();
+                csData oData = new csData();
+                oData.ConnVistaDB = goGlobal.Conn.ToString();
+                oData.SQL = sSQL;
+                oData.FillDataTableVistaDB();
 
-                if (daData.ErrorReturn == "")
+                if (oData.ErrorReturn == "")
                 {
 
-                    dtDataOut = daData.DataOut;
+                    dtDataOut = oData.DataOut;
                 }
                 else
                 {
-                    ErrorReturn = daData.ErrorReturn;
+                    ErrorReturn = oData.ErrorReturn;
                 }
 
             }
@@ -908,17 +908,17 @@ namespace CalvaLia
 
                 csGlobal goGlobal = new csGlobal();
 
-                csData daData = new csData();
+                csData oData = new csData();
                 DataRow dr = null;
 
-                daData.ConnVistaDB = goGlobal.Conn.ToString();
-                daData.SQL = sSQL;
-                daData.FillDataTableVistaDB();
+                oData.ConnVistaDB = goGlobal.Conn.ToString();
+                oData.SQL = sSQL;
+                oData.FillDataTableVistaDB();
 
-                if (daData.ErrorReturn == "")
+                if (oData.ErrorReturn == "")
                 {
 
-                    dtDataOut = daData.DataOut;
+                    dtDataOut = oData.DataOut;
 
                     // Only the first row is read. The key filter is expected to match a single
                     // row.
@@ -1193,11 +1193,11 @@ namespace CalvaLia
                 }
                 else
                 {
-                    ErrorReturn = daData.ErrorReturn;
+                    ErrorReturn = oData.ErrorReturn;
                 }
                 // Dropping the reference is all that happens here; csData is not closed or
                 // disposed in this class.
-                daData = null;
+                oData = null;
             }
             
 
@@ -1211,18 +1211,18 @@ namespace CalvaLia
 
                 csGlobal goGlobal = new csGlobal();
 
-                csData daData = new csData();
+                csData oData = new csData();
 
-                daData.ConnVistaDB = goGlobal.Conn.ToString();
-                daData.SQL = sSQL;
+                oData.ConnVistaDB = goGlobal.Conn.ToString();
+                oData.SQL = sSQL;
                 // UpdateDataVistaDB is used for both the update and the delete statements.
-                daData.UpdateDataVistaDB();
+                oData.UpdateDataVistaDB();
 
-                if (daData.ErrorReturn != "")
+                if (oData.ErrorReturn != "")
                 {
-                    ErrorReturn = daData.ErrorReturn;
+                    ErrorReturn = oData.ErrorReturn;
                 }
-                daData = null;
+                oData = null;
             }
 
 
@@ -1237,22 +1237,22 @@ namespace CalvaLia
 
                 csGlobal goGlobal = new csGlobal();
 
-                csData daData = new csData();
+                csData oData = new csData();
                 DataRow dr = null;
 
-                daData.ConnVistaDB = goGlobal.Conn.ToString();
-                daData.SQL = sSQL;
-                daData.InsertDataVistaDB();
+                oData.ConnVistaDB = goGlobal.Conn.ToString();
+                oData.SQL = sSQL;
+                oData.InsertDataVistaDB();
 
                 // On failure lSetupID is left unchanged, so it still holds whatever key it had
                 // before the call.
-                if (daData.ErrorReturn != "")
+                if (oData.ErrorReturn != "")
                 {
-                    ErrorReturn = daData.ErrorReturn;
+                    ErrorReturn = oData.ErrorReturn;
                 }
                 else
                 {
-                    dtDataOut = daData.DataOut;
+                    dtDataOut = oData.DataOut;
 
                     if (dtDataOut.Rows.Count != 0)
                     {
@@ -1262,7 +1262,7 @@ namespace CalvaLia
                         lSetupID = Convert.ToInt64(dr[0].ToString());
                     }
                 }
-                daData = null;
+                oData = null;
             }
 
 
@@ -1276,16 +1276,16 @@ namespace CalvaLia
 
                 csGlobal goGlobal = new csGlobal();
 
-                csData daData = new csData();
-                daData.ConnVistaDB = goGlobal.Conn.ToString();
-                daData.SQL = sSQL;
-                daData.UpdateDataVistaDB();
+                csData oData = new csData();
+                oData.ConnVistaDB = goGlobal.Conn.ToString();
+                oData.SQL = sSQL;
+                oData.UpdateDataVistaDB();
 
-                if (daData.ErrorReturn != "")
+                if (oData.ErrorReturn != "")
                 {
-                    ErrorReturn = daData.ErrorReturn;
+                    ErrorReturn = oData.ErrorReturn;
                 }
-                daData = null;
+                oData = null;
             }
 
         #endregion

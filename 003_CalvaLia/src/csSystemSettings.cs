@@ -576,15 +576,15 @@ namespace CalvaLia
 			csGlobal cGlobals = new csGlobal();
 
 			
-			csData PrilaNia = new csData();
+			csData oData = new csData();
 			System.Data.DataRow PrilaNiaRow = null;
-			PrilaNia.SQL = sSQL;
-			PrilaNia.ConnVistaDB = cGlobals.Conn.ToString();
-			PrilaNia.FillDataTableVistaDB();
+			oData.SQL = sSQL;
+			oData.ConnVistaDB = cGlobals.Conn.ToString();
+			oData.FillDataTableVistaDB();
 			
-			if (PrilaNia.ErrorReturn == "")
+			if (oData.ErrorReturn == "")
 			{
-				dtDataOut = PrilaNia.DataOut;
+				dtDataOut = oData.DataOut;
 				
 				// An empty table is not treated as an error. The defaults in the fields stay in
 				// place.
@@ -761,10 +761,10 @@ namespace CalvaLia
 			}
 			else
 			{
-				ErrorReturn = PrilaNia.ErrorReturn;
+				ErrorReturn = oData.ErrorReturn;
 			}
 		
-			PrilaNia = null;
+			oData = null;
 		}
 		
 		/// <summary>
@@ -776,17 +776,17 @@ namespace CalvaLia
 			string sSQL = ReturnUpdateSystemSettingsSQL;
 			csGlobal cGlobals = new csGlobal();
 			
-			csData PrilaNia = new csData();
-			PrilaNia.ConnVistaDB = cGlobals.Conn.ToString();
-			PrilaNia.SQL = sSQL;
-			PrilaNia.UpdateDataVistaDB();
+			csData oData = new csData();
+			oData.ConnVistaDB = cGlobals.Conn.ToString();
+			oData.SQL = sSQL;
+			oData.UpdateDataVistaDB();
 			
-			if (PrilaNia.ErrorReturn != "")
+			if (oData.ErrorReturn != "")
 			{
-				ErrorReturn = PrilaNia.ErrorReturn;
+				ErrorReturn = oData.ErrorReturn;
 			}
 
-			PrilaNia = null;
+			oData = null;
 		}
 
 		/// <summary>
@@ -799,19 +799,19 @@ namespace CalvaLia
 			string sSQL = ReturnInsertSystemSettingsSQL;
 			csGlobal cGlobals = new csGlobal();
 			
-			csData PrilaNia = new csData();
+			csData oData = new csData();
 			System.Data.DataRow PrilaNiaRow = null;
-			PrilaNia.ConnVistaDB = cGlobals.Conn.ToString();
-			PrilaNia.SQL = sSQL;
-			PrilaNia.InsertDataVistaDB();
+			oData.ConnVistaDB = cGlobals.Conn.ToString();
+			oData.SQL = sSQL;
+			oData.InsertDataVistaDB();
 			
-			if (PrilaNia.ErrorReturn != "")
+			if (oData.ErrorReturn != "")
 			{
-				ErrorReturn = PrilaNia.ErrorReturn;
+				ErrorReturn = oData.ErrorReturn;
 			}
 			else
 			{
-				dtDataOut = PrilaNia.DataOut;
+				dtDataOut = oData.DataOut;
 						
 				if (dtDataOut.Rows.Count != 0)
 				{
@@ -821,7 +821,7 @@ namespace CalvaLia
 				}
 			}
 			
-			PrilaNia = null;
+			oData = null;
 		}
 
 		/// <summary>
@@ -833,17 +833,17 @@ namespace CalvaLia
 			string sSQL = ReturnDeleteSystemSettingsSQL;
 			csGlobal cGlobals = new csGlobal();
 			
-			csData PrilaNia = new csData();
-			PrilaNia.ConnVistaDB = cGlobals.Conn.ToString();
-			PrilaNia.SQL = sSQL;
-			PrilaNia.UpdateDataVistaDB();
+			csData oData = new csData();
+			oData.ConnVistaDB = cGlobals.Conn.ToString();
+			oData.SQL = sSQL;
+			oData.UpdateDataVistaDB();
 			
-			if (PrilaNia.ErrorReturn != "")
+			if (oData.ErrorReturn != "")
 			{
-				ErrorReturn = PrilaNia.ErrorReturn;
+				ErrorReturn = oData.ErrorReturn;
 			}
 
-			PrilaNia = null;
+			oData = null;
 		}
 	}
 }

@@ -341,21 +341,21 @@ namespace CalvaLia
 			string strSQL = ReturnSelectVINTableSQL;
 
 			csGlobal oueGlobal = new csGlobal();
-			PrilaNia.csData oueData = new PrilaNia.csData();
+			PrilaNia.csData oData = new PrilaNia.csData();
 			System.Data.DataRow dr;
 
-			oueData.ConnVistaDB = oueGlobal.Conn.ToString();
+			oData.ConnVistaDB = oueGlobal.Conn.ToString();
 			// VIN records live in their own database file, separate from images and fees.
-			oueData.DatabaseName = "DDVins.vdb3";
+			oData.DatabaseName = "DDVins.vdb3";
 
-			oueData.SQL = strSQL;
-			oueData.FillDataTableVistaDB();
+			oData.SQL = strSQL;
+			oData.FillDataTableVistaDB();
 
 			// A failed read is copied into ErrorReturn here, like the other methods. DataOut and
 			// the properties do not change.
-			if (oueData.ErrorReturn == "")
+			if (oData.ErrorReturn == "")
 			{
-					dtDataOut = oueData.DataOut;
+					dtDataOut = oData.DataOut;
 					if (dtDataOut.Rows.Count != 0)
 					{
 						dr = dtDataOut.Rows[0];
@@ -411,9 +411,9 @@ namespace CalvaLia
 			}
 			else
 			{
-				ErrorReturn = oueData.ErrorReturn;
+				ErrorReturn = oData.ErrorReturn;
 			}
-			oueData = null;
+			oData = null;
 		}
 
 		/// <summary>
@@ -425,21 +425,21 @@ namespace CalvaLia
 			string strSQL = ReturnUpdateVINTableSQL;
 
 			csGlobal oueGlobal = new csGlobal();
-			PrilaNia.csData oueData = new PrilaNia.csData();
+			PrilaNia.csData oData = new PrilaNia.csData();
 			
-			oueData.ConnVistaDB = oueGlobal.Conn.ToString();
-			oueData.DatabaseName = "DDVins.vdb3";
+			oData.ConnVistaDB = oueGlobal.Conn.ToString();
+			oData.DatabaseName = "DDVins.vdb3";
 			
-			oueData.SQL = strSQL;
+			oData.SQL = strSQL;
 
-			oueData.UpdateDataVistaDB();
+			oData.UpdateDataVistaDB();
   
-			if (oueData.ErrorReturn != "")
+			if (oData.ErrorReturn != "")
 			{
-			    ErrorReturn = oueData.ErrorReturn;
+			    ErrorReturn = oData.ErrorReturn;
 			}
 			
-			oueData = null;
+			oData = null;
 	        
 		}
 
@@ -452,22 +452,22 @@ namespace CalvaLia
 			string strSQL = ReturnInsertVINTableSQL;
 
 			csGlobal oueGlobal = new csGlobal();
-			PrilaNia.csData oueData = new PrilaNia.csData();
+			PrilaNia.csData oData = new PrilaNia.csData();
 			System.Data.DataRow dr;
 
-			oueData.ConnVistaDB = oueGlobal.Conn.ToString();
-			oueData.DatabaseName = "DDVins.vdb3";
+			oData.ConnVistaDB = oueGlobal.Conn.ToString();
+			oData.DatabaseName = "DDVins.vdb3";
 
-			oueData.SQL = strSQL;
-			oueData.InsertDataVistaDB();
+			oData.SQL = strSQL;
+			oData.InsertDataVistaDB();
 
-			if (oueData.ErrorReturn != "")
+			if (oData.ErrorReturn != "")
 			{
-				ErrorReturn = oueData.ErrorReturn;
+				ErrorReturn = oData.ErrorReturn;
 			}
 			else
 			{
-				this.dtDataOut = oueData.DataOut;
+				this.dtDataOut = oData.DataOut;
 							
 				if (dtDataOut.Rows.Count != 0)
 				{
@@ -478,7 +478,7 @@ namespace CalvaLia
 				}
 			}
 
-			oueData = null;
+			oData = null;
 		}
 		/// <summary>
 		/// Removes the row for VINRoot and VINYear. The delete runs through the same update call as
@@ -489,19 +489,19 @@ namespace CalvaLia
 			string strSQL = ReturnDeleteVINTableSQL;
 
 			csGlobal oueGlobal = new csGlobal();
-			PrilaNia.csData oueData = new PrilaNia.csData();
+			PrilaNia.csData oData = new PrilaNia.csData();
 			
-			oueData.ConnVistaDB = oueGlobal.Conn.ToString();
-			oueData.DatabaseName = "DDVins.vdb3";
+			oData.ConnVistaDB = oueGlobal.Conn.ToString();
+			oData.DatabaseName = "DDVins.vdb3";
 			
-			oueData.SQL = strSQL;
-			oueData.UpdateDataVistaDB();
+			oData.SQL = strSQL;
+			oData.UpdateDataVistaDB();
 
-			if (oueData.ErrorReturn != "")
+			if (oData.ErrorReturn != "")
 			{
-				ErrorReturn = oueData.ErrorReturn;
+				ErrorReturn = oData.ErrorReturn;
 			}
-			oueData = null;
+			oData = null;
 		}
 		#endregion
 	}

@@ -147,24 +147,24 @@ namespace CalvaLia
 			string strSQL = "Select * From tblVehImages Where VehID = " + lVehID; 
 
 			csGlobal oueGlobal = new csGlobal();
-			csData oueData = new csData();
+			csData oData = new csData();
 
-			oueData.ConnVistaDB = oueGlobal.Conn.ToString();
-			oueData.DatabaseName = "DDVehImg.vdb3";
+			oData.ConnVistaDB = oueGlobal.Conn.ToString();
+			oData.DatabaseName = "DDVehImg.vdb3";
 			
-			oueData.SQL = strSQL;
-			oueData.FillDataTableVistaDB();
+			oData.SQL = strSQL;
+			oData.FillDataTableVistaDB();
 
-			if (oueData.ErrorReturn == "")
+			if (oData.ErrorReturn == "")
 			{
-				dtDataOut = oueData.DataOut;
+				dtDataOut = oData.DataOut;
 			}
 
-			if (oueData.ErrorReturn != "")
+			if (oData.ErrorReturn != "")
 			{
-					ErrorReturn = oueData.ErrorReturn;
+					ErrorReturn = oData.ErrorReturn;
 			}
-			oueData = null;
+			oData = null;
 		}
 
 		/// <summary>
@@ -175,18 +175,18 @@ namespace CalvaLia
 			string strSQL = ReturnSelectVehImagesSQL;
 
 			csGlobal oueGlobal = new csGlobal();
-			PrilaNia.csData oueData = new PrilaNia.csData();
+			PrilaNia.csData oData = new PrilaNia.csData();
 			System.Data.DataRow dr;
 
-			oueData.ConnVistaDB = oueGlobal.Conn.ToString();
-			oueData.DatabaseName = "DDVehImg.vdb3";
+			oData.ConnVistaDB = oueGlobal.Conn.ToString();
+			oData.DatabaseName = "DDVehImg.vdb3";
 
-			oueData.SQL = strSQL;
-			oueData.FillDataTableVistaDB();
+			oData.SQL = strSQL;
+			oData.FillDataTableVistaDB();
 
-			if (oueData.ErrorReturn == "")
+			if (oData.ErrorReturn == "")
 			{
-					dtDataOut = oueData.DataOut;
+					dtDataOut = oData.DataOut;
 					if (dtDataOut.Rows.Count != 0)
 					{
 						dr = dtDataOut.Rows[0];
@@ -207,11 +207,11 @@ namespace CalvaLia
 					}
 			}
 
-			if (oueData.ErrorReturn != "")
+			if (oData.ErrorReturn != "")
 			{
-				ErrorReturn = oueData.ErrorReturn;
+				ErrorReturn = oData.ErrorReturn;
 			}
-			oueData = null;
+			oData = null;
 		}
 
 		public void UpdateVehImages ()
@@ -219,21 +219,21 @@ namespace CalvaLia
 			string strSQL = ReturnUpdateVehImagesSQL;
 
 			csGlobal oueGlobal = new csGlobal();
-			PrilaNia.csData oueData = new PrilaNia.csData();
+			PrilaNia.csData oData = new PrilaNia.csData();
 			
-			oueData.ConnVistaDB = oueGlobal.Conn.ToString();
-			oueData.DatabaseName = "DDVehImg.vdb3";
+			oData.ConnVistaDB = oueGlobal.Conn.ToString();
+			oData.DatabaseName = "DDVehImg.vdb3";
 			
-			oueData.SQL = strSQL;
+			oData.SQL = strSQL;
 
-			oueData.UpdateDataVistaDB();
+			oData.UpdateDataVistaDB();
   
-			if (oueData.ErrorReturn != "")
+			if (oData.ErrorReturn != "")
 			{
-			    ErrorReturn = oueData.ErrorReturn;
+			    ErrorReturn = oData.ErrorReturn;
 			}
 			
-			oueData = null;
+			oData = null;
 	        
 		}
 
@@ -245,30 +245,30 @@ namespace CalvaLia
 		{
 
 			csGlobal oueGlobal = new csGlobal();
-			PrilaNia.csData oueData = new PrilaNia.csData();
+			PrilaNia.csData oData = new PrilaNia.csData();
 		
-			oueData.ConnVistaDB = oueGlobal.Conn.ToString();
-			oueData.DatabaseName = "DDVehImg.vdb3";
-				oueData.SetCommand("sp_InsertVehImage");
+			oData.ConnVistaDB = oueGlobal.Conn.ToString();
+			oData.DatabaseName = "DDVehImg.vdb3";
+				oData.SetCommand("sp_InsertVehImage");
 
 				// Convert.ToInt32 throws OverflowException if VehID is outside the int range.
-				oueData.SetParameterInt("@VehID", Convert.ToInt32(lVehID));
-				oueData.SetParameterVarChar("@VehImgName", sVehImgName);
-				oueData.SetParameterVarChar("@VehImgDesc", sVehImgDesc);
-				oueData.SetParameterImage("@VehImage", ref byVehImage);
-			oueData.ExecuteSQL();
+				oData.SetParameterInt("@VehID", Convert.ToInt32(lVehID));
+				oData.SetParameterVarChar("@VehImgName", sVehImgName);
+				oData.SetParameterVarChar("@VehImgDesc", sVehImgDesc);
+				oData.SetParameterImage("@VehImage", ref byVehImage);
+			oData.ExecuteSQL();
 
-			if (oueData.ErrorReturn != "")
+			if (oData.ErrorReturn != "")
 			{
-				ErrorReturn = oueData.ErrorReturn;
+				ErrorReturn = oData.ErrorReturn;
 			}
 			else
 			{
 				// The new key comes from InsertID and is only set when no error came back.
-				lVehImgID = oueData.InsertID;
+				lVehImgID = oData.InsertID;
 			}
 
-			oueData = null;
+			oData = null;
 		}
 
 		public void DeleteVehImages()
@@ -277,20 +277,20 @@ namespace CalvaLia
 			string strSQL = ReturnDeleteVehImagesSQL;
 
 			csGlobal oueGlobal = new csGlobal();
-			PrilaNia.csData oueData = new PrilaNia.csData();
+			PrilaNia.csData oData = new PrilaNia.csData();
 			
-			oueData.ConnVistaDB = oueGlobal.Conn.ToString();
-			oueData.DatabaseName = "DDVehImg.vdb3";
+			oData.ConnVistaDB = oueGlobal.Conn.ToString();
+			oData.DatabaseName = "DDVehImg.vdb3";
 			
-			oueData.SQL = strSQL;
-			oueData.UpdateDataVistaDB();
+			oData.SQL = strSQL;
+			oData.UpdateDataVistaDB();
 
-			if (oueData.ErrorReturn != "")
+			if (oData.ErrorReturn != "")
 			{
-				ErrorReturn = oueData.ErrorReturn;
+				ErrorReturn = oData.ErrorReturn;
 			}
 
-			oueData = null;
+			oData = null;
 		}
 	}
 }
