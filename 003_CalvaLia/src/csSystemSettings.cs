@@ -577,7 +577,7 @@ namespace CalvaLia
 
 			
 			csData oData = new csData();
-			System.Data.DataRow PrilaNiaRow = null;
+			System.Data.DataRow drRow = null;
 			oData.SQL = sSQL;
 			oData.ConnVistaDB = cGlobals.Conn.ToString();
 			oData.FillDataTableVistaDB();
@@ -590,172 +590,172 @@ namespace CalvaLia
 				// place.
 				if (dtDataOut.Rows.Count != 0)
 				{
-					PrilaNiaRow = dtDataOut.Rows[0];
-					if(PrilaNiaRow["SystemSetupID"].ToString() != "")
+					drRow = dtDataOut.Rows[0];
+					if(drRow["SystemSetupID"].ToString() != "")
 					{
-						SystemSetupID = System.Convert.ToInt64(PrilaNiaRow["SystemSetupID"].ToString());
+						SystemSetupID = System.Convert.ToInt64(drRow["SystemSetupID"].ToString());
 					}
-					if(PrilaNiaRow["LicenseFeePercent"].ToString() != "")
+					if(drRow["LicenseFeePercent"].ToString() != "")
 					{
-						LicenseFeePercent = System.Convert.ToDouble(PrilaNiaRow["LicenseFeePercent"].ToString());
+						LicenseFeePercent = System.Convert.ToDouble(drRow["LicenseFeePercent"].ToString());
 					}
-					if(PrilaNiaRow["RegistrationFee"].ToString() != "")
+					if(drRow["RegistrationFee"].ToString() != "")
 					{
-						RegistrationFee = System.Convert.ToDouble(PrilaNiaRow["RegistrationFee"].ToString());
+						RegistrationFee = System.Convert.ToDouble(drRow["RegistrationFee"].ToString());
 					}
-					if(PrilaNiaRow["WeightFee"].ToString() != "")
+					if(drRow["WeightFee"].ToString() != "")
 					{
-						WeightFee = System.Convert.ToDouble(PrilaNiaRow["WeightFee"].ToString());
+						WeightFee = System.Convert.ToDouble(drRow["WeightFee"].ToString());
 					}
-					if(PrilaNiaRow["TireWasteFee"].ToString() != "")
+					if(drRow["TireWasteFee"].ToString() != "")
 					{
-						TireWasteFee = System.Convert.ToDouble(PrilaNiaRow["TireWasteFee"].ToString());
+						TireWasteFee = System.Convert.ToDouble(drRow["TireWasteFee"].ToString());
 					}
-					if(PrilaNiaRow["SmogExemptionFee"].ToString() != "")
+					if(drRow["SmogExemptionFee"].ToString() != "")
 					{
-						SmogExemptionFee = System.Convert.ToDouble(PrilaNiaRow["SmogExemptionFee"].ToString());
+						SmogExemptionFee = System.Convert.ToDouble(drRow["SmogExemptionFee"].ToString());
 					}
-					if(PrilaNiaRow["DocumentStampFee"].ToString() != "")
+					if(drRow["DocumentStampFee"].ToString() != "")
 					{
-						DocumentStampFee = System.Convert.ToDouble(PrilaNiaRow["DocumentStampFee"].ToString());
+						DocumentStampFee = System.Convert.ToDouble(drRow["DocumentStampFee"].ToString());
 					}
-					if(PrilaNiaRow["DocumentFee"].ToString() != "")
+					if(drRow["DocumentFee"].ToString() != "")
 					{
-						DocumentFee = System.Convert.ToDouble(PrilaNiaRow["DocumentFee"].ToString());
+						DocumentFee = System.Convert.ToDouble(drRow["DocumentFee"].ToString());
 					}
-					if(PrilaNiaRow["DealerSmogFee"].ToString() != "")
+					if(drRow["DealerSmogFee"].ToString() != "")
 					{
-						DealerSmogFee = System.Convert.ToDouble(PrilaNiaRow["DealerSmogFee"].ToString());
+						DealerSmogFee = System.Convert.ToDouble(drRow["DealerSmogFee"].ToString());
 					}
-					if(PrilaNiaRow["SmogCertFee"].ToString() != "")
+					if(drRow["SmogCertFee"].ToString() != "")
 					{
-						SmogCertFee = System.Convert.ToDouble(PrilaNiaRow["SmogCertFee"].ToString());
+						SmogCertFee = System.Convert.ToDouble(drRow["SmogCertFee"].ToString());
 					}
-					if(PrilaNiaRow["VehicleTitleFee"].ToString() != "")
+					if(drRow["VehicleTitleFee"].ToString() != "")
 					{
-						VehicleTitleFee = System.Convert.ToDouble(PrilaNiaRow["VehicleTitleFee"].ToString());
+						VehicleTitleFee = System.Convert.ToDouble(drRow["VehicleTitleFee"].ToString());
 					}
-					if(PrilaNiaRow["DocumentFilingFee"].ToString() != "")
+					if(drRow["DocumentFilingFee"].ToString() != "")
 					{
-						DocumentFilingFee = System.Convert.ToDouble(PrilaNiaRow["DocumentFilingFee"].ToString());
+						DocumentFilingFee = System.Convert.ToDouble(drRow["DocumentFilingFee"].ToString());
 					}
-					if(PrilaNiaRow["DefaultTaxRate"].ToString() != "")
+					if(drRow["DefaultTaxRate"].ToString() != "")
 					{
-						DefaultTaxRate = System.Convert.ToDouble(PrilaNiaRow["DefaultTaxRate"].ToString());
+						DefaultTaxRate = System.Convert.ToDouble(drRow["DefaultTaxRate"].ToString());
 					}
-					if(PrilaNiaRow["DefaultStateTaxRate"].ToString() != "")
+					if(drRow["DefaultStateTaxRate"].ToString() != "")
 					{
-						DefaultStateTaxRate = System.Convert.ToDouble(PrilaNiaRow["DefaultStateTaxRate"].ToString());
+						DefaultStateTaxRate = System.Convert.ToDouble(drRow["DefaultStateTaxRate"].ToString());
 					}
-					if(PrilaNiaRow["DefaultOtherTaxRate"].ToString() != "")
+					if(drRow["DefaultOtherTaxRate"].ToString() != "")
 					{
-						DefaultOtherTaxRate = System.Convert.ToDouble(PrilaNiaRow["DefaultOtherTaxRate"].ToString());
+						DefaultOtherTaxRate = System.Convert.ToDouble(drRow["DefaultOtherTaxRate"].ToString());
 					}
-					if(PrilaNiaRow["WarrantyTaxable"].ToString() != "")
+					if(drRow["WarrantyTaxable"].ToString() != "")
 					{
 						// Convert.ToBoolean on a string accepts only "True" or "False", ignoring
 						// case. Any other text, such as "1", throws a FormatException.
-						WarrantyTaxable = System.Convert.ToBoolean(PrilaNiaRow["WarrantyTaxable"].ToString());
+						WarrantyTaxable = System.Convert.ToBoolean(drRow["WarrantyTaxable"].ToString());
 					}
-					if(PrilaNiaRow["MiscellaneousTaxable"].ToString() != "")
+					if(drRow["MiscellaneousTaxable"].ToString() != "")
 					{
-						MiscellaneousTaxable = System.Convert.ToBoolean(PrilaNiaRow["MiscellaneousTaxable"].ToString());
+						MiscellaneousTaxable = System.Convert.ToBoolean(drRow["MiscellaneousTaxable"].ToString());
 					}
-					if(PrilaNiaRow["PaidOtherTaxable"].ToString() != "")
+					if(drRow["PaidOtherTaxable"].ToString() != "")
 					{
-						PaidOtherTaxable = System.Convert.ToBoolean(PrilaNiaRow["PaidOtherTaxable"].ToString());
+						PaidOtherTaxable = System.Convert.ToBoolean(drRow["PaidOtherTaxable"].ToString());
 					}
-					if(PrilaNiaRow["TradeInRebateTaxable"].ToString() != "")
+					if(drRow["TradeInRebateTaxable"].ToString() != "")
 					{
-						TradeInRebateTaxable = System.Convert.ToBoolean(PrilaNiaRow["TradeInRebateTaxable"].ToString());
+						TradeInRebateTaxable = System.Convert.ToBoolean(drRow["TradeInRebateTaxable"].ToString());
 					}
-					if(PrilaNiaRow["TradeInTaxRebateRate"].ToString() != "")
+					if(drRow["TradeInTaxRebateRate"].ToString() != "")
 					{
-						TradeInTaxRebateRate = System.Convert.ToDouble(PrilaNiaRow["TradeInTaxRebateRate"].ToString());
+						TradeInTaxRebateRate = System.Convert.ToDouble(drRow["TradeInTaxRebateRate"].ToString());
 					}
-					if(PrilaNiaRow["LuxuryTaxRate"].ToString() != "")
+					if(drRow["LuxuryTaxRate"].ToString() != "")
 					{
-						LuxuryTaxRate = System.Convert.ToDouble(PrilaNiaRow["LuxuryTaxRate"].ToString());
+						LuxuryTaxRate = System.Convert.ToDouble(drRow["LuxuryTaxRate"].ToString());
 					}
-					if(PrilaNiaRow["LuxuryTaxFloorAmt"].ToString() != "")
+					if(drRow["LuxuryTaxFloorAmt"].ToString() != "")
 					{
-						LuxuryTaxFloorAmt = System.Convert.ToDouble(PrilaNiaRow["LuxuryTaxFloorAmt"].ToString());
+						LuxuryTaxFloorAmt = System.Convert.ToDouble(drRow["LuxuryTaxFloorAmt"].ToString());
 					}
-					if(PrilaNiaRow["LocalTaxRate"].ToString() != "")
+					if(drRow["LocalTaxRate"].ToString() != "")
 					{
-						LocalTaxRate = System.Convert.ToDouble(PrilaNiaRow["LocalTaxRate"].ToString());
+						LocalTaxRate = System.Convert.ToDouble(drRow["LocalTaxRate"].ToString());
 					}
-					if(PrilaNiaRow["LocalTaxCeilingAmt"].ToString() != "")
+					if(drRow["LocalTaxCeilingAmt"].ToString() != "")
 					{
-						LocalTaxCeilingAmt = System.Convert.ToDouble(PrilaNiaRow["LocalTaxCeilingAmt"].ToString());
+						LocalTaxCeilingAmt = System.Convert.ToDouble(drRow["LocalTaxCeilingAmt"].ToString());
 					}
-					if(PrilaNiaRow["VehicleTypeDefault"].ToString() != "")
+					if(drRow["VehicleTypeDefault"].ToString() != "")
 					{
-						VehicleTypeDefault = PrilaNiaRow["VehicleTypeDefault"].ToString();
+						VehicleTypeDefault = drRow["VehicleTypeDefault"].ToString();
 					}
-					if(PrilaNiaRow["InventoryTypeDefault"].ToString() != "")
+					if(drRow["InventoryTypeDefault"].ToString() != "")
 					{
-						InventoryTypeDefault = PrilaNiaRow["InventoryTypeDefault"].ToString();
+						InventoryTypeDefault = drRow["InventoryTypeDefault"].ToString();
 					}
-					if(PrilaNiaRow["NewUsedDefault"].ToString() != "")
+					if(drRow["NewUsedDefault"].ToString() != "")
 					{
-						NewUsedDefault = PrilaNiaRow["NewUsedDefault"].ToString();
+						NewUsedDefault = drRow["NewUsedDefault"].ToString();
 					}
-					if(PrilaNiaRow["DealerPackDefault"].ToString() != "")
+					if(drRow["DealerPackDefault"].ToString() != "")
 					{
-						DealerPackDefault = System.Convert.ToDouble(PrilaNiaRow["DealerPackDefault"].ToString());
+						DealerPackDefault = System.Convert.ToDouble(drRow["DealerPackDefault"].ToString());
 					}
-					if(PrilaNiaRow["UseAutoStockNumbering"].ToString() != "")
+					if(drRow["UseAutoStockNumbering"].ToString() != "")
 					{
-						UseAutoStockNumbering = System.Convert.ToBoolean(PrilaNiaRow["UseAutoStockNumbering"].ToString());
+						UseAutoStockNumbering = System.Convert.ToBoolean(drRow["UseAutoStockNumbering"].ToString());
 					}
-					if(PrilaNiaRow["StartingStockNumber"].ToString() != "")
+					if(drRow["StartingStockNumber"].ToString() != "")
 					{
-						StartingStockNumber = System.Convert.ToInt64(PrilaNiaRow["StartingStockNumber"].ToString());
+						StartingStockNumber = System.Convert.ToInt64(drRow["StartingStockNumber"].ToString());
 					}
-					if(PrilaNiaRow["PayPeriodDefault"].ToString() != "")
+					if(drRow["PayPeriodDefault"].ToString() != "")
 					{
-						PayPeriodDefault = PrilaNiaRow["PayPeriodDefault"].ToString();
+						PayPeriodDefault = drRow["PayPeriodDefault"].ToString();
 					}
-					if(PrilaNiaRow["LoanTermDefault"].ToString() != "")
+					if(drRow["LoanTermDefault"].ToString() != "")
 					{
-						LoanTermDefault = System.Convert.ToInt64(PrilaNiaRow["LoanTermDefault"].ToString());
+						LoanTermDefault = System.Convert.ToInt64(drRow["LoanTermDefault"].ToString());
 					}
-					if(PrilaNiaRow["FirstDueInDefault"].ToString() != "")
+					if(drRow["FirstDueInDefault"].ToString() != "")
 					{
-						FirstDueInDefault = System.Convert.ToInt64(PrilaNiaRow["FirstDueInDefault"].ToString());
+						FirstDueInDefault = System.Convert.ToInt64(drRow["FirstDueInDefault"].ToString());
 					}
-					if(PrilaNiaRow["DealTypeDefault"].ToString() != "")
+					if(drRow["DealTypeDefault"].ToString() != "")
 					{
-						DealTypeDefault = PrilaNiaRow["DealTypeDefault"].ToString();
+						DealTypeDefault = drRow["DealTypeDefault"].ToString();
 					}
-					if(PrilaNiaRow["LenderDefault"].ToString() != "")
+					if(drRow["LenderDefault"].ToString() != "")
 					{
-						LenderDefault = System.Convert.ToInt64(PrilaNiaRow["LenderDefault"].ToString());
+						LenderDefault = System.Convert.ToInt64(drRow["LenderDefault"].ToString());
 					}
-					if(PrilaNiaRow["PaymentRoundingDefault"].ToString() != "")
+					if(drRow["PaymentRoundingDefault"].ToString() != "")
 					{
-						PaymentRoundingDefault = PrilaNiaRow["PaymentRoundingDefault"].ToString();
+						PaymentRoundingDefault = drRow["PaymentRoundingDefault"].ToString();
 					}
-					if(PrilaNiaRow["InterestTypeDefault"].ToString() != "")
+					if(drRow["InterestTypeDefault"].ToString() != "")
 					{
-						InterestTypeDefault = PrilaNiaRow["InterestTypeDefault"].ToString();
+						InterestTypeDefault = drRow["InterestTypeDefault"].ToString();
 					}
-					if(PrilaNiaRow["InterestRateDefault"].ToString() != "")
+					if(drRow["InterestRateDefault"].ToString() != "")
 					{
-						InterestRateDefault = System.Convert.ToDouble(PrilaNiaRow["InterestRateDefault"].ToString());
+						InterestRateDefault = System.Convert.ToDouble(drRow["InterestRateDefault"].ToString());
 					}
-					if(PrilaNiaRow["UseOddDayCalculations"].ToString() != "")
+					if(drRow["UseOddDayCalculations"].ToString() != "")
 					{
-						UseOddDayCalculations = System.Convert.ToBoolean(PrilaNiaRow["UseOddDayCalculations"].ToString());
+						UseOddDayCalculations = System.Convert.ToBoolean(drRow["UseOddDayCalculations"].ToString());
 					}
-					if(PrilaNiaRow["AllowPrePaids"].ToString() != "")
+					if(drRow["AllowPrePaids"].ToString() != "")
 					{
-						AllowPrePaids = System.Convert.ToBoolean(PrilaNiaRow["AllowPrePaids"].ToString());
+						AllowPrePaids = System.Convert.ToBoolean(drRow["AllowPrePaids"].ToString());
 					}
-					if(PrilaNiaRow["ChargeInterestOnPrePaids"].ToString() != "")
+					if(drRow["ChargeInterestOnPrePaids"].ToString() != "")
 					{
-						ChargeInterestOnPrePaids = System.Convert.ToBoolean(PrilaNiaRow["ChargeInterestOnPrePaids"].ToString());
+						ChargeInterestOnPrePaids = System.Convert.ToBoolean(drRow["ChargeInterestOnPrePaids"].ToString());
 					}
 				}
 			}
@@ -800,7 +800,7 @@ namespace CalvaLia
 			csGlobal cGlobals = new csGlobal();
 			
 			csData oData = new csData();
-			System.Data.DataRow PrilaNiaRow = null;
+			System.Data.DataRow drRow = null;
 			oData.ConnVistaDB = cGlobals.Conn.ToString();
 			oData.SQL = sSQL;
 			oData.InsertDataVistaDB();
@@ -815,9 +815,9 @@ namespace CalvaLia
 						
 				if (dtDataOut.Rows.Count != 0)
 				{
-					PrilaNiaRow = dtDataOut.Rows[dtDataOut.Rows.Count - 1];
+					drRow = dtDataOut.Rows[dtDataOut.Rows.Count - 1];
 					// Convert.ToInt64 throws if that cell is empty or not a whole number.
-					lSystemSetupID = System.Convert.ToInt64(PrilaNiaRow[0].ToString());
+					lSystemSetupID = System.Convert.ToInt64(drRow[0].ToString());
 				}
 			}
 			
