@@ -60,11 +60,11 @@ namespace CalvaLia
 		{
 			string strSQL = ReturnSelectSQL;
 
-			csGlobal oueGlobal = new csGlobal();
+			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			System.Data.DataRow dr;
 
-			oData.ConnVistaDB = oueGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn.ToString();
 
 			oData.SQL = strSQL;
 			oData.FillDataTableVistaDB();
@@ -101,10 +101,10 @@ namespace CalvaLia
 		{
 			string strSQL = ReturnSelectAllSQL;
 
-			csGlobal oueGlobal = new csGlobal();
+			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 
-			oData.ConnVistaDB = oueGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn.ToString();
 
 			oData.SQL = strSQL;
 			oData.FillDataTableVistaDB();
@@ -124,10 +124,10 @@ namespace CalvaLia
 		{           
 			string strSQL = ReturnUpdateSQL;
 
-			csGlobal oueGlobal = new csGlobal();
+			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			
-			oData.ConnVistaDB = oueGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn.ToString();
 			
 			oData.SQL = strSQL;
 
@@ -150,11 +150,11 @@ namespace CalvaLia
 		{
 			string strSQL = ReturnInsertSQL;
 
-			csGlobal oueGlobal = new csGlobal();
+			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			System.Data.DataRow dr;
 
-			oData.ConnVistaDB = oueGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn.ToString();
 			
 			oData.SQL = strSQL;
 			oData.InsertDataVistaDB();
@@ -181,10 +181,10 @@ namespace CalvaLia
 		{
 			string strSQL = ReturnDeleteSQL;
 
-			csGlobal oueGlobal = new csGlobal();
+			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			
-			oData.ConnVistaDB = oueGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn.ToString();
 			
 			oData.SQL = strSQL;
 			oData.UpdateDataVistaDB();
@@ -289,11 +289,11 @@ namespace CalvaLia
 			{
 				double dLateFeesTotal = 0;
 				string strSQL = "Select Sum(FeeAmount) From tblAcctLateFees Where AcctID = " + lAcctId.ToString();
-				csGlobal oueGlobal = new csGlobal();
+				csGlobal oGlobal = new csGlobal();
 				PrilaNia.csData oData = new PrilaNia.csData();
 				System.Data.DataRow dr;
 				
-				oData.ConnVistaDB = oueGlobal.Conn.ToString();
+				oData.ConnVistaDB = oGlobal.Conn.ToString();
 				
 				oData.SQL = strSQL;
 				oData.FillDataTableVistaDB();

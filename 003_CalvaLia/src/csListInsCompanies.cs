@@ -371,11 +371,11 @@ namespace CalvaLia
 		public void SelectListInsCompanies()
 		{
 			string sSQL = ReturnSelectListInsCompaniesSQL();
-			CalvaLia.csGlobal csGlobals = new CalvaLia.csGlobal();
+			CalvaLia.csGlobal oGlobal = new CalvaLia.csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			DataRow r = null;
 			//Set the properties
-			oData.ConnVistaDB = csGlobals.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn.ToString();
 			oData.SQL = sSQL;
 			oData.FillDataTableVistaDB();
 			if (oData.ErrorReturn != "")
@@ -500,10 +500,10 @@ namespace CalvaLia
 		public void UpdateListInsCompanies()
 		{
 			string sSQL = ReturnUpdateListInsCompaniesSQL();
-			CalvaLia.csGlobal csGlobals = new CalvaLia.csGlobal();
+			CalvaLia.csGlobal oGlobal = new CalvaLia.csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			//Set the properties
-			oData.ConnVistaDB = csGlobals.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn.ToString();
 			oData.SQL = sSQL;
 			oData.UpdateDataVistaDB();
 			// ErrorReturn is only ever set here, never cleared. A message from an earlier call
@@ -518,11 +518,11 @@ namespace CalvaLia
 		public void InsertListInsCompanies()
 		{
 			string sSQL = ReturnInsertListInsCompaniesSQL();
-			CalvaLia.csGlobal csGlobals = new CalvaLia.csGlobal();
+			CalvaLia.csGlobal oGlobal = new CalvaLia.csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			DataRow r = null;
 			//Set the properties
-			oData.ConnVistaDB = csGlobals.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn.ToString();
 			oData.SQL = sSQL;
 			oData.InsertDataVistaDB();
 			// DataOut is read only on success, because the new ID is taken from it.
@@ -548,10 +548,10 @@ namespace CalvaLia
 		public void DeleteListInsCompanies()
 		{
 			string sSQL = ReturnDeleteListInsCompaniesSQL();
-			CalvaLia.csGlobal csGlobals = new CalvaLia.csGlobal();
+			CalvaLia.csGlobal oGlobal = new CalvaLia.csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			//Set the properties
-			oData.ConnVistaDB = csGlobals.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn.ToString();
 			oData.SQL = sSQL;
 			// Delete returns no rows, so it runs through the same call as an update.
 			oData.UpdateDataVistaDB();
@@ -566,10 +566,10 @@ namespace CalvaLia
 		{
 			// Returns every company row in DataOut without filling the single-record properties.
 			string sSQL = ReturnSelectAllListInsCompaniesSQL();
-			CalvaLia.csGlobal csGlobals = new CalvaLia.csGlobal();
+			CalvaLia.csGlobal oGlobal = new CalvaLia.csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			//Set the properties
-			oData.ConnVistaDB = csGlobals.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn.ToString();
 			oData.SQL = sSQL;
 			oData.FillDataTableVistaDB();
 			if (oData.ErrorReturn == "")

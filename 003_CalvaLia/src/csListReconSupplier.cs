@@ -586,9 +586,9 @@ namespace CalvaLia
 		{
 			string sSQL = ReturnSelectListReconSupplierSQL;
 			DataRow retDataRow = null;
-			csGlobal oData = new csGlobal();
+			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oRead = new PrilaNia.csData();
-			oRead.ConnVistaDB = oData.Conn.ToString();
+			oRead.ConnVistaDB = oGlobal.Conn.ToString();
 			oRead.SQL = sSQL;
 			oRead.FillDataTableVistaDB();
 			if (oRead.ErrorReturn == "")
@@ -711,9 +711,9 @@ namespace CalvaLia
 		public void UpdateListReconSupplier()
 		{
 			string sSQL = ReturnUpdateListReconSupplierSQL;
-			csGlobal oData = new csGlobal();
+			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oUpdate = new PrilaNia.csData();
-			oUpdate.ConnVistaDB = oData.Conn.ToString();
+			oUpdate.ConnVistaDB = oGlobal.Conn.ToString();
 			oUpdate.SQL = sSQL;
 			oUpdate.UpdateDataVistaDB();
 			if(oUpdate.ErrorReturn != "")
@@ -730,10 +730,10 @@ namespace CalvaLia
 		public void InsertListReconSupplier()
 		{
 			string sSQL = ReturnInsertListReconSupplierSQL;
-			csGlobal oData = new csGlobal();
+			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oUpdate = new PrilaNia.csData();
 			DataRow retDataRow = null;
-			oUpdate.ConnVistaDB = oData.Conn.ToString();
+			oUpdate.ConnVistaDB = oGlobal.Conn.ToString();
 			oUpdate.SQL = sSQL;
 			oUpdate.InsertDataVistaDB();
 			if(oUpdate.ErrorReturn != "")
@@ -757,9 +757,9 @@ namespace CalvaLia
 		public void DeleteListReconSupplier()
 		{
 			string sSQL = ReturnDeleteListReconSupplierSQL;
-			csGlobal oData = new csGlobal();
+			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oDelete = new PrilaNia.csData();
-			oDelete.ConnVistaDB = oData.Conn.ToString();
+			oDelete.ConnVistaDB = oGlobal.Conn.ToString();
 			oDelete.SQL = sSQL;
 			oDelete.UpdateDataVistaDB();
 			if(oDelete.ErrorReturn != "")
@@ -775,9 +775,9 @@ namespace CalvaLia
 		public void SelectAllListReconSupplier()
 		{
 			string sSQL = ReturnSelectALLListReconSupplierSQL;
-			csGlobal oData = new csGlobal();
+			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oRead = new PrilaNia.csData();
-			oRead.ConnVistaDB = oData.Conn.ToString();
+			oRead.ConnVistaDB = oGlobal.Conn.ToString();
 			oRead.SQL = sSQL;
 			oRead.FillDataTableVistaDB();
 			if (oRead.ErrorReturn == "")
@@ -1017,9 +1017,9 @@ namespace CalvaLia
 		public void UpdateDropAfterMarket()
 		{
 			string sSQL = ReturnUpdateDropAfterMarketSQL;
-			csGlobal oData = new csGlobal();
+			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oUpdate = new PrilaNia.csData();
-			oUpdate.ConnVistaDB = oData.Conn.ToString();
+			oUpdate.ConnVistaDB = oGlobal.Conn.ToString();
 			oUpdate.SQL = sSQL;
 			oUpdate.UpdateDataVistaDB();
 			if(oUpdate.ErrorReturn != "")
@@ -1036,10 +1036,10 @@ namespace CalvaLia
 		public void InsertDropAfterMarket()
 		{
 			string sSQL = ReturnInsertDropAfterMarketSQL;
-			csGlobal oData = new csGlobal();
+			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oUpdate = new PrilaNia.csData();
 			DataRow retDataRow = null;
-			oUpdate.ConnVistaDB = oData.Conn.ToString();
+			oUpdate.ConnVistaDB = oGlobal.Conn.ToString();
 			oUpdate.SQL = sSQL;
 			oUpdate.InsertDataVistaDB();
 			if(oUpdate.ErrorReturn != "")
@@ -1061,9 +1061,9 @@ namespace CalvaLia
 		public void DeleteDropAfterMarket()
 		{
 			string sSQL = ReturnDeleteDropAfterMarketSQL;
-			csGlobal oData = new csGlobal();
+			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oDelete = new PrilaNia.csData();
-			oDelete.ConnVistaDB = oData.Conn.ToString();
+			oDelete.ConnVistaDB = oGlobal.Conn.ToString();
 			oDelete.SQL = sSQL;
 			oDelete.UpdateDataVistaDB();
 			if(oDelete.ErrorReturn != "")

@@ -389,11 +389,11 @@ namespace CalvaLia
 		public void SelectListVendors()
 		{
 			string sSQL = ReturnSelectListVendorsSQL();
-			CalvaLia.csGlobal csGlobals = new CalvaLia.csGlobal();
+			CalvaLia.csGlobal oGlobal = new CalvaLia.csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			DataRow r = null;
 			//Set the properties
-			oData.ConnVistaDB = csGlobals.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn.ToString();
 			oData.SQL = sSQL;
 			oData.FillDataTableVistaDB();
             
@@ -524,10 +524,10 @@ namespace CalvaLia
 		public void UpdateListVendors()
 		{
 			string sSQL = ReturnUpdateListVendorsSQL();
-			CalvaLia.csGlobal csGlobals = new CalvaLia.csGlobal();
+			CalvaLia.csGlobal oGlobal = new CalvaLia.csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			//Set the properties
-			oData.ConnVistaDB = csGlobals.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn.ToString();
 			oData.SQL = sSQL;
 			oData.UpdateDataVistaDB();
 			// ErrorReturn is only ever set here, never cleared. A message from an earlier call
@@ -542,11 +542,11 @@ namespace CalvaLia
 		public void InsertListVendors()
 		{
 			string sSQL = ReturnInsertListVendorsSQL();
-			CalvaLia.csGlobal csGlobals = new CalvaLia.csGlobal();
+			CalvaLia.csGlobal oGlobal = new CalvaLia.csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			DataRow r = null;
 			//Set the properties
-			oData.ConnVistaDB = csGlobals.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn.ToString();
 			oData.SQL = sSQL;
 			oData.InsertDataVistaDB();
 			// DataOut is read only on success, because the new ID is taken from it.
@@ -572,10 +572,10 @@ namespace CalvaLia
 		public void DeleteListVendors()
 		{
 			string sSQL = ReturnDeleteListVendorsSQL();
-			CalvaLia.csGlobal csGlobals = new CalvaLia.csGlobal();
+			CalvaLia.csGlobal oGlobal = new CalvaLia.csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			//Set the properties
-			oData.ConnVistaDB = csGlobals.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn.ToString();
 			oData.SQL = sSQL;
 			// Delete is a statement that returns no rows, so it runs through the same call as an
 			// update.
@@ -591,10 +591,10 @@ namespace CalvaLia
 		{
 			// Returns every vendor row in DataOut without filling the single-record properties.
 			string sSQL = ReturnSelectALLListVendorsSQL();
-			CalvaLia.csGlobal csGlobals = new CalvaLia.csGlobal();
+			CalvaLia.csGlobal oGlobal = new CalvaLia.csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			//Set the properties
-			oData.ConnVistaDB = csGlobals.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn.ToString();
 			oData.SQL = sSQL;
 			oData.FillDataTableVistaDB();
 			// When the query fails, DataOut keeps its previous table and ErrorReturn carries the

@@ -340,11 +340,11 @@ namespace CalvaLia
 		{
 			string strSQL = ReturnSelectVINTableSQL;
 
-			csGlobal oueGlobal = new csGlobal();
+			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			System.Data.DataRow dr;
 
-			oData.ConnVistaDB = oueGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn.ToString();
 			// VIN records live in their own database file, separate from images and fees.
 			oData.DatabaseName = "DDVins.vdb3";
 
@@ -424,10 +424,10 @@ namespace CalvaLia
 		{           
 			string strSQL = ReturnUpdateVINTableSQL;
 
-			csGlobal oueGlobal = new csGlobal();
+			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			
-			oData.ConnVistaDB = oueGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn.ToString();
 			oData.DatabaseName = "DDVins.vdb3";
 			
 			oData.SQL = strSQL;
@@ -451,11 +451,11 @@ namespace CalvaLia
 		{
 			string strSQL = ReturnInsertVINTableSQL;
 
-			csGlobal oueGlobal = new csGlobal();
+			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			System.Data.DataRow dr;
 
-			oData.ConnVistaDB = oueGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn.ToString();
 			oData.DatabaseName = "DDVins.vdb3";
 
 			oData.SQL = strSQL;
@@ -488,10 +488,10 @@ namespace CalvaLia
 		{
 			string strSQL = ReturnDeleteVINTableSQL;
 
-			csGlobal oueGlobal = new csGlobal();
+			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			
-			oData.ConnVistaDB = oueGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn.ToString();
 			oData.DatabaseName = "DDVins.vdb3";
 			
 			oData.SQL = strSQL;

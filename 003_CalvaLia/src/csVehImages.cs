@@ -146,10 +146,10 @@ namespace CalvaLia
 			//select all images related to the vehicle id
 			string strSQL = "Select * From tblVehImages Where VehID = " + lVehID; 
 
-			csGlobal oueGlobal = new csGlobal();
+			csGlobal oGlobal = new csGlobal();
 			csData oData = new csData();
 
-			oData.ConnVistaDB = oueGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn.ToString();
 			oData.DatabaseName = "DDVehImg.vdb3";
 			
 			oData.SQL = strSQL;
@@ -174,11 +174,11 @@ namespace CalvaLia
 		{
 			string strSQL = ReturnSelectVehImagesSQL;
 
-			csGlobal oueGlobal = new csGlobal();
+			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			System.Data.DataRow dr;
 
-			oData.ConnVistaDB = oueGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn.ToString();
 			oData.DatabaseName = "DDVehImg.vdb3";
 
 			oData.SQL = strSQL;
@@ -218,10 +218,10 @@ namespace CalvaLia
 		{           
 			string strSQL = ReturnUpdateVehImagesSQL;
 
-			csGlobal oueGlobal = new csGlobal();
+			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			
-			oData.ConnVistaDB = oueGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn.ToString();
 			oData.DatabaseName = "DDVehImg.vdb3";
 			
 			oData.SQL = strSQL;
@@ -244,10 +244,10 @@ namespace CalvaLia
 		public void InsertVehImages()
 		{
 
-			csGlobal oueGlobal = new csGlobal();
+			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 		
-			oData.ConnVistaDB = oueGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn.ToString();
 			oData.DatabaseName = "DDVehImg.vdb3";
 				oData.SetCommand("sp_InsertVehImage");
 
@@ -276,10 +276,10 @@ namespace CalvaLia
 
 			string strSQL = ReturnDeleteVehImagesSQL;
 
-			csGlobal oueGlobal = new csGlobal();
+			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			
-			oData.ConnVistaDB = oueGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn.ToString();
 			oData.DatabaseName = "DDVehImg.vdb3";
 			
 			oData.SQL = strSQL;

@@ -115,9 +115,9 @@ namespace CalvaLia
 		public void SearchVehicles()
 		{
 			string sSQL = ReturnVehicleSearch;
-			csGlobal oData = new csGlobal();
+			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oRead = new PrilaNia.csData();
-			oRead.ConnVistaDB = oData.Conn.ToString();
+			oRead.ConnVistaDB = oGlobal.Conn.ToString();
 			oRead.SQL = sSQL;
 			oRead.FillDataTableVistaDB();
 			sErrorReturn = oRead.ErrorReturn;
