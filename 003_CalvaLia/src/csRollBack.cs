@@ -129,7 +129,7 @@ namespace CalvaLia
         /// annual percent, so 6 becomes a monthly rate of 0.005. For example, 10000 over 60 months
         /// at 6 is about 193.33. A zero IntRate spreads the amount evenly over the months.
         /// </summary>
-        private double MKCalcPayment(int NumPay, double IntRate, double NPV, double FV)
+        private double CalcPayment(int NumPay, double IntRate, double NPV, double FV)
         {
             double dPayment;
 
@@ -149,7 +149,7 @@ namespace CalvaLia
         /// at a monthly rate of 1/1200 (1% a year) and steps 0.000001 a month (0.0012% a year) in
         /// whichever direction moves the computed term toward NumPay.
         /// </summary>
-        private double MKCalcInterest(double NumPay, double Payment, double NPV, double FV)
+        private double CalcInterestRate(double NumPay, double Payment, double NPV, double FV)
         {
             double IntRate = 0.0008333333333333334;
 
@@ -190,9 +190,9 @@ namespace CalvaLia
 
         /// <summary>
         /// Returns the number of months, possibly fractional, needed to pay off NPV at Payment. The
-        /// rate is an annual percent, as in MKCalcPayment.
+        /// rate is an annual percent, as in CalcPayment.
         /// </summary>
-        private double MKCalcPeriods(double Payment, double IntRate, double NPV, double FV)
+        private double CalcPeriods(double Payment, double IntRate, double NPV, double FV)
         {
             double Answer;
 
@@ -209,7 +209,7 @@ namespace CalvaLia
         /// Returns the balance left after NumPay end-of-month payments, with the rate as an annual
         /// percent.
         /// </summary>
-        private double MKCalcResidual(double Payment, int NumPay, double IntRate, double NPV)
+        private double CalcResidual(double Payment, int NumPay, double IntRate, double NPV)
         {
             double Answer;
             IntRate = IntRate / 1200;
@@ -230,7 +230,7 @@ namespace CalvaLia
             while (NewPayment < dLoanPaymentNew)
             {
                 dInterestRateNew = dInterestRateNew - .01;
-                dLoanPaymentNew = MKCalcPayment(Convert.ToInt32(lLoanTermCur), dInterestRateNew, dLoanAmountCur, 0);
+                dLoanPaymentNew = CalcPayment(Convert.ToInt32(lLoanTermCur), dInterestRateNew, dLoanAmountCur, 0);
             }
         }
 
@@ -248,7 +248,7 @@ namespace CalvaLia
             {
 
                 dLoanAmountNew = dLoanAmountNew - 0.01;
-                dLoanPaymentNew = MKCalcPayment(Convert.ToInt32(lLoanTermCur), dInterestRateCur, dLoanAmountNew, 0);
+                dLoanPaymentNew = CalcPayment(Convert.ToInt32(lLoanTermCur), dInterestRateCur, dLoanAmountNew, 0);
             }
         }
 
@@ -270,7 +270,7 @@ namespace CalvaLia
                 dLoanAmountNew = dLoanAmountCur - dDownPaymentNew;
 
                 
-                dLoanPaymentNew = MKCalcPayment(Convert.ToInt32(lLoanTermCur), dInterestRateCur, dLoanAmountNew, 0);
+                dLoanPaymentNew = CalcPayment(Convert.ToInt32(lLoanTermCur), dInterestRateCur, dLoanAmountNew, 0);
             }
         }
 
@@ -286,7 +286,7 @@ namespace CalvaLia
             while (NewPayment < dLoanPaymentNew)
             {
                 lLoanTermNew++;
-                dLoanPaymentNew = MKCalcPayment(Convert.ToInt32(lLoanTermNew), dInterestRateCur, dLoanAmountCur, 0);
+                dLoanPaymentNew = CalcPayment(Convert.ToInt32(lLoanTermNew), dInterestRateCur, dLoanAmountCur, 0);
             }
         }
 
@@ -306,7 +306,7 @@ namespace CalvaLia
                 dLoanAmountNew = dLoanAmountCur - dTradeAmountNew;
 
                 
-                dLoanPaymentNew = MKCalcPayment(Convert.ToInt32(lLoanTermCur), dInterestRateCur, dLoanAmountNew, 0);
+                dLoanPaymentNew = CalcPayment(Convert.ToInt32(lLoanTermCur), dInterestRateCur, dLoanAmountNew, 0);
             }
         }
 
