@@ -78,7 +78,7 @@ namespace PrilaNia
 				//
                 // fill a dateset with the SQL string.
                 //
-                DataTable dtOrders = new DataTable( "FillDate" );
+                DataTable dtResult = new DataTable( "FillDate" );
 				VistaDBConnection oConn = new VistaDBConnection();
 					string sConn = sConnVistaDB + sDataBaseName;
                 oConn.ConnectionString = sConn;
@@ -89,9 +89,9 @@ namespace PrilaNia
 				oDataAdapter.SelectCommand = new VistaDBCommand(sSQL, oConn);
 				
                 // Fill opens and closes the unopened connection itself.
-                oDataAdapter.Fill( dtOrders );
+                oDataAdapter.Fill( dtResult );
 
-				dtDataOut = dtOrders;
+				dtDataOut = dtResult;
 			
 				oDataAdapter = null;
 			
@@ -240,7 +240,7 @@ namespace PrilaNia
 				oConn.ConnectionString = sConn;
 				VistaDBCommand cmd;
 
-				DataTable dtOrders = new DataTable( "FillDate" );
+				DataTable dtResult = new DataTable( "FillDate" );
 				cmd = new VistaDBCommand( "", oConn );
 
 				sSQL.Replace("''","NULL");
@@ -254,10 +254,10 @@ namespace PrilaNia
 				// to this session. DataOut receives it as a one-row table.
 				VistaDBDataAdapter oDataAdapter = new VistaDBDataAdapter("SELECT @@IDENTITY", oConn);
 
-				oDataAdapter.Fill( dtOrders );
+				oDataAdapter.Fill( dtResult );
 				cmd.Connection.Close();
 						
-				dtDataOut = dtOrders;
+				dtDataOut = dtResult;
 
 				cmd = null;
 
@@ -286,15 +286,15 @@ namespace PrilaNia
 		{
 			try
 			{
-				DataTable dtOrders = new DataTable( "FillDate" );
+				DataTable dtResult = new DataTable( "FillDate" );
 				VistaDBConnection oParamConn = new VistaDBConnection();
 				oParamConn.ConnectionString = sConnVistaDB + sDataBaseName;
 
 				VistaDBDataAdapter oDataAdapter = new VistaDBDataAdapter();
 				oDataAdapter.SelectCommand = ParamCommand(oParamConn);
-				oDataAdapter.Fill( dtOrders );
+				oDataAdapter.Fill( dtResult );
 
-				dtDataOut = dtOrders;
+				dtDataOut = dtResult;
 			}
 			catch(Exception Ex)
 			{
