@@ -1557,7 +1557,7 @@ namespace CalvaLia
             System.Data.DataRow dr = null;
             // Every call builds a fresh connection string from csGlobal. The target database
             // therefore follows whatever csGlobal.Conn holds at the moment of the call.
-            oData.ConnVistaDB = oGlobal.Conn.ToString();
+            oData.ConnVistaDB = oGlobal.Conn;
             oData.SQL = sSQL;
             // FillDataTableVistaDB reports failure through ErrorReturn rather than by throwing, so
             // the check just below is the only sign that the read went wrong.
@@ -1886,7 +1886,7 @@ namespace CalvaLia
             csGlobal oGlobal = new csGlobal();
             PrilaNia.csData oData = new PrilaNia.csData();
 
-            oData.ConnVistaDB = oGlobal.Conn.ToString();
+            oData.ConnVistaDB = oGlobal.Conn;
             oData.SQL = sSQL;
             // UpdateDataVistaDB reports failure through its ErrorReturn. The method returns
             // normally either way, so callers must check this object's ErrorReturn to know whether
@@ -1909,7 +1909,7 @@ namespace CalvaLia
             csGlobal oGlobal = new csGlobal();
             PrilaNia.csData oData = new PrilaNia.csData();
 
-            oData.ConnVistaDB = oGlobal.Conn.ToString();
+            oData.ConnVistaDB = oGlobal.Conn;
             oData.SQL = sSQL;
             // The two updates use separate data objects and connection strings, and nothing here
             // ties them to one transaction.
@@ -1935,7 +1935,7 @@ namespace CalvaLia
             // dr is declared here but only assigned when the insert returns rows.
             System.Data.DataRow dr = null;
 
-            oData.ConnVistaDB = oGlobal.Conn.ToString();
+            oData.ConnVistaDB = oGlobal.Conn;
             oData.SQL = sSQL;
             // InsertDataVistaDB is expected to return a table whose rows carry the new key. Only
             // that returned table is used to learn the new number.
@@ -1977,7 +1977,7 @@ namespace CalvaLia
             csGlobal oGlobal = new csGlobal();
             PrilaNia.csData oData = new PrilaNia.csData();
 
-            oData.ConnVistaDB = oGlobal.Conn.ToString();
+            oData.ConnVistaDB = oGlobal.Conn;
             oData.SQL = sSQL;
             // Deleting a DealID that does not exist is not reported here. Only errors the data
             // layer itself returns reach ErrorReturn.

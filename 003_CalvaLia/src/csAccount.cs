@@ -137,7 +137,7 @@ namespace CalvaLia
 			csData		clsData = new csData();
 			DataRow dr = null;
 
-			clsData.ConnVistaDB = gl.Conn.ToString();
+			clsData.ConnVistaDB = gl.Conn;
 			clsData.SQL = sSelect;
 
 			clsData.FillDataTableVistaDB();
@@ -189,7 +189,7 @@ namespace CalvaLia
 			csGlobal	gl = new csGlobal();
 			csData		clsData = new csData();
 
-			clsData.ConnVistaDB = gl.Conn.ToString();
+			clsData.ConnVistaDB = gl.Conn;
 			clsData.SQL = sSQL;
 
 			clsData.UpdateDataVistaDB();
@@ -211,7 +211,7 @@ namespace CalvaLia
 			csData		clsData = new csData();
 			DataRow dr = null;
 
-			clsData.ConnVistaDB = gl.Conn.ToString();
+			clsData.ConnVistaDB = gl.Conn;
 			clsData.SQL = sSQL;
 
 			clsData.InsertDataVistaDB();
@@ -270,7 +270,7 @@ namespace CalvaLia
 				sSQL += ")";
 
 				clsData = new csData();
-				clsData.ConnVistaDB = gl.Conn.ToString();
+				clsData.ConnVistaDB = gl.Conn;
 				clsData.SQL = sSQL;
 				clsData.UpdateDataVistaDB();
 			}
@@ -298,7 +298,7 @@ namespace CalvaLia
 				sSQL += "Update tblDealDefferedDown Set AcctID = "+lAcctDealID+" Where DefferedDownID = "+Convert.ToInt64(dr[0]);
 
 				clsData = new csData();
-				clsData.ConnVistaDB = gl.Conn.ToString();
+				clsData.ConnVistaDB = gl.Conn;
 				clsData.SQL = sSQL;
 				clsData.UpdateDataVistaDB();
 			}
@@ -333,7 +333,7 @@ namespace CalvaLia
 				sSQL += ")";
 
 				clsData = new csData();
-				clsData.ConnVistaDB = gl.Conn.ToString();
+				clsData.ConnVistaDB = gl.Conn;
 				clsData.SQL = sSQL;
 				clsData.UpdateDataVistaDB();
 			}

@@ -88,7 +88,7 @@ namespace CalvaLia
 				csGlobal Globals = new csGlobal();
 				csData Data = new csData();
 
-				Data.ConnVistaDB = Globals.Conn.ToString();
+				Data.ConnVistaDB = Globals.Conn;
 
 				sSQL = "SELECT AcctID, tblAccounts.AcctNumber as [Account Number], ";
 				sSQL = sSQL + "tblCustomers.ContactLastName As [Buyer Last Name], ";

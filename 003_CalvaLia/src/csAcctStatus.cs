@@ -41,7 +41,7 @@ namespace CalvaLia
             string sSql = "Select AcctStatusID, AcctStatus From tblAcctStatus Where AcctStatusID = " + lAcctStatusID;
             csGlobal global = new csGlobal();
             PrilaNia.csData dd = new PrilaNia.csData();
-			dd.ConnVistaDB = global.Conn.ToString() ;
+			dd.ConnVistaDB = global.Conn ;
 			dd.SQL = sSql;
 			dd.FillDataTableVistaDB();
             if (dd.ErrorReturn == "")
@@ -75,7 +75,7 @@ namespace CalvaLia
             string sSql = "Select AcctStatusID, AcctStatus as [Account Status] From tblAcctStatus";
             csGlobal global = new csGlobal();
             PrilaNia.csData dd = new PrilaNia.csData();
-            dd.ConnVistaDB = global.Conn.ToString();
+            dd.ConnVistaDB = global.Conn;
             dd.SQL = sSql;
             dd.FillDataTableVistaDB();
             if (dd.ErrorReturn == "")

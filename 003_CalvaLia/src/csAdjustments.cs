@@ -94,7 +94,7 @@ namespace CalvaLia
             csGlobal clsGlobal = new csGlobal();
             PrilaNia.csData clsData = new PrilaNia.csData();
             DataRow dr = null;
-            clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobal.Conn;
             clsData.SQL = sSQL;
             clsData.FillDataTableVistaDB();
 
@@ -133,7 +133,7 @@ namespace CalvaLia
             string sSQL = sSQLSelectAllAdjustments;
             csGlobal clsGlobal = new csGlobal();
             PrilaNia.csData clsData = new PrilaNia.csData();
-            clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobal.Conn;
             clsData.SQL = sSQL;
             clsData.FillDataTableVistaDB();
 
@@ -154,7 +154,7 @@ namespace CalvaLia
             string sSQL = sSQLUpdateAdjustment;
             csGlobal clsGlobal = new csGlobal();
             PrilaNia.csData clsData = new PrilaNia.csData();
-            clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobal.Conn;
             clsData.SQL = sSQL;
             clsData.UpdateDataVistaDB();
             if (clsData.ErrorReturn != "") { ErrorReturn = clsData.ErrorReturn; }
@@ -171,7 +171,7 @@ namespace CalvaLia
             csGlobal clsGlobal = new csGlobal();
             PrilaNia.csData clsData = new PrilaNia.csData();
             DataRow dr = null;
-            clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobal.Conn;
             clsData.SQL = sSQL;
             clsData.InsertDataVistaDB();
             if (clsData.ErrorReturn != "")
@@ -196,7 +196,7 @@ namespace CalvaLia
             string sSQL = sSQLDeleteAdjustment;
             csGlobal clsGlobal = new csGlobal();
             PrilaNia.csData clsData = new PrilaNia.csData();
-            clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobal.Conn;
             clsData.SQL = sSQL;
             clsData.UpdateDataVistaDB();
             if (clsData.ErrorReturn != "") { ErrorReturn = clsData.ErrorReturn; }
@@ -328,7 +328,7 @@ namespace CalvaLia
                 csGlobal clsGlobal = new csGlobal();
                 PrilaNia.csData clsData = new PrilaNia.csData();
                 DataRow dr = null;
-                clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+                clsData.ConnVistaDB = clsGlobal.Conn;
                 clsData.SQL = sSQL;
                 clsData.FillDataTableVistaDB();
 

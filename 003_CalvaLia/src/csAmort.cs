@@ -169,7 +169,7 @@ namespace CalvaLia
             csGlobal oGlob = new csGlobal();
             csData oData = new csData();
 
-            oData.ConnVistaDB = oGlob.Conn.ToString();
+            oData.ConnVistaDB = oGlob.Conn;
             oData.SQL = sSel;
             oData.FillDataTableVistaDB();
             if (oData.ErrorReturn == "")

@@ -200,7 +200,7 @@ namespace CalvaLia
 			csGlobal myGlobals = new csGlobal();
 			PrilaNia.csData myData = new PrilaNia.csData();
 			
-			myData.ConnVistaDB = myGlobals.Conn.ToString();
+			myData.ConnVistaDB = myGlobals.Conn;
 			myData.SQL = sSQL;
 			myData.FillDataTableVistaDB();
 			
@@ -227,7 +227,7 @@ namespace CalvaLia
 			csGlobal myGlobals = new csGlobal();
 			PrilaNia.csData myData = new PrilaNia.csData();
 			
-			myData.ConnVistaDB = myGlobals.Conn.ToString();
+			myData.ConnVistaDB = myGlobals.Conn;
 			myData.SQL = sSQL;
 			myData.FillDataTableVistaDB();
 			
@@ -254,7 +254,7 @@ namespace CalvaLia
 			csGlobal myGlobals = new csGlobal();
 			PrilaNia.csData myData = new PrilaNia.csData();
 			
-			myData.ConnVistaDB = myGlobals.Conn.ToString();
+			myData.ConnVistaDB = myGlobals.Conn;
 			myData.SQL = sSQL;
 			myData.FillDataTableVistaDB();
 			
@@ -277,7 +277,7 @@ namespace CalvaLia
 			csGlobal myGlobals = new csGlobal();
 			PrilaNia.csData myData = new PrilaNia.csData();
 			
-			myData.ConnVistaDB = myGlobals.Conn.ToString();
+			myData.ConnVistaDB = myGlobals.Conn;
 			myData.SQL = sSQL;
 			myData.FillDataTableVistaDB();
 			
@@ -304,7 +304,7 @@ namespace CalvaLia
 			PrilaNia.csData myData = new PrilaNia.csData();   
 			System.Data.DataRow myRow = null;
 
-			myData.ConnVistaDB = myGlobals.Conn.ToString();
+			myData.ConnVistaDB = myGlobals.Conn;
 			myData.SQL = sSQL;
 			myData.FillDataTableVistaDB();
 			
@@ -369,7 +369,7 @@ namespace CalvaLia
 			csGlobal myGlobals = new csGlobal();
 			PrilaNia.csData myData = new PrilaNia.csData();
 
-			myData.ConnVistaDB = myGlobals.Conn.ToString();
+			myData.ConnVistaDB = myGlobals.Conn;
 			myData.SQL = sSQL;
 			myData.UpdateDataVistaDB();
 
@@ -392,7 +392,7 @@ namespace CalvaLia
 			PrilaNia.csData myData = new PrilaNia.csData();
 			System.Data.DataRow myRow = null;
 
-			myData.ConnVistaDB = myGlobals.Conn.ToString();
+			myData.ConnVistaDB = myGlobals.Conn;
 			myData.SQL = sSQL;
 			myData.InsertDataVistaDB();
 
@@ -425,7 +425,7 @@ namespace CalvaLia
 			csGlobal myGlobals = new csGlobal();
 			PrilaNia.csData myData = new PrilaNia.csData();
 
-			myData.ConnVistaDB = myGlobals.Conn.ToString();
+			myData.ConnVistaDB = myGlobals.Conn;
 			myData.SQL = sSQL;
 			myData.UpdateDataVistaDB();
 

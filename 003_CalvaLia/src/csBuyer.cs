@@ -542,7 +542,7 @@ namespace CalvaLia
 		{
 			csGlobal oGlobal = new csGlobal();
 			csData oData = new csData();
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQL;
 			oData.SetSQLParameter("@CustomerID", lCustomerID);
 			oData.SetSQLParameter("@ContactFirstName", sContactFirstName);

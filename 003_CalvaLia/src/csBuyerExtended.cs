@@ -1014,7 +1014,7 @@ namespace CalvaLia
 			DataRow oRow = null;
 
 			// **Data Retrieval**
-			oDataClass.ConnVistaDB = oGlobalShared.Conn.ToString();
+			oDataClass.ConnVistaDB = oGlobalShared.Conn;
 			oDataClass.SQL = sSql;
 			oDataClass.FillDataTableVistaDB();
 			if (oDataClass.ErrorReturn == "")
@@ -1141,7 +1141,7 @@ namespace CalvaLia
 			string sSql = "Select * From tblCustomersExtended Where CustomerID = " + lCustomerID;
 
 			// **Data Retrieval**
-			oDataClass.ConnVistaDB = oGlobalShared.Conn.ToString();
+			oDataClass.ConnVistaDB = oGlobalShared.Conn;
 			oDataClass.SQL = sSql;
 			oDataClass.FillDataTableVistaDB();
 			if (oDataClass.ErrorReturn == "")
@@ -1168,7 +1168,7 @@ namespace CalvaLia
 			string sSql = ReturnUpdateCustomersExtendedSQL;
 			
 			// **Data Retrieval**
-			oDataClass.ConnVistaDB = oGlobalShared.Conn.ToString();
+			oDataClass.ConnVistaDB = oGlobalShared.Conn;
 			oDataClass.SQL = sSql;
 			oDataClass.UpdateDataVistaDB();
 			// Only a failure overwrites ErrorReturn. Success does not clear it.
@@ -1200,7 +1200,7 @@ namespace CalvaLia
 			DataRow oRow = null;	
 			
 			// **Data Retrieval**
-			oDataClass.ConnVistaDB = oGlobalShared.Conn.ToString();
+			oDataClass.ConnVistaDB = oGlobalShared.Conn;
 			oDataClass.SQL = sSql;
 			// InsertDataVistaDB is expected to return a table from which the new key is read
 			// below.
@@ -1241,7 +1241,7 @@ namespace CalvaLia
 			string sSql = ReturnDeleteCustomersExtendedSQL;
 			
 			// **Data Retrieval**
-			oDataClass.ConnVistaDB = oGlobalShared.Conn.ToString();
+			oDataClass.ConnVistaDB = oGlobalShared.Conn;
 			oDataClass.SQL = sSql;
 			oDataClass.UpdateDataVistaDB();
 			// The same error rule as Update applies: only a failure overwrites ErrorReturn.

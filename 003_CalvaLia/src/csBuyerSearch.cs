@@ -71,7 +71,7 @@ namespace CalvaLia
 			csGlobal cGlobals = new csGlobal();
 			
 			csData oData = new csData();
-			oData.ConnVistaDB = cGlobals.Conn.ToString();
+			oData.ConnVistaDB = cGlobals.Conn;
 			oData.SQL = sSQL;
 			oData.FillDataTableVistaDB();
 

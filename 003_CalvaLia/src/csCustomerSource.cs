@@ -151,7 +151,7 @@ namespace CalvaLia
             PrilaNia.csData lcldata = new PrilaNia.csData();
             DataRow drw = null;
 
-            lcldata.ConnVistaDB = lclGlobal.Conn.ToString();
+            lcldata.ConnVistaDB = lclGlobal.Conn;
 			lcldata.SQL = sASQL;	
 			lcldata.FillDataTableVistaDB();
 			// A failure here sets ErrorReturn, and the properties keep their earlier values.
@@ -182,7 +182,7 @@ namespace CalvaLia
 			PrilaNia.csData lcldata = new PrilaNia.csData();
 
 
-			lcldata.ConnVistaDB = lclGlobal.Conn.ToString();
+			lcldata.ConnVistaDB = lclGlobal.Conn;
 			lcldata.SQL = sASQL;	
 			lcldata.FillDataTableVistaDB();
 			// On failure the error text goes to ErrorReturn, and DataOut still holds the
@@ -207,7 +207,7 @@ namespace CalvaLia
 
             PrilaNia.csData lcldata = new PrilaNia.csData();
 
-		    lcldata.ConnVistaDB = lclGlobal.Conn.ToString();
+		    lcldata.ConnVistaDB = lclGlobal.Conn;
 		    lcldata.SQL = sASQL;		
 		    lcldata.UpdateDataVistaDB();
 		    if ( lcldata.ErrorReturn != "")
@@ -226,7 +226,7 @@ namespace CalvaLia
             PrilaNia.csData lcldata = new PrilaNia.csData();
             DataRow drw = null;
 
-            lcldata.ConnVistaDB = lclGlobal.Conn.ToString();
+            lcldata.ConnVistaDB = lclGlobal.Conn;
 		    lcldata.SQL = sASQL;		
 		    lcldata.InsertDataVistaDB();
 		    if ( lcldata.ErrorReturn != "")
@@ -254,7 +254,7 @@ namespace CalvaLia
 		
 		    PrilaNia.csData lcldata = new PrilaNia.csData();
 
-            lcldata.ConnVistaDB = lclGlobal.Conn.ToString();
+            lcldata.ConnVistaDB = lclGlobal.Conn;
 		    lcldata.SQL = sASQL;		
 		    lcldata.UpdateDataVistaDB();
 		    if ( lcldata.ErrorReturn != "")

@@ -207,7 +207,7 @@ namespace CalvaLia
             PrilaNia.csData clsData = new PrilaNia.csData();
             DataRow dr = null;
 
-            clsData.ConnVistaDB = clsGlobs.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobs.Conn;
             clsData.SQL = sqlStr;
             clsData.FillDataTableVistaDB();
 
@@ -243,7 +243,7 @@ namespace CalvaLia
             csGlobal clsGlobs = new csGlobal();
             PrilaNia.csData clsData = new PrilaNia.csData();
             
-            clsData.ConnVistaDB = clsGlobs.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobs.Conn;
             clsData.SQL = sqlStr;
             clsData.FillDataTableVistaDB();
 
@@ -265,7 +265,7 @@ namespace CalvaLia
             PrilaNia.csData clsData = new PrilaNia.csData();
             DataRow dr = null;
 
-            clsData.ConnVistaDB = clsGlobs.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobs.Conn;
             clsData.SQL = sqlStr;
             clsData.FillDataTableVistaDB();
 
@@ -296,7 +296,7 @@ namespace CalvaLia
             csGlobal clsGlobs = new csGlobal();
             PrilaNia.csData clsData = new PrilaNia.csData();
 
-            clsData.ConnVistaDB = clsGlobs.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobs.Conn;
             clsData.SQL = sqlStr;
             clsData.UpdateDataVistaDB();
 
@@ -314,7 +314,7 @@ namespace CalvaLia
             PrilaNia.csData clsData = new PrilaNia.csData();
             DataRow dr = null;
             
-            clsData.ConnVistaDB = clsGlobs.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobs.Conn;
             clsData.SQL = sqlStr;
             clsData.InsertDataVistaDB();
 
@@ -344,7 +344,7 @@ namespace CalvaLia
             csGlobal clsGlobs = new csGlobal();
             PrilaNia.csData clsData = new PrilaNia.csData();
 
-            clsData.ConnVistaDB = clsGlobs.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobs.Conn;
             clsData.SQL = sqlStr;
             clsData.UpdateDataVistaDB();
 

@@ -156,7 +156,7 @@ namespace CalvaLia
             csGlobal clsGlobal = new csGlobal();
             PrilaNia.csData clsData = new PrilaNia.csData();
             DataRow dr = null;
-            clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobal.Conn;
             clsData.SQL = sSQL;
             clsData.FillDataTableVistaDB();
             if (clsData.ErrorReturn == "")
@@ -190,7 +190,7 @@ namespace CalvaLia
             string sSQL = ReturnUpdateDealCreditLife;
             csGlobal clsGlobal = new csGlobal();
             PrilaNia.csData clsData = new PrilaNia.csData();
-            clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobal.Conn;
             clsData.SQL = sSQL;
             clsData.UpdateDataVistaDB();
             if (clsData.ErrorReturn != "") { ErrorReturn = clsData.ErrorReturn; }
@@ -204,7 +204,7 @@ namespace CalvaLia
             csGlobal clsGlobal = new csGlobal();
             PrilaNia.csData clsData = new PrilaNia.csData();
             DataRow dr = null;
-            clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobal.Conn;
             clsData.SQL = sSQL;
             clsData.InsertDataVistaDB();
             if (clsData.ErrorReturn != "")
@@ -233,7 +233,7 @@ namespace CalvaLia
             string sSQL = ReturnDeleteDealCreditLife;
             csGlobal clsGlobal = new csGlobal();
             PrilaNia.csData clsData = new PrilaNia.csData();
-            clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobal.Conn;
             clsData.SQL = sSQL;
             clsData.UpdateDataVistaDB();
             if (clsData.ErrorReturn != "") { ErrorReturn = clsData.ErrorReturn; }

@@ -133,7 +133,7 @@ namespace CalvaLia
 			csGlobal globals = new csGlobal();
 			//setup get
 			PrilaNia.csData dd = new PrilaNia.csData();
-			dd.ConnVistaDB = globals.Conn.ToString();
+			dd.ConnVistaDB = globals.Conn;
 			dd.SQL = sSQL;
 			dd.FillDataTableVistaDB();
 			//check for error
@@ -178,7 +178,7 @@ namespace CalvaLia
 			csGlobal globals = new csGlobal();
 			//setup get
 			PrilaNia.csData dd = new PrilaNia.csData();
-			dd.ConnVistaDB = globals.Conn.ToString();
+			dd.ConnVistaDB = globals.Conn;
 			dd.SQL = sSQL;
 			dd.UpdateDataVistaDB();
 			//check for error
@@ -201,7 +201,7 @@ namespace CalvaLia
 			csGlobal globals = new csGlobal();
 			//setup get
 			PrilaNia.csData dd = new PrilaNia.csData();
-			dd.ConnVistaDB = globals.Conn.ToString();
+			dd.ConnVistaDB = globals.Conn;
 			dd.SQL = sSQL;
 			dd.InsertDataVistaDB();
 			//check for error
@@ -237,7 +237,7 @@ namespace CalvaLia
 			csGlobal globals = new csGlobal();
 			//setup get
 			PrilaNia.csData dd = new PrilaNia.csData();
-			dd.ConnVistaDB = globals.Conn.ToString();
+			dd.ConnVistaDB = globals.Conn;
 			dd.SQL = sSQL;
 			dd.UpdateDataVistaDB();
 			//check for error

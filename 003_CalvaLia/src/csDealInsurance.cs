@@ -498,7 +498,7 @@ namespace CalvaLia
             csData oData = new csData();
             DataRow dr = null;
 
-            oData.ConnVistaDB = oGlob.Conn.ToString();
+            oData.ConnVistaDB = oGlob.Conn;
             oData.SQL = sSel;
             oData.FillDataTableVistaDB();
             if (oData.ErrorReturn == "")
@@ -551,7 +551,7 @@ namespace CalvaLia
             csGlobal oGlob = new csGlobal();
             csData oData = new csData();
 
-            oData.ConnVistaDB = oGlob.Conn.ToString();
+            oData.ConnVistaDB = oGlob.Conn;
             oData.SQL = sUpd;
             oData.UpdateDataVistaDB();
             if (oData.ErrorReturn != "")
@@ -572,7 +572,7 @@ namespace CalvaLia
             csData oData = new csData();
             DataRow dr = null;
 
-            oData.ConnVistaDB = oGlob.Conn.ToString();
+            oData.ConnVistaDB = oGlob.Conn;
             oData.SQL = sIns;
             oData.InsertDataVistaDB();
             if (oData.ErrorReturn != "")
@@ -604,7 +604,7 @@ namespace CalvaLia
             csGlobal oGlob = new csGlobal();
             csData oData = new csData();
 
-            oData.ConnVistaDB = oGlob.Conn.ToString();
+            oData.ConnVistaDB = oGlob.Conn;
             oData.SQL = sDel;
             // Failures are reported only through ErrorReturn. This method does not reset the
             // properties after a delete.

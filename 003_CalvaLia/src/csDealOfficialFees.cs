@@ -183,7 +183,7 @@ namespace CalvaLia
 			string sSql = ReturnSelectDealOffialFees;
             csGlobal global = new csGlobal();
             PrilaNia.csData dd = new PrilaNia.csData();
-			dd.ConnVistaDB = global.Conn.ToString() ;
+			dd.ConnVistaDB = global.Conn ;
 			dd.SQL = sSql;
 			dd.FillDataTableVistaDB();
 			if (dd.ErrorReturn != "")
@@ -248,7 +248,7 @@ namespace CalvaLia
 			string sSql = ReturnUpdateDealOffialFees;
             csGlobal global = new csGlobal();
             PrilaNia.csData dd = new PrilaNia.csData();
-			dd.ConnVistaDB = global.Conn.ToString()  ;
+			dd.ConnVistaDB = global.Conn  ;
 			dd.SQL = sSql;
 			dd.UpdateDataVistaDB();
 			if (dd.ErrorReturn != "")
@@ -266,7 +266,7 @@ namespace CalvaLia
             string sSql = ReturnInsertDealOffialFees;
             csGlobal global = new csGlobal();
             PrilaNia.csData dd = new PrilaNia.csData();
-			dd.ConnVistaDB = global.Conn.ToString()  ;
+			dd.ConnVistaDB = global.Conn  ;
 			dd.SQL = sSql;
 			dd.InsertDataVistaDB();
 			if (dd.ErrorReturn != "")
@@ -297,7 +297,7 @@ namespace CalvaLia
 			string sSql = ReturnDeleteDealOffialFees;
             csGlobal global = new csGlobal();
             PrilaNia.csData dd = new PrilaNia.csData();
-			dd.ConnVistaDB = global.Conn.ToString()  ;
+			dd.ConnVistaDB = global.Conn  ;
 			dd.SQL = sSql;
 			dd.UpdateDataVistaDB();
 			if (dd.ErrorReturn != "")

@@ -36,7 +36,7 @@ namespace CalvaLia
 
 			PrilaNia.csData data = new PrilaNia.csData();
 
-			data.ConnVistaDB = gbl.Conn.ToString();
+			data.ConnVistaDB = gbl.Conn;
 			data.SQL = sSQL;
 			data.FillDataTableVistaDB();
 

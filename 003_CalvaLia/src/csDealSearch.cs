@@ -113,7 +113,7 @@ namespace CalvaLia {
 			{
 				csGlobal oGlobal = new csGlobal();
 				PrilaNia.csData oData = new PrilaNia.csData();
-				oData.ConnVistaDB = oGlobal.Conn.ToString();
+				oData.ConnVistaDB = oGlobal.Conn;
 				// This order matters: the deal and status filters begin with "and", so they need
 				// the WHERE added by GetSearchBy.
 				GetOpensSQL();

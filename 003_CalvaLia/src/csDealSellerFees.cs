@@ -178,7 +178,7 @@ namespace CalvaLia
             PrilaNia.csData clsData = new PrilaNia.csData();
             DataRow dr = null;
 
-            clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobal.Conn;
             clsData.SQL = strSQL;
             clsData.FillDataTableVistaDB();
 
@@ -219,7 +219,7 @@ namespace CalvaLia
             csGlobal clsGlobal = new csGlobal();
             PrilaNia.csData clsData = new PrilaNia.csData();
 
-            clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobal.Conn;
             clsData.SQL = strSQL;
             clsData.UpdateDataVistaDB();
 
@@ -239,7 +239,7 @@ namespace CalvaLia
             PrilaNia.csData clsData = new PrilaNia.csData();
             DataRow dr = null;
 
-            clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobal.Conn;
             clsData.SQL = strSQL;
             clsData.InsertDataVistaDB();
 
@@ -267,7 +267,7 @@ namespace CalvaLia
             csGlobal clsGlobal = new csGlobal();
             PrilaNia.csData clsData = new PrilaNia.csData();
 
-            clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobal.Conn;
             clsData.SQL = strSQL;
             clsData.UpdateDataVistaDB();
 

@@ -211,7 +211,7 @@ namespace CalvaLia
 			PrilaNia.csData data = new PrilaNia.csData();
 			DataRow dataRow;
 
-			data.ConnVistaDB = gbl.Conn.ToString();
+			data.ConnVistaDB = gbl.Conn;
 			data.SQL = sSQL;
 			data.FillDataTableVistaDB();
 
@@ -271,7 +271,7 @@ namespace CalvaLia
 
 			PrilaNia.csData data = new PrilaNia.csData();
 
-			data.ConnVistaDB = gbl.Conn.ToString();
+			data.ConnVistaDB = gbl.Conn;
 			data.SQL = sSQL;
 			data.UpdateDataVistaDB();
 
@@ -293,7 +293,7 @@ namespace CalvaLia
 			PrilaNia.csData data = new PrilaNia.csData();
 			DataRow dataRow;
 
-			data.ConnVistaDB = gbl.Conn.ToString();
+			data.ConnVistaDB = gbl.Conn;
 			data.SQL = sSQL;
 			data.InsertDataVistaDB();
 
@@ -327,7 +327,7 @@ namespace CalvaLia
 
 			PrilaNia.csData data = new PrilaNia.csData();
 
-			data.ConnVistaDB = gbl.Conn.ToString();
+			data.ConnVistaDB = gbl.Conn;
 			data.SQL = sSQL;
 			data.UpdateDataVistaDB();
 

@@ -322,7 +322,7 @@ namespace CalvaLia
             csData oData = new csData();
             DataRow dr = null;
 
-            oData.ConnVistaDB = oGlob.Conn.ToString();
+            oData.ConnVistaDB = oGlob.Conn;
             oData.SQL = sSel;
             oData.FillDataTableVistaDB();
             if (oData.ErrorReturn == "")
@@ -365,7 +365,7 @@ namespace CalvaLia
             csGlobal oGlob = new csGlobal();
             csData oData = new csData();
 
-            oData.ConnVistaDB = oGlob.Conn.ToString();
+            oData.ConnVistaDB = oGlob.Conn;
             oData.SQL = sUpd;
             oData.UpdateDataVistaDB();
             if (oData.ErrorReturn != "")
@@ -386,7 +386,7 @@ namespace CalvaLia
             csData oData = new csData();
             DataRow dr = null;
 
-            oData.ConnVistaDB = oGlob.Conn.ToString();
+            oData.ConnVistaDB = oGlob.Conn;
             oData.SQL = sIns;
             oData.InsertDataVistaDB();
             if (oData.ErrorReturn != "")
@@ -418,7 +418,7 @@ namespace CalvaLia
             csGlobal oGlob = new csGlobal();
             csData oData = new csData();
 
-            oData.ConnVistaDB = oGlob.Conn.ToString();
+            oData.ConnVistaDB = oGlob.Conn;
             oData.SQL = sDel;
             // Failures are reported only through ErrorReturn. Nothing is thrown to the caller from
             // this method.

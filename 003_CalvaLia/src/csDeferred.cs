@@ -101,7 +101,7 @@ namespace CalvaLia
             DataRow dr = null;
 
 
-            objData.ConnVistaDB = objGlobal.Conn.ToString();
+            objData.ConnVistaDB = objGlobal.Conn;
             objData.SQL = strSQL;
 
             objData.FillDataTableVistaDB();
@@ -161,7 +161,7 @@ namespace CalvaLia
             csGlobal objGlobal = new csGlobal();
             csData objData = new csData();
 
-            objData.ConnVistaDB = objGlobal.Conn.ToString();
+            objData.ConnVistaDB = objGlobal.Conn;
             objData.SQL = strSQL;
 
             objData.FillDataTableVistaDB();
@@ -187,7 +187,7 @@ namespace CalvaLia
             csGlobal objGlobal = new csGlobal();
             csData objData = new csData();
 
-            objData.ConnVistaDB = objGlobal.Conn.ToString();
+            objData.ConnVistaDB = objGlobal.Conn;
             objData.SQL = strSQL;
 
             objData.FillDataTableVistaDB();
@@ -213,7 +213,7 @@ namespace CalvaLia
             csGlobal objGlobal = new csGlobal();
             csData objData = new csData();
 
-            objData.ConnVistaDB = objGlobal.Conn.ToString();
+            objData.ConnVistaDB = objGlobal.Conn;
             objData.SQL = strSQL;
 
             objData.UpdateDataVistaDB();
@@ -232,7 +232,7 @@ namespace CalvaLia
             csGlobal objGlobal = new csGlobal();
             csData objData = new csData();
 
-            objData.ConnVistaDB = objGlobal.Conn.ToString();
+            objData.ConnVistaDB = objGlobal.Conn;
             objData.SQL = strSQL;
 
             objData.UpdateDataVistaDB();
@@ -257,7 +257,7 @@ namespace CalvaLia
             DataRow dr = null;
 
 
-            objData.ConnVistaDB = objGlobal.Conn.ToString();
+            objData.ConnVistaDB = objGlobal.Conn;
             objData.SQL = strSQL;
 
             objData.InsertDataVistaDB();

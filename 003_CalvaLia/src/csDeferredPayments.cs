@@ -134,7 +134,7 @@ namespace CalvaLia {
 			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			DataRow objRow = null;
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQL;
 			oData.FillDataTableVistaDB();
 			if(oData.ErrorReturn == "")
@@ -167,7 +167,7 @@ namespace CalvaLia {
 			string sSQL = ReturnSelectAllSQL;
 			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQL;
 			oData.FillDataTableVistaDB();
 			if(oData.ErrorReturn == "")
@@ -185,7 +185,7 @@ namespace CalvaLia {
 			string sSQL = ReturnUpdateSQL;
 			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQL;
 			oData.UpdateDataVistaDB();
 			if(oData.ErrorReturn != "")
@@ -201,7 +201,7 @@ namespace CalvaLia {
 			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			DataRow objRow = null;
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQL;
 			oData.InsertDataVistaDB();
 			if(oData.ErrorReturn != "")
@@ -229,7 +229,7 @@ namespace CalvaLia {
 			string sSQL = ReturnDeleteSQL;
 			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQL;
 			oData.UpdateDataVistaDB();
 			if(oData.ErrorReturn != "")
@@ -340,7 +340,7 @@ namespace CalvaLia {
 				csGlobal oGlobal = new csGlobal();
 				PrilaNia.csData oData = new PrilaNia.csData();
 				DataRow objRow = null;
-				oData.ConnVistaDB = oGlobal.Conn.ToString();
+				oData.ConnVistaDB = oGlobal.Conn;
 				oData.SQL = sSQL;
 				oData.FillDataTableVistaDB();
 				if(oData.ErrorReturn == "")

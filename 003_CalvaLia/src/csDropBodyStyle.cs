@@ -144,7 +144,7 @@ namespace CalvaLia {
 			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			DataRow objRow = null;
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQL;
 			oData.FillDataTableVistaDB();
 			// Errors from the select are reported through ErrorReturn.
@@ -169,7 +169,7 @@ namespace CalvaLia {
 			string sSQL = ReturnUpdateDropBodyStyleSQL;
 			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQL;
 			oData.UpdateDataVistaDB();
 			if(oData.ErrorReturn != "")
@@ -184,7 +184,7 @@ namespace CalvaLia {
 			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			DataRow objRow = null;
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQL;
 			oData.InsertDataVistaDB();
 			if(oData.ErrorReturn != "")
@@ -209,7 +209,7 @@ namespace CalvaLia {
 			string sSQL = ReturnDeleteDropBodyStyleSQL;
 			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQL;
 			oData.UpdateDataVistaDB();
 			if(oData.ErrorReturn != "")

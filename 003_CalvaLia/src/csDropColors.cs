@@ -140,7 +140,7 @@ namespace CalvaLia {
 			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			DataRow objRow = null;
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQL;
 			oData.FillDataTableVistaDB();
 			// A select failure is passed on to ErrorReturn.
@@ -165,7 +165,7 @@ namespace CalvaLia {
 			string sSQL = ReturnUpdateDropColorsSQL;
 			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQL;
 			oData.UpdateDataVistaDB();
 			if(oData.ErrorReturn != "")
@@ -180,7 +180,7 @@ namespace CalvaLia {
 			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			DataRow objRow = null;
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQL;
 			oData.InsertDataVistaDB();
 			if(oData.ErrorReturn != "")
@@ -205,7 +205,7 @@ namespace CalvaLia {
 			string sSQL = ReturnDeleteDropColorsSQL;
 			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQL;
 			oData.UpdateDataVistaDB();
 			if(oData.ErrorReturn != "")

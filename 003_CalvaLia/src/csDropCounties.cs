@@ -131,7 +131,7 @@ namespace CalvaLia
             csGlobal clsGlobal = new csGlobal();
             PrilaNia.csData clsData = new PrilaNia.csData();
             DataRow dr = null;
-            clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobal.Conn;
             clsData.SQL = sSQL;
             clsData.FillDataTableVistaDB();
             if (clsData.ErrorReturn == "")
@@ -165,7 +165,7 @@ namespace CalvaLia
             string sSQL = ReturnUpdateDropCountiesSQL;
             csGlobal clsGlobal = new csGlobal();
             PrilaNia.csData clsData = new PrilaNia.csData();
-            clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobal.Conn;
             clsData.SQL = sSQL;
             clsData.UpdateDataVistaDB();
             if (clsData.ErrorReturn != "") { ErrorReturn = clsData.ErrorReturn; }
@@ -178,7 +178,7 @@ namespace CalvaLia
             csGlobal clsGlobal = new csGlobal();
             PrilaNia.csData clsData = new PrilaNia.csData();
             DataRow dr = null;
-            clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobal.Conn;
             clsData.SQL = sSQL;
             clsData.InsertDataVistaDB();
             if (clsData.ErrorReturn != "")
@@ -207,7 +207,7 @@ namespace CalvaLia
             string sSQL = ReturnDeleteDropCountiesSQL;
             csGlobal clsGlobal = new csGlobal();
             PrilaNia.csData clsData = new PrilaNia.csData();
-            clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobal.Conn;
             clsData.SQL = sSQL;
             clsData.UpdateDataVistaDB();
             if (clsData.ErrorReturn != "") { ErrorReturn = clsData.ErrorReturn; }

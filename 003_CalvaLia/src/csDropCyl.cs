@@ -125,7 +125,7 @@ namespace CalvaLia
             csGlobal myGlobal = new csGlobal();
             csData myData = new csData();
             DataRow dtRow = null;
-            myData.ConnVistaDB = myGlobal.Conn.ToString();
+            myData.ConnVistaDB = myGlobal.Conn;
             myData.SQL = sSql;
             myData.FillDataTableVistaDB();
             if (myData.ErrorReturn == "")
@@ -157,7 +157,7 @@ namespace CalvaLia
             string sSql = ReturnUpdateDropCylSQL;
             csGlobal myGlobal = new csGlobal();
             csData myData = new csData();
-            myData.ConnVistaDB = myGlobal.Conn.ToString();
+            myData.ConnVistaDB = myGlobal.Conn;
             myData.SQL = sSql;
             myData.UpdateDataVistaDB();
             if (myData.ErrorReturn != "")
@@ -172,7 +172,7 @@ namespace CalvaLia
             csGlobal myGlobal = new csGlobal();
             csData myData = new csData();
             DataRow dtRow = null;
-            myData.ConnVistaDB = myGlobal.Conn.ToString();
+            myData.ConnVistaDB = myGlobal.Conn;
             myData.SQL = sSql;
             myData.InsertDataVistaDB();
             if (myData.ErrorReturn != "")
@@ -201,7 +201,7 @@ namespace CalvaLia
             string sSql = ReturnDeleteDropCylSQL;
             csGlobal myGlobal = new csGlobal();
             csData myData = new csData();
-            myData.ConnVistaDB = myGlobal.Conn.ToString();
+            myData.ConnVistaDB = myGlobal.Conn;
             myData.SQL = sSql;
             myData.UpdateDataVistaDB();
             if (myData.ErrorReturn != "")

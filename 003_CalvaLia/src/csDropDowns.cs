@@ -458,7 +458,7 @@ namespace CalvaLia
 
             // The connection string is read from a new csGlobal on every fill. A change to it is
             // picked up by the next read of any list.
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
 
             cData.SQL = sSQLTransmissions;
             cData.FillDataTableVistaDB();
@@ -477,7 +477,7 @@ namespace CalvaLia
             csGlobal cGlobal = new csGlobal();
             csData cData = new csData();
 
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
 
             cData.SQL = sSQLColors;
             cData.FillDataTableVistaDB();
@@ -492,7 +492,7 @@ namespace CalvaLia
             csGlobal cGlobal = new csGlobal();
             csData cData = new csData();
 
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
 
             cData.SQL = sSQLTrimColors;
             cData.FillDataTableVistaDB();
@@ -507,7 +507,7 @@ namespace CalvaLia
             csGlobal cGlobal = new csGlobal();
             csData cData = new csData();
 
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
 
             cData.SQL = sSQLFuelTypes;
             cData.FillDataTableVistaDB();
@@ -522,7 +522,7 @@ namespace CalvaLia
             csGlobal cGlobal = new csGlobal();
             csData cData = new csData();
 
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
 
             cData.SQL = sSQLLocation;
             cData.FillDataTableVistaDB();
@@ -537,7 +537,7 @@ namespace CalvaLia
             csGlobal cGlobal = new csGlobal();
             csData cData = new csData();
 
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
 
             cData.SQL = sSQLMakes;
             cData.FillDataTableVistaDB();
@@ -556,7 +556,7 @@ namespace CalvaLia
             csGlobal cGlobal = new csGlobal();
             csData cData = new csData();
 
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
 
             cData.SQL = sSQLModels;
             cData.FillDataTableVistaDB();
@@ -571,7 +571,7 @@ namespace CalvaLia
             csGlobal cGlobal = new csGlobal();
             csData cData = new csData();
 
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
 
             cData.SQL = sSQLBodyStyle;
             cData.FillDataTableVistaDB();
@@ -586,7 +586,7 @@ namespace CalvaLia
             csGlobal cGlobal = new csGlobal();
             csData cData = new csData();
 
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
 
             cData.SQL = sSQLCylinders;
             cData.FillDataTableVistaDB();
@@ -601,7 +601,7 @@ namespace CalvaLia
             csGlobal cGlobal = new csGlobal();
             csData cData = new csData();
 
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
 
             cData.SQL = sSQLInvType;
             cData.FillDataTableVistaDB();
@@ -616,7 +616,7 @@ namespace CalvaLia
             csGlobal cGlobal = new csGlobal();
             csData cData = new csData();
 
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
 
             cData.SQL = sSQLNewUsed;
             cData.FillDataTableVistaDB();
@@ -631,7 +631,7 @@ namespace CalvaLia
             csGlobal cGlobal = new csGlobal();
             csData cData = new csData();
 
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
 
             cData.SQL = sSQLVehTypes;
             cData.FillDataTableVistaDB();
@@ -646,7 +646,7 @@ namespace CalvaLia
             csGlobal cGlobal = new csGlobal();
             csData cData = new csData();
 
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
 
             cData.SQL = sSQLStates;
             cData.FillDataTableVistaDB();
@@ -661,7 +661,7 @@ namespace CalvaLia
             csGlobal cGlobal = new csGlobal();
             csData cData = new csData();
 
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
 
             cData.SQL = sSQLPaymentTypes;
             cData.FillDataTableVistaDB();
@@ -676,7 +676,7 @@ namespace CalvaLia
             csGlobal cGlobal = new csGlobal();
             csData cData = new csData();
 
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
 
             cData.SQL = sSQLReconDesc;
             cData.FillDataTableVistaDB();
@@ -691,7 +691,7 @@ namespace CalvaLia
             csGlobal cGlobal = new csGlobal();
             csData cData = new csData();
 
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
 
             cData.SQL = sSQLReconSuppliers;
             cData.FillDataTableVistaDB();
@@ -706,7 +706,7 @@ namespace CalvaLia
             csGlobal cGlobal = new csGlobal();
             csData cData = new csData();
 
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
 
             cData.SQL = sSQLVehicleSources;
             cData.FillDataTableVistaDB();
@@ -721,7 +721,7 @@ namespace CalvaLia
             csGlobal cGlobal = new csGlobal();
             csData cData = new csData();
 
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
 
             cData.SQL = sSQLCreditLifeTypes;
             cData.FillDataTableVistaDB();
@@ -736,7 +736,7 @@ namespace CalvaLia
             csGlobal cGlobal = new csGlobal();
             csData cData = new csData();
 
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
 
             cData.SQL = sSQLInsCompanies;
             cData.FillDataTableVistaDB();
@@ -751,7 +751,7 @@ namespace CalvaLia
             csGlobal cGlobal = new csGlobal();
             csData cData = new csData();
 
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
 
             cData.SQL = sSQLAftermarket;
             cData.FillDataTableVistaDB();
@@ -766,7 +766,7 @@ namespace CalvaLia
             csGlobal cGlobal = new csGlobal();
             csData cData = new csData();
 
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
 
             cData.SQL = sSQLCounties;
             cData.FillDataTableVistaDB();
@@ -781,7 +781,7 @@ namespace CalvaLia
             csGlobal cGlobal = new csGlobal();
             csData cData = new csData();
 
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
 
             cData.SQL = sSQLLenders;
             cData.FillDataTableVistaDB();
@@ -796,7 +796,7 @@ namespace CalvaLia
             csGlobal cGlobal = new csGlobal();
             csData cData = new csData();
 
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
 
             cData.SQL = sSQLCustomerSources;
             cData.FillDataTableVistaDB();

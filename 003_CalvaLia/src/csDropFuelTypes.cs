@@ -142,7 +142,7 @@ namespace CalvaLia {
 			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			DataRow objRow = null;
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQL;
 			oData.FillDataTableVistaDB();
 			// Select errors are copied to ErrorReturn.
@@ -167,7 +167,7 @@ namespace CalvaLia {
 			string sSQL = ReturnUpdateDropFuelTypesSQL;
 			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQL;
 			oData.UpdateDataVistaDB();
 			if(oData.ErrorReturn != "")
@@ -182,7 +182,7 @@ namespace CalvaLia {
 			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			DataRow objRow = null;
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQL;
 			oData.InsertDataVistaDB();
 			if(oData.ErrorReturn != "")
@@ -207,7 +207,7 @@ namespace CalvaLia {
 			string sSQL = ReturnDeleteDropFuelTypesSQL;
 			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQL;
 			oData.UpdateDataVistaDB();
 			if(oData.ErrorReturn != "")

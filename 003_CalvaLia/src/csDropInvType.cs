@@ -101,7 +101,7 @@ namespace CalvaLia
 			csGlobal objGlobal = new csGlobal();
             csData objData = new csData();
 			DataRow RowData = null;
-			objData.ConnVistaDB = objGlobal.Conn.ToString();
+			objData.ConnVistaDB = objGlobal.Conn;
 			objData.SQL = strSQL;
 			objData.FillDataTableVistaDB();
 // Test Error
@@ -127,7 +127,7 @@ namespace CalvaLia
 			string strSQL = ReturnUpdateDropInvTypeSQL;
 			csGlobal objGlobal = new csGlobal();
             csData objData = new csData();
-			objData.ConnVistaDB = objGlobal.Conn.ToString();
+			objData.ConnVistaDB = objGlobal.Conn;
 			objData.SQL = strSQL;
 			objData.UpdateDataVistaDB();
 // Test Error
@@ -143,7 +143,7 @@ namespace CalvaLia
 			csGlobal objGlobal = new csGlobal();
 			csData objData = new csData();
 			DataRow RowData = null;
-			objData.ConnVistaDB = objGlobal.Conn.ToString();
+			objData.ConnVistaDB = objGlobal.Conn;
 			objData.SQL = strSQL;
 			objData.InsertDataVistaDB();
 // Test Error
@@ -167,7 +167,7 @@ namespace CalvaLia
 			string strSQL = ReturnDeleteDropInvTypeSQL;
 			csGlobal objGlobal = new csGlobal();
 			csData objData = new csData();
-			objData.ConnVistaDB = objGlobal.Conn.ToString();
+			objData.ConnVistaDB = objGlobal.Conn;
 			objData.SQL = strSQL;
 			objData.UpdateDataVistaDB();
 // Test Error

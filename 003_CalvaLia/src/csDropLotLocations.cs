@@ -111,7 +111,7 @@ namespace CalvaLia
 			csGlobal globals = new csGlobal();
 			//setup get
 			PrilaNia.csData dd = new PrilaNia.csData();
-			dd.ConnVistaDB = globals.Conn.ToString();
+			dd.ConnVistaDB = globals.Conn;
 			dd.SQL = sSQL;
 			dd.FillDataTableVistaDB();
 			//check for error
@@ -155,7 +155,7 @@ namespace CalvaLia
 			csGlobal globals = new csGlobal();
 			//setup get
 			PrilaNia.csData dd = new PrilaNia.csData();
-			dd.ConnVistaDB = globals.Conn.ToString();
+			dd.ConnVistaDB = globals.Conn;
 			dd.SQL = sSQL;
 			dd.UpdateDataVistaDB();
 			//check for error
@@ -178,7 +178,7 @@ namespace CalvaLia
 			csGlobal globals = new csGlobal();
 			//setup get
 			PrilaNia.csData dd = new PrilaNia.csData();
-			dd.ConnVistaDB = globals.Conn.ToString();
+			dd.ConnVistaDB = globals.Conn;
 			dd.SQL = sSQL;
 			dd.InsertDataVistaDB();
 			//check for error
@@ -214,7 +214,7 @@ namespace CalvaLia
 			csGlobal globals = new csGlobal();
 			//setup get
 			PrilaNia.csData dd = new PrilaNia.csData();
-			dd.ConnVistaDB = globals.Conn.ToString();
+			dd.ConnVistaDB = globals.Conn;
 			dd.SQL = sSQL;
 			// The delete goes through the update call, which runs a statement that returns no
 			// rows.

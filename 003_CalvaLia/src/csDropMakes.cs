@@ -142,7 +142,7 @@ namespace CalvaLia
 			PrilaNia.csData clsData = new PrilaNia.csData();
 			DataRow dr = null;
         
-			clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+			clsData.ConnVistaDB = clsGlobal.Conn;
 			clsData.SQL = strSQL;
 			clsData.FillDataTableVistaDB();
 
@@ -177,7 +177,7 @@ namespace CalvaLia
 			csGlobal clsGlobal = new csGlobal();
 			PrilaNia.csData clsData = new PrilaNia.csData();
 
-			clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+			clsData.ConnVistaDB = clsGlobal.Conn;
 			clsData.SQL = strSQL;
 			clsData.UpdateDataVistaDB();
 
@@ -197,7 +197,7 @@ namespace CalvaLia
 			PrilaNia.csData clsData = new PrilaNia.csData();
 			DataRow dr = null;
 
-			clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+			clsData.ConnVistaDB = clsGlobal.Conn;
 			clsData.SQL = strSQL;
 			clsData.InsertDataVistaDB();
 
@@ -224,7 +224,7 @@ namespace CalvaLia
 			csGlobal clsGlobal = new csGlobal();
 			PrilaNia.csData clsData = new PrilaNia.csData();
 
-			clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+			clsData.ConnVistaDB = clsGlobal.Conn;
 			clsData.SQL = strSQL;
 			// The delete is sent through UpdateDataVistaDB because it returns no rows.
 			clsData.UpdateDataVistaDB();

@@ -135,7 +135,7 @@ namespace CalvaLia
 			PrilaNia.csData data = new PrilaNia.csData();
 			DataRow dataRow;
 
-			data.ConnVistaDB = gbl.Conn.ToString();
+			data.ConnVistaDB = gbl.Conn;
 			data.SQL = sSQL;
 			data.FillDataTableVistaDB();
 
@@ -171,7 +171,7 @@ namespace CalvaLia
 
 			PrilaNia.csData data = new PrilaNia.csData();
 
-			data.ConnVistaDB = gbl.Conn.ToString();
+			data.ConnVistaDB = gbl.Conn;
 			data.SQL = sSQL;
 			data.UpdateDataVistaDB();
 
@@ -189,7 +189,7 @@ namespace CalvaLia
 			PrilaNia.csData data = new PrilaNia.csData();
 			DataRow dataRow;
 
-			data.ConnVistaDB = gbl.Conn.ToString();
+			data.ConnVistaDB = gbl.Conn;
 			data.SQL = sSQL;
 			data.InsertDataVistaDB();
 
@@ -220,7 +220,7 @@ namespace CalvaLia
 
 			PrilaNia.csData data = new PrilaNia.csData();
 
-			data.ConnVistaDB = gbl.Conn.ToString();
+			data.ConnVistaDB = gbl.Conn;
 			data.SQL = sSQL;
 			data.UpdateDataVistaDB();
 

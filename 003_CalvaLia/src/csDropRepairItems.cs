@@ -137,7 +137,7 @@ namespace CalvaLia
             csGlobal myGlobal = new csGlobal();
             csData myData = new csData();
             DataRow dtRow = null;
-            myData.ConnVistaDB = myGlobal.Conn.ToString();
+            myData.ConnVistaDB = myGlobal.Conn;
             myData.SQL = sSql;
             myData.FillDataTableVistaDB();
             if (myData.ErrorReturn == "")
@@ -169,7 +169,7 @@ namespace CalvaLia
             string sSql = ReturnUpdateDropRepairItemsSQL;
             csGlobal myGlobal = new csGlobal();
             csData myData = new csData();
-            myData.ConnVistaDB = myGlobal.Conn.ToString();
+            myData.ConnVistaDB = myGlobal.Conn;
             myData.SQL = sSql;
             myData.UpdateDataVistaDB();
             if (myData.ErrorReturn != "")
@@ -184,7 +184,7 @@ namespace CalvaLia
             csGlobal myGlobal = new csGlobal();
             csData myData = new csData();
             DataRow dtRow = null;
-            myData.ConnVistaDB = myGlobal.Conn.ToString();
+            myData.ConnVistaDB = myGlobal.Conn;
             myData.SQL = sSql;
             myData.InsertDataVistaDB();
             if (myData.ErrorReturn != "")
@@ -209,7 +209,7 @@ namespace CalvaLia
             string sSql = ReturnDeleteDropRepairItemsSQL;
             csGlobal myGlobal = new csGlobal();
             csData myData = new csData();
-            myData.ConnVistaDB = myGlobal.Conn.ToString();
+            myData.ConnVistaDB = myGlobal.Conn;
             myData.SQL = sSql;
             myData.UpdateDataVistaDB();
             if (myData.ErrorReturn != "")

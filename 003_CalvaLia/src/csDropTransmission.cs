@@ -119,7 +119,7 @@ namespace CalvaLia
             DataRow drw = null;
 
 
-			lcldata.ConnVistaDB = lclGlobal.Conn.ToString();
+			lcldata.ConnVistaDB = lclGlobal.Conn;
 			lcldata.SQL = sASQL;	
 			lcldata.FillDataTableVistaDB();
 			// On failure this method copies csData's error into ErrorReturn.
@@ -151,7 +151,7 @@ namespace CalvaLia
 
             PrilaNia.csData lcldata = new PrilaNia.csData();
 
-		    lcldata.ConnVistaDB = lclGlobal.Conn.ToString();
+		    lcldata.ConnVistaDB = lclGlobal.Conn;
 		    lcldata.SQL = sASQL;		
 		    lcldata.UpdateDataVistaDB();
 		    if ( lcldata.ErrorReturn != "")
@@ -170,7 +170,7 @@ namespace CalvaLia
             PrilaNia.csData lcldata = new PrilaNia.csData();
             DataRow drw = null;
 
-            lcldata.ConnVistaDB = lclGlobal.Conn.ToString();
+            lcldata.ConnVistaDB = lclGlobal.Conn;
 		    lcldata.SQL = sASQL;		
 		    lcldata.InsertDataVistaDB();
 		    if ( lcldata.ErrorReturn != "")
@@ -195,7 +195,7 @@ namespace CalvaLia
 		    string sASQL = ReturnDeleteDropTransmissionSQL;
 		    csGlobal lclGlobal = new csGlobal();
 		    PrilaNia.csData lcldata = new PrilaNia.csData();
-            lcldata.ConnVistaDB = lclGlobal.Conn.ToString();
+            lcldata.ConnVistaDB = lclGlobal.Conn;
 		    lcldata.SQL = sASQL;		
 		    lcldata.UpdateDataVistaDB();
 		    if ( lcldata.ErrorReturn != "")

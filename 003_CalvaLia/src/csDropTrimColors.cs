@@ -117,7 +117,7 @@ namespace CalvaLia
             csGlobal clsGlobal = new csGlobal();
             PrilaNia.csData clsData = new PrilaNia.csData();
             DataRow dr = null;
-            clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobal.Conn;
             clsData.SQL = sSQL;
             clsData.FillDataTableVistaDB();
             if (clsData.ErrorReturn == "")
@@ -146,7 +146,7 @@ namespace CalvaLia
             string sSQL = ReturnUpdateDropTrimColorsSQL;
             csGlobal clsGlobal = new csGlobal();
             PrilaNia.csData clsData = new PrilaNia.csData();
-            clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobal.Conn;
             clsData.SQL = sSQL;
             clsData.UpdateDataVistaDB();
             if (clsData.ErrorReturn != "") { ErrorReturn = clsData.ErrorReturn; }
@@ -159,7 +159,7 @@ namespace CalvaLia
             csGlobal clsGlobal = new csGlobal();
             PrilaNia.csData clsData = new PrilaNia.csData();
             DataRow dr = null;
-            clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobal.Conn;
             clsData.SQL = sSQL;
             clsData.InsertDataVistaDB();
             if (clsData.ErrorReturn != "")
@@ -188,7 +188,7 @@ namespace CalvaLia
             string sSQL = ReturnDeleteDropTrimColorsSQL;
             csGlobal clsGlobal = new csGlobal();
             PrilaNia.csData clsData = new PrilaNia.csData();
-            clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobal.Conn;
             clsData.SQL = sSQL;
             clsData.UpdateDataVistaDB();
             if (clsData.ErrorReturn != "") { ErrorReturn = clsData.ErrorReturn; }

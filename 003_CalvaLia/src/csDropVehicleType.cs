@@ -116,7 +116,7 @@ namespace CalvaLia
 			string sSql = ReturnSelectDropVehicleTypeSQL;
             csGlobal global = new csGlobal();
             PrilaNia.csData dd = new PrilaNia.csData();
-			dd.ConnVistaDB = global.Conn.ToString() ;
+			dd.ConnVistaDB = global.Conn ;
 			dd.SQL = sSql;
 			dd.FillDataTableVistaDB();
 			if (dd.ErrorReturn == "")
@@ -153,7 +153,7 @@ namespace CalvaLia
 			string sSql = ReturnUpdateDropVehicleTypeSQL;
             csGlobal global = new csGlobal();
             PrilaNia.csData dd = new PrilaNia.csData();
-			dd.ConnVistaDB = global.Conn.ToString()  ;
+			dd.ConnVistaDB = global.Conn  ;
 			dd.SQL = sSql;
 			dd.UpdateDataVistaDB();
 			if (dd.ErrorReturn != "")
@@ -171,7 +171,7 @@ namespace CalvaLia
             string sSql = ReturnInsertDropVehicleTypeSQL;
             csGlobal global = new csGlobal();
             PrilaNia.csData dd = new PrilaNia.csData();
-			dd.ConnVistaDB = global.Conn.ToString()  ;
+			dd.ConnVistaDB = global.Conn  ;
 			dd.SQL = sSql;
 			dd.InsertDataVistaDB();
 			if (dd.ErrorReturn != "")
@@ -202,7 +202,7 @@ namespace CalvaLia
 			string sSql = ReturnDeleteDropVehicleTypeSQL;
             csGlobal global = new csGlobal();
             PrilaNia.csData dd = new PrilaNia.csData();
-			dd.ConnVistaDB = global.Conn.ToString()  ;
+			dd.ConnVistaDB = global.Conn  ;
 			dd.SQL = sSql;
 			dd.UpdateDataVistaDB();
 			if (dd.ErrorReturn != "")

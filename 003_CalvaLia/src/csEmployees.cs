@@ -461,7 +461,7 @@ namespace CalvaLia
 			csGlobal objGlobal = new csGlobal();
             csData objData = new csData();
 			DataRow RowData = null;
-			objData.ConnVistaDB = objGlobal.Conn.ToString();
+			objData.ConnVistaDB = objGlobal.Conn;
 			objData.SQL = strSQL;
 			objData.FillDataTableVistaDB();
 // Test Error
@@ -523,7 +523,7 @@ namespace CalvaLia
 				" FROM tblEmployees WHERE   (Title = 'Salesman') ";
 			csGlobal objGlobal = new csGlobal();
             csData objData = new csData();
-			objData.ConnVistaDB = objGlobal.Conn.ToString();
+			objData.ConnVistaDB = objGlobal.Conn;
 			objData.SQL = strSQL;
 			objData.FillDataTableVistaDB();
 			// Test Error
@@ -544,7 +544,7 @@ namespace CalvaLia
 				" FROM tblEmployees WHERE   (Title = 'Closer') ";
 			csGlobal objGlobal = new csGlobal();
             csData objData = new csData();
-			objData.ConnVistaDB = objGlobal.Conn.ToString();
+			objData.ConnVistaDB = objGlobal.Conn;
 			objData.SQL = strSQL;
 			objData.FillDataTableVistaDB();
 			// Test Error
@@ -565,7 +565,7 @@ namespace CalvaLia
 				" FROM tblEmployees WHERE   (Title = 'F&I Manager') ";
 			csGlobal objGlobal = new csGlobal();
             csData objData = new csData();
-			objData.ConnVistaDB = objGlobal.Conn.ToString();
+			objData.ConnVistaDB = objGlobal.Conn;
 			objData.SQL = strSQL;
 			objData.FillDataTableVistaDB();
 			// Test Error
@@ -585,7 +585,7 @@ namespace CalvaLia
 			string strSQL = ReturnSelectALLEmployeesSQL;
 			csGlobal objGlobal = new csGlobal();
             csData objData = new csData();
-			objData.ConnVistaDB = objGlobal.Conn.ToString();
+			objData.ConnVistaDB = objGlobal.Conn;
 			objData.SQL = strSQL;
 			objData.FillDataTableVistaDB();
 			// Test Error
@@ -605,7 +605,7 @@ namespace CalvaLia
 			string strSQL = ReturnUpdateEmployeesSQL;
 			csGlobal objGlobal = new csGlobal();
             csData objData = new csData();
-			objData.ConnVistaDB = objGlobal.Conn.ToString();
+			objData.ConnVistaDB = objGlobal.Conn;
 			objData.SQL = strSQL;
 			objData.UpdateDataVistaDB();
 // Test Error
@@ -622,7 +622,7 @@ namespace CalvaLia
 			csGlobal objGlobal = new csGlobal();
             csData objData = new csData();
 			DataRow RowData = null;
-			objData.ConnVistaDB = objGlobal.Conn.ToString();
+			objData.ConnVistaDB = objGlobal.Conn;
 			objData.SQL = strSQL;
 			objData.InsertDataVistaDB();
 			// Test Error
@@ -646,7 +646,7 @@ namespace CalvaLia
 			string strSQL = ReturnDeleteEmployeesSQL;
 			csGlobal objGlobal = new csGlobal();
             csData objData = new csData();
-			objData.ConnVistaDB = objGlobal.Conn.ToString();
+			objData.ConnVistaDB = objGlobal.Conn;
 			objData.SQL = strSQL;
 			objData.UpdateDataVistaDB();
 // Test Error

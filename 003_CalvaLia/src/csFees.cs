@@ -64,7 +64,7 @@ namespace CalvaLia
 			PrilaNia.csData oData = new PrilaNia.csData();
 			System.Data.DataRow dr;
 
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 
 			oData.SQL = strSQL;
 			oData.FillDataTableVistaDB();
@@ -104,7 +104,7 @@ namespace CalvaLia
 			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 
 			oData.SQL = strSQL;
 			oData.FillDataTableVistaDB();
@@ -127,7 +127,7 @@ namespace CalvaLia
 			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			
 			oData.SQL = strSQL;
 
@@ -154,7 +154,7 @@ namespace CalvaLia
 			PrilaNia.csData oData = new PrilaNia.csData();
 			System.Data.DataRow dr;
 
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			
 			oData.SQL = strSQL;
 			oData.InsertDataVistaDB();
@@ -184,7 +184,7 @@ namespace CalvaLia
 			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			
 			oData.SQL = strSQL;
 			oData.UpdateDataVistaDB();
@@ -293,7 +293,7 @@ namespace CalvaLia
 				PrilaNia.csData oData = new PrilaNia.csData();
 				System.Data.DataRow dr;
 				
-				oData.ConnVistaDB = oGlobal.Conn.ToString();
+				oData.ConnVistaDB = oGlobal.Conn;
 				
 				oData.SQL = strSQL;
 				oData.FillDataTableVistaDB();

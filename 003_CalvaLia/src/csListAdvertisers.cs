@@ -609,7 +609,7 @@ namespace CalvaLia
             DataRow dr = null;
             
 
-            objData.ConnVistaDB = objGlobal.Conn.ToString();
+            objData.ConnVistaDB = objGlobal.Conn;
             objData.SQL = strSQL;
 
             objData.FillDataTableVistaDB();
@@ -742,7 +742,7 @@ namespace CalvaLia
             csGlobal objGlobal = new csGlobal();
             csData objData = new csData();
 
-            objData.ConnVistaDB = objGlobal.Conn.ToString();
+            objData.ConnVistaDB = objGlobal.Conn;
             objData.SQL = strSQL;
 
             objData.UpdateDataVistaDB();
@@ -767,7 +767,7 @@ namespace CalvaLia
             csData objData = new csData();
             DataRow dr = null;
       
-            objData.ConnVistaDB = objGlobal.Conn.ToString();
+            objData.ConnVistaDB = objGlobal.Conn;
             objData.SQL = strSQL;
 
             objData.InsertDataVistaDB();
@@ -802,7 +802,7 @@ namespace CalvaLia
             csGlobal objGlobal = new csGlobal();
             csData objData = new csData();
 
-            objData.ConnVistaDB = objGlobal.Conn.ToString();
+            objData.ConnVistaDB = objGlobal.Conn;
             objData.SQL = strSQL;
 
             objData.UpdateDataVistaDB();
@@ -824,7 +824,7 @@ namespace CalvaLia
             csGlobal objGlobal = new csGlobal();
             csData objData = new csData();
 
-            objData.ConnVistaDB = objGlobal.Conn.ToString();
+            objData.ConnVistaDB = objGlobal.Conn;
             objData.SQL = strSQL;
 
             objData.FillDataTableVistaDB();

@@ -557,7 +557,7 @@ namespace CalvaLia
             csGlobal myGlobal = new csGlobal();
             csData myData = new csData();
             DataRow dtRow = null;
-            myData.ConnVistaDB = myGlobal.Conn.ToString();
+            myData.ConnVistaDB = myGlobal.Conn;
             myData.SQL = sSql;
             myData.FillDataTableVistaDB();
             // A failed fill is copied to ErrorReturn here; on failure DataOut and the
@@ -680,7 +680,7 @@ namespace CalvaLia
             string sSql = ReturnUpdateListDealersSQL;
             csGlobal myGlobal = new csGlobal();
             csData myData = new csData();
-            myData.ConnVistaDB = myGlobal.Conn.ToString();
+            myData.ConnVistaDB = myGlobal.Conn;
             myData.SQL = sSql;
             myData.UpdateDataVistaDB();
             if (myData.ErrorReturn != "")
@@ -699,7 +699,7 @@ namespace CalvaLia
             csGlobal myGlobal = new csGlobal();
             csData myData = new csData();
             DataRow dtRow = null;
-            myData.ConnVistaDB = myGlobal.Conn.ToString();
+            myData.ConnVistaDB = myGlobal.Conn;
             myData.SQL = sSql;
             myData.InsertDataVistaDB();
             if (myData.ErrorReturn != "")
@@ -728,7 +728,7 @@ namespace CalvaLia
             string sSql = ReturnDeleteListDealersSQL;
             csGlobal myGlobal = new csGlobal();
             csData myData = new csData();
-            myData.ConnVistaDB = myGlobal.Conn.ToString();
+            myData.ConnVistaDB = myGlobal.Conn;
             myData.SQL = sSql;
             myData.UpdateDataVistaDB();
             if (myData.ErrorReturn != "")
@@ -745,7 +745,7 @@ namespace CalvaLia
             string sSql = ReturnSelectALLListDealersSQL;
             csGlobal myGlobal = new csGlobal();
             csData myData = new csData();
-            myData.ConnVistaDB = myGlobal.Conn.ToString();
+            myData.ConnVistaDB = myGlobal.Conn;
             myData.SQL = sSql;
             myData.FillDataTableVistaDB();
             if (myData.ErrorReturn == "")

@@ -375,7 +375,7 @@ namespace CalvaLia
 			PrilaNia.csData oData = new PrilaNia.csData();
 			DataRow r = null;
 			//Set the properties
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQL;
 			oData.FillDataTableVistaDB();
 			if (oData.ErrorReturn != "")
@@ -503,7 +503,7 @@ namespace CalvaLia
 			CalvaLia.csGlobal oGlobal = new CalvaLia.csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			//Set the properties
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQL;
 			oData.UpdateDataVistaDB();
 			// ErrorReturn is only ever set here, never cleared. A message from an earlier call
@@ -522,7 +522,7 @@ namespace CalvaLia
 			PrilaNia.csData oData = new PrilaNia.csData();
 			DataRow r = null;
 			//Set the properties
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQL;
 			oData.InsertDataVistaDB();
 			// DataOut is read only on success, because the new ID is taken from it.
@@ -551,7 +551,7 @@ namespace CalvaLia
 			CalvaLia.csGlobal oGlobal = new CalvaLia.csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			//Set the properties
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQL;
 			// Delete returns no rows, so it runs through the same call as an update.
 			oData.UpdateDataVistaDB();
@@ -569,7 +569,7 @@ namespace CalvaLia
 			CalvaLia.csGlobal oGlobal = new CalvaLia.csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			//Set the properties
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQL;
 			oData.FillDataTableVistaDB();
 			if (oData.ErrorReturn == "")

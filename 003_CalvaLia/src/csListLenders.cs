@@ -425,7 +425,7 @@ namespace CalvaLia
             PrilaNia.csData lcldata = new PrilaNia.csData();
             DataRow drw = null;
 
-            lcldata.ConnVistaDB = lclGlobal.Conn.ToString();
+            lcldata.ConnVistaDB = lclGlobal.Conn;
 		    lcldata.SQL = sSQL;	
 		    lcldata.FillDataTableVistaDB();
 		    // An empty ErrorReturn from csData is the only success signal. The row is copied into
@@ -485,7 +485,7 @@ namespace CalvaLia
 
             PrilaNia.csData lcldata = new PrilaNia.csData();
 
-            lcldata.ConnVistaDB = lclGlobal.Conn.ToString();
+            lcldata.ConnVistaDB = lclGlobal.Conn;
             lcldata.SQL = sSQL;
             lcldata.FillDataTableVistaDB();
             if (lcldata.ErrorReturn == "")
@@ -512,7 +512,7 @@ namespace CalvaLia
 
 			PrilaNia.csData lcldata = new PrilaNia.csData();
 		
-			lcldata.ConnVistaDB = lclGlobal.Conn.ToString();
+			lcldata.ConnVistaDB = lclGlobal.Conn;
 
 			sSQL = "";
             sSQL = sSQL + "SELECT ";
@@ -543,7 +543,7 @@ namespace CalvaLia
 
             PrilaNia.csData lcldata = new PrilaNia.csData();
 
-		    lcldata.ConnVistaDB = lclGlobal.Conn.ToString();
+		    lcldata.ConnVistaDB = lclGlobal.Conn;
 		    lcldata.SQL = sSQL;		
 		    lcldata.UpdateDataVistaDB();
 		    if ( lcldata.ErrorReturn != "")
@@ -562,7 +562,7 @@ namespace CalvaLia
             PrilaNia.csData lcldata = new PrilaNia.csData();
             DataRow drw = null;
 
-            lcldata.ConnVistaDB = lclGlobal.Conn.ToString();
+            lcldata.ConnVistaDB = lclGlobal.Conn;
 		    lcldata.SQL = sSQL;		
 		    lcldata.InsertDataVistaDB();
 		    if ( lcldata.ErrorReturn != "")
@@ -592,7 +592,7 @@ namespace CalvaLia
 		
 		    PrilaNia.csData lcldata = new PrilaNia.csData();
 
-            lcldata.ConnVistaDB = lclGlobal.Conn.ToString();
+            lcldata.ConnVistaDB = lclGlobal.Conn;
 		    lcldata.SQL = sSQL;		
 		    // The delete goes through the same non-query call as the update.
 		    lcldata.UpdateDataVistaDB();

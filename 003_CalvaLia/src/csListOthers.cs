@@ -392,7 +392,7 @@ namespace CalvaLia
 			string sSql = ReturnSelectListOthersSQL;
             csGlobal global = new csGlobal();
             PrilaNia.csData dd = new PrilaNia.csData();
-			dd.ConnVistaDB = global.Conn.ToString() ;
+			dd.ConnVistaDB = global.Conn ;
 			dd.SQL = sSql;
 			dd.FillDataTableVistaDB();
 			// On failure DataOut keeps whatever it held before and ErrorReturn is set from the
@@ -523,7 +523,7 @@ namespace CalvaLia
 			string sSql = ReturnUpdateListOthersSQL;
             csGlobal global = new csGlobal();
             PrilaNia.csData dd = new PrilaNia.csData();
-			dd.ConnVistaDB = global.Conn.ToString()  ;
+			dd.ConnVistaDB = global.Conn  ;
 			dd.SQL = sSql;
 			dd.UpdateDataVistaDB();
 			if (dd.ErrorReturn != "")
@@ -542,7 +542,7 @@ namespace CalvaLia
             string sSql = ReturnInsertListOthersSQL;
             csGlobal global = new csGlobal();
             PrilaNia.csData dd = new PrilaNia.csData();
-			dd.ConnVistaDB = global.Conn.ToString()  ;
+			dd.ConnVistaDB = global.Conn  ;
 			dd.SQL = sSql;
 			dd.InsertDataVistaDB();
 			if (dd.ErrorReturn != "")
@@ -577,7 +577,7 @@ namespace CalvaLia
 			string sSql = ReturnDeleteListOthersSQL;
             csGlobal global = new csGlobal();
             PrilaNia.csData dd = new PrilaNia.csData();
-			dd.ConnVistaDB = global.Conn.ToString()  ;
+			dd.ConnVistaDB = global.Conn  ;
 			dd.SQL = sSql;
 			dd.UpdateDataVistaDB();
 			if (dd.ErrorReturn != "")
@@ -594,7 +594,7 @@ namespace CalvaLia
 			string sSql = ReturnSelectALLListOthersSQL;
             csGlobal global = new csGlobal();
             PrilaNia.csData dd = new PrilaNia.csData();
-			dd.ConnVistaDB = global.Conn.ToString();
+			dd.ConnVistaDB = global.Conn;
 			dd.SQL = sSql;
 			dd.FillDataTableVistaDB();
 			if (dd.ErrorReturn == "")

@@ -588,7 +588,7 @@ namespace CalvaLia
 			DataRow retDataRow = null;
 			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oRead = new PrilaNia.csData();
-			oRead.ConnVistaDB = oGlobal.Conn.ToString();
+			oRead.ConnVistaDB = oGlobal.Conn;
 			oRead.SQL = sSQL;
 			oRead.FillDataTableVistaDB();
 			if (oRead.ErrorReturn == "")
@@ -713,7 +713,7 @@ namespace CalvaLia
 			string sSQL = ReturnUpdateListReconSupplierSQL;
 			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oUpdate = new PrilaNia.csData();
-			oUpdate.ConnVistaDB = oGlobal.Conn.ToString();
+			oUpdate.ConnVistaDB = oGlobal.Conn;
 			oUpdate.SQL = sSQL;
 			oUpdate.UpdateDataVistaDB();
 			if(oUpdate.ErrorReturn != "")
@@ -733,7 +733,7 @@ namespace CalvaLia
 			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oUpdate = new PrilaNia.csData();
 			DataRow retDataRow = null;
-			oUpdate.ConnVistaDB = oGlobal.Conn.ToString();
+			oUpdate.ConnVistaDB = oGlobal.Conn;
 			oUpdate.SQL = sSQL;
 			oUpdate.InsertDataVistaDB();
 			if(oUpdate.ErrorReturn != "")
@@ -759,7 +759,7 @@ namespace CalvaLia
 			string sSQL = ReturnDeleteListReconSupplierSQL;
 			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oDelete = new PrilaNia.csData();
-			oDelete.ConnVistaDB = oGlobal.Conn.ToString();
+			oDelete.ConnVistaDB = oGlobal.Conn;
 			oDelete.SQL = sSQL;
 			oDelete.UpdateDataVistaDB();
 			if(oDelete.ErrorReturn != "")
@@ -777,7 +777,7 @@ namespace CalvaLia
 			string sSQL = ReturnSelectALLListReconSupplierSQL;
 			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oRead = new PrilaNia.csData();
-			oRead.ConnVistaDB = oGlobal.Conn.ToString();
+			oRead.ConnVistaDB = oGlobal.Conn;
 			oRead.SQL = sSQL;
 			oRead.FillDataTableVistaDB();
 			if (oRead.ErrorReturn == "")
@@ -977,7 +977,7 @@ namespace CalvaLia
 			csGlobal oCsGlobal = new csGlobal();
 			PrilaNia.csData oRead = new PrilaNia.csData();
 			DataRow retDataRow = null;
-			oRead.ConnVistaDB = oCsGlobal.Conn.ToString();
+			oRead.ConnVistaDB = oCsGlobal.Conn;
 			oRead.SQL = sSQL;
 			oRead.FillDataTableVistaDB();
 			if (oRead.ErrorReturn == "")
@@ -1019,7 +1019,7 @@ namespace CalvaLia
 			string sSQL = ReturnUpdateDropAfterMarketSQL;
 			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oUpdate = new PrilaNia.csData();
-			oUpdate.ConnVistaDB = oGlobal.Conn.ToString();
+			oUpdate.ConnVistaDB = oGlobal.Conn;
 			oUpdate.SQL = sSQL;
 			oUpdate.UpdateDataVistaDB();
 			if(oUpdate.ErrorReturn != "")
@@ -1039,7 +1039,7 @@ namespace CalvaLia
 			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oUpdate = new PrilaNia.csData();
 			DataRow retDataRow = null;
-			oUpdate.ConnVistaDB = oGlobal.Conn.ToString();
+			oUpdate.ConnVistaDB = oGlobal.Conn;
 			oUpdate.SQL = sSQL;
 			oUpdate.InsertDataVistaDB();
 			if(oUpdate.ErrorReturn != "")
@@ -1063,7 +1063,7 @@ namespace CalvaLia
 			string sSQL = ReturnDeleteDropAfterMarketSQL;
 			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oDelete = new PrilaNia.csData();
-			oDelete.ConnVistaDB = oGlobal.Conn.ToString();
+			oDelete.ConnVistaDB = oGlobal.Conn;
 			oDelete.SQL = sSQL;
 			oDelete.UpdateDataVistaDB();
 			if(oDelete.ErrorReturn != "")

@@ -393,7 +393,7 @@ namespace CalvaLia
 			PrilaNia.csData oData = new PrilaNia.csData();
 			DataRow r = null;
 			//Set the properties
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQL;
 			oData.FillDataTableVistaDB();
             
@@ -527,7 +527,7 @@ namespace CalvaLia
 			CalvaLia.csGlobal oGlobal = new CalvaLia.csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			//Set the properties
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQL;
 			oData.UpdateDataVistaDB();
 			// ErrorReturn is only ever set here, never cleared. A message from an earlier call
@@ -546,7 +546,7 @@ namespace CalvaLia
 			PrilaNia.csData oData = new PrilaNia.csData();
 			DataRow r = null;
 			//Set the properties
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQL;
 			oData.InsertDataVistaDB();
 			// DataOut is read only on success, because the new ID is taken from it.
@@ -575,7 +575,7 @@ namespace CalvaLia
 			CalvaLia.csGlobal oGlobal = new CalvaLia.csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			//Set the properties
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQL;
 			// Delete is a statement that returns no rows, so it runs through the same call as an
 			// update.
@@ -594,7 +594,7 @@ namespace CalvaLia
 			CalvaLia.csGlobal oGlobal = new CalvaLia.csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			//Set the properties
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQL;
 			oData.FillDataTableVistaDB();
 			// When the query fails, DataOut keeps its previous table and ErrorReturn carries the

@@ -428,7 +428,7 @@ namespace CalvaLia
             PrilaNia.csData clsData = new PrilaNia.csData();
             DataRow dr = null;
 
-            clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobal.Conn;
             clsData.SQL = strSQL;
             clsData.FillDataTableVistaDB();
 
@@ -510,7 +510,7 @@ namespace CalvaLia
             csGlobal clsGlobal = new csGlobal();
             PrilaNia.csData clsData = new PrilaNia.csData();
 
-            clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobal.Conn;
             clsData.SQL = strSQL;
             clsData.FillDataTableVistaDB();
 
@@ -533,7 +533,7 @@ namespace CalvaLia
             csGlobal clsGlobal = new csGlobal();
             PrilaNia.csData clsData = new PrilaNia.csData();
 
-            clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobal.Conn;
             clsData.SQL = strSQL;
             clsData.UpdateDataVistaDB();
 
@@ -553,7 +553,7 @@ namespace CalvaLia
             PrilaNia.csData clsData = new PrilaNia.csData();
             DataRow dr = null;
 
-            clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobal.Conn;
             clsData.SQL = strSQL;
             clsData.InsertDataVistaDB();
 
@@ -582,7 +582,7 @@ namespace CalvaLia
             csGlobal clsGlobal = new csGlobal();
             PrilaNia.csData clsData = new PrilaNia.csData();
 
-            clsData.ConnVistaDB = clsGlobal.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobal.Conn;
             clsData.SQL = strSQL;
             // The delete goes through UpdateDataVistaDB because it returns no rows.
             clsData.UpdateDataVistaDB();

@@ -242,7 +242,7 @@ namespace CalvaLia
 			PrilaNia.csData myData = new PrilaNia.csData();   
 			System.Data.DataRow myRow = null;
 
-			myData.ConnVistaDB = myGlobals.Conn.ToString();
+			myData.ConnVistaDB = myGlobals.Conn;
 			myData.SQL = lsSQL;
 			myData.FillDataTableVistaDB();
 			
@@ -314,7 +314,7 @@ namespace CalvaLia
 			csGlobal myGlobals = new csGlobal();
 			PrilaNia.csData myData = new PrilaNia.csData();   
 
-			myData.ConnVistaDB = myGlobals.Conn.ToString();
+			myData.ConnVistaDB = myGlobals.Conn;
 			myData.SQL = lsSQL;
 			myData.FillDataTableVistaDB();
 			
@@ -334,7 +334,7 @@ namespace CalvaLia
 			csGlobal myGlobals = new csGlobal();
 			PrilaNia.csData myData = new PrilaNia.csData();
 
-			myData.ConnVistaDB = myGlobals.Conn.ToString();
+			myData.ConnVistaDB = myGlobals.Conn;
 			myData.SQL = lsSQL;
 			myData.UpdateDataVistaDB();
 
@@ -356,7 +356,7 @@ namespace CalvaLia
 			PrilaNia.csData myData = new PrilaNia.csData();
 			System.Data.DataRow myRow = null;
 
-			myData.ConnVistaDB = myGlobals.Conn.ToString();
+			myData.ConnVistaDB = myGlobals.Conn;
 			myData.SQL = lsSQL;
 			myData.InsertDataVistaDB();
 
@@ -389,7 +389,7 @@ namespace CalvaLia
 			csGlobal myGlobals = new csGlobal();
 			PrilaNia.csData myData = new PrilaNia.csData();
 
-			myData.ConnVistaDB = myGlobals.Conn.ToString();
+			myData.ConnVistaDB = myGlobals.Conn;
 			myData.SQL = lsSQL;
 			myData.UpdateDataVistaDB();
 

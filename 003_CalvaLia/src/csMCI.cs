@@ -879,7 +879,7 @@ namespace CalvaLia
                 csGlobal goGlobal = new csGlobal();
                 
                 csData oData = new csData();
-                oData.ConnVistaDB = goGlobal.Conn.ToString();
+                oData.ConnVistaDB = goGlobal.Conn;
                 oData.SQL = sSQL;
                 oData.FillDataTableVistaDB();
 
@@ -911,7 +911,7 @@ namespace CalvaLia
                 csData oData = new csData();
                 DataRow dr = null;
 
-                oData.ConnVistaDB = goGlobal.Conn.ToString();
+                oData.ConnVistaDB = goGlobal.Conn;
                 oData.SQL = sSQL;
                 oData.FillDataTableVistaDB();
 
@@ -1213,7 +1213,7 @@ namespace CalvaLia
 
                 csData oData = new csData();
 
-                oData.ConnVistaDB = goGlobal.Conn.ToString();
+                oData.ConnVistaDB = goGlobal.Conn;
                 oData.SQL = sSQL;
                 // UpdateDataVistaDB is used for both the update and the delete statements.
                 oData.UpdateDataVistaDB();
@@ -1240,7 +1240,7 @@ namespace CalvaLia
                 csData oData = new csData();
                 DataRow dr = null;
 
-                oData.ConnVistaDB = goGlobal.Conn.ToString();
+                oData.ConnVistaDB = goGlobal.Conn;
                 oData.SQL = sSQL;
                 oData.InsertDataVistaDB();
 
@@ -1277,7 +1277,7 @@ namespace CalvaLia
                 csGlobal goGlobal = new csGlobal();
 
                 csData oData = new csData();
-                oData.ConnVistaDB = goGlobal.Conn.ToString();
+                oData.ConnVistaDB = goGlobal.Conn;
                 oData.SQL = sSQL;
                 oData.UpdateDataVistaDB();
 

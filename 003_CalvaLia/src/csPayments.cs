@@ -397,7 +397,7 @@ namespace CalvaLia
 			csGlobal globals = new csGlobal();
 			//setup get
 			PrilaNia.csData dd = new PrilaNia.csData();
-			dd.ConnVistaDB = globals.Conn.ToString();
+			dd.ConnVistaDB = globals.Conn;
 			dd.SQL = sSQL;
 			dd.FillDataTableVistaDB();
 			//check for error
@@ -421,7 +421,7 @@ namespace CalvaLia
 			csGlobal globals = new csGlobal();
 			//setup get
 			PrilaNia.csData dd = new PrilaNia.csData();
-			dd.ConnVistaDB = globals.Conn.ToString();
+			dd.ConnVistaDB = globals.Conn;
 			dd.SQL = sSQL;
 			dd.FillDataTableVistaDB();
 			//check for error
@@ -470,7 +470,7 @@ namespace CalvaLia
 			csGlobal globals = new csGlobal();
 			//setup get
 			PrilaNia.csData dd = new PrilaNia.csData();
-			dd.ConnVistaDB = globals.Conn.ToString();
+			dd.ConnVistaDB = globals.Conn;
 			dd.SQL = sSQL;
 			dd.FillDataTableVistaDB();
 			//check for error
@@ -514,7 +514,7 @@ namespace CalvaLia
 			csGlobal globals = new csGlobal();
 			//setup get
 			PrilaNia.csData dd = new PrilaNia.csData();
-			dd.ConnVistaDB = globals.Conn.ToString();
+			dd.ConnVistaDB = globals.Conn;
 			dd.SQL = sSQL;
 			dd.FillDataTableVistaDB();
 			//check for error
@@ -553,7 +553,7 @@ namespace CalvaLia
 			csGlobal globals = new csGlobal();
 			//setup get
 			PrilaNia.csData dd = new PrilaNia.csData();
-			dd.ConnVistaDB = globals.Conn.ToString();
+			dd.ConnVistaDB = globals.Conn;
 			dd.SQL = sSQL;
 			dd.FillDataTableVistaDB();
 			//check for error
@@ -606,7 +606,7 @@ namespace CalvaLia
 			csGlobal globals = new csGlobal();
 			//setup get
 			PrilaNia.csData dd = new PrilaNia.csData();
-			dd.ConnVistaDB = globals.Conn.ToString();
+			dd.ConnVistaDB = globals.Conn;
 			dd.SQL = sSQL;
 			dd.FillDataTableVistaDB();
 			//check for error
@@ -639,7 +639,7 @@ namespace CalvaLia
 				sSQL+="Where AcctID = " + lAcctID + " AND DueDate<=#" + System.DateTime.Today.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) + "#";
 			//prepare connection
 			dd = new PrilaNia.csData();
-			dd.ConnVistaDB = globals.Conn.ToString();
+			dd.ConnVistaDB = globals.Conn;
 			dd.SQL = sSQL;
 			dd.FillDataTableVistaDB();
 			//check for error
@@ -684,7 +684,7 @@ namespace CalvaLia
 			csGlobal globals = new csGlobal();
 			//setup get
 			PrilaNia.csData dd = new PrilaNia.csData();
-			dd.ConnVistaDB = globals.Conn.ToString();
+			dd.ConnVistaDB = globals.Conn;
 			dd.SQL = sSQL;
 			dd.InsertDataVistaDB();
 			//check for error
@@ -721,7 +721,7 @@ namespace CalvaLia
 			csGlobal globals = new csGlobal();
 			//setup get
 			PrilaNia.csData dd = new PrilaNia.csData();
-			dd.ConnVistaDB = globals.Conn.ToString();
+			dd.ConnVistaDB = globals.Conn;
 			dd.SQL = sSQL;
 			dd.UpdateDataVistaDB();
 			//check for error

@@ -94,7 +94,7 @@ namespace CalvaLia
 			csGlobal oGlobal = new csGlobal();
 			csData oData = new csData();
 
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = strSQL;
 			oData.FillDataTableVistaDB();
 
@@ -120,7 +120,7 @@ namespace CalvaLia
 			csGlobal oGlobal = new csGlobal();
 			csData oData = new csData();
 
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = strSQL;
 			oData.FillDataTableVistaDB();
 
@@ -143,7 +143,7 @@ namespace CalvaLia
 			csGlobal oGlobal = new csGlobal();
 			csData oData = new csData();
 
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = strSQL;
 			oData.FillDataTableVistaDB();
 
@@ -175,7 +175,7 @@ namespace CalvaLia
 			csGlobal oGlobal = new csGlobal();
 			csData oData = new csData();
 
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = strSQL;
 			oData.FillDataTableVistaDB();
 
@@ -207,7 +207,7 @@ namespace CalvaLia
 			csGlobal oGlobal = new csGlobal();
 			csData oData = new csData();
 
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = strSQL;
 			oData.FillDataTableVistaDB();
 

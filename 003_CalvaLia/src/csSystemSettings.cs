@@ -579,7 +579,7 @@ namespace CalvaLia
 			csData oData = new csData();
 			System.Data.DataRow drRow = null;
 			oData.SQL = sSQL;
-			oData.ConnVistaDB = cGlobals.Conn.ToString();
+			oData.ConnVistaDB = cGlobals.Conn;
 			oData.FillDataTableVistaDB();
 			
 			if (oData.ErrorReturn == "")
@@ -777,7 +777,7 @@ namespace CalvaLia
 			csGlobal cGlobals = new csGlobal();
 			
 			csData oData = new csData();
-			oData.ConnVistaDB = cGlobals.Conn.ToString();
+			oData.ConnVistaDB = cGlobals.Conn;
 			oData.SQL = sSQL;
 			oData.UpdateDataVistaDB();
 			
@@ -801,7 +801,7 @@ namespace CalvaLia
 			
 			csData oData = new csData();
 			System.Data.DataRow drRow = null;
-			oData.ConnVistaDB = cGlobals.Conn.ToString();
+			oData.ConnVistaDB = cGlobals.Conn;
 			oData.SQL = sSQL;
 			oData.InsertDataVistaDB();
 			
@@ -834,7 +834,7 @@ namespace CalvaLia
 			csGlobal cGlobals = new csGlobal();
 			
 			csData oData = new csData();
-			oData.ConnVistaDB = cGlobals.Conn.ToString();
+			oData.ConnVistaDB = cGlobals.Conn;
 			oData.SQL = sSQL;
 			oData.UpdateDataVistaDB();
 			

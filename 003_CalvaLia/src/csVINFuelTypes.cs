@@ -147,7 +147,7 @@ namespace CalvaLia
 			csData objData = new csData();
 			DataRow  dr = null;
 
-			objData.ConnVistaDB = objGlobal.Conn.ToString();
+			objData.ConnVistaDB = objGlobal.Conn;
 				// Must be set before the call, or the data layer uses its default database and not
 				// the VIN tables.
 				objData.DatabaseName = "DDVins.vdb3"; 
@@ -189,7 +189,7 @@ namespace CalvaLia
 			csGlobal objGlobal = new csGlobal();
 			csData objData = new csData();
 
-			objData.ConnVistaDB = objGlobal.Conn.ToString();
+			objData.ConnVistaDB = objGlobal.Conn;
 			objData.DatabaseName = "DDVins.vdb3"; 
 			objData.SQL = strSQL;
 
@@ -210,7 +210,7 @@ namespace CalvaLia
 			csData objData = new csData();
 			DataRow  dr = null;
 
-			objData.ConnVistaDB = objGlobal.Conn.ToString();
+			objData.ConnVistaDB = objGlobal.Conn;
 			objData.DatabaseName = "DDVins.vdb3"; 
 			objData.SQL = strSQL;
 
@@ -242,7 +242,7 @@ namespace CalvaLia
 			csGlobal objGlobal = new csGlobal();
 			csData objData = new csData();
 
-			objData.ConnVistaDB = objGlobal.Conn.ToString();
+			objData.ConnVistaDB = objGlobal.Conn;
 			objData.DatabaseName = "DDVins.vdb3"; 
 			objData.SQL = strSQL;
 

@@ -141,7 +141,7 @@ public class csVINMakes
 			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			DataRow objRow = null;
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			// This class alone names DDVins.vdb3; the other lookup classes rely on the default
 			// database of csData.
 			oData.DatabaseName = "DDVins.vdb3";
@@ -170,7 +170,7 @@ public class csVINMakes
 			string sSQL = ReturnUpdateVINMakesSQL;
 			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.DatabaseName = "DDVins.vdb3";
 			oData.SQL = sSQL;
 			oData.UpdateDataVistaDB();
@@ -186,7 +186,7 @@ public class csVINMakes
 			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			DataRow objRow = null;
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.DatabaseName = "DDVins.vdb3";
 			oData.SQL = sSQL;
 			oData.InsertDataVistaDB();
@@ -212,7 +212,7 @@ public class csVINMakes
 			string sSQL = ReturnDeleteVINMakesSQL;
 			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.DatabaseName = "DDVins.vdb3";
 			oData.SQL = sSQL;
 			oData.UpdateDataVistaDB();

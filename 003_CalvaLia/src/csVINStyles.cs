@@ -137,7 +137,7 @@ namespace CalvaLia
 			// class sets it the same way.
 			string sVinsDatabaseName = "DDVins.vdb3"; 
 
-			data.ConnVistaDB = gbl.Conn.ToString();
+			data.ConnVistaDB = gbl.Conn;
 			data.DatabaseName = sVinsDatabaseName;
 			data.SQL = sSQL;
 			data.FillDataTableVistaDB();
@@ -176,7 +176,7 @@ namespace CalvaLia
 			PrilaNia.csData data = new PrilaNia.csData();
 			string sVinsDatabaseName = "DDVins.vdb3"; 
 
-			data.ConnVistaDB = gbl.Conn.ToString();
+			data.ConnVistaDB = gbl.Conn;
 			data.DatabaseName = sVinsDatabaseName;
 			data.SQL = sSQL;
 			data.UpdateDataVistaDB();
@@ -196,7 +196,7 @@ namespace CalvaLia
 			DataRow dataRow;
 			string sVinsDatabaseName = "DDVins.vdb3"; 
 
-			data.ConnVistaDB = gbl.Conn.ToString();
+			data.ConnVistaDB = gbl.Conn;
 			data.DatabaseName = sVinsDatabaseName;
 			data.SQL = sSQL;
 			data.InsertDataVistaDB();
@@ -230,7 +230,7 @@ namespace CalvaLia
 			PrilaNia.csData data = new PrilaNia.csData();
 			string sVinsDatabaseName = "DDVins.vdb3"; 
 
-			data.ConnVistaDB = gbl.Conn.ToString();
+			data.ConnVistaDB = gbl.Conn;
 			data.DatabaseName = sVinsDatabaseName;
 			data.SQL = sSQL;
 			data.UpdateDataVistaDB();

@@ -344,7 +344,7 @@ namespace CalvaLia
 			PrilaNia.csData oData = new PrilaNia.csData();
 			System.Data.DataRow dr;
 
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			// VIN records live in their own database file, separate from images and fees.
 			oData.DatabaseName = "DDVins.vdb3";
 
@@ -427,7 +427,7 @@ namespace CalvaLia
 			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.DatabaseName = "DDVins.vdb3";
 			
 			oData.SQL = strSQL;
@@ -455,7 +455,7 @@ namespace CalvaLia
 			PrilaNia.csData oData = new PrilaNia.csData();
 			System.Data.DataRow dr;
 
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.DatabaseName = "DDVins.vdb3";
 
 			oData.SQL = strSQL;
@@ -491,7 +491,7 @@ namespace CalvaLia
 			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.DatabaseName = "DDVins.vdb3";
 			
 			oData.SQL = strSQL;

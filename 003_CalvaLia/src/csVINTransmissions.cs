@@ -139,7 +139,7 @@ namespace CalvaLia
                                     
             DataRow drHold = null;                        
                         
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
             // Every data method opens the same database file by name, so all four must change
             // together if it moves.
             cData.DatabaseName = "DDVins.vdb3";
@@ -185,7 +185,7 @@ namespace CalvaLia
             //create an instance of the DataAccess class
             PrilaNia.csData cData = new PrilaNia.csData();
 
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
             cData.DatabaseName = "DDVins.vdb3";
             cData.SQL = sSQL;
             cData.UpdateDataVistaDB();
@@ -213,7 +213,7 @@ namespace CalvaLia
             //Variables
             DataRow drHold = null;
 
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
             cData.DatabaseName = "DDVins.vdb3";
             cData.SQL = sSQL;
             cData.InsertDataVistaDB();
@@ -253,7 +253,7 @@ namespace CalvaLia
             //create an instance of the DataAccess class
             PrilaNia.csData cData = new PrilaNia.csData();
 
-            cData.ConnVistaDB = cGlobal.Conn.ToString();
+            cData.ConnVistaDB = cGlobal.Conn;
             cData.DatabaseName = "DDVins.vdb3";
             cData.SQL = sSQL;
             // Delete runs through the same update call as UpdateVINTransmissions, since neither

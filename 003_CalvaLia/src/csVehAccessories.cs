@@ -909,7 +909,7 @@ namespace CalvaLia
             csData VehAccessoriesData = new csData();
             DataRow rowVehAccessoriesData = null;
 
-            VehAccessoriesData.ConnVistaDB = Globals.Conn.ToString();
+            VehAccessoriesData.ConnVistaDB = Globals.Conn;
             VehAccessoriesData.SQL = strSQL;
             VehAccessoriesData.FillDataTableVistaDB();
 
@@ -1140,7 +1140,7 @@ namespace CalvaLia
             String strSQL = ReturnUpdateVehAccessoriesSQL;
             csGlobal Globals = new csGlobal();
             csData VehAccessoriesData = new csData();
-            VehAccessoriesData.ConnVistaDB = Globals.Conn.ToString();
+            VehAccessoriesData.ConnVistaDB = Globals.Conn;
             VehAccessoriesData.SQL = strSQL;
             VehAccessoriesData.UpdateDataVistaDB();
 
@@ -1166,7 +1166,7 @@ namespace CalvaLia
             csData VehAccessoriesData = new csData();
             DataRow rowVehAccessoriesData = null;
 
-            VehAccessoriesData.ConnVistaDB = Globals.Conn.ToString();
+            VehAccessoriesData.ConnVistaDB = Globals.Conn;
             VehAccessoriesData.SQL = strSQL;
             VehAccessoriesData.InsertDataVistaDB();
 
@@ -1196,7 +1196,7 @@ namespace CalvaLia
             String strSQL = ReturnDeleteVehAccessoriesSQL;
             csGlobal Globals = new csGlobal();
             csData VehAccessoriesData = new csData();
-            VehAccessoriesData.ConnVistaDB = Globals.Conn.ToString();
+            VehAccessoriesData.ConnVistaDB = Globals.Conn;
             VehAccessoriesData.SQL = strSQL;
             // The delete goes through UpdateDataVistaDB because that call runs a statement that
             // returns no rows. A missing row is not an error.

@@ -149,7 +149,7 @@ namespace CalvaLia
 			csGlobal oGlobal = new csGlobal();
 			csData oData = new csData();
 
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.DatabaseName = "DDVehImg.vdb3";
 			
 			oData.SQL = strSQL;
@@ -178,7 +178,7 @@ namespace CalvaLia
 			PrilaNia.csData oData = new PrilaNia.csData();
 			System.Data.DataRow dr;
 
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.DatabaseName = "DDVehImg.vdb3";
 
 			oData.SQL = strSQL;
@@ -221,7 +221,7 @@ namespace CalvaLia
 			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.DatabaseName = "DDVehImg.vdb3";
 			
 			oData.SQL = strSQL;
@@ -247,7 +247,7 @@ namespace CalvaLia
 			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 		
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.DatabaseName = "DDVehImg.vdb3";
 				oData.SetCommand("sp_InsertVehImage");
 
@@ -279,7 +279,7 @@ namespace CalvaLia
 			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oData = new PrilaNia.csData();
 			
-			oData.ConnVistaDB = oGlobal.Conn.ToString();
+			oData.ConnVistaDB = oGlobal.Conn;
 			oData.DatabaseName = "DDVehImg.vdb3";
 			
 			oData.SQL = strSQL;

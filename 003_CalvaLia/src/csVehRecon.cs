@@ -228,7 +228,7 @@ namespace CalvaLia
             PrilaNia.csData clsData = new PrilaNia.csData();
             DataRow dr = null;
 
-            clsData.ConnVistaDB = clsGlobs.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobs.Conn;
             clsData.SQL = sqlStr;
             clsData.FillDataTableVistaDB();
 
@@ -268,7 +268,7 @@ namespace CalvaLia
             csGlobal clsGlobs = new csGlobal();
             PrilaNia.csData clsData = new PrilaNia.csData();
 
-            clsData.ConnVistaDB = clsGlobs.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobs.Conn;
             clsData.SQL = sqlStr;
             clsData.FillDataTableVistaDB();
 
@@ -291,7 +291,7 @@ namespace CalvaLia
             PrilaNia.csData clsData = new PrilaNia.csData();
             DataRow dr = null;
 
-            clsData.ConnVistaDB = clsGlobs.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobs.Conn;
             clsData.SQL = sqlStr;
             clsData.FillDataTableVistaDB();
 
@@ -320,7 +320,7 @@ namespace CalvaLia
             csGlobal clsGlobs = new csGlobal();
             PrilaNia.csData clsData = new PrilaNia.csData();
 
-            clsData.ConnVistaDB = clsGlobs.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobs.Conn;
             clsData.SQL = sqlStr;
             clsData.UpdateDataVistaDB();
 
@@ -338,7 +338,7 @@ namespace CalvaLia
             PrilaNia.csData clsData = new PrilaNia.csData();
             DataRow dr = null;
 
-            clsData.ConnVistaDB = clsGlobs.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobs.Conn;
             clsData.SQL = sqlStr;
             clsData.InsertDataVistaDB();
 
@@ -368,7 +368,7 @@ namespace CalvaLia
             csGlobal clsGlobs = new csGlobal();
             PrilaNia.csData clsData = new PrilaNia.csData();
 
-            clsData.ConnVistaDB = clsGlobs.Conn.ToString();
+            clsData.ConnVistaDB = clsGlobs.Conn;
             clsData.SQL = sqlStr;
             clsData.UpdateDataVistaDB();
 

@@ -1298,7 +1298,7 @@ namespace CalvaLia
 				PrilaNia.csData data = new PrilaNia.csData();
 				System.Data.DataRow dr = null;
 
-				data.ConnVistaDB = global.Conn.ToString();
+				data.ConnVistaDB = global.Conn;
 				data.SQL = strSelect;
 				// The database error, if any, comes back in data.ErrorReturn. An empty string
 				// means the fill worked.
@@ -1623,7 +1623,7 @@ namespace CalvaLia
 
 				// Each call opens its work through a new csData object that uses the connection
 				// string from csGlobal.Conn.
-				data.ConnVistaDB = global.Conn.ToString();
+				data.ConnVistaDB = global.Conn;
 				data.SQL = strUpdate;
 				data.UpdateDataVistaDB();
 				if (data.ErrorReturn != "") 
@@ -1644,7 +1644,7 @@ namespace CalvaLia
 				CalvaLia.csGlobal global = new CalvaLia.csGlobal();
 				PrilaNia.csData data = new PrilaNia.csData();
 
-				data.ConnVistaDB = global.Conn.ToString();
+				data.ConnVistaDB = global.Conn;
 				data.SQL = strDelete;
 				data.UpdateDataVistaDB();
 				if (data.ErrorReturn != "") 
@@ -1666,7 +1666,7 @@ namespace CalvaLia
 				PrilaNia.csData data = new PrilaNia.csData();
 				System.Data.DataRow dr = null;
 
-				data.ConnVistaDB = global.Conn.ToString();
+				data.ConnVistaDB = global.Conn;
 				data.SQL = strInsert;
 				data.InsertDataVistaDB(); 
 				if (data.ErrorReturn != "") 

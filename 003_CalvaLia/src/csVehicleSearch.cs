@@ -117,7 +117,7 @@ namespace CalvaLia
 			string sSQL = ReturnVehicleSearch;
 			csGlobal oGlobal = new csGlobal();
 			PrilaNia.csData oRead = new PrilaNia.csData();
-			oRead.ConnVistaDB = oGlobal.Conn.ToString();
+			oRead.ConnVistaDB = oGlobal.Conn;
 			oRead.SQL = sSQL;
 			oRead.FillDataTableVistaDB();
 			sErrorReturn = oRead.ErrorReturn;
