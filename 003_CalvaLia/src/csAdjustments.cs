@@ -162,7 +162,7 @@ namespace CalvaLia
         }
 
         /// <summary>
-        /// Insert and update use the string fields directly with ToString, so they throw if any
+        /// Insert and update use the string fields directly, so they throw if any
         /// text property was set to null.
         /// </summary>
         public void InsertAdjustment()
@@ -258,15 +258,15 @@ namespace CalvaLia
                 sSQL += "Update tblAcctAdjustments ";
                 sSQL += "Set ";
                 sSQL += "AcctID = " + lAcctId.ToString() + " ";
-                sSQL += ", AdjDesc = '" + sAdjDesc.ToString().Replace("'", "''") + "' ";
+                sSQL += ", AdjDesc = '" + sAdjDesc.Replace("'", "''") + "' ";
                 // The date goes in as an invariant yyyy-MM-dd HH:mm:ss string literal.
                 sSQL += ", AdjDTApplied = '" + dAdjDTApplied.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "' ";
                 // Amount is written with the invariant culture so the decimal separator is always
                 // a period.
                 sSQL += ", AdjAmount = " + dAdjAmount.ToString(System.Globalization.CultureInfo.InvariantCulture);
-                sSQL += ", AdjRONumber = '" + sAdjRONumber.ToString().Replace("'", "''") + "' ";
-                sSQL += ", AdjRefNumber = '" + sAdjRefNumber.ToString().Replace("'", "''") + "' ";
-                sSQL += ", AdjPurchFrom = '" + sAdjPurchFrom.ToString().Replace("'", "''") + "' ";
+                sSQL += ", AdjRONumber = '" + sAdjRONumber.Replace("'", "''") + "' ";
+                sSQL += ", AdjRefNumber = '" + sAdjRefNumber.Replace("'", "''") + "' ";
+                sSQL += ", AdjPurchFrom = '" + sAdjPurchFrom.Replace("'", "''") + "' ";
                 sSQL += "Where AcctAdjID = " + lAcctAdjID.ToString() + " ";
                 return sSQL;
             }
@@ -289,12 +289,12 @@ namespace CalvaLia
                 // The account ID is quoted as text here, though the update writes it unquoted, so
                 // the column must accept both.
                 sSQL += " '" + lAcctId.ToString() + "' ";
-                sSQL += ", '" + sAdjDesc.ToString().Replace("'", "''") + "' ";
+                sSQL += ", '" + sAdjDesc.Replace("'", "''") + "' ";
                 sSQL += ", '" + dAdjDTApplied.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "' ";
                 sSQL += ", " + dAdjAmount.ToString(System.Globalization.CultureInfo.InvariantCulture);
-                sSQL += ", '" + sAdjRONumber.ToString().Replace("'", "''") + "' ";
-                sSQL += ", '" + sAdjRefNumber.ToString().Replace("'", "''") + "' ";
-                sSQL += ", '" + sAdjPurchFrom.ToString().Replace("'", "''") + "') ";
+                sSQL += ", '" + sAdjRONumber.Replace("'", "''") + "' ";
+                sSQL += ", '" + sAdjRefNumber.Replace("'", "''") + "' ";
+                sSQL += ", '" + sAdjPurchFrom.Replace("'", "''") + "') ";
                 return sSQL;
             }
         }

@@ -257,7 +257,7 @@ namespace CalvaLia
 		private static string ReturnLetter(string Num)
 		{
 			string sTemp = "";
-            switch (Num.ToString())
+            switch (Num)
 			{
 				case "01":
 					sTemp = "A";

@@ -59,7 +59,7 @@ namespace CalvaLia
 				sSQL = sSQL + "FROM tblCustomers ";
 			
 				if (sSearchBy != "")
-					sSQL = sSQL + "WHERE [" + sSearchBy.ToString().Replace("]", "]]") + "] Like '%" + sSearchText.ToString().Replace("'", "''") + "%' ORDER BY ContactLastName";
+					sSQL = sSQL + "WHERE [" + sSearchBy.Replace("]", "]]") + "] Like '%" + sSearchText.Replace("'", "''") + "%' ORDER BY ContactLastName";
 		
 				return sSQL;
 			}

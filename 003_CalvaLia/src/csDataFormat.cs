@@ -61,10 +61,10 @@ namespace CalvaLia
 					return;
 				case "CleanCurrency":
 					// Removes only "$", so any thousands separator stays in the text.
-					sDataOut = sDataIn.Replace("$","").ToString();
+					sDataOut = sDataIn.Replace("$","");
 					return;
 				case "CleanPercent":
-					sDataOut = sDataIn.Replace("%","").ToString();
+					sDataOut = sDataIn.Replace("%","");
 					return;
                 case "AddQuotes":
 					sDataOut = "'" + sDataIn + "'";

@@ -297,17 +297,17 @@ namespace CalvaLia
 				// Amounts are stored as currency-formatted text through csDataFormat, unlike the
 				// simple schedule, which stores the raw doubles.
 				myDataFormat.DataIn = dPayment.ToString();
-				drAmortRow["Payment Amount"] = myDataFormat.DataOut.ToString();
+				drAmortRow["Payment Amount"] = myDataFormat.DataOut;
 				myDataFormat.DataIn = dPrinAmount.ToString();
-				drAmortRow["Principal"] = myDataFormat.DataOut.ToString();
+				drAmortRow["Principal"] = myDataFormat.DataOut;
 				myDataFormat.DataIn = dIntAmount.ToString();
-				drAmortRow["Interest"] = myDataFormat.DataOut.ToString();
+				drAmortRow["Interest"] = myDataFormat.DataOut;
 				myDataFormat.DataIn = dTPrinAmount.ToString();
-				drAmortRow["Total Principal"] = myDataFormat.DataOut.ToString();
+				drAmortRow["Total Principal"] = myDataFormat.DataOut;
 				myDataFormat.DataIn = dTIntAmount.ToString();
-				drAmortRow["Total Interest"] = myDataFormat.DataOut.ToString();
+				drAmortRow["Total Interest"] = myDataFormat.DataOut;
 				myDataFormat.DataIn = dPrincipleBal.ToString();
-				drAmortRow["Principle Balance"] = myDataFormat.DataOut.ToString();
+				drAmortRow["Principle Balance"] = myDataFormat.DataOut;
 
 				//********** add the payment row to the schedule
 				dtAmortSch.Rows.Add(drAmortRow);

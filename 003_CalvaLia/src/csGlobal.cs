@@ -26,7 +26,7 @@ namespace CalvaLia
             sConn = "Data Source = ";
             // BaseDirectory normally ends in a separator, so the result has a doubled backslash
             // before Data, which Windows paths accept.
-            sConn += System.AppDomain.CurrentDomain.BaseDirectory.ToString();
+            sConn += System.AppDomain.CurrentDomain.BaseDirectory;
             sConn += "\\Data\\";
         }
     }

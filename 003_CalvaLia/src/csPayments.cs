@@ -359,7 +359,7 @@ namespace CalvaLia
 				sSQL+="DueDate Between ";
 				sSQL+="#" + sToday + "# ";
 				sSQL+="And ";
-				sSQL+="#" + sEnd.ToString() + "# ";
+				sSQL+="#" + sEnd + "# ";
 				sSQL+="ORDER BY DueDate";
 				return sSQL;
 			}

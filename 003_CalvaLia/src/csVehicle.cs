@@ -1230,7 +1230,7 @@ namespace CalvaLia
 						sqlValues += SqlTextOrNull(this.Sold) + " ";
 
 						SQL = "Insert Into tblVehicles (";
-						SQL += sqlFields.ToString();
+						SQL += sqlFields;
 						SQL += ") Values (";
 						SQL += sqlValues.ToString();
 						SQL += ")";

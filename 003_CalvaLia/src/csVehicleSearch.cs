@@ -88,7 +88,7 @@ namespace CalvaLia
 				// before going into the LIKE pattern, so a value such as O'Brien matches
 				// literally. The search text is wrapped in % on both sides, so an empty text
 				// matches every non-null value in the column.
-				sSQL = sSQL + "WHERE " + QuoteColumnName(sSearchBy.ToString()) + " Like  '%" + EscapeSqlText(sSearchText) + "%' ";
+				sSQL = sSQL + "WHERE " + QuoteColumnName(sSearchBy) + " Like  '%" + EscapeSqlText(sSearchText) + "%' ";
 				// Only "Sold" and "InStock" add a filter; any other value besides "ALL" behaves
 				// like "ALL". The comparison is case-sensitive, and a null SearchLimitBy or
 				// SearchBy throws here.
