@@ -168,8 +168,8 @@ namespace CalvaLia
                     // Each column is assigned only when not empty, so NULL columns leave the
                     // previous property value in place.
                     if (dr["CreditDisabilityID"].ToString() != "") { CreditDisabilityID = Convert.ToInt64(dr["CreditDisabilityID"].ToString()); }
-                    if (dr["DisCompany"].ToString() != "") { DisCompany = Convert.ToString(dr["DisCompany"].ToString()); }
-                    if (dr["DisType"].ToString() != "") { DisType = Convert.ToString(dr["DisType"].ToString()); }
+                    if (dr["DisCompany"].ToString() != "") { DisCompany = dr["DisCompany"].ToString(); }
+                    if (dr["DisType"].ToString() != "") { DisType = dr["DisType"].ToString(); }
                     if (dr["DisCredit"].ToString() != "") { DisCredit = Convert.ToDouble(dr["DisCredit"].ToString()); }
                     if (dr["DisAmt"].ToString() != "") { DisAmt = Convert.ToDouble(dr["DisAmt"].ToString()); }
                     if (dr["DisPremium"].ToString() != "") { DisPremium = Convert.ToDouble(dr["DisPremium"].ToString()); }

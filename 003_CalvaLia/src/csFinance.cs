@@ -329,7 +329,7 @@ namespace CalvaLia
 			if(dtAmortSch.Rows.Count != 0)
 			{
 				DataRow drRow = dtAmortSch.Rows[(dtAmortSch.Rows.Count)-1];
-				dPaymentFinal = Convert.ToDouble(System.Convert.ToString(drRow["Payment Amount"].ToString()).Replace("$",""));
+				dPaymentFinal = Convert.ToDouble(drRow["Payment Amount"].ToString().Replace("$",""));
 				dFinalDue = Convert.ToDateTime(drRow["Date Due"].ToString());
 				dTotalInterest = dTIntAmount;
 				dTotalPayments = dTIntAmount + dTPrinAmount;

@@ -1208,9 +1208,9 @@ namespace CalvaLia
 						sqlFields += "NotActMiles, ";
 						// bool.ToString gives "True" or "False", and the Replace calls turn these
 						// into 1 or 0 unquoted.
-						sqlValues += System.Convert.ToString(this.NotActMiles.ToString()).Replace("False","0").Replace("True","1") + ", ";
+						sqlValues += this.NotActMiles.ToString().Replace("False","0").Replace("True","1") + ", ";
 						sqlFields += "MilesExceeded, ";
-						sqlValues += System.Convert.ToString(this.MilesExceeded.ToString()).Replace("False","0").Replace("True","1") + ", ";
+						sqlValues += this.MilesExceeded.ToString().Replace("False","0").Replace("True","1") + ", ";
 						sqlFields += "DealerPack, ";
 						sqlValues += SqlTextOrNull(this.DealerPack) + ", ";
 						sqlFields += "Location, ";
@@ -1218,7 +1218,7 @@ namespace CalvaLia
 						sqlFields += "DealerBuyer, ";
 						sqlValues += SqlTextOrNull(this.DealerBuyer) + ", ";
 						sqlFields += "TitleIn, ";
-						sqlValues += System.Convert.ToString(this.TitleIn.ToString()).Replace("False","0").Replace("True","1") + ", ";
+						sqlValues += this.TitleIn.ToString().Replace("False","0").Replace("True","1") + ", ";
 						sqlFields += "TitleInDate, ";
 						sqlValues += "'" + this.TitleInDate.ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) + "', ";
 						sqlFields += "TitleNumber, ";
