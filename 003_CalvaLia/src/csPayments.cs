@@ -299,8 +299,7 @@ namespace CalvaLia
 		{
 			get
 			{
-				string sSQL="";
-				return sSQL;
+				return "";
 			}
 		}
 

@@ -154,7 +154,6 @@ namespace CalvaLia
             double IntRate = 0.0008333333333333334;
 
             double dGetInt;
-            double Answer;
 
             // The sign is flipped because the log formula expects the present value as a cash
             // outflow.
@@ -183,9 +182,7 @@ namespace CalvaLia
             }
 
             // Converts the monthly rate back to an annual percent. For example, 0.005 becomes 6.
-            Answer = IntRate * 1200;
-
-            return Answer;
+            return IntRate * 1200;
         }
 
         /// <summary>
@@ -194,15 +191,12 @@ namespace CalvaLia
         /// </summary>
         private double CalcPeriods(double Payment, double IntRate, double NPV, double FV)
         {
-            double Answer;
-
             IntRate = IntRate / 1200;
             NPV = NPV * -1;
 
             // x = log((Payment + Payment*r*0 - FV*r) / (NPV*r + Payment + Payment*r*0)) / log(1 + r)
 
-            Answer = (System.Math.Log((Payment + Payment * IntRate * 0 - FV * IntRate) / (NPV * IntRate + Payment + Payment * IntRate * 0)) / System.Math.Log(1 + IntRate));
-            return Answer;
+            return (System.Math.Log((Payment + Payment * IntRate * 0 - FV * IntRate) / (NPV * IntRate + Payment + Payment * IntRate * 0)) / System.Math.Log(1 + IntRate));
         }
 
         /// <summary>
@@ -211,10 +205,8 @@ namespace CalvaLia
         /// </summary>
         private double CalcResidual(double Payment, int NumPay, double IntRate, double NPV)
         {
-            double Answer;
             IntRate = IntRate / 1200;
-            Answer = -Payment * ((1 + IntRate * 0) * (((System.Math.Pow(1 + IntRate, NumPay) - 1)) / IntRate)) + NPV * System.Math.Pow(1 + IntRate, (NumPay));
-            return Answer;
+            return -Payment * ((1 + IntRate * 0) * (((System.Math.Pow(1 + IntRate, NumPay) - 1)) / IntRate)) + NPV * System.Math.Pow(1 + IntRate, (NumPay));
         }
 
         /// <summary>
