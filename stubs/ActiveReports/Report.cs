@@ -550,15 +550,3 @@ namespace DataDynamics.ActiveReports.Document
 		internal void RaiseChanged() { if (Changed != null) Changed(this, EventArgs.Empty); }
 	}
 }
-
-namespace ActiveReports
-{
-	/// <summary>Holds the namespace some files import; nothing in it is used.</summary>
-	public static class StandIn { }
-}
-
-namespace ActiveReports.Viewer
-{
-	/// <summary>Holds the namespace some files import; nothing in it is used.</summary>
-	public static class StandIn { }
-}
