@@ -1,5 +1,0 @@
-Partial Class frmDealRecap
-    Inherits System.Windows.Forms.Form
-
-
-End Class
