@@ -327,7 +327,7 @@ namespace CalvaLia
 				sSQL += "Values (";
 				sSQL += sAcctID+" ";
 				sSQL += ", '"+Convert.ToString(dr["Due In Days"]).Replace("'","''")+"' ";
-				sSQL += ", '"+Convert.ToString(dr["Date Due"]).Replace("'","''")+"' ";
+				sSQL += ", '"+string.Format(CultureInfo.InvariantCulture, "{0:yyyy-MM-dd HH:mm:ss}", dr["Date Due"]).Replace("'","''")+"' ";
 				sSQL += ", "+AmountLiteral(dr["Deferred Amount"])+" ";
 				sSQL += ", 'Open' ";
 				sSQL += ")";
@@ -348,7 +348,7 @@ namespace CalvaLia
 			// "$" and "," are stripped before parsing, so "$1,234.50" parses as 1234.50. The value
 			// is then written with invariant culture, so the SQL literal always uses "." as the
 			// decimal point. Empty or non-numeric text makes decimal.Parse throw FormatException.
-			string sText = Convert.ToString(value).Replace("$","").Replace(",","");
+			string sText = Convert.ToString(value, CultureInfo.InvariantCulture).Replace("$","").Replace(",","");
 			decimal dAmount = decimal.Parse(sText, NumberStyles.Number, CultureInfo.InvariantCulture);
 			return dAmount.ToString(CultureInfo.InvariantCulture);
 		}
