@@ -186,10 +186,6 @@ namespace CalvaLia
 			dd.ConnVistaDB = global.Conn ;
 			dd.SQL = sSql;
 			dd.FillDataTableVistaDB();
-			if (dd.ErrorReturn != "")
-			{
-			  ErrorReturn = dd.ErrorReturn;
-			}
 			if (dd.ErrorReturn == "")
 			{
 			  dtDataOut = dd.DataOut;
@@ -240,6 +236,10 @@ namespace CalvaLia
 				  FeeTotal = System.Convert.ToDouble(drDataRow["FeeTotal"].ToString());
 				}
 			  }
+			}
+			else
+			{
+			  ErrorReturn = dd.ErrorReturn;
 			}
 			dd = null;
 		}

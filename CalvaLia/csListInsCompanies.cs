@@ -378,10 +378,6 @@ namespace CalvaLia
 			oData.ConnVistaDB = oGlobal.Conn;
 			oData.SQL = sSQL;
 			oData.FillDataTableVistaDB();
-			if (oData.ErrorReturn != "")
-			{
-				this.sErrorReturn = oData.ErrorReturn;
-			}
 			// DataOut and the properties are replaced only when csData reports no error.
 			if (oData.ErrorReturn == "")
 			{
@@ -494,6 +490,10 @@ namespace CalvaLia
 					}
 				}
 			}		
+			else
+			{
+				this.sErrorReturn = oData.ErrorReturn;
+			}
 			oData = null;	
 		}
 

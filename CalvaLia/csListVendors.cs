@@ -399,10 +399,6 @@ namespace CalvaLia
             
 			// DataOut and the properties are replaced only when csData reports no error. Otherwise
 			// they keep their earlier values and ErrorReturn carries the error.
-			if (oData.ErrorReturn != "")
-			{
-				this.ErrorReturn = oData.ErrorReturn;
-			}
 			if (oData.ErrorReturn == "")
 			{
 				this.dtDataOut = oData.DataOut;
@@ -518,6 +514,10 @@ namespace CalvaLia
 					}
 				}
 			}		
+			else
+			{
+				this.ErrorReturn = oData.ErrorReturn;
+			}
 			oData = null;	
 		}
 
@@ -599,13 +599,13 @@ namespace CalvaLia
 			oData.FillDataTableVistaDB();
 			// When the query fails, DataOut keeps its previous table and ErrorReturn carries the
 			// error.
-			if (oData.ErrorReturn != "")
-			{
-				this.ErrorReturn = oData.ErrorReturn;
-			}
 			if (oData.ErrorReturn == "")
 			{
 				this.dtDataOut = oData.DataOut;
+			}
+			else
+			{
+				this.ErrorReturn = oData.ErrorReturn;
 			}
 			oData = null;	
 		}

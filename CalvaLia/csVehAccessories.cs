@@ -916,10 +916,6 @@ namespace CalvaLia
             // On a failed query, ErrorReturn is copied here, as in update, insert and
             // delete. The failure leaves the properties untouched, and dtDataOut keeps its
             // previous table.
-            if (VehAccessoriesData.ErrorReturn != "")
-            {
-                this.ErrorReturn = VehAccessoriesData.ErrorReturn;
-            }
             if (VehAccessoriesData.ErrorReturn == "")
             {
                 dtDataOut = VehAccessoriesData.DataOut;
@@ -1127,6 +1123,10 @@ namespace CalvaLia
                         this.WireWheels = Convert.ToBoolean(rowVehAccessoriesData["WireWheels"].ToString());
                     }
                 }
+            }
+            else
+            {
+                this.ErrorReturn = VehAccessoriesData.ErrorReturn;
             }
             VehAccessoriesData = null;
         }
