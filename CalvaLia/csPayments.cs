@@ -345,7 +345,7 @@ namespace CalvaLia
 				// parsing it month-first. For example, on 14 March the range runs from 3/14 to
 				// 4/30, covering the rest of this month and the next.
 				string sStart = System.DateTime.Now.Month.ToString() + "/01/" + System.DateTime.Now.Year.ToString();
-				string sToday = System.DateTime.Now.Month.ToString() + "/" + System.DateTime.Now.Day.ToString() + "/" + System.DateTime.Now.Year.ToString();
+				string sToday = System.DateTime.Today.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture);
 				System.DateTime d1 = Convert.ToDateTime(sStart);
 				System.DateTime d2 = d1.AddMonths(2);
 				System.DateTime d3 = d2.AddDays(-1);
