@@ -22,7 +22,7 @@ namespace PrilaNia
 		private string sSQL;
 		
 		//SQL properties
-		VistaDBConnection oConn=new VistaDBConnection();
+		VistaDBConnection oConn;
 		private DataTable dtDataOut;
 		private VistaDBCommand cmd;
 		private Int32 iInsertID;
