@@ -24,7 +24,9 @@ Public Class CustomPrintDocument
         ' The base call raises the PrintPage event, so attached handlers run before this text is
         ' drawn.
         MyBase.OnPrintPage(e)
-        e.Graphics.DrawString("this is a test", New Font("Arial", 24), Brushes.Black, 100, 100)
+        Using pageFont As New Font("Arial", 24)
+            e.Graphics.DrawString("this is a test", pageFont, Brushes.Black, 100, 100)
+        End Using
 
       ' False ends the job after this single page; True would make the print controller call
       ' OnPrintPage again.
