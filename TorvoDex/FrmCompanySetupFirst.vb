@@ -116,16 +116,19 @@ Public Class frmCompanySetupFirst
 
             myResponse = CType(myRequest.GetResponse(), HttpWebResponse)
 
-            myStream = myResponse.GetResponseStream()
-            myReader = New IO.StreamReader(myStream)
-            myString = myReader.ReadToEnd()
-            Console.WriteLine(myString)
+            Try
+                myStream = myResponse.GetResponseStream()
+                myReader = New IO.StreamReader(myStream)
+                myString = myReader.ReadToEnd()
+                Console.WriteLine(myString)
 
-            GetSource = "DONE"
+                GetSource = "DONE"
 
-            myReader.Close()
-            myStream.Close()
-            myResponse.Close()
+                myReader.Close()
+                myStream.Close()
+            Finally
+                myResponse.Close()
+            End Try
         Catch
 
             GetSource = "NOINTERNET"
