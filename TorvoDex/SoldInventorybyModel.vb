@@ -53,7 +53,7 @@ Public Class SoldInventorybyModel
         ' Must come first; the data source, sections and controls exist only once the layout is
         ' loaded. The resource name is resolved against this type and has to match the embedded
         ' .rpx exactly.
-        Me.LoadLayout(Me.GetType, "TorvoDex.ActiveInventory.rpx")
+        Me.LoadLayout(Me.GetType, "TorvoDex.ActiveInventorybyModel.rpx")
         ' Throws InvalidCastException if the layout's data source is not an XMLDataSource; ds
         ' stays Nothing if the layout has none.
         Me.ds = CType(Me.DataSource, DataDynamics.ActiveReports.DataSources.XMLDataSource)
