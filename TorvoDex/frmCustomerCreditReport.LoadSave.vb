@@ -70,11 +70,15 @@ Partial Public Class frmCustomerCreditReport
             cBuyer.UpdateCustomer()
             ' A customer with no extended row yet gets one inserted on the first save, and an
             ' existing one is updated. The row count comes from the select run when the ID was
-            ' set.
+            ' set; after an insert DataOut holds the new key's row, so a second save updates.
             If cBuyerExt.DataOut.Rows.Count <> 0 Then
                 cBuyerExt.UpdateCustomersExtended()
             Else
                 cBuyerExt.InsertCustomersExtended()
+            End If
+            If cBuyer.ErrorReturn <> "" OrElse cBuyerExt.ErrorReturn <> "" Then
+                MessageBox.Show(cBuyer.ErrorReturn & " " & cBuyerExt.ErrorReturn)
+                Exit Sub
             End If
         End If
 
@@ -84,6 +88,10 @@ Partial Public Class frmCustomerCreditReport
                 cCoBuyerExt.UpdateCustomersExtended()
             Else
                 cCoBuyerExt.InsertCustomersExtended()
+            End If
+            If cCoBuyer.ErrorReturn <> "" OrElse cCoBuyerExt.ErrorReturn <> "" Then
+                MessageBox.Show(cCoBuyer.ErrorReturn & " " & cCoBuyerExt.ErrorReturn)
+                Exit Sub
             End If
         End If
 
