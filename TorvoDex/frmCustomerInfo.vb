@@ -99,8 +99,10 @@ Public Class frmCustomerInfo
     End Sub
 
     Private Sub cmdPrint_ClickEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrint.Click
-        Call CreateCustomerXML(CInt(Me.txtCustomerID.Text))
-        MessageBox.Show("Customer File Created", "Create Customer XML File", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+        If Me.txtCustomerID.Text <> "" Then
+            Call CreateCustomerXML(CInt(Me.txtCustomerID.Text))
+            MessageBox.Show("Customer File Created", "Create Customer XML File", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
+        End If
     End Sub
 
     Private Sub frmCustomerInfo_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -109,11 +111,11 @@ Public Class frmCustomerInfo
 
 
     Private Sub tblBuyConBDay_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles tblBuyConBDay.LostFocus
-        tblBuyConAge.Value = CStr(VB.DateDiff(VB.DateInterval.Year, tblBuyConBDay.Value, VB.Now))
+        CalcAges()
     End Sub
 
     Private Sub tblBuySpouseBDay_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles tblBuySpouseBDay.LostFocus
-        Me.tblBuySpouseAge.Text = VB.DateDiff(VB.DateInterval.Year, tblBuySpouseBDay.Value, VB.Now)
+        CalcAges()
     End Sub
 
     ''' <summary>
