@@ -65,8 +65,8 @@ Partial Public Class frmDealRecap
         txtVehProfit.Text = CStr(Format((decDblCalc - decDblAsValue - decDblAmount), "Currency"))
 
         decDblVehProfit = CDbl(String.Format(txtVehProfit.Text, "C"))
-        decDblTrade1 = CDbl(String.Format(txtDealRecapTradeIn1.Text, "C"))
-        decDblTrade2 = CDbl(String.Format(txtDealRecapTradeIn2.Text, "C"))
+        decDblTrade1 = CDbl(txtACVTradeIn1.Value) - CDbl(String.Format(txtAllowTradeIn1.Text, "C"))
+        decDblTrade2 = CDbl(txtACVTradeIn2.Value) - CDbl(String.Format(txtAllowTradeIn2.Text, "C"))
 
         txtDealRecapVehGross.Text = CStr(Format((decDblVehProfit + decDblTrade1 + decDblTrade2), "Currency"))
 
@@ -139,7 +139,7 @@ Partial Public Class frmDealRecap
         decDblCommRate = decDblCommRate / 100
 
         txtDealRecapCreditLife.Text = CStr(Format(decDblCalc * decDblCommRate, "Currency"))
-        txtBackEndCreditLife.Text = CStr(Format((decDblCalc - decDblCommRate), "Currency"))
+        txtBackEndCreditLife.Text = CStr(Format((decDblCalc * decDblCommRate), "Currency"))
         decDblCalc = CDbl(String.Format(txtBackEndCreditLife.Text, "C"))
         decDblCommRate = CDbl(txtCommCreditLife.Value)
         decDblCommRate = decDblCommRate / 100
@@ -152,7 +152,7 @@ Partial Public Class frmDealRecap
         decDblCommRate = CDbl(txtAllowAHDisability.Value)
         decDblCommRate = decDblCommRate / 100
         txtDealRecapAHDisability.Text = CStr(Format(decDblCalc * decDblCommRate, "Currency"))
-        txtBackEndAHDisability.Text = CStr(Format(decDblCalc - decDblCommRate, "Currency"))
+        txtBackEndAHDisability.Text = CStr(Format(decDblCalc * decDblCommRate, "Currency"))
         decDblCalc = CDbl(String.Format(txtBackEndAHDisability.Text, "C"))
         decDblCommRate = CDbl(txtCommAHDisability.Value)
         decDblCommRate = decDblCommRate / 100
@@ -303,6 +303,10 @@ Partial Public Class frmDealRecap
         decFIGAPAdj = CDbl(String.Format(txtAmountGAPIns.Text, "C"))
 
         txtCommTotalFIComm.Text = CStr(Format(decFIFinChrgAdj + decFICreditLifeAdj + decFIAHDisabilityAdj + decFIVehInsAdj + decFISvrContract1Adj + decFISvrContract2Adj + decFIPaidOtherAdj + decFIGAPAdj, "Currency"))
+
+        decDblCalc = CDbl(String.Format(txtDealRecapSalesGross.Text, "C"))
+        decDblAsValue = CDbl(String.Format(txtDealRecapFIGross.Text, "C"))
+        txtDealRecapTotalGross.Text = CStr(Format((decDblCalc + decDblAsValue), "Currency"))
 
         decDblCalc = CDbl(String.Format(txtDealRecapTotalGross.Text, "C"))
         decDblAsValue = CDbl(txtDealRecapBankDisc.Value)

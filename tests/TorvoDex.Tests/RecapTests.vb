@@ -110,6 +110,27 @@ Public Class RecapTests
         Assert.Equal(3000.0, CDbl(Query("SELECT BackEndTotalGross FROM tblDealMain WHERE DealID = " & f.DealID).Rows(0)(0)))
     End Sub
 
+    ''' <summary>Deal recap: one recalculation, as leaving a field runs it, takes a new trade
+    ''' allowance into the vehicle gross, the credit life dealer share into its back end, and both
+    ''' into the total gross.</summary>
+    <Fact>
+    Public Sub RecapPassTakesTradeAndCreditLife()
+        Dim f As frmDeals = NewSavedDeal()
+        Answer(Of frmDealRecap)(Sub() Click(f, "cmdDealRecap"),
+            Sub(r)
+                [Get](Of TextBox)(r, "txtAllowTradeIn1").Text = "$500.00"
+                [Get](Of TextBox)(r, "txtACVCreditLife").Text = "$1,000.00"
+                [Get](Of UltraNumericEditor)(r, "txtAllowCreditLife").Value = 40
+                Raise([Get](Of Control)(r, "txtDealRecapBankDisc"), "OnLostFocus")
+                ' 9,000 sale - 6,000 cost, less the trade allowed 500 over its ACV
+                Assert.Equal("$2,500.00", [Get](Of TextBox)(r, "txtDealRecapVehGross").Text)
+                ' 40 % of the 1,000 credit life premium
+                Assert.Equal("$400.00", [Get](Of TextBox)(r, "txtBackEndCreditLife").Text)
+                Assert.Equal(FieldToDouble([Get](Of TextBox)(r, "txtDealRecapSalesGross").Text) + FieldToDouble([Get](Of TextBox)(r, "txtDealRecapFIGross").Text),
+                             FieldToDouble([Get](Of TextBox)(r, "txtDealRecapTotalGross").Text), 2)
+            End Sub)
+    End Sub
+
     ''' <summary>Save and Transfer to SOLD saves the co-buyer only when he is named, so a deal without
     ''' one adds no empty customer.</summary>
     <Fact>
