@@ -179,6 +179,7 @@ Partial Public Class frmDealRecap
         Try
             Dim frmDealSold As New frmDealSold
             frmDealSold.ShowDialog()
+            frmDealSold.Dispose()
             frmDealSold = Nothing
         Catch
             MessageBox.Show(Err.Description & " " & Err.Number)
@@ -206,6 +207,7 @@ Partial Public Class frmDealRecap
         If frmDeals.GlobalForm.VehID <> 0 Then
             Dim frmDealRecon As New frmDealRecon
             frmDealRecon.ShowDialog()
+            frmDealRecon.Dispose()
             frmDealRecon = Nothing
         Else
             MessageBox.Show("You must first select a vehicle before viewing Recons and Costs.")
