@@ -133,6 +133,10 @@ Public Class frmDealRecon
             cData.ReconID = lReconID
             cData.UpdateVehRecon()
         End If
+        If cData.ErrorReturn <> "" Then
+            MessageBox.Show(cData.ErrorReturn)
+            Exit Sub
+        End If
         cData = Nothing
         ' Back to insert mode, so the next Add does not overwrite the item just saved.
         lReconID = 0
