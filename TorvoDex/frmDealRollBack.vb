@@ -149,6 +149,8 @@ Public Class frmDealRollBack
     ''' parsed back from the rounded display text.
     ''' </summary>
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
+        ' A zero desired payment leaves the deal as it is.
+        If txtDesiredPmt.Value = 0 Then Exit Sub
         Select Case uosLimitTo.CheckedItem.Tag.ToString
             Case "Price"
                 ResetObject()
@@ -168,9 +170,9 @@ Public Class frmDealRollBack
                 cRoll.LoanAmountCur = dLoanAsking + dLoanOther
                 cRoll.GetNewTradePmt(txtDesiredPmt.Value)
                 txtNewAmt.Text = CurrencyToZero(cRoll.TradeAmountNew - dDown - dMFR)
-                ' The shown trade value is net of payoff. Adding TrdPayOff1 back gives the gross
-                ' allowance, and only trade 1 changes.
-                frmDeals.GlobalForm.cDealTrades.TrdAllowance1 = FieldToDouble(txtNewAmt.Text) + frmDeals.GlobalForm.cDealTrades.TrdPayOff1
+                ' The shown trade value is the total net of payoff for both trades. Taking out trade 2's
+                ' net and adding TrdPayOff1 back gives the gross allowance, and only trade 1 changes.
+                frmDeals.GlobalForm.cDealTrades.TrdAllowance1 = FieldToDouble(txtNewAmt.Text) - (frmDeals.GlobalForm.cDealTrades.TrdAllowance2 - frmDeals.GlobalForm.cDealTrades.TrdPayOff2) + frmDeals.GlobalForm.cDealTrades.TrdPayOff1
 
                 ' Deal trade totals must be rebuilt from both trades after allowance 1 changes.
                 TotalTrade()

@@ -51,6 +51,31 @@ Public Class CreditReportTests
     End Sub
 
     ''' <summary>
+    ''' Roll Back Payment on the trade-in changes trade 1 only: at the payment the deal has, the
+    ''' second trade stays counted once and trade 1 keeps its allowance.
+    ''' </summary>
+    <Fact>
+    Public Sub RollBackTradeKeepsTheSecondTrade()
+        Dim f As frmDeals = NewSavedDeal()
+        Answer(Of frmSDealTradeIns)(Sub() Click(f, "cmdTransIns"),
+            Sub(d)
+                [Get](Of UltraCurrencyEditor)(d, "txtTradeAllow1").Value = 2000
+                [Get](Of UltraCurrencyEditor)(d, "txtTradeAllow2").Value = 1000
+                Click(d, "cmdOK")
+            End Sub)
+        Answer(Sub() Click(f, "cmdPayment"))
+        Dim payment As Double = FieldToDouble([Get](Of TextBox)(f, "txtPaymentAmt").Text)
+        Answer(Of frmDealRollBack)(Sub() Raise([Get](Of Button)(f, "cmdRollBackPayment"), "OnClick"),
+            Sub(r)
+                [Get](Of UltraOptionSet)(r, "uosLimitTo").CheckedIndex = 2
+                [Get](Of UltraCurrencyEditor)(r, "txtDesiredPmt").Value = payment
+                Click(r, "cmdOK")
+            End Sub)
+        Assert.InRange(f.cDealTrades.TrdAllowance1, 1990.0, 2010.0)
+        Assert.InRange(f.cDeal.TNetTrade, 2990.0, 3010.0)
+    End Sub
+
+    ''' <summary>
     ''' The buyer's credit application from the deal saves the buyer's employment and income,
     ''' and its print shows them in the credit report.
     ''' </summary>
