@@ -15,6 +15,10 @@ Public Class frmDealSold
     ''' through and returns the Boolean default, False.
     ''' </summary>
     Private Function SaveAccount() As Boolean
+        If dtAmort Is Nothing Then
+            MessageBox.Show("The amortization schedule could not be calculated for this deal.")
+            Return False
+        End If
         Dim clsAcct As CalvaLia.csAccount = New CalvaLia.csAccount()
 
         clsAcct.DealID = frmDeals.GlobalForm.DealID
@@ -45,9 +49,6 @@ Public Class frmDealSold
     Private Sub cmdSaveSold_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSaveSold.Click
         Dim clsAccount As CalvaLia.csAccount = New CalvaLia.csAccount
 
-        ' This only sets the status on the in-memory deal and vehicle, and it happens for every
-        ' option. SaveDeal below writes it out.
-        UpdateDealandVehicle()
         ' The schedule must be filled before SaveAccount, which inserts dtAmort for the new
         ' account.
         FillAmortSchedule()
@@ -64,14 +65,23 @@ Public Class frmDealSold
                     If dtDeffered.Rows.Count <> 0 Then
                         clsAccount.UpdateDefferedDown(dtDeffered, lAccountID)
                     End If
+                Else
+                    MessageBox.Show("The financing account could not be saved. The deal was not saved.")
+                    Exit Sub
                 End If
             Case "InHouseALL"
                 If SaveAccount() = True Then
                     If dtDeffered.Rows.Count <> 0 Then
                         clsAccount.UpdateDefferedDown(dtDeffered, lAccountID)
                     End If
+                Else
+                    MessageBox.Show("The financing account could not be saved. The deal was not saved.")
+                    Exit Sub
                 End If
         End Select
+        ' This only sets the status on the in-memory deal and vehicle, and it happens for every
+        ' option. SaveDeal below writes it out.
+        UpdateDealandVehicle()
         ' These saves run for every option, including outside financing. SaveDeal saves a named
         ' co-buyer, so a deal without one adds no customer.
         frmDeals.GlobalForm.MoveDealToForm()
@@ -82,8 +92,8 @@ Public Class frmDealSold
     End Sub
     Private Sub FillAmortSchedule()
         Dim clsFinance As CalvaLia.csFinance = New CalvaLia.csFinance
-        ' Any exception is swallowed, so dtAmort keeps its previous contents, which start as an
-        ' empty table.
+        ' Any exception clears dtAmort, so SaveAccount will not create an account without a
+        ' schedule.
         Try
             clsFinance.Payments = CInt(frmDeals.GlobalForm.cDeal.LoanTerm)
             clsFinance.IntRate = frmDeals.GlobalForm.cDeal.LoanIntRate
@@ -93,6 +103,7 @@ Public Class frmDealSold
             clsFinance.Return78AmortSchedule()
             dtAmort = clsFinance.AmortSch
         Catch
+            dtAmort = Nothing
         Finally
             clsFinance = Nothing
         End Try
