@@ -431,6 +431,7 @@ Partial Public Class frmDeals
 
             'throw new deal into DB
             cDeal.InsertDealMain()
+            If cDeal.ErrorReturn <> "" Then MessageBox.Show(cDeal.ErrorReturn) : Exit Sub
             lDealID = cDeal.DealID
 
 
@@ -445,30 +446,38 @@ Partial Public Class frmDeals
             'Add new Official Fee Record to DB
             MoveFormToOfficialFees()
             cOffialFees.InsertDealOffialFees()
+            If cOffialFees.ErrorReturn <> "" Then MessageBox.Show(cOffialFees.ErrorReturn) : Exit Sub
             lOffialFeeID = cOffialFees.DealOfficeID
             'Add new Gap Record to DB
             cGapIns.InsertDealGAPIns()
+            If cGapIns.ErrorReturn <> "" Then MessageBox.Show(cGapIns.ErrorReturn) : Exit Sub
             lGapInsID = cGapIns.GapInsID
             'Add new Seller Record to DB
             cSellerFees.InsertDealSellerFees()
+            If cSellerFees.ErrorReturn <> "" Then MessageBox.Show(cSellerFees.ErrorReturn) : Exit Sub
             lSellerFeeID = cSellerFees.DealSellerID
             'Add new Credit Life Record to DB
             cCreditLife.InsertDealCreditLife()
+            If cCreditLife.ErrorReturn <> "" Then MessageBox.Show(cCreditLife.ErrorReturn) : Exit Sub
             lCreditDisabilityID = cCreditLife.CreditDisabilityID
             'Add new Service Contract 1 Record to DB
             cServiceContract1.DealID = lDealID
             cServiceContract1.InserDealWarranty()
+            If cServiceContract1.ErrorReturn <> "" Then MessageBox.Show(cServiceContract1.ErrorReturn) : Exit Sub
             lServiceCon1ID = cServiceContract1.WarrantyID
             'Add new Service Contract 2 Record to DB
             cServiceContract2.DealID = lDealID
             cServiceContract2.InserDealWarranty()
+            If cServiceContract2.ErrorReturn <> "" Then MessageBox.Show(cServiceContract2.ErrorReturn) : Exit Sub
             lServiceCon2ID = cServiceContract2.WarrantyID
             'Add new Trade Ins Record to DB
             cDealTrades.DealID = DealID
             cDealTrades.InsertDealTradeIns()
+            If cDealTrades.ErrorReturn <> "" Then MessageBox.Show(cDealTrades.ErrorReturn) : Exit Sub
             lTradeInID = cDealTrades.TradeInID
             'Add new Vehicle Insurence Record to DB
             cVehIns.InsertDealInsurance()
+            If cVehIns.ErrorReturn <> "" Then MessageBox.Show(cVehIns.ErrorReturn) : Exit Sub
             lInsuranceID = cVehIns.DealInsuranceID
             'Load all the other screens that are part of a deal
             LoadOffFees()
@@ -482,6 +491,7 @@ Partial Public Class frmDeals
             'Update all the IDs for related records in our main deal record now that they all have IDs
             MoveDealToObject()
             cDeal.UpdateDealMain()
+            If cDeal.ErrorReturn <> "" Then MessageBox.Show(cDeal.ErrorReturn) : Exit Sub
             MessageBox.Show("Deal Added successfully to the system.")
         Catch ex As Exception
             Cursor.Current = Cursors.Default
@@ -748,6 +758,9 @@ Partial Public Class frmDeals
                     npDeal.HeaderText = "Add / Edit Deal For " & lblDealDetailsStock.Text & " " & lblDealDetailsBuyer.Text
                     txtVehicleInformation.Text = lblDealDetailsStock.Text & " " & lblDealDetailsBuyer.Text
                 End With
+            Else
+                lDealID = 0
+                MessageBox.Show(cDeal.ErrorReturn)
             End If
             ' Tax is recomputed after loading, so the amount shown comes from CalcTax and replaces
             ' the stored TTax put in by MoveDealToForm.
