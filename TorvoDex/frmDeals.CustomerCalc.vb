@@ -170,12 +170,12 @@ Partial Public Class frmDeals
 
 
     ''' <summary>
-    ''' DateDiff by year counts calendar year boundaries, not full years lived. Someone whose
-    ''' birthday is later this year is counted one year older.
+    ''' CalcAges counts full years lived, taking one year off when the birthday has not yet come
+    ''' this year.
     ''' </summary>
     Private Sub txtCoBuyBDay_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCoBuyBDay.LostFocus
         'Tired something else not sure if I like it or not
-        txtCoBuyAge.Value = CStr(DateDiff(DateInterval.Year, txtCoBuyBDay.Value, DateTime.Today))
+        Call CalcAges()
     End Sub
 
     Public Sub GetLender()
@@ -285,7 +285,7 @@ Partial Public Class frmDeals
         ' The same figure goes to both the label and the tax amount box.
         lblSalesTax.Text = CurrencyToZero((dblDestiAmt + dblSmogAmt + dblSalesTaxAmt + dblAccTaxAmt) * dblSalesTaxRate)
         txtSalesTaxAmt.Text = lblSalesTax.Text
-        CalcTax = String.Format(CStr((dblDestiAmt + dblSmogAmt + dblSalesTaxAmt + dblAccTaxAmt) * dblSalesTaxRate), "C")
+        CalcTax = String.Format("{0:C}", (dblDestiAmt + dblSmogAmt + dblSalesTaxAmt + dblAccTaxAmt) * dblSalesTaxRate)
     End Function
 
 
@@ -360,6 +360,8 @@ Partial Public Class frmDeals
                 txtDealAddOn.Text = FieldToPercent((dblAddon / dblLoanFinaced / 6) * 100)
             Case 84
                 txtDealAddOn.Text = FieldToPercent((dblAddon / dblLoanFinaced / 7) * 100)
+            Case Else
+                txtDealAddOn.Text = FieldToPercent((dblAddon / dblLoanFinaced / (CDbl(ucLoanTerm.Text) / 12)) * 100)
         End Select
         lblAddOn.Text = txtDealAddOn.Text
     End Sub
