@@ -140,8 +140,8 @@ Partial Public Class frmDeals
     End Sub
 
     Private Sub txtCashDown_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCashDown.LostFocus
-        If txtAskingPrice.Value.ToString = "0D" Then
-            txtAskingPrice.Value = 0
+        If txtCashDown.Value.ToString = "0D" Then
+            txtCashDown.Value = 0
         End If
         ' Tax is recalculated before DealDetails so the details use the new tax amount.
         txtSalesTaxAmt.Text = CalcTax()
