@@ -113,8 +113,8 @@ Public Class frmEmployees
 
                 End If
 
-                ' MoveFormToEmployee catches its own errors, so a failure while copying fields
-                ' does not stop the insert or update.
+                ' MoveFormToEmployee reports and rethrows its errors, so a failure while copying
+                ' fields stops the insert or update.
                 MoveFormToEmployee()
 
                 ' An empty ID means no record is loaded, so OK inserts; any ID text updates that
@@ -131,10 +131,11 @@ Public Class frmEmployees
 
                 End If
 
-                ' An error text from the data class is shown, but the reset, reload and completion
-                ' message below still run.
+                ' An error text from the data class is shown, and the reset, reload and completion
+                ' message below are skipped.
                 If cEmp.ErrorReturn <> "" Then
                     MessageBox.Show(cEmp.ErrorReturn)
+                    Exit Sub
                 End If
 
                 ResetEmployeeObject()
@@ -247,6 +248,7 @@ Public Class frmEmployees
 
             MessageBox.Show(Err.Description & " " & Err.Number)
             Err.Clear()
+            Throw
             Exit Sub
 
         End Try
