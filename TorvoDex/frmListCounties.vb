@@ -92,48 +92,57 @@ Public Class frmListCounties
 
             If resp = Windows.Forms.DialogResult.Yes Then
 
-                cCounties.CountyID = CLng(txtCountiesID.Text)
-                cCounties.DeleteDropCounties()
+                Try
 
-                ' Clears every TextBox inside a Panel on the form, including the ID box, which
-                ' returns the form to insert mode. Types are matched by their exact name, so
-                ' subclasses are not cleared.
-                For Each ctl In Me.Controls
+                    cCounties.CountyID = CLng(txtCountiesID.Text)
+                    cCounties.DeleteDropCounties()
 
-                    For Each ctlPanel In ctl.Controls
+                    ' Clears every TextBox inside a Panel on the form, including the ID box, which
+                    ' returns the form to insert mode. Types are matched by their exact name, so
+                    ' subclasses are not cleared.
+                    For Each ctl In Me.Controls
 
-                        If ctlPanel.GetType.ToString = "System.Windows.Forms.Panel" Then
+                        For Each ctlPanel In ctl.Controls
 
-                            For Each ctlIndiv In ctlPanel.Controls
+                            If ctlPanel.GetType.ToString = "System.Windows.Forms.Panel" Then
 
-                                Select Case ctlIndiv.GetType.ToString
+                                For Each ctlIndiv In ctlPanel.Controls
 
-                                    Case "System.Windows.Forms.TextBox"
-                                        ctlIndiv.Text = ""
+                                    Select Case ctlIndiv.GetType.ToString
 
-                                    Case "system.Windows.Forms.MaskedTextBox"
-                                        ctlIndiv.Text = ""
+                                        Case "System.Windows.Forms.TextBox"
+                                            ctlIndiv.Text = ""
 
-                                End Select
+                                        Case "system.Windows.Forms.MaskedTextBox"
+                                            ctlIndiv.Text = ""
 
-                            Next
+                                    End Select
 
-                        Else
+                                Next
 
-                            If ctlPanel.GetType.ToString = "System.Windows.Forms.TextBox" Then
+                            Else
 
-                                ctlPanel.Text = ""
+                                If ctlPanel.GetType.ToString = "System.Windows.Forms.TextBox" Then
+
+                                    ctlPanel.Text = ""
+
+                                End If
 
                             End If
 
-                        End If
+                        Next
 
-                    Next
+                    Next ctl
 
-                Next ctl
+                    ResetCountiesObject()
+                    LoadCounties()
 
-                ResetCountiesObject()
-                LoadCounties()
+                Catch
+
+                    MessageBox.Show([Err].Description & " " & CStr([Err].Number))
+                    [Err].Clear()
+
+                End Try
 
             End If
 
