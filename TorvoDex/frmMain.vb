@@ -75,9 +75,10 @@ Public Class frmMain
                         'Quick Deals
                         '
                         Dim frm As New frmQuickDeal
-                        ' A form shown with ShowDialog is not disposed when it closes. Setting frm
-                        ' to Nothing only drops this reference.
+                        ' A form shown with ShowDialog is not disposed when it closes, so it is
+                        ' disposed here before the reference is dropped.
                         frm.ShowDialog()
+                        frm.Dispose()
                         frm = Nothing
 
                     Case 5
@@ -113,11 +114,13 @@ Public Class frmMain
                         '
                         Dim frm As New frmVehDetails
                         frm.ShowDialog()
+                        frm.Dispose()
                         frm = Nothing
 
                     Case 1
                         Dim frm As New frmInventoryList
                         frm.ShowDialog()
+                        frm.Dispose()
                         frm = Nothing
 
                     Case 2
@@ -132,6 +135,7 @@ Public Class frmMain
 
                         frm.ShowDialog()
 
+                        frm.Dispose()
                         frm = Nothing
 
 
@@ -147,6 +151,7 @@ Public Class frmMain
                     Case 4
                         Dim frm As New frmWarrantPlans
                         frm.ShowDialog()
+                        frm.Dispose()
                         frm = Nothing
                     Case 5
 
@@ -176,12 +181,14 @@ Public Class frmMain
                         ' Set before ShowDialog so the search form has its owner during Load.
                         frm.BuyOwner = "frmMain"
                         frm.ShowDialog()
+                        frm.Dispose()
                         frm = Nothing
                     Case 2
                         '' Add Customer
                         Dim frm As New frmCustomerInfo
 
                         frm.ShowDialog()
+                        frm.Dispose()
                         frm = Nothing
 
                 End Select
@@ -195,6 +202,7 @@ Public Class frmMain
                     Case 1
                         Dim frm As New frmReports
                         frm.ShowDialog()
+                        frm.Dispose()
                         frm = Nothing
                     Case 2
                         MsgBox("Custom Designed Reports")
@@ -204,7 +212,7 @@ Public Class frmMain
             Case 7
                 Select Case e.Item.Index
                     Case 0
-                        Throw New ArgumentException("Age cannot be negative")
+
 
                     Case 1
 
@@ -228,6 +236,7 @@ Public Class frmMain
                         '' Company INFO
                         Dim frm As New frmCompanySetup
                         frm.ShowDialog()
+                        frm.Dispose()
                         frm = Nothing
                     Case 1
                         ' System Defaults
@@ -237,6 +246,7 @@ Public Class frmMain
                         Call frm.LoadDropsDowns()
                         Call frm.MoveObjectToForm()
                         frm.ShowDialog()
+                        frm.Dispose()
                         frm = Nothing
 
                     Case 2
@@ -254,6 +264,7 @@ Public Class frmMain
                         Dim frm As New frmEmployees
                         Call frm.LoadEmployees()
                         frm.ShowDialog()
+                        frm.Dispose()
                         frm = Nothing
 
                     Case 6
@@ -261,6 +272,7 @@ Public Class frmMain
                         Dim frm As New frmEditContacts
                         Call frm.LoadLenders()
                         frm.ShowDialog()
+                        frm.Dispose()
                         frm = Nothing
 
                     Case 7
@@ -268,6 +280,7 @@ Public Class frmMain
                         Dim frm As New frmWarrantyProviders
                         frm.LoadWarranty()
                         frm.ShowDialog()
+                        frm.Dispose()
                         frm = Nothing
 
 
@@ -276,12 +289,14 @@ Public Class frmMain
                         Dim frm As New frmEditContacts
                         Call frm.LoadDealers()
                         frm.ShowDialog()
+                        frm.Dispose()
                         frm = Nothing
                     Case 9
                         '"Advertisers
                         Dim frm As New frmEditContacts
                         Call frm.LoadAdvertisers()
                         frm.ShowDialog()
+                        frm.Dispose()
                         frm = Nothing
 
                     Case 10
@@ -289,6 +304,7 @@ Public Class frmMain
                         Dim frm As New frmEditContacts
                         Call frm.LoadReconSuppliers()
                         frm.ShowDialog()
+                        frm.Dispose()
                         frm = Nothing
 
                     Case 11
@@ -298,6 +314,7 @@ Public Class frmMain
                         '
                         Call frm.LoadVendors()
                         frm.ShowDialog()
+                        frm.Dispose()
                         frm = Nothing
 
                     Case 12
@@ -305,6 +322,7 @@ Public Class frmMain
                         Dim frm As New frmEditContacts
                         Call frm.LoadOther()
                         frm.ShowDialog()
+                        frm.Dispose()
                         frm = Nothing
 
                     Case 13
@@ -322,6 +340,7 @@ Public Class frmMain
                         Dim frm As New frmListCounties
                         Call frm.LoadCounties()
                         frm.ShowDialog()
+                        frm.Dispose()
                         frm = Nothing
 
                     Case 15
@@ -329,6 +348,7 @@ Public Class frmMain
                         Dim frm As New frmInsCompanies
                         Call frm.LoadInsCompany()
                         frm.ShowDialog()
+                        frm.Dispose()
                         frm = Nothing
 
                 End Select
@@ -406,7 +426,8 @@ Public Class frmMain
 
         Dim frm As New frmQuickDeal
         frm.ShowDialog()
-        ' Releases the reference only. The closed modal form is not disposed here.
+        ' The closed modal form is disposed, then the reference is released.
+        frm.Dispose()
         frm = Nothing
 
     End Sub
@@ -418,6 +439,7 @@ Public Class frmMain
 
         Dim frm As New frmVehDetails
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
 
 
@@ -427,6 +449,7 @@ Public Class frmMain
 
         Dim frm As New frmInventoryList
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
 
     End Sub
@@ -441,6 +464,7 @@ Public Class frmMain
 
         frm.ShowDialog()
 
+        frm.Dispose()
         frm = Nothing
 
     End Sub
@@ -472,6 +496,7 @@ Public Class frmMain
         Dim frm As New frmSDealBuyer
         frm.BuyOwner = "frmMain"
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
 
     End Sub
@@ -483,6 +508,7 @@ Public Class frmMain
         frm.LoadDropsDowns()
         frm.MoveObjectToForm()
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
 
 
@@ -494,6 +520,7 @@ Public Class frmMain
         Dim frm As New frmEmployees
         frm.LoadEmployees()
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
 
     End Sub
@@ -505,6 +532,7 @@ Public Class frmMain
         Dim frm As New frmEditContacts
         frm.LoadLenders()
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
 
     End Sub
@@ -516,6 +544,7 @@ Public Class frmMain
         Dim frm As New frmWarrantyProviders
         frm.LoadWarranty()
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
 
     End Sub
@@ -524,8 +553,9 @@ Public Class frmMain
 
 
         Dim frm As New frmEditContacts
-        frm.LoadLenders()
+        frm.LoadDealers()
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
 
     End Sub
@@ -533,8 +563,9 @@ Public Class frmMain
     Private Sub AdvertisersToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AdvertisersToolStripMenuItem.Click
         '"Advertisers
         Dim frm As New frmEditContacts
-        frm.LoadLenders()
+        frm.LoadAdvertisers()
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
 
 
@@ -543,8 +574,9 @@ Public Class frmMain
     Private Sub ReconSuppliersToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReconSuppliersToolStripMenuItem.Click
         '"Recon Suppliers
         Dim frm As New frmEditContacts
-        frm.LoadLenders()
+        frm.LoadReconSuppliers()
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
 
     End Sub
@@ -552,8 +584,9 @@ Public Class frmMain
     Private Sub VendorsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VendorsToolStripMenuItem.Click
         '"Vendors
         Dim frm As New frmEditContacts
-        frm.LoadLenders()
+        frm.LoadVendors()
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
 
     End Sub
@@ -562,8 +595,9 @@ Public Class frmMain
 
         '"Other contacts
         Dim frm As New frmEditContacts
-        frm.LoadLenders()
+        frm.LoadOther()
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
 
     End Sub
@@ -586,6 +620,7 @@ Public Class frmMain
         Dim frm As New frmListCounties
         frm.LoadCounties()
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
 
     End Sub
@@ -595,6 +630,7 @@ Public Class frmMain
         Dim frm As New frmInsCompanies
         frm.LoadInsCompany()
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
 
     End Sub
@@ -602,6 +638,7 @@ Public Class frmMain
     Private Sub WarrantySetupToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WarrantySetupToolStripMenuItem.Click
         Dim frm As New frmWarrantPlans
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
 
     End Sub
@@ -648,6 +685,7 @@ Public Class frmMain
         ' Company INFO
         Dim frm As New frmCompanySetup
         frm.ShowDialog()
+        frm.Dispose()
         frm = Nothing
 
     End Sub
