@@ -50,6 +50,8 @@ Partial Public Class frmQuickDeal
                         grpCtl.Text = "0.00"
                     ElseIf grpCtl.Name.ToString = "txtQDAPRRate" Then
                         grpCtl.Text = "0.00"
+                    ElseIf grpCtl.Name.ToString = "txtQDStockNumber" Then
+                        grpCtl.Text = ""
                     Else
                         grpCtl.Text = "$0.00"
                     End If
@@ -62,7 +64,7 @@ Partial Public Class frmQuickDeal
                 ElseIf Sname = "Infragistics.Win.UltraWinGrid.UltraCombo" Then
                     grpCtl.Text = "$0.00"
                 ElseIf Sname = "Infragistics.Win.UltraWinSchedule.UltraCalendarCombo" Then
-                    grpCtl.Text = "$0.00"
+                    grpCtl.Text = ""
                 ElseIf Sname = "System.Windows.Forms.GroupBox" Then
                     Dim grpCtl2 As Control
                     For Each grpCtl2 In grpCtl.Controls
@@ -74,6 +76,8 @@ Partial Public Class frmQuickDeal
                                 grpCtl2.Text = "0.00"
                             ElseIf grpCtl2.Name.ToString = "txtQDAPRRate" Then
                                 grpCtl2.Text = "0.00"
+                            ElseIf grpCtl2.Name.ToString = "txtQDStockNumber" Then
+                                grpCtl2.Text = ""
                             Else
                                 grpCtl2.Text = "$0.00"
                             End If
@@ -114,6 +118,7 @@ Partial Public Class frmQuickDeal
         frmS.fQuickDeal = Me
         frmS.OwnerFrom = "frmQuickDeal"
         frmS.ShowDialog()
+        frmS.Dispose()
         frmS = Nothing
     End Sub
 #End Region
@@ -248,64 +253,69 @@ Partial Public Class frmQuickDeal
 
         ' String.Format returns the box text as it stands because the text has no placeholders, so
         ' CDbl does the parsing and accepts currency text such as "$1,250.00". A box holding
-        ' non-numeric text makes CDbl throw, and nothing in this method catches it.
-        CashPrice = CDbl(String.Format(txtQDCashPrice.Text, "C"))
-        Acc = CDbl(String.Format(txtQDAccessories.Text, "C"))
+        ' non-numeric text makes CDbl throw, and the Catch at the end of this method reports it.
+        Try
+            CashPrice = CDbl(String.Format(txtQDCashPrice.Text, "C"))
+            Acc = CDbl(String.Format(txtQDAccessories.Text, "C"))
 
-        SmogFees = CDbl(String.Format(txtQDSmogFees.Text, "C"))
-        Registeration = CDbl(String.Format(txtQDRegistrationFee.Text, "C"))
-        SmogCert = CDbl(String.Format(txtQDSmogCert.Text, "C"))
-        GAP = CDbl(String.Format(txtQDGAPInsurance.Text, "C"))
-        InsTotal = CDbl(String.Format(txtQDInsuranceTotal.Text, "C"))
-        DocPrep = CDbl(String.Format(txtQDDocPrep.Text, "C"))
+            SmogFees = CDbl(String.Format(txtQDSmogFees.Text, "C"))
+            Registeration = CDbl(String.Format(txtQDRegistrationFee.Text, "C"))
+            SmogCert = CDbl(String.Format(txtQDSmogCert.Text, "C"))
+            GAP = CDbl(String.Format(txtQDGAPInsurance.Text, "C"))
+            InsTotal = CDbl(String.Format(txtQDInsuranceTotal.Text, "C"))
+            DocPrep = CDbl(String.Format(txtQDDocPrep.Text, "C"))
 
-        Licencse = CDbl(String.Format(txtQDLicesnseFee.Text, "C"))
-        CashDown = CDbl(String.Format(txtQDCashDown.Text, "C"))
-        TradeIn = CDbl(String.Format(txtQDTradeInAmount.Text, "C"))
-        Payoff = CDbl(String.Format(txtQDPayoff.Text, "C"))
-        ServiceContact = CDbl(String.Format(txtQDServiceContact.Text, "C"))
-        TaxRate = CDbl(String.Format(txtQDTaxRate.Text, "P"))
-        AddON = CDbl(String.Format(txtQDAddOnRate.Text, "P"))
-        APRRate = CDbl(String.Format(txtQDAPRRate.Text, "P"))
+            Licencse = CDbl(String.Format(txtQDLicesnseFee.Text, "C"))
+            CashDown = CDbl(String.Format(txtQDCashDown.Text, "C"))
+            TradeIn = CDbl(String.Format(txtQDTradeInAmount.Text, "C"))
+            Payoff = CDbl(String.Format(txtQDPayoff.Text, "C"))
+            ServiceContact = CDbl(String.Format(txtQDServiceContact.Text, "C"))
+            TaxRate = CDbl(String.Format(txtQDTaxRate.Text, "P"))
+            AddON = CDbl(String.Format(txtQDAddOnRate.Text, "P"))
+            APRRate = CDbl(String.Format(txtQDAPRRate.Text, "P"))
 
-        ' Each derived total is written to its box as currency and then read back, so later steps
-        ' use the cent-rounded figure shown on screen. For example, 10,000 + 500 + 50 + 80 gives
-        ' 10,630.00 taxable.
-        txtQDTaxableSales.Text = Format(CashPrice + Acc + SmogFees + DocPrep, "Currency")
-        TaxableSales = CDbl(String.Format(txtQDTaxableSales.Text, "C"))
-        ' The tax rate is entered as a percent, so 8.25 means 8.25%. For example, 10,000.00
-        ' taxable gives 825.00 tax.
-        txtQDSalesTax.Text = Format(TaxableSales * (TaxRate / 100), "Currency")
-        SalesTax = CDbl(String.Format(txtQDSalesTax.Text, "C"))
-        ' A payoff larger than the trade-in makes the total down negative, which raises the amount
-        ' financed. For example, trade 3,000, payoff 5,000 and cash 1,000 give -1,000.00.
-        txtQDTotalDown.Text = Format(TradeIn - Payoff + CashDown, "Currency")
-        TotalDown = CDbl(String.Format(txtQDTotalDown.Text, "C"))
-        ' Sales tax applies only to the taxable sale. License, registration, smog certificate,
-        ' insurance, GAP and service contract are added untaxed.
-        txtQDAmountFinanced.Text = Format(TaxableSales + SalesTax + Licencse + Registeration + SmogCert _
-              + InsTotal + GAP + ServiceContact - TotalDown, "Currency")
-        AmountFinanced = CDbl(String.Format(txtQDAmountFinanced.Text, "C"))
+            ' Each derived total is written to its box as currency and then read back, so later steps
+            ' use the cent-rounded figure shown on screen. For example, 10,000 + 500 + 50 + 80 gives
+            ' 10,630.00 taxable.
+            txtQDTaxableSales.Text = Format(CashPrice + Acc + SmogFees + DocPrep, "Currency")
+            TaxableSales = CDbl(String.Format(txtQDTaxableSales.Text, "C"))
+            ' The tax rate is entered as a percent, so 8.25 means 8.25%. For example, 10,000.00
+            ' taxable gives 825.00 tax.
+            txtQDSalesTax.Text = Format(TaxableSales * (TaxRate / 100), "Currency")
+            SalesTax = CDbl(String.Format(txtQDSalesTax.Text, "C"))
+            ' A payoff larger than the trade-in makes the total down negative, which raises the amount
+            ' financed. For example, trade 3,000, payoff 5,000 and cash 1,000 give -1,000.00.
+            txtQDTotalDown.Text = Format(TradeIn - Payoff + CashDown, "Currency")
+            TotalDown = CDbl(String.Format(txtQDTotalDown.Text, "C"))
+            ' Sales tax applies only to the taxable sale. License, registration, smog certificate,
+            ' insurance, GAP and service contract are added untaxed.
+            txtQDAmountFinanced.Text = Format(TaxableSales + SalesTax + Licencse + Registeration + SmogCert _
+                  + InsTotal + GAP + ServiceContact - TotalDown, "Currency")
+            AmountFinanced = CDbl(String.Format(txtQDAmountFinanced.Text, "C"))
+            If AmountFinanced < 0 Then AmountFinanced = 0
 
 
-        ' The monthly rate is APR / 100 / 12. Pmt returns a negative figure for a positive amount
-        ' financed, and Abs shows it unsigned, so a negative amount financed also displays as a
-        ' positive payment. At 0% Pmt divides evenly, so 12,000 over 60 months shows 200.00.
-        lblQD6.Text = Format(Abs(Pmt(APRRate / 100 / 12, 6, AmountFinanced, 0, DueDate.EndOfPeriod)).ToString, "Currency")
-        lblQD12.Text = Format(Abs(Pmt(APRRate / 100 / 12, 12, AmountFinanced, 0, DueDate.EndOfPeriod)).ToString, "Currency")
-        lblQD18.Text = Format(Abs(Pmt(APRRate / 100 / 12, 18, AmountFinanced, 0, DueDate.EndOfPeriod)).ToString, "Currency")
-        lblQD24.Text = Format(Abs(Pmt(APRRate / 100 / 12, 24, AmountFinanced, 0, DueDate.EndOfPeriod)).ToString, "Currency")
-        lblQD30.Text = Format(Abs(Pmt(APRRate / 100 / 12, 30, AmountFinanced, 0, DueDate.EndOfPeriod)).ToString, "Currency")
-        lblQD36.Text = Format(Abs(Pmt(APRRate / 100 / 12, 36, AmountFinanced, 0, DueDate.EndOfPeriod)).ToString, "Currency")
-        lblQD42.Text = Format(Abs(Pmt(APRRate / 100 / 12, 42, AmountFinanced, 0, DueDate.EndOfPeriod)).ToString, "Currency")
-        lblQD48.Text = Format(Abs(Pmt(APRRate / 100 / 12, 48, AmountFinanced, 0, DueDate.EndOfPeriod)).ToString, "Currency")
-        lblQD54.Text = Format(Abs(Pmt(APRRate / 100 / 12, 54, AmountFinanced, 0, DueDate.EndOfPeriod)).ToString, "Currency")
-        lblQD60.Text = Format(Abs(Pmt(APRRate / 100 / 12, 60, AmountFinanced, 0, DueDate.EndOfPeriod)).ToString, "Currency")
-        lblQD66.Text = Format(Abs(Pmt(APRRate / 100 / 12, 66, AmountFinanced, 0, DueDate.EndOfPeriod)).ToString, "Currency")
-        lblQD72.Text = Format(Abs(Pmt(APRRate / 100 / 12, 72, AmountFinanced, 0, DueDate.EndOfPeriod)).ToString, "Currency")
-        lblQD78.Text = Format(Abs(Pmt(APRRate / 100 / 12, 78, AmountFinanced, 0, DueDate.EndOfPeriod)).ToString, "Currency")
-        lblQD84.Text = Format(Abs(Pmt(APRRate / 100 / 12, 84, AmountFinanced, 0, DueDate.EndOfPeriod)).ToString, "Currency")
-        lblQD90.Text = Format(Abs(Pmt(APRRate / 100 / 12, 90, AmountFinanced, 0, DueDate.EndOfPeriod)).ToString, "Currency")
+            ' The monthly rate is APR / 100 / 12. Pmt returns a negative figure for a positive amount
+            ' financed, and Abs shows it unsigned. A negative amount financed is taken as zero, so
+            ' the payments show $0.00. At 0% Pmt divides evenly, so 12,000 over 60 months shows 200.00.
+            lblQD6.Text = Format(Abs(Pmt(APRRate / 100 / 12, 6, AmountFinanced, 0, DueDate.EndOfPeriod)).ToString, "Currency")
+            lblQD12.Text = Format(Abs(Pmt(APRRate / 100 / 12, 12, AmountFinanced, 0, DueDate.EndOfPeriod)).ToString, "Currency")
+            lblQD18.Text = Format(Abs(Pmt(APRRate / 100 / 12, 18, AmountFinanced, 0, DueDate.EndOfPeriod)).ToString, "Currency")
+            lblQD24.Text = Format(Abs(Pmt(APRRate / 100 / 12, 24, AmountFinanced, 0, DueDate.EndOfPeriod)).ToString, "Currency")
+            lblQD30.Text = Format(Abs(Pmt(APRRate / 100 / 12, 30, AmountFinanced, 0, DueDate.EndOfPeriod)).ToString, "Currency")
+            lblQD36.Text = Format(Abs(Pmt(APRRate / 100 / 12, 36, AmountFinanced, 0, DueDate.EndOfPeriod)).ToString, "Currency")
+            lblQD42.Text = Format(Abs(Pmt(APRRate / 100 / 12, 42, AmountFinanced, 0, DueDate.EndOfPeriod)).ToString, "Currency")
+            lblQD48.Text = Format(Abs(Pmt(APRRate / 100 / 12, 48, AmountFinanced, 0, DueDate.EndOfPeriod)).ToString, "Currency")
+            lblQD54.Text = Format(Abs(Pmt(APRRate / 100 / 12, 54, AmountFinanced, 0, DueDate.EndOfPeriod)).ToString, "Currency")
+            lblQD60.Text = Format(Abs(Pmt(APRRate / 100 / 12, 60, AmountFinanced, 0, DueDate.EndOfPeriod)).ToString, "Currency")
+            lblQD66.Text = Format(Abs(Pmt(APRRate / 100 / 12, 66, AmountFinanced, 0, DueDate.EndOfPeriod)).ToString, "Currency")
+            lblQD72.Text = Format(Abs(Pmt(APRRate / 100 / 12, 72, AmountFinanced, 0, DueDate.EndOfPeriod)).ToString, "Currency")
+            lblQD78.Text = Format(Abs(Pmt(APRRate / 100 / 12, 78, AmountFinanced, 0, DueDate.EndOfPeriod)).ToString, "Currency")
+            lblQD84.Text = Format(Abs(Pmt(APRRate / 100 / 12, 84, AmountFinanced, 0, DueDate.EndOfPeriod)).ToString, "Currency")
+            lblQD90.Text = Format(Abs(Pmt(APRRate / 100 / 12, 90, AmountFinanced, 0, DueDate.EndOfPeriod)).ToString, "Currency")
+        Catch ex As InvalidCastException
+            MessageBox.Show(ex.Message)
+        End Try
 
         ' The payment boxes follow # Of Payments with the deal window's rules: the last payment is
         ' the same figure, and the totals use the cent-rounded payment. An empty # Of Payments
@@ -369,6 +379,7 @@ Partial Public Class frmQuickDeal
         Try
             frmReportCreator.GlobalForm.ShowDialog()
         Catch
+            MessageBox.Show(Err.Number & " " & Err.Description)
             Err.Clear()
         End Try
     End Sub

@@ -47,7 +47,7 @@ Public Class QuickDealTests
     End Sub
 
     ''' <summary>Quick Deal: # Of Payments fills the payment, the last payment and the totals; an
-    ''' empty one counts as none.</summary>
+    ''' empty one counts as none, and a down payment over the price leaves no payment.</summary>
     <Fact>
     Public Sub QuickDealNumberOfPaymentsFillsPaymentBoxes()
         Dim q As New frmQuickDeal
@@ -64,6 +64,10 @@ Public Class QuickDealTests
                 cbo.Text = ""
                 Raise(cbo, "OnLostFocus")
                 Assert.All(boxes, Sub(b) Assert.Equal("$0.00", [Get](Of TextBox)(w, b).Text))
+                ' A down payment over the price leaves nothing to finance, so no payment.
+                [Get](Of TextBox)(w, "txtQDCashDown").Text = "20000"
+                Raise([Get](Of TextBox)(w, "txtQDCashDown"), "OnLostFocus")
+                Assert.Equal("$0.00", [Get](Of Label)(w, "lblQD36").Text)
             End Sub)
     End Sub
 End Class
