@@ -55,6 +55,8 @@ Public Class frmSDealAccessories
             'Set the acc ID back to zero
             lAccId = 0
         Catch ex As Exception
+            System.Windows.Forms.Cursor.Current = Cursors.Default
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
