@@ -114,6 +114,7 @@ Public Class frmSDealBuyer
                         (CInt(lvResults.Selected.Rows(0).Cells(0).Text))
 
                     MyForm.ShowDialog()
+                    MyForm.Dispose()
                     MyForm = Nothing
 
                 Case "frmCustomer"
@@ -125,6 +126,7 @@ Public Class frmSDealBuyer
 
                     MyForm.ShowDialog()
 
+                    MyForm.Dispose()
                     MyForm = Nothing
 
                     Me.Close()
