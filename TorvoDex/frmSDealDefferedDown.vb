@@ -53,9 +53,9 @@ Public Class frmSDealDefferedDown
         Dim dbAmount As Double
         Dim c As Integer, dbPrice As Double
         For c = 0 To lvDeffered.Rows.Count - 1
-            ' Column 3 shows "$#,##0.00" text, so the sum is built from the displayed text. Rows
+            ' Column 3 shows "$#,##0.00" text, so the sum is built from the cell values. Rows
             ' of $100.00 and $250.50 give $350.50, and an empty grid gives 0.
-            dbPrice = String.Format(lvDeffered.Rows(c).Cells(3).Text.ToString, "C")
+            dbPrice = CDbl(lvDeffered.Rows(c).Cells(3).Value)
             dbAmount = dbAmount + dbPrice
         Next
         ' The deal form takes the total and recalculates before this dialog closes.
@@ -152,8 +152,8 @@ Public Class frmSDealDefferedDown
         If txtInDays.Value = 0 Then
             txtInDays.Value = 0
         End If
-        ' The days are added to the date already in the picker, not to today. With a due date of 1
-        ' March and 30 days it becomes 31 March, and leaving the box again moves it to 30 April.
-        txtDateDue.Value = DateAdd(DateInterval.Day, CInt(txtInDays.Value), txtDateDue.Value)
+        ' The days are added to today, not to the date already in the picker, so leaving the box
+        ' again gives the same due date.
+        txtDateDue.Value = DateAdd(DateInterval.Day, CInt(txtInDays.Value), Date.Today)
     End Sub
 End Class
