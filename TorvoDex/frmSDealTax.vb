@@ -58,6 +58,7 @@ Public Class frmSDealTax
         newCounties.fDealTax = Me
         newCounties.LoadCounties()
         newCounties.ShowDialog()
+        newCounties.Dispose()
 
         newCounties = Nothing
 
