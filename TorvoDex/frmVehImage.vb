@@ -47,6 +47,7 @@ Public Class frmVehImage
         'Shows image in pic box
         Dim mStream As New System.IO.MemoryStream(b, True)
         mStream.Write(b, 0, b.Length)
+        mStream.Position = 0
         Dim bm As New Bitmap(mStream)
         Dim itemBounds As New Rectangle()
         Dim sizeF As New SizeF()
@@ -63,6 +64,7 @@ Public Class frmVehImage
         Me.pbVehImage.Image = New Bitmap(bm, sizeF.ToSize())
 
 
+        bm.Dispose()
         mStream.Close()
     End Sub
     Private Sub SaveImage()
@@ -104,7 +106,7 @@ Public Class frmVehImage
             Dim s As String = FileOpenDlg.FileName
 
             Dim fStream As New System.IO.FileStream(s, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-            ReDim b(CInt(fStream.Length))
+            ReDim b(CInt(fStream.Length) - 1)
             fStream.Read(b, 0, CInt(fStream.Length))
             fStream.Close()
 
