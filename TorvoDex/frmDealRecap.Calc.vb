@@ -62,13 +62,13 @@ Partial Public Class frmDealRecap
         decDblAmount = CDbl(String.Format(txtCostRateReconTotal.Text, "C"))
 
         ' Vehicle profit is sale less cost less recon. For example, 20,000 - 16,500 - 700 = 2,800.
-        txtVehProfit.Text = CStr(Format((decDblCalc - decDblAsValue - decDblAmount), "Currency"))
+        txtVehProfit.Text = Format((decDblCalc - decDblAsValue - decDblAmount), "Currency")
 
         decDblVehProfit = CDbl(String.Format(txtVehProfit.Text, "C"))
         decDblTrade1 = CDbl(txtACVTradeIn1.Value) - CDbl(String.Format(txtAllowTradeIn1.Text, "C"))
         decDblTrade2 = CDbl(txtACVTradeIn2.Value) - CDbl(String.Format(txtAllowTradeIn2.Text, "C"))
 
-        txtDealRecapVehGross.Text = CStr(Format((decDblVehProfit + decDblTrade1 + decDblTrade2), "Currency"))
+        txtDealRecapVehGross.Text = Format((decDblVehProfit + decDblTrade1 + decDblTrade2), "Currency")
 
         decDblCalc = CDbl(String.Format(txtDealRecapVehGross.Text, "C"))
         decDblAsValue = CDbl(txtDealRecapDealerPack.Value)
@@ -76,7 +76,7 @@ Partial Public Class frmDealRecap
 
         ' Commissionable gross is vehicle gross less dealer pack and bank discount. For example,
         ' 3,300 - 500 - 300 = 2,500.
-        txtDealRecapCommGross.Text = CStr(Format((decDblCalc - decDblAsValue - decDblAmount), "Currency"))
+        txtDealRecapCommGross.Text = Format((decDblCalc - decDblAsValue - decDblAmount), "Currency")
 
 
         '****************************************************************
@@ -84,7 +84,7 @@ Partial Public Class frmDealRecap
         '****************************************************************
         decDblCalc = CDbl(String.Format(txtDealRecapSalesGross.Text, "C"))
         decDblAsValue = CDbl(String.Format(txtDealRecapFIGross.Text, "C"))
-        txtDealRecapTotalGross.Text = CStr(Format((decDblCalc + decDblAsValue), "Currency"))
+        txtDealRecapTotalGross.Text = Format((decDblCalc + decDblAsValue), "Currency")
 
         '****************************************************************
         '*   Trade In 1 & 2                                             *
@@ -93,23 +93,23 @@ Partial Public Class frmDealRecap
         decDblAsValue = CDbl(String.Format(txtAllowTradeIn1.Text, "C"))
         ' Trade result is ACV minus allowance, which goes negative when the customer is allowed
         ' more than the ACV. For example, 8,000 - 9,000 = -1,000.
-        txtDealRecapTradeIn1.Text = CStr(Format(decDblCalc - decDblAsValue, "Currency"))
+        txtDealRecapTradeIn1.Text = Format(decDblCalc - decDblAsValue, "Currency")
 
         decDblCalc = CDbl(txtACVTradeIn2.Value)
         decDblAsValue = CDbl(String.Format(txtAllowTradeIn2.Text, "C"))
-        txtDealRecapTradeIn2.Text = CStr(Format(decDblCalc - decDblAsValue, "Currency"))
+        txtDealRecapTradeIn2.Text = Format(decDblCalc - decDblAsValue, "Currency")
 
         '****************************************************************
         '*   Paid Other                                                 *
         '****************************************************************
         decDblCalc = CDbl(String.Format(txtACVPaidOther.Text, "C"))
         decDblAsValue = CDbl((txtAllowPaidOther.Value))
-        txtDealRecapPaidOther.Text = CStr(Format(decDblCalc - decDblAsValue, "Currency"))
+        txtDealRecapPaidOther.Text = Format(decDblCalc - decDblAsValue, "Currency")
 
         '****************************************************************
         '*   Retain into True Back End Fields                           *
         '****************************************************************
-        txtBackEndPaidOther.Text = CStr(Format(decDblCalc - decDblAsValue, "Currency"))
+        txtBackEndPaidOther.Text = Format(decDblCalc - decDblAsValue, "Currency")
         ' Reading the back-end amount from its formatted text means the commission rate applies to
         ' the cent-rounded figure.
         decDblCalc = CDbl(String.Format(txtBackEndPaidOther.Text, "C"))
@@ -117,7 +117,7 @@ Partial Public Class frmDealRecap
         ' Commission rates are entered as percents. For example, 10 on a 1,200 back-end amount
         ' gives 120.
         decDblCommRate = decDblCommRate / 100
-        txtAmountPaidOther.Text = CStr(Format(decDblCalc * decDblCommRate, "Currency"))
+        txtAmountPaidOther.Text = Format(decDblCalc * decDblCommRate, "Currency")
 
         '****************************************************************
         '*   Finance Charge(s)                                          *
@@ -126,7 +126,7 @@ Partial Public Class frmDealRecap
         decDblCommRate = CDbl(txtAllowFinChrg.Value)
         decDblCommRate = decDblCommRate / 100
 
-        txtDealRecapFinChrg.Text = CStr(Format(decDblCalc * decDblCommRate, "Currency"))
+        txtDealRecapFinChrg.Text = Format(decDblCalc * decDblCommRate, "Currency")
         txtBackEndFinChrg.Text = txtDealRecapFinChrg.Text
 
         '****************************************************************
@@ -138,12 +138,12 @@ Partial Public Class frmDealRecap
         decDblCommRate = CDbl(txtAllowCreditLife.Value)
         decDblCommRate = decDblCommRate / 100
 
-        txtDealRecapCreditLife.Text = CStr(Format(decDblCalc * decDblCommRate, "Currency"))
-        txtBackEndCreditLife.Text = CStr(Format((decDblCalc * decDblCommRate), "Currency"))
+        txtDealRecapCreditLife.Text = Format(decDblCalc * decDblCommRate, "Currency")
+        txtBackEndCreditLife.Text = Format((decDblCalc * decDblCommRate), "Currency")
         decDblCalc = CDbl(String.Format(txtBackEndCreditLife.Text, "C"))
         decDblCommRate = CDbl(txtCommCreditLife.Value)
         decDblCommRate = decDblCommRate / 100
-        txtAmountCreditLife.Text = CStr(Format(decDblCalc * decDblCommRate, "Currency"))
+        txtAmountCreditLife.Text = Format(decDblCalc * decDblCommRate, "Currency")
 
         '****************************************************************
         '*   A&H Disability                                             *
@@ -151,12 +151,12 @@ Partial Public Class frmDealRecap
         decDblCalc = CDbl(String.Format(txtACVAHDisability.Text, "C"))
         decDblCommRate = CDbl(txtAllowAHDisability.Value)
         decDblCommRate = decDblCommRate / 100
-        txtDealRecapAHDisability.Text = CStr(Format(decDblCalc * decDblCommRate, "Currency"))
-        txtBackEndAHDisability.Text = CStr(Format(decDblCalc * decDblCommRate, "Currency"))
+        txtDealRecapAHDisability.Text = Format(decDblCalc * decDblCommRate, "Currency")
+        txtBackEndAHDisability.Text = Format(decDblCalc * decDblCommRate, "Currency")
         decDblCalc = CDbl(String.Format(txtBackEndAHDisability.Text, "C"))
         decDblCommRate = CDbl(txtCommAHDisability.Value)
         decDblCommRate = decDblCommRate / 100
-        txtAmountAHDisability.Text = CStr(Format(decDblCalc * decDblCommRate, "Currency"))
+        txtAmountAHDisability.Text = Format(decDblCalc * decDblCommRate, "Currency")
 
         '****************************************************************
         '*   Vehicle Insurance                                          *
@@ -165,50 +165,50 @@ Partial Public Class frmDealRecap
         ' Dealer amount is ACV less allowance. The same difference is stored as the back-end
         ' amount that commission is figured on.
         decDblAsValue = CDbl(txtAllowVehIns.Value)
-        txtDealRecapVehIns.Text = CStr(Format((decDblCalc - decDblAsValue), "Currency"))
-        txtBackEndVehIns.Text = CStr(Format(decDblCalc - decDblAsValue, "Currency"))
+        txtDealRecapVehIns.Text = Format((decDblCalc - decDblAsValue), "Currency")
+        txtBackEndVehIns.Text = Format(decDblCalc - decDblAsValue, "Currency")
         decDblCalc = CDbl(String.Format(txtBackEndVehIns.Text, "C"))
         decDblCommRate = CDbl(txtCommVehIns.Value)
         decDblCommRate = decDblCommRate / 100
-        txtAmountVehIns.Text = CStr(Format(decDblCalc * decDblCommRate, "Currency"))
+        txtAmountVehIns.Text = Format(decDblCalc * decDblCommRate, "Currency")
 
         '****************************************************************
         '*   Service Contract 1                                         *
         '****************************************************************
         decDblCalc = CDbl(String.Format(txtACVSrvContract1.Text, "C"))
         decDblAsValue = CDbl(txtAllowSvrContract1.Value)
-        txtDealRecapSrvContract1.Text = CStr(Format((decDblCalc - decDblAsValue), "Currency"))
+        txtDealRecapSrvContract1.Text = Format((decDblCalc - decDblAsValue), "Currency")
 
-        txtBackEndServiceContract1.Text = CStr(Format((decDblCalc - decDblAsValue), "Currency"))
+        txtBackEndServiceContract1.Text = Format((decDblCalc - decDblAsValue), "Currency")
         decDblCalc = CDbl(String.Format(txtBackEndServiceContract1.Text, "C"))
         decDblCommRate = CDbl(txtCommServiceContract1.Value)
         decDblCommRate = decDblCommRate / 100
-        txtAmountServiceContract1.Text = CStr(Format(decDblCalc * decDblCommRate, "Currency"))
+        txtAmountServiceContract1.Text = Format(decDblCalc * decDblCommRate, "Currency")
 
         '****************************************************************
         '*   Service Contract 2                                         *
         '****************************************************************
         decDblCalc = CDbl(String.Format(txtACVSrvContract2.Text, "C"))
         decDblAsValue = CDbl(txtAllowSvrContract2.Value)
-        txtDealRecapSrvContract2.Text = CStr(Format((decDblCalc - decDblAsValue), "Currency"))
-        txtBackEndServiceContract2.Text = CStr(Format((decDblCalc - decDblAsValue), "Currency"))
+        txtDealRecapSrvContract2.Text = Format((decDblCalc - decDblAsValue), "Currency")
+        txtBackEndServiceContract2.Text = Format((decDblCalc - decDblAsValue), "Currency")
 
         decDblCalc = CDbl(String.Format(txtBackEndServiceContract2.Text, "C"))
         decDblCommRate = CDbl(txtCommServiceContract2.Value)
         decDblCommRate = decDblCommRate / 100
-        txtAmountServiceContract2.Text = CStr(Format(decDblCalc * decDblCommRate, "Currency"))
+        txtAmountServiceContract2.Text = Format(decDblCalc * decDblCommRate, "Currency")
 
         '****************************************************************
         '*   GAP INSURANCE                                              *
         '****************************************************************
         decDblCalc = CDbl(String.Format(txtACVGapIns.Text, "C"))
         decDblAsValue = CDbl(txtAllowGapIns.Value)
-        txtDealRecapGAPIns.Text = CStr(Format((decDblCalc - decDblAsValue), "Currency"))
-        txtBackEndGapInsurance.Text = CStr(Format((decDblCalc - decDblAsValue), "Currency"))
+        txtDealRecapGAPIns.Text = Format((decDblCalc - decDblAsValue), "Currency")
+        txtBackEndGapInsurance.Text = Format((decDblCalc - decDblAsValue), "Currency")
         decDblCalc = CDbl(String.Format(txtBackEndGapInsurance.Text, "C"))
         decDblCommRate = CDbl(txtCommGAPIns.Value)
         decDblCommRate = decDblCommRate / 100
-        txtAmountGAPIns.Text = CStr(Format(decDblCalc * decDblCommRate, "Currency"))
+        txtAmountGAPIns.Text = Format(decDblCalc * decDblCommRate, "Currency")
 
         '****************************************************************
         '*   Salesman & Closer Split 1 & 2                              *
@@ -218,22 +218,22 @@ Partial Public Class frmDealRecap
         decDblCommRate = decDblCommRate / 100
         ' Each split applies its own rate to the whole commissionable gross, not to what earlier
         ' splits leave. For example, 2,500 at 25 gives 625.
-        txtCommAmtSalesRep1.Text = CStr(Format(decDblCalc * decDblCommRate, "Currency"))
+        txtCommAmtSalesRep1.Text = Format(decDblCalc * decDblCommRate, "Currency")
         decDblCalc = CDbl(String.Format(txtDealRecapCommGross.Text, "C"))
 
         decDblCommRate = CDbl(txtCommSalesRep2.Value)
         decDblCommRate = decDblCommRate / 100
-        txtCommAmtSalesRep2.Text = CStr(Format(decDblCalc * decDblCommRate, "Currency"))
+        txtCommAmtSalesRep2.Text = Format(decDblCalc * decDblCommRate, "Currency")
         decDblCalc = CDbl(String.Format(txtDealRecapCommGross.Text, "C"))
 
         decDblCommRate = CDbl(txtCommCloser1.Value)
         decDblCommRate = decDblCommRate / 100
-        txtCommAmtCloser1.Text = CStr(Format(decDblCalc * decDblCommRate, "Currency"))
+        txtCommAmtCloser1.Text = Format(decDblCalc * decDblCommRate, "Currency")
         decDblCalc = CDbl(String.Format(txtDealRecapCommGross.Text, "C"))
 
         decDblCommRate = CDbl(txtCommCloser2.Value)
         decDblCommRate = decDblCommRate / 100
-        txtCommAmtCloser2.Text = CStr(Format(decDblCalc * decDblCommRate, "Currency"))
+        txtCommAmtCloser2.Text = Format(decDblCalc * decDblCommRate, "Currency")
 
         '****************************************************************
         '*   Commission Totals                                          *
@@ -244,7 +244,7 @@ Partial Public Class frmDealRecap
         decDblAmount = CDbl(String.Format(txtCommAmtCloser2.Text, "C"))
 
         ' decDblCommRate and the other working variables hold dollar amounts here, not rates.
-        txtCommAmtTotal.Text = CStr(Format((decDblCalc + decDblCommRate + decDblAsValue + decDblAmount), "Currency"))
+        txtCommAmtTotal.Text = Format((decDblCalc + decDblCommRate + decDblAsValue + decDblAmount), "Currency")
 
         ' ***********************************************************************
         '   Set sales gross
@@ -259,7 +259,7 @@ Partial Public Class frmDealRecap
 
         ' Sales gross adds vehicle profit, both trade results, accessories, paid other and dealer
         ' fees.
-        txtDealRecapSalesGross.Text = CStr(Format(decDblVehProfit + decDblTrade1 + decDblTrade2 + decDblAccess + decDblPaidOther + decDblDealerFees, "Currency"))
+        txtDealRecapSalesGross.Text = Format(decDblVehProfit + decDblTrade1 + decDblTrade2 + decDblAccess + decDblPaidOther + decDblDealerFees, "Currency")
 
         '****************************************************************
         '*  CALCULATE F&I RECAP TOTALS & PROFIT GRID                    *
@@ -274,7 +274,7 @@ Partial Public Class frmDealRecap
         ' finance charge section.
         decDblCommRate = CDbl((txtCommFinChrg.Value))
         decDblCommRate = decDblCommRate / 100
-        txtAmountFinChrg.Text = CStr(Format(decDblCalc * decDblCommRate, "Currency"))
+        txtAmountFinChrg.Text = Format(decDblCalc * decDblCommRate, "Currency")
 
         '****************************************************************
         '*   FI Gross Profit                                            *
@@ -287,7 +287,7 @@ Partial Public Class frmDealRecap
         decFISvrContract2 = CDbl(String.Format(txtDealRecapSrvContract2.Text, "C"))
         decFIGAPIns = CDbl(String.Format(txtDealRecapGAPIns.Text, "C"))
 
-        txtDealRecapFIGross.Text = CStr(Format(decFIFinance + decFICreditLife + decFIAHDisability + decFIVehIns + decFISvrContract1 + decFISvrContract2 + decFIGAPIns, "Currency"))
+        txtDealRecapFIGross.Text = Format(decFIFinance + decFICreditLife + decFIAHDisability + decFIVehIns + decFISvrContract1 + decFISvrContract2 + decFIGAPIns, "Currency")
 
         '****************************************************************
         '*   FI Total Commission                                        *
@@ -302,16 +302,16 @@ Partial Public Class frmDealRecap
         decFIPaidOtherAdj = CDbl(String.Format(txtAmountPaidOther.Text, "C"))
         decFIGAPAdj = CDbl(String.Format(txtAmountGAPIns.Text, "C"))
 
-        txtCommTotalFIComm.Text = CStr(Format(decFIFinChrgAdj + decFICreditLifeAdj + decFIAHDisabilityAdj + decFIVehInsAdj + decFISvrContract1Adj + decFISvrContract2Adj + decFIPaidOtherAdj + decFIGAPAdj, "Currency"))
+        txtCommTotalFIComm.Text = Format(decFIFinChrgAdj + decFICreditLifeAdj + decFIAHDisabilityAdj + decFIVehInsAdj + decFISvrContract1Adj + decFISvrContract2Adj + decFIPaidOtherAdj + decFIGAPAdj, "Currency")
 
         decDblCalc = CDbl(String.Format(txtDealRecapSalesGross.Text, "C"))
         decDblAsValue = CDbl(String.Format(txtDealRecapFIGross.Text, "C"))
-        txtDealRecapTotalGross.Text = CStr(Format((decDblCalc + decDblAsValue), "Currency"))
+        txtDealRecapTotalGross.Text = Format((decDblCalc + decDblAsValue), "Currency")
 
         decDblCalc = CDbl(String.Format(txtDealRecapTotalGross.Text, "C"))
         decDblAsValue = CDbl(txtDealRecapBankDisc.Value)
         ' Gross profit is total gross less the bank discount.
-        txtDealRecapGrossProfit.Text = CStr(Format(decDblCalc - decDblAsValue, "Currency"))
+        txtDealRecapGrossProfit.Text = Format(decDblCalc - decDblAsValue, "Currency")
 
         '+++++++++ F & I Recap SummaryGrid ***********************************
         ' ************************************************************
@@ -321,7 +321,7 @@ Partial Public Class frmDealRecap
         txtSummarySalesComm.Text = txtCommAmtTotal.Text
         decDblCalc = CDbl(String.Format(txtSummarySalesGross.Text, "C"))
         decDblCommRate = CDbl(String.Format(txtSummarySalesComm.Text, "C"))
-        txtSummarySalesProfit.Text = CStr(Format(decDblCalc - decDblCommRate, "Currency"))
+        txtSummarySalesProfit.Text = Format(decDblCalc - decDblCommRate, "Currency")
 
         ' ************************************************************
         '       Net F & I Profit
@@ -330,7 +330,7 @@ Partial Public Class frmDealRecap
         txtSummaryFIGross.Text = txtDealRecapFIGross.Text
         decDblCalc = CDbl(String.Format(txtSummaryFIComm.Text, "C"))
         decDblCommRate = CDbl(String.Format(txtSummaryFIGross.Text, "C"))
-        txtSummaryFIProfit.Text = CStr(Format(decDblCommRate - decDblCalc, "Currency"))
+        txtSummaryFIProfit.Text = Format(decDblCommRate - decDblCalc, "Currency")
 
         '*  Total Deal Profit
         ' ************************************************************
@@ -339,14 +339,14 @@ Partial Public Class frmDealRecap
 
         decDblCalc = CDbl(String.Format(txtSummarySalesGross.Text, "C"))
         decDblCommRate = CDbl(String.Format(txtSummaryFIGross.Text, "C"))
-        txtSummaryTotalGross.Text = CStr(Format((decDblCalc + decDblCommRate), "Currency"))
+        txtSummaryTotalGross.Text = Format((decDblCalc + decDblCommRate), "Currency")
 
         ' ************************************************************
         '       Total Sales And F & I Commission
         ' ************************************************************
         decDblCalc = CDbl(String.Format(txtSummaryFIComm.Text, "C"))
         decDblCommRate = CDbl(String.Format(txtSummarySalesComm.Text, "C"))
-        txtSummaryTotalComm.Text = CStr(Format(decDblCalc + decDblCommRate, "Currency"))
+        txtSummaryTotalComm.Text = Format(decDblCalc + decDblCommRate, "Currency")
 
         ' ************************************************************
         '       Total Sales And F & I Net Profit
@@ -357,7 +357,7 @@ Partial Public Class frmDealRecap
         decDblAsValue = CDbl(txtDealRecapBankDisc.Value)
         ' Net profit is combined gross less all commission less bank discount. For example, 5,000
         ' - 1,200 - 300 = 3,500.
-        txtSummaryNetProfit.Text = CStr(Format(decDblCalc - decDblCommRate - decDblAsValue, "Currency"))
+        txtSummaryNetProfit.Text = Format(decDblCalc - decDblCommRate - decDblAsValue, "Currency")
 
     End Sub
 
@@ -397,7 +397,7 @@ Partial Public Class frmDealRecap
 
         ' Term, APR and amount are read from frmDeals.GlobalForm, so that form must be open with a
         ' deal loaded.
-        intNumLoanTerm = Convert.ToInt32(CStr(FixNullInt(frmDeals.GlobalForm.ucLoanTerm.Text)))
+        intNumLoanTerm = FixNullInt(frmDeals.GlobalForm.ucLoanTerm.Text)
         ' The percent sign is stripped so IntRate gets a whole percent such as 5.9, not 0.059.
         decDblIntRate = Convert.ToDouble(Replace(FieldToPercent((frmDeals.GlobalForm.txtDealAPR.Text)), "%", ""))
 
@@ -417,7 +417,7 @@ Partial Public Class frmDealRecap
         ' apply.
         txtAllowFinChrg.ReadOnly = False
         txtAllowFlatAmt.ReadOnly = False
-        txtACVFinChrg.Text = CStr(CurrencyToZero(decTotalInterest))
+        txtACVFinChrg.Text = CurrencyToZero(decTotalInterest)
 
         If chkFlatReserve.CheckState = CheckState.Unchecked Then
             txtAllowFlatAmt.Value = CDec(0)
@@ -447,7 +447,7 @@ Partial Public Class frmDealRecap
 
         ' The unchecked-mode result is the rate spread in dollars. For example, 3,000 of interest
         ' at the APR and 2,200 at the buy rate give 800.
-        txtDealRecapFinChrg.Text = CStr(CurrencyToZero(decTotalInterest - decTotalInterestReduced))
+        txtDealRecapFinChrg.Text = CurrencyToZero(decTotalInterest - decTotalInterestReduced)
         txtBackEndFinChrg.Text = txtDealRecapFinChrg.Text
         objFinance = Nothing
 
