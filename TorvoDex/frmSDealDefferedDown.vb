@@ -5,10 +5,10 @@ Public Class frmSDealDefferedDown
     ''' </summary>
     Private lDefID As Long = 0
     Private Sub cmdOK_ClickEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
-        Dim lDefDown As New CalvaLia.csDeferred()
+        Dim cDefDown As New CalvaLia.csDeferred()
         If lDefID = 0 Then
             If txtInDays.Value <> 0 Then
-                With lDefDown
+                With cDefDown
                     .DealID = frmDeals.GlobalForm.DealID
                     .DefInDays = txtInDays.Value
                     .DefStatus = "Open"
@@ -29,7 +29,7 @@ Public Class frmSDealDefferedDown
                 MessageBox.Show("You must first enter the In Days and Amount.")
             End If
         Else
-            With lDefDown
+            With cDefDown
                 .DealID = frmDeals.GlobalForm.DealID
                 .DefferedDownID = lDefID
                 .DefInDays = txtInDays.Value
@@ -46,7 +46,7 @@ Public Class frmSDealDefferedDown
             txtDefAmt.Value = 0
             lDefID = 0
         End If
-        lDefDown = Nothing
+        cDefDown = Nothing
     End Sub
 
     Private Sub cmdCancel_ClickEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
@@ -65,22 +65,22 @@ Public Class frmSDealDefferedDown
     End Sub
 
     Private Sub FillDeffered()
-        Dim lDefDwn As New CalvaLia.csDeferred()
+        Dim cDefDown As New CalvaLia.csDeferred()
         Try
-            lDefDwn.DealID = frmDeals.GlobalForm.DealID
-            lDefDwn.SelectAllDeferredDownDealID()
+            cDefDown.DealID = frmDeals.GlobalForm.DealID
+            cDefDown.SelectAllDeferredDownDealID()
             ' On an error the grid keeps its previous data source.
-            If lDefDwn.ErrorReturn = "" Then
-                lvDeffered.DataSource = lDefDwn.DataOut
+            If cDefDown.ErrorReturn = "" Then
+                lvDeffered.DataSource = cDefDown.DataOut
 
             Else
-                MessageBox.Show(lDefDwn.ErrorReturn)
+                MessageBox.Show(cDefDown.ErrorReturn)
             End If
         Catch ex As Exception
             Cursor.Current = Cursors.Default
             MessageBox.Show(ex.Message)
         Finally
-            lDefDwn = Nothing
+            cDefDown = Nothing
         End Try
         Cursor.Current = Cursors.Default
     End Sub
@@ -127,15 +127,15 @@ Public Class frmSDealDefferedDown
     End Sub
 
     Private Sub cmdDelete_ClickEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDelete.Click
-        Dim lDefDown As New CalvaLia.csDeferred()
+        Dim cDefDown As New CalvaLia.csDeferred()
         If lDefID <> 0 Then
             Dim response As DialogResult = MessageBox.Show("Are you sure you want to Delete This Deffered Down item?", "Delete Deffered Down Item", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
             ' Only Yes deletes. No and Cancel keep the row and the loaded ID.
             If response = DialogResult.Yes Then
-                lDefDown.DefferedDownID = lDefID
-                lDefDown.DeleteDeferredDown()
-                If lDefDown.ErrorReturn <> "" Then
-                    MessageBox.Show(lDefDown.ErrorReturn)
+                cDefDown.DefferedDownID = lDefID
+                cDefDown.DeleteDeferredDown()
+                If cDefDown.ErrorReturn <> "" Then
+                    MessageBox.Show(cDefDown.ErrorReturn)
                 End If
                 FillDeffered()
                 txtInDays.Value = 0
@@ -145,7 +145,7 @@ Public Class frmSDealDefferedDown
         Else
             MessageBox.Show("To delete an item must first select it by Double Clicking on it in the List and then Click Delete.")
         End If
-        lDefDown = Nothing
+        cDefDown = Nothing
     End Sub
 
     Private Sub txtInDays_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtInDays.LostFocus
