@@ -109,11 +109,11 @@ Public Class frmDealSold
         End Try
     End Sub
     Private Sub FillDefferedDown()
-        Dim cls As CalvaLia.csDeferred = New CalvaLia.csDeferred
-        cls.DealID = frmDeals.GlobalForm.DealID
-        cls.SelectAllDeferredDownDealID()
-        dtDeffered = cls.DataOut
-        cls = Nothing
+        Dim clsDeferred As CalvaLia.csDeferred = New CalvaLia.csDeferred
+        clsDeferred.DealID = frmDeals.GlobalForm.DealID
+        clsDeferred.SelectAllDeferredDownDealID()
+        dtDeffered = clsDeferred.DataOut
+        clsDeferred = Nothing
     End Sub
     Private Sub UpdateDealandVehicle()
         frmDeals.GlobalForm.cDeal.DealStatus = "Completed"
