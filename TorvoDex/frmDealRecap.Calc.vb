@@ -54,39 +54,6 @@ Partial Public Class frmDealRecap
         FinCommission()
 
         '****************************************************************
-        '*   VEHICLE SALES                                              *
-        '****************************************************************
-
-        decDblCalc = CDbl(String.Format(txtSalesAmtVehicle.Text, "C"))
-        decDblAsValue = CDbl(String.Format(txtCostRateVehicle.Text, "C"))
-        decDblAmount = CDbl(String.Format(txtCostRateReconTotal.Text, "C"))
-
-        ' Vehicle profit is sale less cost less recon. For example, 20,000 - 16,500 - 700 = 2,800.
-        txtVehProfit.Text = Format((decDblCalc - decDblAsValue - decDblAmount), "Currency")
-
-        decDblVehProfit = CDbl(String.Format(txtVehProfit.Text, "C"))
-        decDblTrade1 = CDbl(txtACVTradeIn1.Value) - CDbl(String.Format(txtAllowTradeIn1.Text, "C"))
-        decDblTrade2 = CDbl(txtACVTradeIn2.Value) - CDbl(String.Format(txtAllowTradeIn2.Text, "C"))
-
-        txtDealRecapVehGross.Text = Format((decDblVehProfit + decDblTrade1 + decDblTrade2), "Currency")
-
-        decDblCalc = CDbl(String.Format(txtDealRecapVehGross.Text, "C"))
-        decDblAsValue = CDbl(txtDealRecapDealerPack.Value)
-        decDblAmount = CDbl(txtDealRecapBankDisc.Value)
-
-        ' Commissionable gross is vehicle gross less dealer pack and bank discount. For example,
-        ' 3,300 - 500 - 300 = 2,500.
-        txtDealRecapCommGross.Text = Format((decDblCalc - decDblAsValue - decDblAmount), "Currency")
-
-
-        '****************************************************************
-        '*   Sales Deal Recap Gross Profit & Net Profit                 *
-        '****************************************************************
-        decDblCalc = CDbl(String.Format(txtDealRecapSalesGross.Text, "C"))
-        decDblAsValue = CDbl(String.Format(txtDealRecapFIGross.Text, "C"))
-        txtDealRecapTotalGross.Text = Format((decDblCalc + decDblAsValue), "Currency")
-
-        '****************************************************************
         '*   Trade In 1 & 2                                             *
         '****************************************************************
         decDblCalc = CDbl(txtACVTradeIn1.Value)
@@ -98,6 +65,32 @@ Partial Public Class frmDealRecap
         decDblCalc = CDbl(txtACVTradeIn2.Value)
         decDblAsValue = CDbl(String.Format(txtAllowTradeIn2.Text, "C"))
         txtDealRecapTradeIn2.Text = Format(decDblCalc - decDblAsValue, "Currency")
+
+        '****************************************************************
+        '*   VEHICLE SALES                                              *
+        '****************************************************************
+
+        decDblCalc = CDbl(String.Format(txtSalesAmtVehicle.Text, "C"))
+        decDblAsValue = CDbl(String.Format(txtCostRateVehicle.Text, "C"))
+        decDblAmount = CDbl(String.Format(txtCostRateReconTotal.Text, "C"))
+
+        ' Vehicle profit is sale less cost less recon. For example, 20,000 - 16,500 - 700 = 2,800.
+        txtVehProfit.Text = Format((decDblCalc - decDblAsValue - decDblAmount), "Currency")
+
+        decDblVehProfit = CDbl(String.Format(txtVehProfit.Text, "C"))
+        decDblTrade1 = CDbl(String.Format(txtDealRecapTradeIn1.Text, "C"))
+        decDblTrade2 = CDbl(String.Format(txtDealRecapTradeIn2.Text, "C"))
+
+        txtDealRecapVehGross.Text = Format((decDblVehProfit + decDblTrade1 + decDblTrade2), "Currency")
+
+        decDblCalc = CDbl(String.Format(txtDealRecapVehGross.Text, "C"))
+        decDblAsValue = CDbl(txtDealRecapDealerPack.Value)
+        decDblAmount = CDbl(txtDealRecapBankDisc.Value)
+
+        ' Commissionable gross is vehicle gross less dealer pack and bank discount. For example,
+        ' 3,300 - 500 - 300 = 2,500.
+        txtDealRecapCommGross.Text = Format((decDblCalc - decDblAsValue - decDblAmount), "Currency")
+
 
         '****************************************************************
         '*   Paid Other                                                 *
@@ -304,6 +297,9 @@ Partial Public Class frmDealRecap
 
         txtCommTotalFIComm.Text = Format(decFIFinChrgAdj + decFICreditLifeAdj + decFIAHDisabilityAdj + decFIVehInsAdj + decFISvrContract1Adj + decFISvrContract2Adj + decFIPaidOtherAdj + decFIGAPAdj, "Currency")
 
+        '****************************************************************
+        '*   Sales Deal Recap Gross Profit & Net Profit                 *
+        '****************************************************************
         decDblCalc = CDbl(String.Format(txtDealRecapSalesGross.Text, "C"))
         decDblAsValue = CDbl(String.Format(txtDealRecapFIGross.Text, "C"))
         txtDealRecapTotalGross.Text = Format((decDblCalc + decDblAsValue), "Currency")
