@@ -58,18 +58,9 @@ Public Class frmDealSold
         Select Case uosLimitTo.CheckedItem.DataValue.ToString
             Case "OutSide"
                 'DO not do anything
-            Case "InhouseDeferred"
+            Case "InhouseDeferred", "InHouseALL"
                 ' Deferred down payments are written only after the account exists, because they
                 ' are keyed by lAccountID.
-                If SaveAccount() = True Then
-                    If dtDeffered.Rows.Count <> 0 Then
-                        clsAccount.UpdateDefferedDown(dtDeffered, lAccountID)
-                    End If
-                Else
-                    MessageBox.Show("The financing account could not be saved. The deal was not saved.")
-                    Exit Sub
-                End If
-            Case "InHouseALL"
                 If SaveAccount() = True Then
                     If dtDeffered.Rows.Count <> 0 Then
                         clsAccount.UpdateDefferedDown(dtDeffered, lAccountID)
