@@ -113,8 +113,8 @@ Public Class frmEmployees
 
                 End If
 
-                ' MoveFormToEmployee reports and rethrows its errors, so a failure while copying
-                ' fields stops the insert or update.
+                ' A failure while copying fields reaches the Catch below, so it stops the insert or
+                ' update.
                 MoveFormToEmployee()
 
                 ' An empty ID means no record is loaded, so OK inserts; any ID text updates that
@@ -216,42 +216,32 @@ Public Class frmEmployees
     End Sub
     Private Sub MoveFormToEmployee()
 
-        Try
-            With cEmp
+        With cEmp
 
-                .Firstname = Me.txtEmployeesFirst.Text
-                .Middlename = Me.txtEmployeesMI.Text
-                .Lastname = Me.txtEmployeesLast.Text
-                .JrSr = Me.txtEmployeesJrSr.Text
-                .Addr1 = Me.txtEmployeesAddr1.Text
-                .Addr2 = Me.txtEmployeesAddr2.Text
-                .City = Me.txtEmployeesCity.Text
-                .State = Me.txtEmployeesState.Text
-                .Zip = Me.txtEmployeesPostal.Text
-                .HomePhone = Me.txtEmployeesPhone.Text
-                .FaxPhone = Me.txtEmployeesFax.Text
-                .EmailAddr = Me.txtEmployeesEmail.Text
-                .Comments = Me.txtEmployeesNotes.Text
+            .Firstname = Me.txtEmployeesFirst.Text
+            .Middlename = Me.txtEmployeesMI.Text
+            .Lastname = Me.txtEmployeesLast.Text
+            .JrSr = Me.txtEmployeesJrSr.Text
+            .Addr1 = Me.txtEmployeesAddr1.Text
+            .Addr2 = Me.txtEmployeesAddr2.Text
+            .City = Me.txtEmployeesCity.Text
+            .State = Me.txtEmployeesState.Text
+            .Zip = Me.txtEmployeesPostal.Text
+            .HomePhone = Me.txtEmployeesPhone.Text
+            .FaxPhone = Me.txtEmployeesFax.Text
+            .EmailAddr = Me.txtEmployeesEmail.Text
+            .Comments = Me.txtEmployeesNotes.Text
 
-                .CommissionRate = Me.txtEmployeesCommission.Value
-                .SalesLicense = Me.txtEmployeesSalesLic.Text
-                .SecLevel = Me.txtEmployeesSecLevel.Text
-                .EmpUserName = Me.txtEmployeesUserName.Text
-                .EmpPassword = Me.txtEmployeesPassword.Text
+            .CommissionRate = Me.txtEmployeesCommission.Value
+            .SalesLicense = Me.txtEmployeesSalesLic.Text
+            .SecLevel = Me.txtEmployeesSecLevel.Text
+            .EmpUserName = Me.txtEmployeesUserName.Text
+            .EmpPassword = Me.txtEmployeesPassword.Text
 
-                .Title = Me.cboTitle.Text
-                .Comments = Me.txtEmployeesNotes.Text
+            .Title = Me.cboTitle.Text
+            .Comments = Me.txtEmployeesNotes.Text
 
-            End With
-
-        Catch
-
-            MessageBox.Show(Err.Description & " " & Err.Number)
-            Err.Clear()
-            Throw
-            Exit Sub
-
-        End Try
+        End With
 
     End Sub
     ''' <summary>
