@@ -31,10 +31,15 @@ namespace TELTETOR
             cBuyer.CustomerID = lBuyerID;
             cBuyer.LoadCustomer();
             // The form is filled only when LoadCustomer left ErrorReturn empty. Otherwise the
-            // fields stay at their defaults.
+            // error is shown and Save is turned off, so the defaults are not saved over the buyer.
             if (cBuyer.ErrorReturn == "")
             {
                 MoveObjectToForm();
+            }
+            else
+            {
+                MessageBox.Show(cBuyer.ErrorReturn);
+                cmdSave.Enabled = false;
             }
         }
 

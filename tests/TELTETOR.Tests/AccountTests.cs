@@ -388,6 +388,31 @@ namespace TELTETOR.Tests
 			Assert.Equal("9 Elm St", Box("tblBuyCurAddr1"));
 		}
 
+		/// <summary>
+		/// With the database out of reach while the buyer screen opens, the blank screen can't be
+		/// saved over the buyer.
+		/// </summary>
+		[Fact]
+		public void BuyerDetailsThatFailToLoadOrSaveAreNotLost()
+		{
+			string sDb = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "PrilaNia.vdb3");
+			AcctTest.Find<UltraTabControl>(detail, "utcAccountInfo").Tabs[1].Selected = true;
+			AcctTest.Find<UltraTabControl>(detail, "utCustomer").Tabs[0].Selected = true;
+
+			File.Move(sDb, sDb + ".away");
+			FormKit.AnswerMessages(delegate
+			{
+				AcctTest.WhenShown<frmBuyer>(delegate(frmBuyer f)
+				{
+					File.Move(sDb + ".away", sDb);
+					AcctTest.Click(f, "cmdSave");
+					f.Close();
+				});
+				AcctTest.Click(detail, "cmdCustomerDetails1");
+			});
+			Assert.Equal("John", FormKit.Query("SELECT ContactFirstName FROM tblCustomers WHERE CustomerID = 1").Rows[0][0].ToString());
+		}
+
 		[Fact]
 		public void StatusChangeIsSavedAndShownInTheHeader()
 		{
