@@ -92,10 +92,14 @@ namespace TELTETOR
             else
             {
                 MessageBox.Show(cBuyer.ErrorReturn);
+                // A failed update keeps the form open with the user's input, so Save can be tried
+                // again.
+                cBuyer.ErrorReturn = "";
+                return;
             }
             cBuyer.ErrorReturn = "";
-            // The form closes whether or not the update succeeded. The buyer object is dropped, so
-            // nothing may use cBuyer after this.
+            // The form closes after a successful update. The buyer object is dropped, so nothing
+            // may use cBuyer after this.
             cBuyer = null;
             Close();
         }

@@ -390,7 +390,7 @@ namespace TELTETOR.Tests
 
 		/// <summary>
 		/// With the database out of reach while the buyer screen opens, the blank screen can't be
-		/// saved over the buyer.
+		/// saved over the buyer; a save that fails keeps the screen and its input for another try.
 		/// </summary>
 		[Fact]
 		public void BuyerDetailsThatFailToLoadOrSaveAreNotLost()
@@ -411,6 +411,20 @@ namespace TELTETOR.Tests
 				AcctTest.Click(detail, "cmdCustomerDetails1");
 			});
 			Assert.Equal("John", FormKit.Query("SELECT ContactFirstName FROM tblCustomers WHERE CustomerID = 1").Rows[0][0].ToString());
+
+			FormKit.AnswerMessages(delegate
+			{
+				AcctTest.WhenShown<frmBuyer>(delegate(frmBuyer f)
+				{
+					AcctTest.Find<TextBox>(f, "tblBuyCurAddr1").Text = "9 Elm St";
+					File.Move(sDb, sDb + ".away");
+					AcctTest.Click(f, "cmdSave");
+					File.Move(sDb + ".away", sDb);
+					AcctTest.Click(f, "cmdSave");
+				});
+				AcctTest.Click(detail, "cmdCustomerDetails1");
+			});
+			Assert.Equal("9 Elm St", FormKit.Query("SELECT Address1 FROM tblCustomers WHERE CustomerID = 1").Rows[0][0].ToString());
 		}
 
 		[Fact]
