@@ -96,8 +96,8 @@ Partial Public Class frmCustomerCreditReport
             ' The purchase date is taken from the date picker's Value, not from text, so it always
             ' carries whatever date the picker holds.
             .MortDtPurchased = dtBuyLandLordDtPurchased.Value
-            ' Home age is converted with CLng and stored as a whole number.
-            .MortHomeAge = CLng(txtBuyLandLordHmAge.Text)
+            ' Home age is stored as a whole number; an empty box, as a renter leaves it, is 0.
+            .MortHomeAge = CLng(FieldToDouble(txtBuyLandLordHmAge.Text))
             .MortCost = FieldToDouble(txtBuyLandLordPricePaid.Text)
             .MortValue = FieldToDouble(txtBuyLandLordMarket.Text)
             .Mort2ndAmt = FieldToDouble(txtBuyLandLord2ndMortAmt.Text)

@@ -88,7 +88,12 @@ Public Class CreditReportTests
                 [Get](Of TextBox)(c, "txtBuyCurEmployer").Text = "Acme Tools"
                 [Get](Of TextBox)(c, "txtBuyPrevEmployerHLMonths1").Text = "7"
                 [Get](Of TextBox)(c, "txtBuyMonthlyGrossIncome").Text = "3000"
+                [Get](Of TextBox)(c, "txtBuyLandLordHmAge").Text = "12"
                 Raise([Get](Of TextBox)(c, "txtBuyMonthlyGrossIncome"), "OnLostFocus")
+                Click(c, "cmdSave")
+                ' A second save updates the extended record the first one added; a home age left
+                ' empty, as a renter leaves it, saves as 0.
+                [Get](Of TextBox)(c, "txtBuyLandLordHmAge").Text = ""
                 Click(c, "cmdSave")
                 Answer(Of frmPreviewReport)(Sub() Click(c, "cmdPrint"),
                     Sub(p)
@@ -97,7 +102,9 @@ Public Class CreditReportTests
                         Assert.Contains(items, Function(i) i.Text = "3,000.00")
                     End Sub)
             End Sub)
-        Dim ext As DataTable = Query("SELECT Employer, Months1 FROM tblCustomersExtended WHERE CustomerID = " & f.CustomerID)
+        Dim ext As DataTable = Query("SELECT Employer, Months1, MortHomeAge FROM tblCustomersExtended WHERE CustomerID = " & f.CustomerID)
+        Assert.Equal(1, ext.Rows.Count)
+        Assert.Equal(0L, CLng(ext.Rows(0)(2)))
         Assert.Equal("Acme Tools", ext.Rows(0)(0).ToString())
         Assert.Equal("7", ext.Rows(0)(1).ToString())
         Assert.Equal(3000.0, CDbl(Query("SELECT MonthlyTotalIncome FROM tblCustomers WHERE CustomerID = " & f.CustomerID).Rows(0)(0)))
