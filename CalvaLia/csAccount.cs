@@ -273,6 +273,10 @@ namespace CalvaLia
 				clsData.ConnVistaDB = gl.Conn;
 				clsData.SQL = sSQL;
 				clsData.UpdateDataVistaDB();
+				if(clsData.ErrorReturn != "")
+				{
+					ErrorReturn = clsData.ErrorReturn;
+				}
 			}
 			clsData = null;
 		}
@@ -301,6 +305,10 @@ namespace CalvaLia
 				clsData.ConnVistaDB = gl.Conn;
 				clsData.SQL = sSQL;
 				clsData.UpdateDataVistaDB();
+				if(clsData.ErrorReturn != "")
+				{
+					ErrorReturn = clsData.ErrorReturn;
+				}
 			}
 			clsData = null;
 		}
@@ -336,6 +344,10 @@ namespace CalvaLia
 				clsData.ConnVistaDB = gl.Conn;
 				clsData.SQL = sSQL;
 				clsData.UpdateDataVistaDB();
+				if(clsData.ErrorReturn != "")
+				{
+					ErrorReturn = clsData.ErrorReturn;
+				}
 			}
 			clsData = null;
 		}

@@ -104,5 +104,51 @@ namespace CalvaLia.Tests
 			cPayment.LoadNextPayment();
 			Assert.Equal(dToday.AddDays(1), cPayment.NextPayment);
 		}
+
+		[Fact]
+		public void Account_schedule_and_deferred_rows_that_cannot_be_written_report_an_error()
+		{
+			csAccount cAcct = new csAccount();
+			cAcct.AcctNumber = "1001";
+			cAcct.InsertAccount();
+			Assert.Equal("", cAcct.ErrorReturn);
+
+			csFinance cFinance = new csFinance();
+			cFinance.Payments = 2;
+			cFinance.IntRate = 10;
+			cFinance.Principal = 1000;
+			cFinance.StartDate = new DateTime(2009, 4, 1);
+			cFinance.ReturnPaymentAmt();
+			cFinance.Return78AmortSchedule();
+			DataTable dtDeferred = new DataTable();
+			dtDeferred.Columns.Add("Due In Days", typeof(int));
+			dtDeferred.Columns.Add("Date Due", typeof(DateTime));
+			dtDeferred.Columns.Add("Deferred Amount", typeof(double));
+			dtDeferred.Rows.Add(30, new DateTime(2009, 5, 1), 250.0);
+			DataTable dtDeferredIDs = new DataTable();
+			dtDeferredIDs.Columns.Add("DefferedDownID", typeof(long));
+			dtDeferredIDs.Rows.Add(1L);
+
+			// The database refuses every write to the two tables.
+			foreach (string sTable in new[] { "tblAcctAmort", "tblDealDefferedDown" })
+			{
+				PrilaNia.csData oData = new PrilaNia.csData();
+				oData.ConnVistaDB = new csGlobal().Conn;
+				oData.SQL = "DROP TABLE " + sTable;
+				oData.UpdateDataVistaDB();
+				Assert.Equal("", oData.ErrorReturn);
+			}
+
+			cAcct.InsertAmortSchedule(cFinance.AmortSch);
+			Assert.NotEqual("", cAcct.ErrorReturn);
+
+			csAccount cDeferred = new csAccount();
+			cDeferred.InsertDeferredDown(dtDeferred);
+			Assert.NotEqual("", cDeferred.ErrorReturn);
+
+			csAccount cLink = new csAccount();
+			cLink.UpdateDefferedDown(dtDeferredIDs, cAcct.AcctID);
+			Assert.NotEqual("", cLink.ErrorReturn);
+		}
 	}
 }
