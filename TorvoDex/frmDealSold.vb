@@ -41,6 +41,7 @@ Public Class frmDealSold
         lAccountID = clsAcct.AcctID
 
         clsAcct.InsertAmortSchedule(dtAmort)
+        If clsAcct.ErrorReturn <> "" Then MessageBox.Show(clsAcct.ErrorReturn)
         clsAcct = Nothing
         If lAccountID <> 0 Then
             Return True
@@ -64,6 +65,7 @@ Public Class frmDealSold
                 If SaveAccount() = True Then
                     If dtDeffered.Rows.Count <> 0 Then
                         clsAccount.UpdateDefferedDown(dtDeffered, lAccountID)
+                        If clsAccount.ErrorReturn <> "" Then MessageBox.Show(clsAccount.ErrorReturn)
                     End If
                 Else
                     MessageBox.Show("The financing account could not be saved. The deal was not saved.")

@@ -148,4 +148,21 @@ Public Class RecapTests
             Assert.Equal(If(coBuyer = "", "Lee", "Lee Max"), String.Join(" ", Query("SELECT ContactLastName FROM tblCustomers ORDER BY CustomerID").Rows.Cast(Of DataRow).Select(Function(c) c(0).ToString())))
         Next
     End Sub
+
+    ''' <summary>Save Sold (Buy Here / Pay Here) shows the error when the account's schedule can't be
+    ''' written, instead of leaving the lost schedule unsaid.</summary>
+    <Fact>
+    Public Sub SaveSoldReportsAScheduleThatCannotBeWritten()
+        Dim f As frmDeals = NewSavedDeal()
+        Query("DROP TABLE tblAcctAmort")
+        Dim texts As New List(Of String)
+        texts.AddRange(Answer(Of frmDealRecap)(Sub() Click(f, "cmdDealRecap"),
+            Sub(r) texts.AddRange(Answer(Of frmDealSold)(Sub() Click(r, "cmdSaveSold"),
+                Sub(s)
+                    [Get](Of TextBox)(s, "txtAccountNumber").Text = "BH-2"
+                    [Get](Of UltraOptionSet)(s, "uosLimitTo").CheckedIndex = 2
+                    Click(s, "cmdSaveSold")
+                End Sub))))
+        Assert.Contains(texts, Function(m) m.Contains("tblAcctAmort"))
+    End Sub
 End Class
