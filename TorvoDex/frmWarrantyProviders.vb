@@ -144,14 +144,13 @@ Public Class frmWarrantyProviders
             .Email = Me.txtWarrantyEmail.Text
             .Website = Me.txtWarrantyWebsite.Text
             .ContractNumber = Me.txtWarrantyPlanNum.Text
-            ' CLng and Convert.ToInt64 round to whole numbers, with halves going to the even
-            ' number. For example, 1234.56 becomes 1235, 99.50 becomes 100, and 98.50 becomes 98.
-            ' An empty editor gives Nothing, which converts to 0.
+            ' CLng rounds miles and term to whole numbers, with halves going to the even number;
+            ' the amounts keep their cents. An empty editor gives Nothing, which converts to 0.
             .ContractMiles = CLng(Me.txtWarrantyMileage.Value)
             .ContractTerm = CLng(Me.txtWarrantyTerm.Value)
-            .ContractCost = Convert.ToInt64(Me.txtWarrantyCost.Value)
-            .ContractPrice = Convert.ToInt64(Me.txtWarrantyRetail.Value)
-            .ContractDeductable = Convert.ToInt64(Me.txtWarrantyDeductible.Value)
+            .ContractCost = Convert.ToDouble(Me.txtWarrantyCost.Value)
+            .ContractPrice = Convert.ToDouble(Me.txtWarrantyRetail.Value)
+            .ContractDeductable = Convert.ToDouble(Me.txtWarrantyDeductible.Value)
             .FedTaxNum = Me.txtWarrantyFederalTaxNum.Text
             .StateTaxNum = Me.txtWarrantyStateTaxNum.Text
             .Notes = Me.txtWarrantyNotes.Text
@@ -177,8 +176,8 @@ Public Class frmWarrantyProviders
             Me.txtWarrantyPlanNum.Text = .ContractNumber
             Me.txtWarrantyMileage.Value = .ContractMiles.ToString
             Me.txtWarrantyTerm.Value = .ContractTerm
-            ' Stored whole amounts come back as decimals for the currency editors. For example,
-            ' 1235 shows as 1235.00.
+            ' Stored amounts come back as decimals for the currency editors. For example, 1234.5
+            ' shows as 1234.50.
             Me.txtWarrantyCost.Value = CDec(.ContractCost)
             Me.txtWarrantyRetail.Value = CDec(.ContractPrice)
             Me.txtWarrantyDeductible.Value = CDec(.ContractDeductable)

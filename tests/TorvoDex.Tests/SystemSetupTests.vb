@@ -78,7 +78,7 @@ Public Class SystemSetupTests
         Next
     End Sub
 
-    ''' <summary>Warranty Providers: a provider added is saved, listed and loads back.</summary>
+    ''' <summary>Warranty Providers: a provider added is saved, cents and all, listed and loads back.</summary>
     <Fact>
     Public Sub WarrantyProviderIsSavedListedAndLoadsBack()
         Dim frm As New frmWarrantyProviders
@@ -88,17 +88,18 @@ Public Class SystemSetupTests
                 f.txtWarrantyCompany.Text = "SafeDrive"
                 f.ttxtWarrantyCity.Text = "Fresno"
                 f.txtWarrantyTerm.Value = 24
-                [Get](Of UltraCurrencyEditor)(f, "txtWarrantyCost").Value = 400
+                [Get](Of UltraCurrencyEditor)(f, "txtWarrantyCost").Value = 400.25
                 f.cmdOK.PerformClick()
                 Assert.Equal(1, f.ugEditWarranty.Rows.Count)
                 f.ugEditWarranty.Rows(0).Selected = True
                 Raise(f.ugEditWarranty, "OnDoubleClick")
                 Assert.Equal("SafeDrive", f.txtWarrantyCompany.Text)
-                Assert.Equal(400.0, CDbl([Get](Of UltraCurrencyEditor)(f, "txtWarrantyCost").Value))
+                Assert.Equal(400.25, CDbl([Get](Of UltraCurrencyEditor)(f, "txtWarrantyCost").Value))
             End Sub))
-        Dim dt As DataTable = Query("SELECT City, ContractTerm FROM tblListWarranty WHERE CompanyName = 'SafeDrive'")
+        Dim dt As DataTable = Query("SELECT City, ContractTerm, ContractCost FROM tblListWarranty WHERE CompanyName = 'SafeDrive'")
         Assert.Equal("Fresno", dt.Rows(0)("City").ToString)
         Assert.Equal(24.0, CDbl(dt.Rows(0)("ContractTerm")))
+        Assert.Equal(400.25, CDbl(dt.Rows(0)("ContractCost")))
     End Sub
 
     ''' <summary>Counties: a county added is saved with its rate, listed, and a change is saved.</summary>
