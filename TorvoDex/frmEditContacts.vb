@@ -145,7 +145,7 @@ Public Class frmEditContacts
 
         End Select
     End Sub
-    Private Sub cmdCancel_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdCancel.Enter
+    Private Sub cmdCancel_ClickEvent(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
         Me.Close()
     End Sub
     Private Sub cmdOK_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -295,8 +295,8 @@ Public Class frmEditContacts
                         cAdvert.UpdateListAdvertisers()
                     End If
                     ' Failures from the list class come back in ErrorReturn rather than as
-                    ' exceptions. An empty string means success.
-                    If cAdvert.ErrorReturn <> "" Then MessageBox.Show(cAdvert.ErrorReturn)
+                    ' exceptions. An empty string means success; any other is raised for cmdOK.
+                    If cAdvert.ErrorReturn <> "" Then Throw New Exception(cAdvert.ErrorReturn)
                     cAdvert = Nothing
                 Case "Dealers"
                     cDealers = New CalvaLia.csListDealers
@@ -307,7 +307,7 @@ Public Class frmEditContacts
                         cDealers.DealerID = CLng(txtCurrentID.Text)
                         cDealers.UpdateListDealers()
                     End If
-                    If cDealers.ErrorReturn <> "" Then MessageBox.Show(cDealers.ErrorReturn)
+                    If cDealers.ErrorReturn <> "" Then Throw New Exception(cDealers.ErrorReturn)
                     cDealers = Nothing
                 Case "Recon"
                     cRecon = New CalvaLia.csListReconSupplier
@@ -318,7 +318,7 @@ Public Class frmEditContacts
                         cRecon.ReconSupID = CLng(txtCurrentID.Text)
                         cRecon.UpdateListReconSupplier()
                     End If
-                    If cRecon.ErrorReturn <> "" Then MessageBox.Show(cRecon.ErrorReturn)
+                    If cRecon.ErrorReturn <> "" Then Throw New Exception(cRecon.ErrorReturn)
                     cRecon = Nothing
                 Case "Vendors"
                     cVendors = New CalvaLia.csListVendors
@@ -329,7 +329,7 @@ Public Class frmEditContacts
                         cVendors.VendorID = CLng(txtCurrentID.Text)
                         cVendors.UpdateListVendors()
                     End If
-                    If cVendors.ErrorReturn <> "" Then MessageBox.Show(cVendors.ErrorReturn)
+                    If cVendors.ErrorReturn <> "" Then Throw New Exception(cVendors.ErrorReturn)
                     cVendors = Nothing
                 Case "Other"
                     cOther = New CalvaLia.csListOthers
@@ -340,7 +340,7 @@ Public Class frmEditContacts
                         cOther.OtherID = CLng(txtCurrentID.Text)
                         cOther.UpdateListOthers()
                     End If
-                    If cOther.ErrorReturn <> "" Then MessageBox.Show(cOther.ErrorReturn)
+                    If cOther.ErrorReturn <> "" Then Throw New Exception(cOther.ErrorReturn)
                     cOther = Nothing
                 Case "Lenders"
                     cLenders = New CalvaLia.csListLenders
@@ -351,20 +351,21 @@ Public Class frmEditContacts
                         cLenders.LenderID = CLng(txtCurrentID.Text)
                         cLenders.UpdateListLenders()
                     End If
-                    If cLenders.ErrorReturn <> "" Then MessageBox.Show(cLenders.ErrorReturn)
+                    If cLenders.ErrorReturn <> "" Then Throw New Exception(cLenders.ErrorReturn)
                     cLenders = Nothing
                 Case Else
                     MessageBox.Show(sWhat)
             End Select
         Catch
             Cursor.Current = Cursors.Default
-            MessageBox.Show(Err.Description & " Load Contact Information")
-            Err.Clear()
+            ' cmdOK reports the failure and keeps the contact on the form.
+            Throw
         End Try
     End Sub
     ''' <summary>
     ''' Deletes the contact whose ID is in txtCurrentID, which GetContact filled. A grid row must
-    ''' still be selected, but its ID is not read here.
+    ''' still be selected, but its ID is not read here. txtCurrentID is emptied only when the
+    ''' contact was deleted.
     ''' </summary>
     Private Sub DeleteContact(ByVal sWhat As String)
         If ugEditContacts.Selected.Rows.Count = 0 Then Exit Sub
@@ -374,31 +375,37 @@ Public Class frmEditContacts
                     cAdvert = New CalvaLia.csListAdvertisers
                     cAdvert.AdvertiserID = CLng(txtCurrentID.Text)
                     cAdvert.DeleteListAdvertisers()
+                    If cAdvert.ErrorReturn <> "" Then Throw New Exception(cAdvert.ErrorReturn)
                     cAdvert = Nothing
                 Case "Dealers"
                     cDealers = New CalvaLia.csListDealers
                     cDealers.DealerID = CLng(txtCurrentID.Text)
                     cDealers.DeleteListDealers()
+                    If cDealers.ErrorReturn <> "" Then Throw New Exception(cDealers.ErrorReturn)
                     cDealers = Nothing
                 Case "Recon"
                     cRecon = New CalvaLia.csListReconSupplier
                     cRecon.ReconSupID = CLng(txtCurrentID.Text)
                     cRecon.DeleteListReconSupplier()
+                    If cRecon.ErrorReturn <> "" Then Throw New Exception(cRecon.ErrorReturn)
                     cRecon = Nothing
                 Case "Vendors"
                     cVendors = New CalvaLia.csListVendors
                     cVendors.VendorID = CLng(txtCurrentID.Text)
                     cVendors.DeleteListVendors()
+                    If cVendors.ErrorReturn <> "" Then Throw New Exception(cVendors.ErrorReturn)
                     cVendors = Nothing
                 Case "Other"
                     cOther = New CalvaLia.csListOthers
                     cOther.OtherID = CLng(txtCurrentID.Text)
                     cOther.DeleteListOthers()
+                    If cOther.ErrorReturn <> "" Then Throw New Exception(cOther.ErrorReturn)
                     cOther = Nothing
                 Case "Lenders"
                     cLenders = New CalvaLia.csListLenders
                     cLenders.LenderID = CLng(txtCurrentID.Text)
                     cLenders.DeleteListLenders()
+                    If cLenders.ErrorReturn <> "" Then Throw New Exception(cLenders.ErrorReturn)
                     cLenders = Nothing
                 Case Else
                     MessageBox.Show(sWhat)
@@ -493,6 +500,8 @@ Public Class frmEditContacts
                         MessageBox.Show(uosEditContacts.Value.ToString())
 
                 End Select
+                ' An ID still there means nothing was deleted, so the contact stays on the form.
+                If txtCurrentID.Text <> "" Then Exit Sub
                 ' Rebinds the list so the deleted row disappears.
                 Select Case uosEditContacts.Value.ToString()
                     Case "Advertisers"

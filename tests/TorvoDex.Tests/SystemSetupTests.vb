@@ -78,6 +78,36 @@ Public Class SystemSetupTests
         Next
     End Sub
 
+    ''' <summary>
+    ''' Other Contacts: a delete with no row left to act on, or a save or delete the database
+    ''' refuses, is not reported as done and leaves the contact on the screen; tabbing onto Close
+    ''' does not close the screen, a click does.
+    ''' </summary>
+    <Fact>
+    Public Sub ContactNotSavedOrDeletedStaysOnScreen()
+        Dim f As New frmEditContacts
+        f.LoadOther()
+        f.Show()
+        f.txtCompanyName.Text = "Acme"
+        Answer(Sub() f.cmdOK.PerformClick())
+        f.ugEditContacts.Rows(0).Selected = True
+        Raise(f.ugEditContacts, "OnDoubleClick")
+        f.ugEditContacts.Rows(0).Selected = False
+        CustomerTests.AnswerWith(DialogResult.Yes, Sub() f.cmdDelete.PerformClick())
+        Assert.Equal("Acme", f.txtCompanyName.Text)
+        Query("DROP TABLE tblListOthers")
+        f.txtCity.Text = "Fresno"
+        Assert.DoesNotContain("Update Complete", String.Join("|", Answer(Sub() f.cmdOK.PerformClick())))
+        Assert.Equal("Fresno", f.txtCity.Text)
+        f.ugEditContacts.Rows(0).Selected = True
+        CustomerTests.AnswerWith(DialogResult.Yes, Sub() f.cmdDelete.PerformClick())
+        Assert.Equal("Acme", f.txtCompanyName.Text)
+        Raise(f.cmdCancel, "OnEnter")
+        Assert.False(f.IsDisposed)
+        f.cmdCancel.PerformClick()
+        Assert.True(f.IsDisposed)
+    End Sub
+
     ''' <summary>Warranty Providers: a provider added is saved, cents and all, listed and loads back.</summary>
     <Fact>
     Public Sub WarrantyProviderIsSavedListedAndLoadsBack()
