@@ -54,7 +54,7 @@ Module modCreateXML
                     dt1.Columns.Add(colname)
 
                     'assign value to column from data table.
-                    If colname = "BuyerInfoCustomerID" Then
+                    If colname = "CustomerCustomerID" Then
                         'assign primary key
                         id = CStr(dr2(ds.Tables(tbl).Columns(col)))
                         dt1.Rows.Add(New Object() {id})

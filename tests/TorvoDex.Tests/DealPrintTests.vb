@@ -1,5 +1,6 @@
 ''' <summary>
-''' The deal summary and purchase order print-outs of the deals window, in the report preview.
+''' The deal summary and purchase order print-outs of the deals window, in the report preview,
+''' and the customer file that Customers prints.
 ''' </summary>
 <Collection("TorvoDex")>
 Public Class DealPrintTests
@@ -60,6 +61,14 @@ Public Class DealPrintTests
             Assert.Contains("1FAFP34N55W100002", s)
             Assert.Contains("7,500.00", s)
         Next
+
+        ' Customers: the buyer's print writes the customer file, the buyer in it.
+        Dim info As New frmCustomerInfo
+        info.Show()
+        info.LoadCustomer(CLng(Query("SELECT CustomerID FROM tblDealMain").Rows(0)(0)))
+        Answer(Sub() Click(info, "cmdPrint"))
+        info.Close()
+        Assert.Contains("Lee", File.ReadAllText(Path.Combine(Application.StartupPath, "DDReports", "CustomerInfo.xml")))
     End Sub
 
 End Class
