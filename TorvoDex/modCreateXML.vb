@@ -437,38 +437,41 @@ Module modCreateXML
         Dim dtrow2 As DataRow = dt.Rows(0)
         Dim sPadded As String
         Dim iyear As Date
-        sPadded = dtrow2("VehicleInfoMileageOut").ToString
-        While Len(sPadded) < 6
-            sPadded = "0" & sPadded
-        End While
-        dtrow2("VehicleInfoMileage6") = sPadded.Substring(0, 1)
-        dtrow2("VehicleInfoMileage5") = sPadded.Substring(1, 1)
-        dtrow2("VehicleInfoMileage4") = sPadded.Substring(2, 1)
-        dtrow2("VehicleInfoMileage3") = sPadded.Substring(3, 1)
-        dtrow2("VehicleInfoMileage2") = sPadded.Substring(4, 1)
-        dtrow2("VehicleInfoMileage1") = sPadded.Substring(5, 1)
+        ' A deal with no vehicle row has no vehicle columns; its mileage and VIN boxes stay empty.
+        If dt.Columns.Contains("VehicleInfoVinNumber") Then
+            sPadded = dtrow2("VehicleInfoMileageOut").ToString
+            While Len(sPadded) < 6
+                sPadded = "0" & sPadded
+            End While
+            dtrow2("VehicleInfoMileage6") = sPadded.Substring(0, 1)
+            dtrow2("VehicleInfoMileage5") = sPadded.Substring(1, 1)
+            dtrow2("VehicleInfoMileage4") = sPadded.Substring(2, 1)
+            dtrow2("VehicleInfoMileage3") = sPadded.Substring(3, 1)
+            dtrow2("VehicleInfoMileage2") = sPadded.Substring(4, 1)
+            dtrow2("VehicleInfoMileage1") = sPadded.Substring(5, 1)
 
-        sPadded = dtrow2("VehicleInfoVinNumber").ToString
-        While Len(sPadded) < 17
-            sPadded = " " & sPadded
-        End While
-        dtrow2("VehicleInfoVin17") = sPadded.Substring(0, 1)
-        dtrow2("VehicleInfoVin16") = sPadded.Substring(1, 1)
-        dtrow2("VehicleInfoVin15") = sPadded.Substring(2, 1)
-        dtrow2("VehicleInfoVin14") = sPadded.Substring(3, 1)
-        dtrow2("VehicleInfoVin13") = sPadded.Substring(4, 1)
-        dtrow2("VehicleInfoVin12") = sPadded.Substring(5, 1)
-        dtrow2("VehicleInfoVin11") = sPadded.Substring(6, 1)
-        dtrow2("VehicleInfoVin10") = sPadded.Substring(7, 1)
-        dtrow2("VehicleInfoVin9") = sPadded.Substring(8, 1)
-        dtrow2("VehicleInfoVin8") = sPadded.Substring(9, 1)
-        dtrow2("VehicleInfoVin7") = sPadded.Substring(10, 1)
-        dtrow2("VehicleInfoVin6") = sPadded.Substring(11, 1)
-        dtrow2("VehicleInfoVin5") = sPadded.Substring(12, 1)
-        dtrow2("VehicleInfoVin4") = sPadded.Substring(13, 1)
-        dtrow2("VehicleInfoVin3") = sPadded.Substring(14, 1)
-        dtrow2("VehicleInfoVin2") = sPadded.Substring(15, 1)
-        dtrow2("VehicleInfoVin1") = sPadded.Substring(16, 1)
+            sPadded = dtrow2("VehicleInfoVinNumber").ToString
+            While Len(sPadded) < 17
+                sPadded = " " & sPadded
+            End While
+            dtrow2("VehicleInfoVin17") = sPadded.Substring(0, 1)
+            dtrow2("VehicleInfoVin16") = sPadded.Substring(1, 1)
+            dtrow2("VehicleInfoVin15") = sPadded.Substring(2, 1)
+            dtrow2("VehicleInfoVin14") = sPadded.Substring(3, 1)
+            dtrow2("VehicleInfoVin13") = sPadded.Substring(4, 1)
+            dtrow2("VehicleInfoVin12") = sPadded.Substring(5, 1)
+            dtrow2("VehicleInfoVin11") = sPadded.Substring(6, 1)
+            dtrow2("VehicleInfoVin10") = sPadded.Substring(7, 1)
+            dtrow2("VehicleInfoVin9") = sPadded.Substring(8, 1)
+            dtrow2("VehicleInfoVin8") = sPadded.Substring(9, 1)
+            dtrow2("VehicleInfoVin7") = sPadded.Substring(10, 1)
+            dtrow2("VehicleInfoVin6") = sPadded.Substring(11, 1)
+            dtrow2("VehicleInfoVin5") = sPadded.Substring(12, 1)
+            dtrow2("VehicleInfoVin4") = sPadded.Substring(13, 1)
+            dtrow2("VehicleInfoVin3") = sPadded.Substring(14, 1)
+            dtrow2("VehicleInfoVin2") = sPadded.Substring(15, 1)
+            dtrow2("VehicleInfoVin1") = sPadded.Substring(16, 1)
+        End If
 
         iyear = CType(dtrow2("DealDataSalesDate").ToString, Date)
         dtrow2("DealSaleMonth") = iyear.Month.ToString

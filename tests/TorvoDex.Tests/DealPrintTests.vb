@@ -69,6 +69,12 @@ Public Class DealPrintTests
         Answer(Sub() Click(info, "cmdPrint"))
         info.Close()
         Assert.Contains("Lee", File.ReadAllText(Path.Combine(Application.StartupPath, "DDReports", "CustomerInfo.xml")))
+
+        ' A deal whose vehicle has gone from the inventory still prints its summary.
+        v.DeleteVehicle()
+        Dim sNoVehicle As String = Nothing
+        Answer(Of frmPreviewReport)(Sub() Click(f, "cmdPrintSummary"), Sub(p) sNoVehicle = PageText(p.Report.Document))
+        Assert.Contains("Lee", sNoVehicle)
     End Sub
 
 End Class
