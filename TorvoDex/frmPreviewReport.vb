@@ -108,7 +108,14 @@ Public Class frmPreviewReport
         Dim proc As New System.Diagnostics.Process
         ' Every PDF export writes to the same fixed path, so each export replaces the file from
         ' the previous one. The other formats follow the same pattern with their own extensions.
-        PdfExport1.Export(_rpt.Document, "c:\preview.pdf")
+        ' A file that cannot be written (no rights there, or still open in its viewer) is
+        ' reported, and nothing is opened.
+        Try
+            PdfExport1.Export(_rpt.Document, "c:\preview.pdf")
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Exit Sub
+        End Try
         'Code to preview
         proc.EnableRaisingEvents = False
         proc.StartInfo.FileName = "c:\preview.pdf"
@@ -119,7 +126,12 @@ Public Class frmPreviewReport
 
     Private Sub mnuHtmlExport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuHtmlExport.Click
         Dim proc As New System.Diagnostics.Process
-        HtmlExport1.Export(_rpt.Document, "c:\preview.html")
+        Try
+            HtmlExport1.Export(_rpt.Document, "c:\preview.html")
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Exit Sub
+        End Try
         'Code to preview
         proc.EnableRaisingEvents = False
         proc.StartInfo.FileName = "c:\preview.html"
@@ -128,7 +140,12 @@ Public Class frmPreviewReport
 
     Private Sub mnuRTFExport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuRTFExport.Click
         Dim proc As New System.Diagnostics.Process
-        RtfExport1.Export(_rpt.Document, "c:\preview.rtf")
+        Try
+            RtfExport1.Export(_rpt.Document, "c:\preview.rtf")
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Exit Sub
+        End Try
         'Code to preview
         proc.EnableRaisingEvents = False
         proc.StartInfo.FileName = "c:\preview.rtf"
@@ -137,7 +154,12 @@ Public Class frmPreviewReport
 
     Private Sub mnuTextExport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuTextExport.Click
         Dim proc As New System.Diagnostics.Process
-        TextExport1.Export(_rpt.Document, "c:\preview.txt")
+        Try
+            TextExport1.Export(_rpt.Document, "c:\preview.txt")
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Exit Sub
+        End Try
         'Code to preview
         proc.EnableRaisingEvents = False
         proc.StartInfo.FileName = "c:\preview.txt"
@@ -146,7 +168,12 @@ Public Class frmPreviewReport
 
     Private Sub mnuTiffExport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuTiffExport.Click
         Dim proc As New System.Diagnostics.Process
-        TiffExport1.Export(_rpt.Document, "c:\preview.tiff")
+        Try
+            TiffExport1.Export(_rpt.Document, "c:\preview.tiff")
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Exit Sub
+        End Try
         'Code to preview
         proc.EnableRaisingEvents = False
         proc.StartInfo.FileName = "c:\preview.tiff"
@@ -155,7 +182,12 @@ Public Class frmPreviewReport
 
     Private Sub mnuXLSExport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuXLSExport.Click
         Dim proc As New System.Diagnostics.Process
-        XlsExport1.Export(_rpt.Document, "c:\preview.xls")
+        Try
+            XlsExport1.Export(_rpt.Document, "c:\preview.xls")
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Exit Sub
+        End Try
         'Code to preview
         proc.EnableRaisingEvents = False
         proc.StartInfo.FileName = "c:\preview.xls"

@@ -24,11 +24,13 @@ Public Class ReportTests
 
     ''' <summary>
     ''' A system report runs over the inventory into the preview, and the text export writes its
-    ''' file (at c:\ as the code names it, the root here).
+    ''' file (at c:\ as the code names it, the root here); an export whose file can't be written
+    ''' (a folder in its place) is told in a message, and the preview stays.
     ''' </summary>
     <Fact>
     Public Sub SystemReportPreviewsAndExports()
         File.Delete("/preview.txt")
+        Directory.CreateDirectory("/preview.xls")
         Dim frm As New frmReports
         frm.Show()
         For i As Integer = 0 To frm.lvResults.Rows.Count - 1
@@ -38,16 +40,23 @@ Public Class ReportTests
         frm.dtFrom.Value = Date.Today.AddDays(-30)
         frm.dtTo.Value = Date.Today.AddDays(1)
 
-        Answer(Of frmPreviewReport)(
-            Sub() frm.cmdRunReport.PerformClick(),
-            Sub(p)
-                Assert.Contains("R100", PageText(p.Report.Document))
-                Try
-                    p.mnuTextExport.PerformClick()
-                Catch ex As System.ComponentModel.Win32Exception
-                    ' The file is written; this machine has no program to open it with.
-                End Try
-            End Sub)
+        Dim texts As List(Of String)
+        Try
+            texts = Answer(Of frmPreviewReport)(
+                Sub() frm.cmdRunReport.PerformClick(),
+                Sub(p)
+                    Assert.Contains("R100", PageText(p.Report.Document))
+                    Try
+                        p.mnuTextExport.PerformClick()
+                    Catch ex As System.ComponentModel.Win32Exception
+                        ' The file is written; this machine has no program to open it with.
+                    End Try
+                    p.mnuXLSExport.PerformClick()
+                End Sub)
+        Finally
+            Directory.Delete("/preview.xls")
+        End Try
+        Assert.Contains(texts, Function(t) t.Contains("preview.xls"))
         ' frmMain shows it modally, so closing hides it rather than disposing it.
         frm.Hide()
         Application.DoEvents()
