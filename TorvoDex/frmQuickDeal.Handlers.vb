@@ -250,6 +250,7 @@ Partial Public Class frmQuickDeal
         Dim CashDown, CashPrice, Acc, TradeIn, Payoff, ServiceContact, TaxRate, AddON, APRRate As Double
         Dim AmountFinanced, SalesTax, Registeration, TotalDown, TaxableSales, SmogFees, SmogCert As Double
         Dim InsTotal, GAP, Licencse, DocPrep As Double
+        Dim NumPayments As Integer
 
         ' String.Format returns the box text as it stands because the text has no placeholders, so
         ' CDbl does the parsing and accepts currency text such as "$1,250.00". A box holding
@@ -313,14 +314,17 @@ Partial Public Class frmQuickDeal
             lblQD78.Text = Format(Abs(Pmt(APRRate / 100 / 12, 78, AmountFinanced, 0, DueDate.EndOfPeriod)).ToString, "Currency")
             lblQD84.Text = Format(Abs(Pmt(APRRate / 100 / 12, 84, AmountFinanced, 0, DueDate.EndOfPeriod)).ToString, "Currency")
             lblQD90.Text = Format(Abs(Pmt(APRRate / 100 / 12, 90, AmountFinanced, 0, DueDate.EndOfPeriod)).ToString, "Currency")
+            ' Read here so that text that is no number in # Of Payments is reported by the same
+            ' Catch, one message for each recalculation.
+            NumPayments = FixNullInt(cboQDNumPayments.Text)
         Catch ex As InvalidCastException
             MessageBox.Show(ex.Message)
         End Try
 
         ' The payment boxes follow # Of Payments with the deal window's rules: the last payment is
         ' the same figure, and the totals use the cent-rounded payment. An empty # Of Payments
-        ' counts as none, so the five boxes show $0.00.
-        Dim NumPayments As Integer = FixNullInt(cboQDNumPayments.Text)
+        ' counts as none, so the five boxes show $0.00, and so does one holding text that is no
+        ' number.
         Dim Payment, TotalPayments, FinanceCharge, TotalSale As Double
         If NumPayments > 0 Then
             Payment = CDbl(Format(Abs(Pmt(APRRate / 100 / 12, NumPayments, AmountFinanced, 0, DueDate.EndOfPeriod)), "Currency"))

@@ -70,4 +70,19 @@ Public Class QuickDealTests
                 Assert.Equal("$0.00", [Get](Of Label)(w, "lblQD36").Text)
             End Sub)
     End Sub
+
+    ''' <summary>Quick Deal: text that is no number, left in a money, rate or # Of Payments box,
+    ''' is told in a message.</summary>
+    <Fact>
+    Public Sub QuickDealTellsOfTextInANumberBox()
+        Dim w As New frmQuickDeal
+        w.Show()
+        For Each name As String In {"txtQDCashPrice", "txtQDAPRRate", "cboQDNumPayments"}
+            Dim box As Control = [Get](Of Control)(w, name)
+            box.Text = "abc"
+            Assert.Contains("Conversion from string ""abc""", String.Join("|", Answer(Sub() Raise(box, "OnLostFocus"))))
+            box.Text = "0"
+        Next
+        w.Close()
+    End Sub
 End Class
