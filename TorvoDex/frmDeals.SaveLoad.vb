@@ -422,7 +422,9 @@ Partial Public Class frmDeals
             ' used. With no ID and no full name, the save stops before any row is written.
             If lCustomerID = 0 And tblBuyConFirst.Text <> "" And tblBuyConLast.Text <> "" Then
                 MoveFormToCustomer()
+                cBuyer.ErrorReturn = ""
                 cBuyer.InsertCustomer()
+                If cBuyer.ErrorReturn <> "" Then MessageBox.Show(cBuyer.ErrorReturn) : Exit Sub
                 lCustomerID = cBuyer.CustomerID
             ElseIf lCustomerID = 0 Then
                 MessageBox.Show("In order to add this new deal you must first enter the Buyers First and Last Name.", "Add new deal", MessageBoxButtons.OK)
@@ -430,6 +432,9 @@ Partial Public Class frmDeals
             End If
 
             'throw new deal into DB
+            ' Cleared, as the buyer's above, so that the check below reflects only this insert and
+            ' not an earlier failed load or save.
+            cDeal.ErrorReturn = ""
             cDeal.InsertDealMain()
             If cDeal.ErrorReturn <> "" Then MessageBox.Show(cDeal.ErrorReturn) : Exit Sub
             lDealID = cDeal.DealID
@@ -440,6 +445,7 @@ Partial Public Class frmDeals
             If lCoCustomerID = 0 And txtCoBuyFirst.Text <> "" And txtCoBuyLast.Text <> "" Then
                 MoveFormToCoCustomer()
                 cCoBuyer.InsertCustomer()
+                If cCoBuyer.ErrorReturn <> "" Then MessageBox.Show(cCoBuyer.ErrorReturn) : Exit Sub
                 lCoCustomerID = cCoBuyer.CustomerID
             End If
 

@@ -372,4 +372,29 @@ Public Class DealTests
         SaveAndReopen(f)
         Assert.Equal(500.0, Deal("TDefeeredDown"))
     End Sub
+
+    ''' <summary>
+    ''' A deal that cannot be read, or a buyer that cannot be stored, is told as an error: the
+    ''' screen does not keep the unread deal's ID, no deal is said to be added, and the save
+    ''' goes through once the fault is gone.
+    ''' </summary>
+    <Fact>
+    Public Sub DealReadAndSaveErrorsAreTold()
+        Dim f As frmDeals = SavedDeal()
+        Dim id As Long = f.DealID
+        Query("ALTER TABLE tblDealMain RENAME TO tblDealMainGone")
+        Assert.NotEmpty(Answer(Sub() f.LoadDeal(CInt(id))))
+        Query("ALTER TABLE tblDealMainGone RENAME TO tblDealMain")
+        Assert.Equal(0L, f.DealID)
+
+        Query("CREATE TRIGGER tblCustomersStop BEFORE INSERT ON tblCustomers BEGIN SELECT RAISE(ABORT, 'Customer not stored'); END")
+        f.tblBuyConFirst.Text = "Bo" : f.tblBuyConLast.Text = "Ray" : f.VehID = lVehID : Answer(Sub() f.LoadVehicle())
+        Dim texts As String = String.Join("|", Answer(Sub() Click(f, "cmdSave")))
+        Assert.Contains("Customer not stored", texts)
+        Assert.DoesNotContain("Deal Added successfully", texts)
+        Assert.Equal(1, Query("SELECT DealID FROM tblDealMain").Rows.Count)
+        Query("DROP TRIGGER tblCustomersStop")
+        Assert.Contains("Deal Added successfully to the system.", String.Join("|", Answer(Sub() Click(f, "cmdSave"))))
+        Assert.Equal(2, Query("SELECT DealID FROM tblDealMain").Rows.Count)
+    End Sub
 End Class
